@@ -1,0 +1,56 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_Page6 As System.Windows.Forms.TabControl
+    Friend WithEvents KPO As System.Windows.Forms.TabPage
+    Friend WithEvents Label278 As System.Windows.Forms.Label
+    Friend WithEvents pnlAddOn As System.Windows.Forms.Panel
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber10 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber11 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_10 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label250 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber4 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber3 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber5 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber1 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber0 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblAddOnNumber2 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_AddFrame_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_AddFrame_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents KPOB As System.Windows.Forms.TabPage
+    Friend WithEvents Label279 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label251 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber7 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label253 As System.Windows.Forms.Label
+    Friend WithEvents Label254 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber6 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_AddFrame_8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label258 As System.Windows.Forms.Label
+    Friend WithEvents Label259 As System.Windows.Forms.Label
+    Friend WithEvents Label260 As System.Windows.Forms.Label
+    Friend WithEvents Label261 As System.Windows.Forms.Label
+    Friend WithEvents Label262 As System.Windows.Forms.Label
+    Friend WithEvents Label263 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber9 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber8 As System.Windows.Forms.Label
+End Class

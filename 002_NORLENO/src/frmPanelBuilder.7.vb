@@ -1,0 +1,7 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,916 @@
+Partial Public Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart9()
+        'Ex_Acoustic1
+        Me.Ex_Acoustic1.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Acoustic0
+        Me.Ex_Acoustic0.ACADColor = "999"
+        Me.Ex_Acoustic0.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic0.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Acoustic0.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Acoustic0.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic0.Caption = ""
+        Me.Ex_Acoustic0.Complete = False
+        Me.Ex_Acoustic0.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Acoustic0.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Acoustic0.Imported = False
+        Me.Ex_Acoustic0.Index = 0
+        Me.Ex_Acoustic0.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Acoustic0.Level = 0
+        Me.Ex_Acoustic0.Location = New System.Drawing.Point(18, 31)
+        Me.Ex_Acoustic0.Name = "Ex_Acoustic0"
+        Me.Ex_Acoustic0.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic0.PartNumber = Nothing
+        Me.Ex_Acoustic0.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Acoustic0.Picture = Nothing
+        Me.Ex_Acoustic0.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic0.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Acoustic0.Placed = False
+        Me.Ex_Acoustic0.PlacedLeft = 0
+        Me.Ex_Acoustic0.PlacedLevel = 0
+        Me.Ex_Acoustic0.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic0.PlacedTop = 0
+        Me.Ex_Acoustic0.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Acoustic0.Size = New System.Drawing.Size(115, 18)
+        Me.Ex_Acoustic0.StackOnLevel = 0
+        Me.Ex_Acoustic0.TabIndex = 89
+        Me.Ex_Acoustic0.Tag = "0"
+        Me.Ex_Acoustic0.TileBottom = 0
+        Me.Ex_Acoustic0.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Acoustic0.TileHeight = TLE_EuroPad.TileHeights.TH_15
+        Me.Ex_Acoustic0.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic0.VeritcalPosition = 0
+        Me.Ex_Acoustic0.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Label194
+        Me.Label194.AutoSize = True
+        Me.Label194.BackColor = System.Drawing.Color.Transparent
+        Me.Label194.Location = New System.Drawing.Point(183, 95)
+        Me.Label194.Name = "Label194"
+        Me.Label194.Size = New System.Drawing.Size(47, 13)
+        Me.Label194.TabIndex = 69
+        Me.Label194.Text = "53cm  H"
+        'Label192
+        Me.Label192.AutoSize = True
+        Me.Label192.BackColor = System.Drawing.Color.Transparent
+        Me.Label192.Location = New System.Drawing.Point(52, 214)
+        Me.Label192.Name = "Label192"
+        Me.Label192.Size = New System.Drawing.Size(47, 13)
+        Me.Label192.TabIndex = 67
+        Me.Label192.Text = "30cm  H"
+        'Label193
+        Me.Label193.AutoSize = True
+        Me.Label193.BackColor = System.Drawing.Color.Transparent
+        Me.Label193.Location = New System.Drawing.Point(50, 129)
+        Me.Label193.Name = "Label193"
+        Me.Label193.Size = New System.Drawing.Size(50, 13)
+        Me.Label193.TabIndex = 65
+        Me.Label193.Text = "23cm  H "
+        'Label9
+        Me.Label9.AutoSize = True
+        Me.Label9.BackColor = System.Drawing.Color.Transparent
+        Me.Label9.Location = New System.Drawing.Point(75, 7)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(133, 13)
+        Me.Label9.TabIndex = 63
+        Me.Label9.Text = "Acoustic Elements (MKES)"
+        'Label4
+        Me.Label4.AutoSize = True
+        Me.Label4.BackColor = System.Drawing.Color.Transparent
+        Me.Label4.Location = New System.Drawing.Point(314, 142)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(47, 13)
+        Me.Label4.TabIndex = 62
+        Me.Label4.Text = "91cm  H"
+        'Label24
+        Me.Label24.AutoSize = True
+        Me.Label24.BackColor = System.Drawing.Color.Transparent
+        Me.Label24.Location = New System.Drawing.Point(311, 311)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(53, 13)
+        Me.Label24.TabIndex = 60
+        Me.Label24.Text = "114cm  H"
+        'Label25
+        Me.Label25.AutoSize = True
+        Me.Label25.BackColor = System.Drawing.Color.Transparent
+        Me.Label25.Location = New System.Drawing.Point(183, 311)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(47, 13)
+        Me.Label25.TabIndex = 58
+        Me.Label25.Text = "76cm  H"
+        'Label23
+        Me.Label23.AutoSize = True
+        Me.Label23.BackColor = System.Drawing.Color.Transparent
+        Me.Label23.Location = New System.Drawing.Point(183, 192)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(47, 13)
+        Me.Label23.TabIndex = 56
+        Me.Label23.Text = "61cm  H"
+        'Label8
+        Me.Label8.AutoSize = True
+        Me.Label8.BackColor = System.Drawing.Color.Transparent
+        Me.Label8.Location = New System.Drawing.Point(52, 311)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(47, 13)
+        Me.Label8.TabIndex = 54
+        Me.Label8.Text = "38cm  H"
+        'Label2
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Location = New System.Drawing.Point(50, 52)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(47, 13)
+        Me.Label2.TabIndex = 52
+        Me.Label2.Text = "15cm  H"
+        'ASquare
+        Me.ASquare.AutoScroll = True
+        Me.ASquare.AutoScrollMargin = New System.Drawing.Size(13, 0)
+        Me.ASquare.BackColor = System.Drawing.Color.White
+        Me.ASquare.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.ASquare.Controls.Add(Me.Ex_Acoustic_Corridor12)
+        Me.ASquare.Controls.Add(Me.Ex_Acoustic_Corridor10)
+        Me.ASquare.Controls.Add(Me.Ex_Acoustic_Corridor8)
+        Me.ASquare.Controls.Add(Me.Ex_Acoustic_Corridor6)
+        Me.ASquare.Controls.Add(Me.Ex_Acoustic_Corridor5)
+        Me.ASquare.Controls.Add(Me.Ex_Acoustic_Corridor2)
+        Me.ASquare.Controls.Add(Me.Ex_Acoustic_Corridor3)
+        Me.ASquare.Controls.Add(Me.Ex_Acoustic_Corridor1)
+        Me.ASquare.Controls.Add(Me.Ex_Acoustic_Corridor0)
+        Me.ASquare.Controls.Add(Me.Label3)
+        Me.ASquare.Controls.Add(Me.Label15)
+        Me.ASquare.Controls.Add(Me.Label16)
+        Me.ASquare.Controls.Add(Me.Label20)
+        Me.ASquare.Controls.Add(Me.Label21)
+        Me.ASquare.Controls.Add(Me.Label22)
+        Me.ASquare.Controls.Add(Me.Label26)
+        Me.ASquare.Controls.Add(Me.Label27)
+        Me.ASquare.Controls.Add(Me.Label31)
+        Me.ASquare.Controls.Add(Me.Label43)
+        Me.ASquare.Location = New System.Drawing.Point(4, 22)
+        Me.ASquare.Name = "ASquare"
+        Me.ASquare.Size = New System.Drawing.Size(285, 349)
+        Me.ASquare.TabIndex = 2
+        Me.ASquare.Text = "MKESC"
+        Me.ASquare.ToolTipText = "Acoustic Elements - Corridor Width (MKESC)"
+        'Ex_Acoustic_Corridor12
+        Me.Ex_Acoustic_Corridor12.ACADColor = "999"
+        Me.Ex_Acoustic_Corridor12.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor12.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Acoustic_Corridor12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Acoustic_Corridor12.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor12.Caption = ""
+        Me.Ex_Acoustic_Corridor12.Complete = False
+        Me.Ex_Acoustic_Corridor12.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Acoustic_Corridor12.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Acoustic_Corridor12.Imported = False
+        Me.Ex_Acoustic_Corridor12.Index = 0
+        Me.Ex_Acoustic_Corridor12.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Acoustic_Corridor12.Level = 0
+        Me.Ex_Acoustic_Corridor12.Location = New System.Drawing.Point(280, 171)
+        Me.Ex_Acoustic_Corridor12.Name = "Ex_Acoustic_Corridor12"
+        Me.Ex_Acoustic_Corridor12.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor12.PartNumber = Nothing
+        Me.Ex_Acoustic_Corridor12.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Acoustic_Corridor12.Picture = Nothing
+        Me.Ex_Acoustic_Corridor12.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor12.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Acoustic_Corridor12.Placed = False
+        Me.Ex_Acoustic_Corridor12.PlacedLeft = 0
+        Me.Ex_Acoustic_Corridor12.PlacedLevel = 0
+        Me.Ex_Acoustic_Corridor12.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor12.PlacedTop = 0
+        Me.Ex_Acoustic_Corridor12.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Acoustic_Corridor12.Size = New System.Drawing.Size(115, 135)
+        Me.Ex_Acoustic_Corridor12.StackOnLevel = 0
+        Me.Ex_Acoustic_Corridor12.TabIndex = 192
+        Me.Ex_Acoustic_Corridor12.Tag = "12"
+        Me.Ex_Acoustic_Corridor12.TileBottom = 0
+        Me.Ex_Acoustic_Corridor12.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Acoustic_Corridor12.TileHeight = TLE_EuroPad.TileHeights.TH_114
+        Me.Ex_Acoustic_Corridor12.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor12.VeritcalPosition = 0
+        Me.Ex_Acoustic_Corridor12.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Acoustic_Corridor10
+        Me.Ex_Acoustic_Corridor10.ACADColor = "999"
+        Me.Ex_Acoustic_Corridor10.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor10.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Acoustic_Corridor10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Acoustic_Corridor10.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor10.Caption = ""
+        Me.Ex_Acoustic_Corridor10.Complete = False
+        Me.Ex_Acoustic_Corridor10.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Acoustic_Corridor10.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Acoustic_Corridor10.Imported = False
+        Me.Ex_Acoustic_Corridor10.Index = 0
+        Me.Ex_Acoustic_Corridor10.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Acoustic_Corridor10.Level = 0
+        Me.Ex_Acoustic_Corridor10.Location = New System.Drawing.Point(280, 31)
+        Me.Ex_Acoustic_Corridor10.Name = "Ex_Acoustic_Corridor10"
+        Me.Ex_Acoustic_Corridor10.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor10.PartNumber = Nothing
+        Me.Ex_Acoustic_Corridor10.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Acoustic_Corridor10.Picture = Nothing
+        Me.Ex_Acoustic_Corridor10.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor10.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Acoustic_Corridor10.Placed = False
+        Me.Ex_Acoustic_Corridor10.PlacedLeft = 0
+        Me.Ex_Acoustic_Corridor10.PlacedLevel = 0
+        Me.Ex_Acoustic_Corridor10.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor10.PlacedTop = 0
+        Me.Ex_Acoustic_Corridor10.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Acoustic_Corridor10.Size = New System.Drawing.Size(115, 108)
+        Me.Ex_Acoustic_Corridor10.StackOnLevel = 0
+        Me.Ex_Acoustic_Corridor10.TabIndex = 191
+        Me.Ex_Acoustic_Corridor10.Tag = "10"
+        Me.Ex_Acoustic_Corridor10.TileBottom = 0
+        Me.Ex_Acoustic_Corridor10.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Acoustic_Corridor10.TileHeight = TLE_EuroPad.TileHeights.TH_91
+        Me.Ex_Acoustic_Corridor10.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor10.VeritcalPosition = 0
+        Me.Ex_Acoustic_Corridor10.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Acoustic_Corridor8
+        Me.Ex_Acoustic_Corridor8.ACADColor = "999"
+        Me.Ex_Acoustic_Corridor8.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor8.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Acoustic_Corridor8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Acoustic_Corridor8.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor8.Caption = ""
+        Me.Ex_Acoustic_Corridor8.Complete = False
+        Me.Ex_Acoustic_Corridor8.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Acoustic_Corridor8.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Acoustic_Corridor8.Imported = False
+        Me.Ex_Acoustic_Corridor8.Index = 0
+        Me.Ex_Acoustic_Corridor8.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Acoustic_Corridor8.Level = 0
+        Me.Ex_Acoustic_Corridor8.Location = New System.Drawing.Point(149, 216)
+        Me.Ex_Acoustic_Corridor8.Name = "Ex_Acoustic_Corridor8"
+        Me.Ex_Acoustic_Corridor8.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor8.PartNumber = Nothing
+        Me.Ex_Acoustic_Corridor8.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Acoustic_Corridor8.Picture = Nothing
+        Me.Ex_Acoustic_Corridor8.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor8.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Acoustic_Corridor8.Placed = False
+        Me.Ex_Acoustic_Corridor8.PlacedLeft = 0
+        Me.Ex_Acoustic_Corridor8.PlacedLevel = 0
+        Me.Ex_Acoustic_Corridor8.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor8.PlacedTop = 0
+        Me.Ex_Acoustic_Corridor8.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Acoustic_Corridor8.Size = New System.Drawing.Size(115, 90)
+        Me.Ex_Acoustic_Corridor8.StackOnLevel = 0
+        Me.Ex_Acoustic_Corridor8.TabIndex = 190
+        Me.Ex_Acoustic_Corridor8.Tag = "8"
+        Me.Ex_Acoustic_Corridor8.TileBottom = 0
+        Me.Ex_Acoustic_Corridor8.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Acoustic_Corridor8.TileHeight = TLE_EuroPad.TileHeights.TH_76
+        Me.Ex_Acoustic_Corridor8.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor8.VeritcalPosition = 0
+        Me.Ex_Acoustic_Corridor8.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Acoustic_Corridor6
+        Me.Ex_Acoustic_Corridor6.ACADColor = "999"
+        Me.Ex_Acoustic_Corridor6.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Acoustic_Corridor6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Acoustic_Corridor6.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor6.Caption = ""
+        Me.Ex_Acoustic_Corridor6.Complete = False
+        Me.Ex_Acoustic_Corridor6.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Acoustic_Corridor6.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Acoustic_Corridor6.Imported = False
+        Me.Ex_Acoustic_Corridor6.Index = 0
+        Me.Ex_Acoustic_Corridor6.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Acoustic_Corridor6.Level = 0
+        Me.Ex_Acoustic_Corridor6.Location = New System.Drawing.Point(149, 119)
+        Me.Ex_Acoustic_Corridor6.Name = "Ex_Acoustic_Corridor6"
+        Me.Ex_Acoustic_Corridor6.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor6.PartNumber = Nothing
+        Me.Ex_Acoustic_Corridor6.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Acoustic_Corridor6.Picture = Nothing
+        Me.Ex_Acoustic_Corridor6.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor6.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Acoustic_Corridor6.Placed = False
+        Me.Ex_Acoustic_Corridor6.PlacedLeft = 0
+        Me.Ex_Acoustic_Corridor6.PlacedLevel = 0
+        Me.Ex_Acoustic_Corridor6.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor6.PlacedTop = 0
+        Me.Ex_Acoustic_Corridor6.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Acoustic_Corridor6.Size = New System.Drawing.Size(115, 72)
+        Me.Ex_Acoustic_Corridor6.StackOnLevel = 0
+        Me.Ex_Acoustic_Corridor6.TabIndex = 189
+        Me.Ex_Acoustic_Corridor6.Tag = "6"
+        Me.Ex_Acoustic_Corridor6.TileBottom = 0
+        Me.Ex_Acoustic_Corridor6.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Acoustic_Corridor6.TileHeight = TLE_EuroPad.TileHeights.TH_61
+        Me.Ex_Acoustic_Corridor6.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor6.VeritcalPosition = 0
+        Me.Ex_Acoustic_Corridor6.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Acoustic_Corridor5
+        Me.Ex_Acoustic_Corridor5.ACADColor = "999"
+        Me.Ex_Acoustic_Corridor5.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor5.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Acoustic_Corridor5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Acoustic_Corridor5.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor5.Caption = ""
+        Me.Ex_Acoustic_Corridor5.Complete = False
+        Me.Ex_Acoustic_Corridor5.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Acoustic_Corridor5.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Acoustic_Corridor5.Imported = False
+        Me.Ex_Acoustic_Corridor5.Index = 0
+        Me.Ex_Acoustic_Corridor5.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Acoustic_Corridor5.Level = 0
+        Me.Ex_Acoustic_Corridor5.Location = New System.Drawing.Point(149, 31)
+        Me.Ex_Acoustic_Corridor5.Name = "Ex_Acoustic_Corridor5"
+        Me.Ex_Acoustic_Corridor5.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor5.PartNumber = Nothing
+        Me.Ex_Acoustic_Corridor5.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Acoustic_Corridor5.Picture = Nothing
+        Me.Ex_Acoustic_Corridor5.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor5.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Acoustic_Corridor5.Placed = False
+        Me.Ex_Acoustic_Corridor5.PlacedLeft = 0
+        Me.Ex_Acoustic_Corridor5.PlacedLevel = 0
+        Me.Ex_Acoustic_Corridor5.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor5.PlacedTop = 0
+        Me.Ex_Acoustic_Corridor5.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Acoustic_Corridor5.Size = New System.Drawing.Size(115, 63)
+        Me.Ex_Acoustic_Corridor5.StackOnLevel = 0
+        Me.Ex_Acoustic_Corridor5.TabIndex = 188
+        Me.Ex_Acoustic_Corridor5.Tag = "5"
+        Me.Ex_Acoustic_Corridor5.TileBottom = 0
+        Me.Ex_Acoustic_Corridor5.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Acoustic_Corridor5.TileHeight = TLE_EuroPad.TileHeights.TH_53
+        Me.Ex_Acoustic_Corridor5.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor5.VeritcalPosition = 0
+        Me.Ex_Acoustic_Corridor5.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Acoustic_Corridor2
+        Me.Ex_Acoustic_Corridor2.ACADColor = "999"
+        Me.Ex_Acoustic_Corridor2.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Acoustic_Corridor2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Acoustic_Corridor2.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor2.Caption = ""
+        Me.Ex_Acoustic_Corridor2.Complete = False
+        Me.Ex_Acoustic_Corridor2.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Acoustic_Corridor2.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Acoustic_Corridor2.Imported = False
+        Me.Ex_Acoustic_Corridor2.Index = 0
+        Me.Ex_Acoustic_Corridor2.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Acoustic_Corridor2.Level = 0
+        Me.Ex_Acoustic_Corridor2.Location = New System.Drawing.Point(18, 174)
+        Me.Ex_Acoustic_Corridor2.Name = "Ex_Acoustic_Corridor2"
+        Me.Ex_Acoustic_Corridor2.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor2.PartNumber = Nothing
+        Me.Ex_Acoustic_Corridor2.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Acoustic_Corridor2.Picture = Nothing
+        Me.Ex_Acoustic_Corridor2.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor2.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Acoustic_Corridor2.Placed = False
+        Me.Ex_Acoustic_Corridor2.PlacedLeft = 0
+        Me.Ex_Acoustic_Corridor2.PlacedLevel = 0
+        Me.Ex_Acoustic_Corridor2.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor2.PlacedTop = 0
+        Me.Ex_Acoustic_Corridor2.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Acoustic_Corridor2.Size = New System.Drawing.Size(115, 36)
+        Me.Ex_Acoustic_Corridor2.StackOnLevel = 0
+        Me.Ex_Acoustic_Corridor2.TabIndex = 187
+        Me.Ex_Acoustic_Corridor2.Tag = "2"
+        Me.Ex_Acoustic_Corridor2.TileBottom = 0
+        Me.Ex_Acoustic_Corridor2.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Acoustic_Corridor2.TileHeight = TLE_EuroPad.TileHeights.TH_30
+        Me.Ex_Acoustic_Corridor2.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor2.VeritcalPosition = 0
+        Me.Ex_Acoustic_Corridor2.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Acoustic_Corridor3
+        Me.Ex_Acoustic_Corridor3.ACADColor = "999"
+        Me.Ex_Acoustic_Corridor3.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Acoustic_Corridor3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Acoustic_Corridor3.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor3.Caption = ""
+        Me.Ex_Acoustic_Corridor3.Complete = False
+        Me.Ex_Acoustic_Corridor3.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Acoustic_Corridor3.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Acoustic_Corridor3.Imported = False
+        Me.Ex_Acoustic_Corridor3.Index = 0
+        Me.Ex_Acoustic_Corridor3.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Acoustic_Corridor3.Level = 0
+        Me.Ex_Acoustic_Corridor3.Location = New System.Drawing.Point(18, 261)
+        Me.Ex_Acoustic_Corridor3.Name = "Ex_Acoustic_Corridor3"
+        Me.Ex_Acoustic_Corridor3.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor3.PartNumber = Nothing
+        Me.Ex_Acoustic_Corridor3.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Acoustic_Corridor3.Picture = Nothing
+        Me.Ex_Acoustic_Corridor3.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor3.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Acoustic_Corridor3.Placed = False
+        Me.Ex_Acoustic_Corridor3.PlacedLeft = 0
+        Me.Ex_Acoustic_Corridor3.PlacedLevel = 0
+        Me.Ex_Acoustic_Corridor3.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor3.PlacedTop = 0
+        Me.Ex_Acoustic_Corridor3.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Acoustic_Corridor3.Size = New System.Drawing.Size(115, 45)
+        Me.Ex_Acoustic_Corridor3.StackOnLevel = 0
+        Me.Ex_Acoustic_Corridor3.TabIndex = 186
+        Me.Ex_Acoustic_Corridor3.Tag = "3"
+        Me.Ex_Acoustic_Corridor3.TileBottom = 0
+        Me.Ex_Acoustic_Corridor3.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Acoustic_Corridor3.TileHeight = TLE_EuroPad.TileHeights.TH_38
+        Me.Ex_Acoustic_Corridor3.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor3.VeritcalPosition = 0
+        Me.Ex_Acoustic_Corridor3.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Acoustic_Corridor1
+        Me.Ex_Acoustic_Corridor1.ACADColor = "999"
+        Me.Ex_Acoustic_Corridor1.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Acoustic_Corridor1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Acoustic_Corridor1.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor1.Caption = ""
+        Me.Ex_Acoustic_Corridor1.Complete = False
+        Me.Ex_Acoustic_Corridor1.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Acoustic_Corridor1.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Acoustic_Corridor1.Imported = False
+        Me.Ex_Acoustic_Corridor1.Index = 0
+        Me.Ex_Acoustic_Corridor1.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Acoustic_Corridor1.Level = 0
+        Me.Ex_Acoustic_Corridor1.Location = New System.Drawing.Point(18, 98)
+        Me.Ex_Acoustic_Corridor1.Name = "Ex_Acoustic_Corridor1"
+        Me.Ex_Acoustic_Corridor1.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor1.PartNumber = Nothing
+        Me.Ex_Acoustic_Corridor1.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Acoustic_Corridor1.Picture = Nothing
+        Me.Ex_Acoustic_Corridor1.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor1.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Acoustic_Corridor1.Placed = False
+        Me.Ex_Acoustic_Corridor1.PlacedLeft = 0
+        Me.Ex_Acoustic_Corridor1.PlacedLevel = 0
+        Me.Ex_Acoustic_Corridor1.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor1.PlacedTop = 0
+        Me.Ex_Acoustic_Corridor1.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Acoustic_Corridor1.Size = New System.Drawing.Size(115, 28)
+        Me.Ex_Acoustic_Corridor1.StackOnLevel = 0
+        Me.Ex_Acoustic_Corridor1.TabIndex = 185
+        Me.Ex_Acoustic_Corridor1.Tag = "1"
+        Me.Ex_Acoustic_Corridor1.TileBottom = 0
+        Me.Ex_Acoustic_Corridor1.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Acoustic_Corridor1.TileHeight = TLE_EuroPad.TileHeights.TH_23
+        Me.Ex_Acoustic_Corridor1.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor1.VeritcalPosition = 0
+        Me.Ex_Acoustic_Corridor1.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Acoustic_Corridor0
+        Me.Ex_Acoustic_Corridor0.ACADColor = "999"
+        Me.Ex_Acoustic_Corridor0.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor0.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Acoustic_Corridor0.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Acoustic_Corridor0.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Acoustic_Corridor0.Caption = ""
+        Me.Ex_Acoustic_Corridor0.Complete = False
+        Me.Ex_Acoustic_Corridor0.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Acoustic_Corridor0.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Acoustic_Corridor0.Imported = False
+        Me.Ex_Acoustic_Corridor0.Index = 0
+        Me.Ex_Acoustic_Corridor0.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Acoustic_Corridor0.Level = 0
+        Me.Ex_Acoustic_Corridor0.Location = New System.Drawing.Point(18, 31)
+        Me.Ex_Acoustic_Corridor0.Name = "Ex_Acoustic_Corridor0"
+        Me.Ex_Acoustic_Corridor0.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor0.PartNumber = Nothing
+        Me.Ex_Acoustic_Corridor0.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Acoustic_Corridor0.Picture = Nothing
+        Me.Ex_Acoustic_Corridor0.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor0.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Acoustic_Corridor0.Placed = False
+        Me.Ex_Acoustic_Corridor0.PlacedLeft = 0
+        Me.Ex_Acoustic_Corridor0.PlacedLevel = 0
+        Me.Ex_Acoustic_Corridor0.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Acoustic_Corridor0.PlacedTop = 0
+        Me.Ex_Acoustic_Corridor0.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Acoustic_Corridor0.Size = New System.Drawing.Size(115, 18)
+        Me.Ex_Acoustic_Corridor0.StackOnLevel = 0
+        Me.Ex_Acoustic_Corridor0.TabIndex = 184
+        Me.Ex_Acoustic_Corridor0.Tag = "0"
+        Me.Ex_Acoustic_Corridor0.TileBottom = 0
+        Me.Ex_Acoustic_Corridor0.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Acoustic_Corridor0.TileHeight = TLE_EuroPad.TileHeights.TH_15
+        Me.Ex_Acoustic_Corridor0.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Acoustic_Corridor0.VeritcalPosition = 0
+        Me.Ex_Acoustic_Corridor0.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Label3
+        Me.Label3.AutoSize = True
+        Me.Label3.BackColor = System.Drawing.Color.Transparent
+        Me.Label3.Location = New System.Drawing.Point(52, 214)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(47, 13)
+        Me.Label3.TabIndex = 183
+        Me.Label3.Text = "30cm  H"
+        'Label15
+        Me.Label15.AutoSize = True
+        Me.Label15.BackColor = System.Drawing.Color.Transparent
+        Me.Label15.Location = New System.Drawing.Point(50, 129)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(50, 13)
+        Me.Label15.TabIndex = 182
+        Me.Label15.Text = "23cm  H "
+        'Label16
+        Me.Label16.AutoSize = True
+        Me.Label16.BackColor = System.Drawing.Color.Transparent
+        Me.Label16.Location = New System.Drawing.Point(183, 95)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(47, 13)
+        Me.Label16.TabIndex = 181
+        Me.Label16.Text = "53cm  H"
+        'Label20
+        Me.Label20.AutoSize = True
+        Me.Label20.BackColor = System.Drawing.Color.Transparent
+        Me.Label20.Location = New System.Drawing.Point(314, 142)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(47, 13)
+        Me.Label20.TabIndex = 180
+        Me.Label20.Text = "91cm  H"
+        'Label21
+        Me.Label21.AutoSize = True
+        Me.Label21.BackColor = System.Drawing.Color.Transparent
+        Me.Label21.Location = New System.Drawing.Point(311, 311)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(53, 13)
+        Me.Label21.TabIndex = 179
+        Me.Label21.Text = "114cm  H"
+        'Label22
+        Me.Label22.AutoSize = True
+        Me.Label22.BackColor = System.Drawing.Color.Transparent
+        Me.Label22.Location = New System.Drawing.Point(183, 311)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(47, 13)
+        Me.Label22.TabIndex = 178
+        Me.Label22.Text = "76cm  H"
+        'Label26
+        Me.Label26.AutoSize = True
+        Me.Label26.BackColor = System.Drawing.Color.Transparent
+        Me.Label26.Location = New System.Drawing.Point(183, 192)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(47, 13)
+        Me.Label26.TabIndex = 177
+        Me.Label26.Text = "61cm  H"
+        'Label27
+        Me.Label27.AutoSize = True
+        Me.Label27.BackColor = System.Drawing.Color.Transparent
+        Me.Label27.Location = New System.Drawing.Point(52, 311)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(47, 13)
+        Me.Label27.TabIndex = 176
+        Me.Label27.Text = "38cm  H"
+        'Label31
+        Me.Label31.AutoSize = True
+        Me.Label31.BackColor = System.Drawing.Color.Transparent
+        Me.Label31.Location = New System.Drawing.Point(50, 52)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(50, 13)
+        Me.Label31.TabIndex = 175
+        Me.Label31.Text = "15cm  H "
+        'Label43
+        Me.Label43.AutoSize = True
+        Me.Label43.BackColor = System.Drawing.Color.Transparent
+        Me.Label43.Location = New System.Drawing.Point(33, 7)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(216, 13)
+        Me.Label43.TabIndex = 64
+        Me.Label43.Text = "Acoustic Elements - Corridor Width (MKESC)"
+        'Tab_Page10
+        Me.Tab_Page10.Controls.Add(Me.TabPage11)
+        Me.Tab_Page10.Controls.Add(Me.TabPage2)
+        Me.Tab_Page10.Location = New System.Drawing.Point(376, 62)
+        Me.Tab_Page10.Name = "Tab_Page10"
+        Me.Tab_Page10.Padding = New System.Drawing.Point(54, 3)
+        Me.Tab_Page10.SelectedIndex = 0
+        Me.Tab_Page10.ShowToolTips = True
+        Me.Tab_Page10.Size = New System.Drawing.Size(293, 375)
+        Me.Tab_Page10.TabIndex = 75
+        Me.Tab_Page10.TabStop = False
+        Me.Tab_Page10.Tag = "10"
+        'TabPage11
+        Me.TabPage11.AutoScroll = True
+        Me.TabPage11.AutoScrollMargin = New System.Drawing.Size(13, 0)
+        Me.TabPage11.BackColor = System.Drawing.Color.White
+        Me.TabPage11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TabPage11.Controls.Add(Me.Ex_Fabric12)
+        Me.TabPage11.Controls.Add(Me.Ex_Fabric10)
+        Me.TabPage11.Controls.Add(Me.Ex_Fabric8)
+        Me.TabPage11.Controls.Add(Me.Ex_Fabric6)
+        Me.TabPage11.Controls.Add(Me.Ex_Fabric5)
+        Me.TabPage11.Controls.Add(Me.Ex_Fabric2)
+        Me.TabPage11.Controls.Add(Me.Ex_Fabric3)
+        Me.TabPage11.Controls.Add(Me.Ex_Fabric1)
+        Me.TabPage11.Controls.Add(Me.Ex_Fabric0)
+        Me.TabPage11.Controls.Add(Me.Label201)
+        Me.TabPage11.Controls.Add(Me.Label202)
+        Me.TabPage11.Controls.Add(Me.Label200)
+        Me.TabPage11.Controls.Add(Me.Label28)
+        Me.TabPage11.Controls.Add(Me.Label29)
+        Me.TabPage11.Controls.Add(Me.Label129)
+        Me.TabPage11.Controls.Add(Me.Label130)
+        Me.TabPage11.Controls.Add(Me.Label131)
+        Me.TabPage11.Controls.Add(Me.Label135)
+        Me.TabPage11.Controls.Add(Me.Label143)
+        Me.TabPage11.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage11.Name = "TabPage11"
+        Me.TabPage11.Size = New System.Drawing.Size(285, 349)
+        Me.TabPage11.TabIndex = 1
+        Me.TabPage11.Text = "MKEN"
+        Me.TabPage11.ToolTipText = "Fabric Elements (MKEN)"
+        'Ex_Fabric12
+        Me.Ex_Fabric12.ACADColor = "999"
+        Me.Ex_Fabric12.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric12.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Fabric12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Fabric12.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric12.Caption = ""
+        Me.Ex_Fabric12.Complete = False
+        Me.Ex_Fabric12.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Fabric12.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Fabric12.Imported = False
+        Me.Ex_Fabric12.Index = 0
+        Me.Ex_Fabric12.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Fabric12.Level = 0
+        Me.Ex_Fabric12.Location = New System.Drawing.Point(280, 171)
+        Me.Ex_Fabric12.Name = "Ex_Fabric12"
+        Me.Ex_Fabric12.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric12.PartNumber = Nothing
+        Me.Ex_Fabric12.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Fabric12.Picture = Nothing
+        Me.Ex_Fabric12.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric12.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Fabric12.Placed = False
+        Me.Ex_Fabric12.PlacedLeft = 0
+        Me.Ex_Fabric12.PlacedLevel = 0
+        Me.Ex_Fabric12.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric12.PlacedTop = 0
+        Me.Ex_Fabric12.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Fabric12.Size = New System.Drawing.Size(115, 135)
+        Me.Ex_Fabric12.StackOnLevel = 0
+        Me.Ex_Fabric12.TabIndex = 113
+        Me.Ex_Fabric12.Tag = "12"
+        Me.Ex_Fabric12.TileBottom = 0
+        Me.Ex_Fabric12.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Fabric12.TileHeight = TLE_EuroPad.TileHeights.TH_114
+        Me.Ex_Fabric12.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric12.VeritcalPosition = 0
+        Me.Ex_Fabric12.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Fabric10
+        Me.Ex_Fabric10.ACADColor = "999"
+        Me.Ex_Fabric10.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric10.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Fabric10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Fabric10.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric10.Caption = ""
+        Me.Ex_Fabric10.Complete = False
+        Me.Ex_Fabric10.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Fabric10.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Fabric10.Imported = False
+        Me.Ex_Fabric10.Index = 0
+        Me.Ex_Fabric10.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Fabric10.Level = 0
+        Me.Ex_Fabric10.Location = New System.Drawing.Point(280, 31)
+        Me.Ex_Fabric10.Name = "Ex_Fabric10"
+        Me.Ex_Fabric10.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric10.PartNumber = Nothing
+        Me.Ex_Fabric10.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Fabric10.Picture = Nothing
+        Me.Ex_Fabric10.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric10.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Fabric10.Placed = False
+        Me.Ex_Fabric10.PlacedLeft = 0
+        Me.Ex_Fabric10.PlacedLevel = 0
+        Me.Ex_Fabric10.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric10.PlacedTop = 0
+        Me.Ex_Fabric10.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Fabric10.Size = New System.Drawing.Size(115, 108)
+        Me.Ex_Fabric10.StackOnLevel = 0
+        Me.Ex_Fabric10.TabIndex = 112
+        Me.Ex_Fabric10.Tag = "10"
+        Me.Ex_Fabric10.TileBottom = 0
+        Me.Ex_Fabric10.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Fabric10.TileHeight = TLE_EuroPad.TileHeights.TH_91
+        Me.Ex_Fabric10.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric10.VeritcalPosition = 0
+        Me.Ex_Fabric10.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Fabric8
+        Me.Ex_Fabric8.ACADColor = "999"
+        Me.Ex_Fabric8.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric8.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Fabric8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Fabric8.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric8.Caption = ""
+        Me.Ex_Fabric8.Complete = False
+        Me.Ex_Fabric8.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Fabric8.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Fabric8.Imported = False
+        Me.Ex_Fabric8.Index = 0
+        Me.Ex_Fabric8.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Fabric8.Level = 0
+        Me.Ex_Fabric8.Location = New System.Drawing.Point(149, 216)
+        Me.Ex_Fabric8.Name = "Ex_Fabric8"
+        Me.Ex_Fabric8.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric8.PartNumber = Nothing
+        Me.Ex_Fabric8.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Fabric8.Picture = Nothing
+        Me.Ex_Fabric8.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric8.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Fabric8.Placed = False
+        Me.Ex_Fabric8.PlacedLeft = 0
+        Me.Ex_Fabric8.PlacedLevel = 0
+        Me.Ex_Fabric8.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric8.PlacedTop = 0
+        Me.Ex_Fabric8.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Fabric8.Size = New System.Drawing.Size(115, 90)
+        Me.Ex_Fabric8.StackOnLevel = 0
+        Me.Ex_Fabric8.TabIndex = 111
+        Me.Ex_Fabric8.Tag = "8"
+        Me.Ex_Fabric8.TileBottom = 0
+        Me.Ex_Fabric8.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Fabric8.TileHeight = TLE_EuroPad.TileHeights.TH_76
+        Me.Ex_Fabric8.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric8.VeritcalPosition = 0
+        Me.Ex_Fabric8.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Fabric6
+        Me.Ex_Fabric6.ACADColor = "999"
+        Me.Ex_Fabric6.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Fabric6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Fabric6.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric6.Caption = ""
+        Me.Ex_Fabric6.Complete = False
+        Me.Ex_Fabric6.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Fabric6.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Fabric6.Imported = False
+        Me.Ex_Fabric6.Index = 0
+        Me.Ex_Fabric6.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Fabric6.Level = 0
+        Me.Ex_Fabric6.Location = New System.Drawing.Point(149, 119)
+        Me.Ex_Fabric6.Name = "Ex_Fabric6"
+        Me.Ex_Fabric6.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric6.PartNumber = Nothing
+        Me.Ex_Fabric6.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Fabric6.Picture = Nothing
+        Me.Ex_Fabric6.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric6.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Fabric6.Placed = False
+        Me.Ex_Fabric6.PlacedLeft = 0
+        Me.Ex_Fabric6.PlacedLevel = 0
+        Me.Ex_Fabric6.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric6.PlacedTop = 0
+        Me.Ex_Fabric6.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Fabric6.Size = New System.Drawing.Size(115, 72)
+        Me.Ex_Fabric6.StackOnLevel = 0
+        Me.Ex_Fabric6.TabIndex = 110
+        Me.Ex_Fabric6.Tag = "6"
+        Me.Ex_Fabric6.TileBottom = 0
+        Me.Ex_Fabric6.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Fabric6.TileHeight = TLE_EuroPad.TileHeights.TH_61
+        Me.Ex_Fabric6.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric6.VeritcalPosition = 0
+        Me.Ex_Fabric6.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Fabric5
+        Me.Ex_Fabric5.ACADColor = "999"
+        Me.Ex_Fabric5.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric5.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Fabric5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Fabric5.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric5.Caption = ""
+        Me.Ex_Fabric5.Complete = False
+        Me.Ex_Fabric5.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Fabric5.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Fabric5.Imported = False
+        Me.Ex_Fabric5.Index = 0
+        Me.Ex_Fabric5.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Fabric5.Level = 0
+        Me.Ex_Fabric5.Location = New System.Drawing.Point(149, 31)
+        Me.Ex_Fabric5.Name = "Ex_Fabric5"
+        Me.Ex_Fabric5.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric5.PartNumber = Nothing
+        Me.Ex_Fabric5.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Fabric5.Picture = Nothing
+        Me.Ex_Fabric5.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric5.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Fabric5.Placed = False
+        Me.Ex_Fabric5.PlacedLeft = 0
+        Me.Ex_Fabric5.PlacedLevel = 0
+        Me.Ex_Fabric5.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric5.PlacedTop = 0
+        Me.Ex_Fabric5.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Fabric5.Size = New System.Drawing.Size(115, 63)
+        Me.Ex_Fabric5.StackOnLevel = 0
+        Me.Ex_Fabric5.TabIndex = 109
+        Me.Ex_Fabric5.Tag = "5"
+        Me.Ex_Fabric5.TileBottom = 0
+        Me.Ex_Fabric5.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Fabric5.TileHeight = TLE_EuroPad.TileHeights.TH_53
+        Me.Ex_Fabric5.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric5.VeritcalPosition = 0
+        Me.Ex_Fabric5.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Fabric2
+        Me.Ex_Fabric2.ACADColor = "999"
+        Me.Ex_Fabric2.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Fabric2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Fabric2.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric2.Caption = ""
+        Me.Ex_Fabric2.Complete = False
+        Me.Ex_Fabric2.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Fabric2.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Fabric2.Imported = False
+        Me.Ex_Fabric2.Index = 0
+        Me.Ex_Fabric2.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Fabric2.Level = 0
+        Me.Ex_Fabric2.Location = New System.Drawing.Point(18, 174)
+        Me.Ex_Fabric2.Name = "Ex_Fabric2"
+        Me.Ex_Fabric2.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric2.PartNumber = Nothing
+        Me.Ex_Fabric2.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Fabric2.Picture = Nothing
+        Me.Ex_Fabric2.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric2.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Fabric2.Placed = False
+        Me.Ex_Fabric2.PlacedLeft = 0
+        Me.Ex_Fabric2.PlacedLevel = 0
+        Me.Ex_Fabric2.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric2.PlacedTop = 0
+        Me.Ex_Fabric2.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Fabric2.Size = New System.Drawing.Size(115, 36)
+        Me.Ex_Fabric2.StackOnLevel = 0
+        Me.Ex_Fabric2.TabIndex = 108
+        Me.Ex_Fabric2.Tag = "2"
+        Me.Ex_Fabric2.TileBottom = 0
+        Me.Ex_Fabric2.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Fabric2.TileHeight = TLE_EuroPad.TileHeights.TH_30
+        Me.Ex_Fabric2.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric2.VeritcalPosition = 0
+        Me.Ex_Fabric2.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Fabric3
+        Me.Ex_Fabric3.ACADColor = "999"
+        Me.Ex_Fabric3.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Fabric3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Fabric3.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric3.Caption = ""
+        Me.Ex_Fabric3.Complete = False
+        Me.Ex_Fabric3.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Fabric3.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Fabric3.Imported = False
+        Me.Ex_Fabric3.Index = 0
+        Me.Ex_Fabric3.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Fabric3.Level = 0
+        Me.Ex_Fabric3.Location = New System.Drawing.Point(18, 261)
+        Me.Ex_Fabric3.Name = "Ex_Fabric3"
+        Me.Ex_Fabric3.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric3.PartNumber = Nothing
+        Me.Ex_Fabric3.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Fabric3.Picture = Nothing
+        Me.Ex_Fabric3.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric3.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Fabric3.Placed = False
+        Me.Ex_Fabric3.PlacedLeft = 0
+        Me.Ex_Fabric3.PlacedLevel = 0
+        Me.Ex_Fabric3.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric3.PlacedTop = 0
+        Me.Ex_Fabric3.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+        Me.Ex_Fabric3.Size = New System.Drawing.Size(115, 45)
+        Me.Ex_Fabric3.StackOnLevel = 0
+        Me.Ex_Fabric3.TabIndex = 107
+        Me.Ex_Fabric3.Tag = "3"
+        Me.Ex_Fabric3.TileBottom = 0
+        Me.Ex_Fabric3.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
+        Me.Ex_Fabric3.TileHeight = TLE_EuroPad.TileHeights.TH_38
+        Me.Ex_Fabric3.Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric3.VeritcalPosition = 0
+        Me.Ex_Fabric3.WhiteBoardOption = TLE_EuroPad.WhiteBoardOptions.None
+        'Ex_Fabric1
+        Me.Ex_Fabric1.ACADColor = "999"
+        Me.Ex_Fabric1.BackColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Ex_Fabric1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Ex_Fabric1.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(104, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.Ex_Fabric1.Caption = ""
+        Me.Ex_Fabric1.Complete = False
+        Me.Ex_Fabric1.FinishStyle = TLE_EuroPad.TileFinishStyles.None
+        Me.Ex_Fabric1.GlazingFinish = TLE_EuroPad.GlazingFinishStyles.None
+        Me.Ex_Fabric1.Imported = False
+        Me.Ex_Fabric1.Index = 0
+        Me.Ex_Fabric1.InterationalPowerConfiguration = TLE_EuroPad.InternationalPowerConfigurations.None
+        Me.Ex_Fabric1.Level = 0
+        Me.Ex_Fabric1.Location = New System.Drawing.Point(18, 98)
+        Me.Ex_Fabric1.Name = "Ex_Fabric1"
+        Me.Ex_Fabric1.PanelLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric1.PartNumber = Nothing
+        Me.Ex_Fabric1.Patterns = TLE_EuroPad.TilePatterns.None
+        Me.Ex_Fabric1.Picture = Nothing
+        Me.Ex_Fabric1.Place_Type = TLE_EuroPad.TileTypes.None_PT
+        Me.Ex_Fabric1.Placeable = TLE_EuroPad.PlacementConstants.Place_Default
+        Me.Ex_Fabric1.Placed = False
+        Me.Ex_Fabric1.PlacedLeft = 0
+        Me.Ex_Fabric1.PlacedLevel = 0
+        Me.Ex_Fabric1.PlacedLocation = TLE_EuroPad.PanelLocations.PanelOutside
+        Me.Ex_Fabric1.PlacedTop = 0
+        Me.Ex_Fabric1.PowerConfiguration = TLE_EuroPad.PowerConfigurations.None
+    End Sub
+
+End Class

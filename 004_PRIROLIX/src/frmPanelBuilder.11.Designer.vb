@@ -1,0 +1,50 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents InsidePanel_3 As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lblDoorSwing As System.Windows.Forms.Label
+    Friend WithEvents picTopTrimOption As System.Windows.Forms.PictureBox
+    Friend WithEvents lblTopTrim As System.Windows.Forms.Label
+    Friend WithEvents lblTopTrimText As System.Windows.Forms.Label
+    Friend WithEvents OutsidePanel_0 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut0 As System.Windows.Forms.Label
+    Friend WithEvents lblOutMark3 As System.Windows.Forms.Label
+    Friend WithEvents lblOutMark2 As System.Windows.Forms.Label
+    Friend WithEvents lblOutMark1 As System.Windows.Forms.Label
+    Friend WithEvents lblOutMark0 As System.Windows.Forms.Label
+    Friend WithEvents OutsideR As System.Windows.Forms.Panel
+    Public WithEvents Label99 As System.Windows.Forms.Label
+    Public WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents InsidePanel_0 As System.Windows.Forms.Panel
+    Friend WithEvents lblInMark3 As System.Windows.Forms.Label
+    Friend WithEvents lblInMark2 As System.Windows.Forms.Label
+    Friend WithEvents lblInMark0 As System.Windows.Forms.Label
+    Friend WithEvents lblInMark1 As System.Windows.Forms.Label
+    Friend WithEvents InsideR As System.Windows.Forms.Panel
+    Public WithEvents Label98 As System.Windows.Forms.Label
+    Public WithEvents Label94 As System.Windows.Forms.Label
+    Public WithEvents picHeightBox As System.Windows.Forms.Panel
+    Public WithEvents lblTotalHeight As System.Windows.Forms.Label
+    Friend WithEvents lblNumberOfAddOn As System.Windows.Forms.Label
+    Public WithEvents lblAddOnHeight As System.Windows.Forms.Label
+    Public WithEvents LabelStackHeight As System.Windows.Forms.Label
+    Public WithEvents lblBaseHeight As System.Windows.Forms.Label
+    Public WithEvents LabelBaseHeight As System.Windows.Forms.Label
+    Public WithEvents LabelTotalHeight As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page4 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage23 As System.Windows.Forms.TabPage
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Power2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Power3 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage24 As System.Windows.Forms.TabPage
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Power5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_Power4 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuRefresh As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents mnuMain As System.Windows.Forms.MenuStrip
+    Public WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuNew As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuImport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSaveAs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuPrintPreview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPN As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuGraphic As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStatusbar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOnTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPath As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuShowTip As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSIFOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSIFTag3SideLevel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSIFTag3Color As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSIFTAG2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSIFTag1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPanelOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuRemoveTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRemoveAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuClearAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuMatch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuProperties As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents pnlGroup As System.Windows.Forms.Panel
+    Friend WithEvents Tab_Page6 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_AddFrame6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_AddFrame3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblAddOnNumber3 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame5 As System.Windows.Forms.PictureBox
+End Class

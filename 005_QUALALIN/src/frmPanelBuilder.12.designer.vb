@@ -1,0 +1,51 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Protected WithEvents mnuPopupPanel As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuCPanel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCatalogView_Panel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCSpecial As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCRemoveSpecial As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCRemoveTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCRemoveAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCClearAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCMatch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCProperties As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer As System.Windows.Forms.Timer
+    Protected WithEvents mnuPopupTile As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuTileColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTileToDefault As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDefaultToTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuEditColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCatalogView_Tile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMakeSpecials As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents munRemoveSpecials As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsertTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDeleteTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInput As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPowerCommOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWhiteboardTrayOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator29 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuTileProperties As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents pnlGroup As System.Windows.Forms.Panel
+    Friend WithEvents TabG_13 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_12 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_7 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_5 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_10 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_11 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_9 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_6 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_8 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents fraSave As System.Windows.Forms.GroupBox
+End Class

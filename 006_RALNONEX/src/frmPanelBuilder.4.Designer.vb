@@ -1,0 +1,57 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblOutMark3 As System.Windows.Forms.Label
+    Friend WithEvents lblPanelOut0 As System.Windows.Forms.Label
+    Public WithEvents picHeightBox As System.Windows.Forms.Panel
+    Public WithEvents lblTotalHeight As System.Windows.Forms.Label
+    Public WithEvents lblBaseHeight As System.Windows.Forms.Label
+    Public WithEvents LabelBaseHeight As System.Windows.Forms.Label
+    Friend WithEvents lblNumberOfAddOn As System.Windows.Forms.Label
+    Public WithEvents lblAddOnHeight As System.Windows.Forms.Label
+    Public WithEvents LabelTotalHeight As System.Windows.Forms.Label
+    Public WithEvents LabelStackHeight As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents fraPanelInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents lstPanelPartnumber As System.Windows.Forms.ListBox
+    Friend WithEvents pnlTileProperty As System.Windows.Forms.Panel
+    Friend WithEvents lblPropPanelPartnum As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelColor As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelLocation As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelWidth As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelHeight As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelLevel As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelSide As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelType As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents txtTag2 As System.Windows.Forms.TextBox
+    Friend WithEvents fraSave As System.Windows.Forms.GroupBox
+    Friend WithEvents txtPanelTypeDescription As System.Windows.Forms.TextBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents lstTypesList As System.Windows.Forms.ListBox
+    Friend WithEvents cboTypes As System.Windows.Forms.ComboBox
+    Friend WithEvents btnSaveType As System.Windows.Forms.Button
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page6 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage17 As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_Beam0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_SBeam2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Ex_SBeam1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Ex_SBeam3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page8 As System.Windows.Forms.TabControl
+    Friend WithEvents tbElevatedPanelWall As System.Windows.Forms.TabPage
+End Class

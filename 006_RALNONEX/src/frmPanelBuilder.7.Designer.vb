@@ -1,0 +1,52 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents lblClampOn0 As System.Windows.Forms.Label
+    Public WithEvents lblClampOn1 As System.Windows.Forms.Label
+    Friend WithEvents Ex_ClampOn1 As System.Windows.Forms.PictureBox
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Ex_ClampOn0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page0 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Laminate4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Laminate3 As System.Windows.Forms.PictureBox
+    Protected WithEvents mnuMain As System.Windows.Forms.MenuStrip
+    Public WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuNew As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuImport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSaveAs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuPrintPreview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPN As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuGraphic As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStatusbar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOnTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPath As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuShowTip As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSIFOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSIFTag3SideLevel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSIFTag3Color As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSIFTAG2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSIFTag1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPanelOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuAutoBeam As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRemoveTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRemoveAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuClearAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuClearAllBeam As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+End Class

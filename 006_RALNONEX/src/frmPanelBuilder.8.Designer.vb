@@ -1,0 +1,60 @@
+Imports System.Data.SqlClient
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuMatch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuProperties As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents mnuPopupTile As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuTileColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTileToDefault As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDefaultToTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuEditColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCatalogView_Tile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDeleteTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuChangeSBPower As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuChangeWhiteboardCnfg As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInput As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator29 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuTileProperties As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents MnuToolBar As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btOpen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btPrintpreview As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btPrint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btPN As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btGraphic As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btCatalogView As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btOnTop As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btStatus As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btToolTip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents btHelp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Protected WithEvents mnuPopup_File As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuCOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCPreview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuRefresh As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents mnuPopupPanel As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuCPanel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCatalogView_Panel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCRemoveTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCRemoveAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCClearAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCClearAllBeam As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCMatch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCProperties As System.Windows.Forms.ToolStripMenuItem
+End Class
