@@ -91,7 +91,7 @@ Public Class frmProject
         ' and the check passes.
         Try
             MkDir(FolderPathToCheck)
-            MkDir(FolderPathToCheck & "\3DSYM ")
+            MkDir(FolderPathToCheck & "\3DSYM")
             MkDir(FolderPathToCheck & "\DRAWINGS")
             MkDir(FolderPathToCheck & "\SIFFILES")
 
@@ -133,7 +133,7 @@ Public Class frmProject
         If CheckTheProjectFolders(strFolder) = True Then
             ' Splits the full path at its last backslash. For "C:\Work\Alpha.PRJ" the backslash is
             ' at position 8, giving name "Alpha.PRJ" and root "C:\Work" (the first 7 characters).
-            mp = InStrRev(strFolder, "\")               ' Pulls out the project folder name...
+            mp = Math.Max(InStrRev(strFolder, "\"), InStrRev(strFolder, "/")) ' Pulls out the project folder name...
             strTheName = Mid(strFolder, mp + 1)          ' ......
             strThePath = strFolder.Substring(0, mp - 1) ' Pulls out the project root folder...
 
@@ -310,7 +310,7 @@ Get_New_Project_Name:
 
         Try
             MkDir(strTheProjectPath)
-            MkDir(strTheProjectPath & "\3DSYM ")
+            MkDir(strTheProjectPath & "\3DSYM")
             MkDir(strTheProjectPath & "\DRAWINGS")
             MkDir(strTheProjectPath & "\SIFFILES")
 
@@ -368,7 +368,7 @@ Get_New_Project_Name:
         ' folder raises and goes to the handler below.
         Try
             If strTheProjectPath = "" Then
-                ChDir("C:\")
+                ChDir(IO.Path.GetPathRoot(CurDir()))
 
             Else
                 ChDir(strTheProjectPath)

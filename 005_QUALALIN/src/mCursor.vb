@@ -5,7 +5,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 
 
-Module mCursor
+Public Class cCursor
 
     Public Const NUM_OF_CURSORS As Integer = 8
 
@@ -43,4 +43,4 @@ Module mCursor
 
     End Sub
 
-End Module
+End Class

@@ -133,6 +133,13 @@ Public Class RIEPAD
         TH_80 = 308
     End Enum
     ''' <summary>
+    ''' Thresholds compared with a tile's Heights value: TH_19 lies four pixels (one inch) below
+    ''' TH_20, so fabric tiles of 20" and taller are at or above it.
+    ''' </summary>
+    Enum TileHeights
+        TH_19 = 64
+    End Enum
+    ''' <summary>
     ''' Implicit numbering gives Place_NotOK = 1 and Place_OK = 2.
     ''' </summary>
     Enum PlacementConstants

@@ -28,7 +28,7 @@ Partial Public Class frmPanelBuilder
                 For WidthValue As Integer = 18 To 114 Step 6
                     ' File names join the folder, the width and the panel type name, so a width of
                     ' 24 and a type name of ABC give "24ABC.typ"; stepping by 6 covers 17 widths.
-                    NewDocFile = filePath & "\" & WidthValue & mDeclare.strPanelTypeName & ".typ"
+                    NewDocFile = filePath & "\" & WidthValue & strPanelTypeName & ".typ"
                     If Dir(NewDocFile, FileAttribute.Normal) <> "" Then Kill(NewDocFile)
                 Next
             End If
@@ -47,7 +47,7 @@ Partial Public Class frmPanelBuilder
                 ' at the end of the loop.
                 If WidthOK(x) = True Then
 
-                    NewDocFile = filePath & "\" & x & mDeclare.strPanelTypeName & ".typ"
+                    NewDocFile = filePath & "\" & x & strPanelTypeName & ".typ"
                     If NewDocFile = "" Then
                         MsgBox("No file path specified to save to.", _
                             MsgBoxStyle.Exclamation, _
@@ -216,7 +216,7 @@ Partial Public Class frmPanelBuilder
         Try
             If boolReplaceExistFile = True Then
                 For WidthValue As Integer = 18 To 114 Step 6
-                    NewDocFile = FilePath & "\" & WidthValue & mDeclare.strPanelTypeName & ".sif"
+                    NewDocFile = FilePath & "\" & WidthValue & strPanelTypeName & ".sif"
                     If System.IO.File.Exists(NewDocFile) Then Kill(NewDocFile)
                 Next
             End If
@@ -224,8 +224,8 @@ Partial Public Class frmPanelBuilder
                 If WidthOK(x) = True Then
                     ' For width 24 and type name ABC, T1 becomes "24ABC", the same text as the
                     ' file name without its extension.
-                    If bool_TAG1 = True Then Tag1 = x & mDeclare.strPanelTypeName
-                    NewDocFile = FilePath & "\" & x & mDeclare.strPanelTypeName & ".sif"
+                    If bool_TAG1 = True Then Tag1 = x & strPanelTypeName
+                    NewDocFile = FilePath & "\" & x & strPanelTypeName & ".sif"
                     If NewDocFile = "" Then
                         MsgBox("No file path specified to save to.", _
                             MsgBoxStyle.Exclamation, _
@@ -344,19 +344,19 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>
     ''' Shows frmPrompt modally with a message naming the panel type name and reads the answer from
-    ''' mDeclare.Cancel after the dialog closes: True means go ahead, False means the user
+    ''' Cancel after the dialog closes: True means go ahead, False means the user
     ''' cancelled.
     ''' </summary>
     Private Function ConfirmFileOverwrite(ByVal fileName As String, ByVal txt As String) As Boolean
         Dim prompter As New frmPrompt
         With prompter
             .Text = mDeclare.STITLE
-            .lblPrompt.Text = "The file '" & """" & mDeclare.strPanelTypeName & """ already exists."
+            .lblPrompt.Text = "The file '" & """" & strPanelTypeName & """ already exists."
             .ShowDialog()
         End With
-        ' The answer comes from the shared mDeclare.Cancel flag rather than from the ShowDialog
+        ' The answer comes from the shared Cancel flag rather than from the ShowDialog
         ' result, so the prompt form must set that flag before it closes.
-        If mDeclare.Cancel = True Then Return False
+        If Cancel = True Then Return False
         Return True
     End Function
 

@@ -274,7 +274,7 @@ Partial Public Class frmPanelBuilder
 
         Dim f As String = filePath & "." & imgFormat.ToString
 
-        bmpPanelType.Save(f, imgFormat)
+        bmpPanelType.Save(f.Replace("\"c, IO.Path.DirectorySeparatorChar), imgFormat)
 
     End Sub
 

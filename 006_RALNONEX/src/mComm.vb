@@ -16,7 +16,7 @@ Imports System.Windows.Forms
 ''' AppPath and INI_Write to place the settings file and record the version and root folder at
 ''' startup.
 ''' </summary>
-Module mComm
+Public Module mComm
 
     Public Function AppPath() As String
         ' Purpose: Return the current folder of the project
@@ -53,12 +53,6 @@ Module mComm
     'The API Functions are:
 
 
-    Private Declare Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
-    ''' <summary>
-    ''' The ANSI profile API fills the StringBuilder and returns how many characters it copied, not
-    ''' counting the terminating null.
-    ''' </summary>
-    Private Declare Function GetPrivateProfileString Lib "kernel32.dll" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     Private Declare Function GetTempPath Lib "kernel32.dll" Alias "GetTempPathA" (ByVal nBufferLength As Integer, ByVal lpBuffer As String) As Integer
     Private Declare Function CheckAccessCodeVB Lib "pmaccess.dll" (ByVal ProgramCode As Integer) As Integer
 
@@ -193,10 +187,6 @@ Module mComm
 #End Region
     Const MF_BYPOSITION As Int32 = 1024
     Const MF_REMOVE As Int32 = 4096
-    Private Declare Auto Function GetSystemMenu Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal bRevert As Int32) As IntPtr
-    Private Declare Auto Function GetMenuItemCount Lib "user32.dll" (ByVal hMenu As IntPtr) As Int32
-    Private Declare Auto Function DrawMenuBar Lib "user32.dll" (ByVal hWnd As IntPtr) As Int32
-    Private Declare Auto Function RemoveMenu Lib "user32.dll" (ByVal hMenu As IntPtr, ByVal nPosition As Int32, ByVal wFlags As Int32) As Int32
 
     ''' <summary>
     ''' Takes the last two entries off the form's window menu by position and redraws the title bar

@@ -19,9 +19,7 @@ Module mDeclare
     Public cTile() As RIEPAD
 
     Public planSymbol2D, planName2D As String
-    Public strPanelTypeName, strPanelToptrimDesc As String
     Public bmpPanelType As Bitmap
-    Public SelectedTypes() As String
     Public Panel_type As String
     Public PreviewPanelType() As String
     Public PreviewPanelTypeDescription() As String
@@ -30,7 +28,6 @@ Module mDeclare
     Public PanelTypeBitmap() As Bitmap
     Public strFabricLegend(,) As String
     Public Fabric_Color_Legend(,) As String
-    Public SelectedListIndex, TotalPanelType As Integer
     Public Text_Notes(,) As String
 
     Public dsTypes As DataSet
@@ -97,8 +94,6 @@ Module mDeclare
     Public bprint As Boolean
 
 
-    Public strTheProjectName As String, strThe3DSym_Dir As String, strTheDrawings_Dir As String, strTheSIFFiles_Dir As String
-    Public strTheProjectPath As String, strTheMDBPath As String
 
     ''' <summary>
     ''' Bound 10 gives indexes 0 to 10; FabricColorLegend reads ColorText from 1 to 10 only.
@@ -106,7 +101,6 @@ Module mDeclare
     Public ColorColor(10) As Color, ColorText(10) As String
     Public ColorLegend_Text(1) As Label
     Public boolViewPartNumber As Boolean
-    Public strVersion As String
     Public ShowOptionWindow As Boolean = True
     Public Wait As Boolean = False
 
@@ -130,8 +124,6 @@ Module mDeclare
     Public Captured As Boolean
     Public strTag2 As String
     Public typeChanged As Boolean
-    Public SpecialTileName As String
-    Public UseSpecialName As Boolean
     Public BaseBoardLevel As Integer
     Public insidePanelLeft As Integer
     Public outsidePanelLeft As Integer
@@ -140,9 +132,7 @@ Module mDeclare
     Public ViewOne As Boolean
     Public SBMPower As RIEPAD.ServiceBeamPowerOptions
 
-    Public ReplaceExistingFile As Boolean
     Public myDocument As String
-    Public Cancel As Boolean
     Public CurrentSelectedType As String
 
     Public bStart As Boolean

@@ -13,11 +13,6 @@ Imports System.Runtime.InteropServices
 Module mFont
 
     'Use this to do a graceful exit if they refuse to switch so they can fix their problem.
-    Private Declare Function GetTextMetrics Lib "GDI32" Alias "GetTextMetricsA" (ByVal hDC As Int32, ByRef lpMetrics As TEXTMETRIC) As Int32
-    Private Declare Function SetMapMode Lib "GDI32" (ByVal hDC As Int32, ByVal nMapMode As Int32) As Int32
-    Private Declare Function GetDesktopWindow Lib "user32" () As Int32
-    Private Declare Function GetWindowDC Lib "user32" (ByVal hwnd As Int32) As Int32
-    Private Declare Function ReleaseDC Lib "user32" (ByVal hwnd As Int32, ByVal hDC As Int32) As Int32
 
     Private Const MM_TEXT As Int16 = 1
 

@@ -117,7 +117,7 @@ Module mPanelBuilder
         Dim strtmp() As String
         Dim counter As Integer
         Dim lst As ListBox
-        If MsgBox("Are you sure you want to delete the panel type(s)?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "  Confirm Delete") = MsgBoxResult.Yes Then
+        If MsgBox("Are you sure you want to delete the panel type(s)?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "  Confirm Delete") = MsgBoxResult.Yes Then
 
             lst = lstBox
             ReDim strtmp(lst.Items.Count - 1)

@@ -1,3 +1,4 @@
+Imports RALNONEX.RIEPAD
 Imports RALNONEX.mDeclare
 Imports System
 Imports System.Windows.Forms
