@@ -10,6 +10,16 @@ Module mStart
         With RALNONEX.frmProjectBuilt.Builders
             .Add(New KeyValuePair(Of String, Func(Of Form))("RALNONEX", _
                 Function() If(RALNONEX.StartPB(IO.Path.GetTempPath()), New RALNONEX.frmPanelBuilder, Nothing)))
+            ' ZenneRex's builder has no close code of its own: the project window comes back on its close
+            .Add(New KeyValuePair(Of String, Func(Of Form))("ZenneRex", Function()
+                ZenneRex.StartPB()
+                Dim f As New ZenneRex.frmPanelBuilder
+                AddHandler f.FormClosed, Sub()
+                    f.Hide()
+                    Call New RALNONEX.frmProjectBuilt().ShowDialog()
+                End Sub
+                Return f
+            End Function))
         End With
         Dim chooser As New LANLADOR.frmProject
         chooser.ShowDialog()

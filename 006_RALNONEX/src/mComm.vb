@@ -94,6 +94,17 @@ Public Module mComm
     End Function
 
     ''' <summary>
+    ''' Same rule as ConvertStrToInt but with CShort: non-numeric text gives 0.
+    ''' </summary>
+    Function ConvertStrToShort(ByVal str As String) As Short
+        If IsNumeric(str) Then
+            Return CShort(str)
+        Else
+            Return 0
+        End If
+    End Function
+
+    ''' <summary>
     ''' Same rule as ConvertStrToInt but with CDbl, so "2.5" stays 2.5 and non-numeric text gives 0.
     ''' </summary>
     Function ConvertStrToDbl(ByVal str As String) As Double
