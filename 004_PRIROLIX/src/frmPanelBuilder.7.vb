@@ -44,10 +44,10 @@ Partial Public Class frmPanelBuilder
     Private Sub frmPanelBuilder_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.TopMost = True
 
-        ' SelectionOk acts as a one-shot flag. It is cleared before SetPrintVariables runs, so
+        ' bPrint acts as a one-shot flag. It is cleared before SetPrintVariables runs, so
         ' each selection is applied only once even if the form is activated again.
-        If SelectionOk = True Then
-            SelectionOk = False
+        If bPrint = True Then
+            bPrint = False
             SetPrintVariables(TotalPanelType, SelectedTypes)
         End If
     End Sub

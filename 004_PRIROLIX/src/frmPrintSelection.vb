@@ -38,7 +38,7 @@ Public Class frmPrintSelection
         Next
         ' Pressing OK with nothing checked gives the same result as Cancel.
         If be = False Then
-            SelectionOk = False
+            bPrint = False
             Me.Visible = False
             Me.Close()
             Exit Sub
@@ -60,15 +60,15 @@ Public Class frmPrintSelection
         End With
         ' This is the last index, not the count: four items give 3.
         TotalPanelType = Me.chklstPanelType.Items.Count - 1
-        SelectionOk = True
+        bPrint = True
         Me.Visible = False
         Me.Close()
     End Sub
 
     Private Sub bntCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bntCancel.Click
-        ' The Cancel button also sets DialogResult to Cancel, and SelectionOk tells the printing
+        ' The Cancel button also sets DialogResult to Cancel, and bPrint tells the printing
         ' step not to run.
-        SelectionOk = False
+        bPrint = False
         Me.Visible = False
         Me.Close()
     End Sub

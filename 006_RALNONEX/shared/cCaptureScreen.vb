@@ -6,7 +6,9 @@ Public Class cCaptureScreen
 
     Public Function GetFormImage(ByVal ctrl As Control) As Bitmap
         Dim bmp As New Bitmap(Math.Max(ctrl.Width, 1), Math.Max(ctrl.Height, 1))
-        ctrl.DrawToBitmap(bmp, New Rectangle(0, 0, bmp.Width, bmp.Height))
+        Using g As Graphics = Graphics.FromImage(bmp)
+            g.CopyFromScreen(ctrl.PointToScreen(Point.Empty), Point.Empty, bmp.Size)
+        End Using
         Return bmp
     End Function
 

@@ -321,6 +321,8 @@ Partial Public Class frmPanelBuilder
                 'Let the user select files or panel type
                 Dim s As New frmPrintSelection
                 s.ShowDialog()
+                ' Activated prints the selection; Mono raises it only under a window manager
+                If bPrint Then OnActivated(EventArgs.Empty)
             End If
         Else
             'The panel type has not been saved yet

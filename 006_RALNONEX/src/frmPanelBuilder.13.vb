@@ -49,8 +49,6 @@ Partial Public Class frmPanelBuilder
                 End If
             End If
         Next TileIndex
-        strTempLabel = strTempPanelLabel
-        strTempPanelLabel = Nothing
         ColorTextLabel = strTempPanelLabel & "|" & strTempLabel
     End Function
 

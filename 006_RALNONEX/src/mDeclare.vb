@@ -21,14 +21,7 @@ Module mDeclare
     Public planSymbol2D, planName2D As String
     Public bmpPanelType As Bitmap
     Public Panel_type As String
-    Public PreviewPanelType() As String
-    Public PreviewPanelTypeDescription() As String
-    Public TileColorTextLabel() As String
-    Public TileColorTextLabelTop() As String
-    Public PanelTypeBitmap() As Bitmap
-    Public strFabricLegend(,) As String
     Public Fabric_Color_Legend(,) As String
-    Public Text_Notes(,) As String
 
     Public dsTypes As DataSet
     Public dsPanelToptrim As DataSet
@@ -91,7 +84,6 @@ Module mDeclare
     Public Const MAX_PATH As Integer = 260
     Public Const TILEDRIFTALLOWANCE As Integer = 3
 
-    Public bprint As Boolean
 
 
 

@@ -1,38 +1,12 @@
 Option Strict Off
 Option Explicit On
 ''' <summary>
-''' Builds the data the print preview draws from: one option record per call and the color text
-''' labels for each panel. SetupPanelOptionStructure fills PanelOptionPreview(m) from the two cPanel
-''' frames and the placed outside tiles. It joins each item's option codes, descriptions and levels
-''' into newline-separated text. ShowPrintPreview joins the tile color label strings for panels 1 to
-''' pnlIndex and hands them to GetColorText, which splits them into the four module-level label
-''' arrays. Those arrays are rebuilt from scratch on every call.
+''' Builds the data the print preview draws from: one option record per call.
+''' SetupPanelOptionStructure fills PanelOptionPreview(m) (mShared) from the two cPanel frames and the
+''' placed outside tiles. It joins each item's option codes, descriptions and levels into
+''' newline-separated text.
 ''' </summary>
 Module mPrint
-	''' <summary>
-	''' Indexed as (entry, side, item), where item runs 0 to 9; GetColorText fills only side 0 of
-	''' the Outside arrays and only side 1 of the Inside arrays.
-	''' </summary>
-	Public InsideColorTextLabel(,,) As String
-	Public OutsideColorTextLabel(,,) As String
-	Public InsideColorTextTop(,,) As String
-	Public OutsideColorTextTop(,,) As String
-	Public PanelTypeDocument() As System.Drawing.Bitmap
-	Public CurrentPage As Integer
-	''' <summary>
-	''' PN, OC, OD, UL, Side and IndexLevel are parallel arrays: slot n of each describes the same
-	''' frame or tile, and OC, OD and UL hold one line per option.
-	''' </summary>
-	Public Structure PanelOptionPreviewType
-		Dim Itemcount As Integer
-		Dim PN() As String
-		Dim OC() As String
-		Dim OD() As String
-		Dim UL() As String
-        Dim Side() As String
-        Dim IndexLevel() As Integer
-    End Structure
-	Public PanelOptionPreview() As PanelOptionPreviewType
 	
 	''' <summary>
 	''' Adds a row for each visible frame with option groups, then one for each placed outside tile
@@ -157,113 +131,4 @@ Module mPrint
 
 	End Sub
 	
-	''' <summary>
-	''' Joins labels 1 to pnlIndex with ';', so "R,G|B" and "W|X" give "R,G|B;W|X". Any exception,
-	''' including one from a malformed label, ends in a message box and is not rethrown.
-	''' </summary>
-	Public Sub ShowPrintPreview(ByVal pnlIndex As Integer)
-		Dim nCount As Integer
-		Dim Data1 As String
-		Dim Data2 As String
-		Dim ErrExport As Exception
-		
-		Try
-			
-			Data1 = ""
-			Data2 = ""
-			Dim initialvalue1 As Integer = 1
-			Dim finalvalue1 As Integer = pnlIndex
-			
-			For nCount = initialvalue1 To finalvalue1
-				If Data1 = "" Then
-					Data1 = TileColorTextLabel(nCount)
-					Data2 = TileColorTextLabelTop(nCount)
-				Else
-					Data1 = Data1 & ";" & TileColorTextLabel(nCount)
-					Data2 = Data2 & ";" & TileColorTextLabelTop(nCount)
-					
-				End If
-			Next nCount
-			GetColorText(Data1, Data2, pnlIndex)
-			
-			
-		Catch ErrExport
-			MsgBox(ErrExport.Message, MsgBoxStyle.Critical, "Print Preview - Error")
-		End Try
-	End Sub
-	
-    ''' <summary>
-    ''' Each entry is an outside part and an inside part separated by '|', each a comma list of at
-    ''' most ten items. The top text needs at least as many items per part as the label text;
-    ''' otherwise an index error is raised.
-    ''' </summary>
-    Private Sub GetColorText(ByVal colorText As String, ByVal colorTextLabelTop As String, ByVal typeIndex As Integer)
-        Dim Label(1) As String
-        Dim lc As Integer
-        Dim PanelData() As String
-        Dim PanelLine() As String
-        Dim ItemData() As String
-        Dim ItemLine() As String
-        Dim j As Integer
-        Dim y As Integer = 0
-        Dim x As Integer = 0
-        Dim SplitData() As String
-        Dim PNData() As String
-        Dim NewLine() As String
-        Dim NewData() As String
-        Dim LabelTop(1) As String
-        Dim UpperBound As Integer
-        Dim k As Integer
-
-        lc = 9
-        ReDim NewLine(typeIndex - 1)
-        ReDim NewData(typeIndex - 1)
-
-        ReDim OutsideColorTextLabel(typeIndex - 1, 1, lc)
-        ReDim OutsideColorTextTop(typeIndex - 1, 1, lc)
-        ReDim InsideColorTextLabel(typeIndex - 1, 1, lc)
-        ReDim InsideColorTextTop(typeIndex - 1, 1, lc)
-
-        ' Without ';' the whole text is one entry stored at index 0. With ';' the first typeIndex
-        ' pieces are taken, and fewer pieces than that raise an index error.
-        If InStr(colorText, ";") > 0 Then
-            SplitData = Split(colorText, ";")
-            PNData = Split(colorTextLabelTop, ";")
-
-            For y = 0 To typeIndex - 1
-                NewLine(y) = SplitData(y)
-                NewData(y) = PNData(y)
-            Next y
-        Else
-            NewLine(y) = colorText
-            NewData(y) = colorTextLabelTop
-        End If
-
-        For y = 0 To typeIndex - 1
-            PanelData = Split(NewLine(y), "|")
-            PanelLine = Split(NewData(y), "|")
-
-            ' For "R,G|B", OutsideColorTextLabel(y,0,0) is "R" and (y,0,1) is "G", while
-            ' InsideColorTextLabel(y,1,0) is "B".
-            For j = 0 To 1
-                Label(j) = PanelData(j)
-                LabelTop(j) = PanelLine(j)
-                ItemData = Split(Label(j), ",")
-                ItemLine = Split(PanelLine(j), ",")
-                x = ItemData.GetLowerBound(0)
-                UpperBound = ItemData.GetUpperBound(0)
-                If j = 0 Then
-                    For k = x To UpperBound
-                        OutsideColorTextLabel(y, j, k) = ItemData(k)
-                        OutsideColorTextTop(y, j, k) = ItemLine(k)
-                    Next k
-                Else
-                    For k = x To UpperBound
-                        InsideColorTextLabel(y, j, k) = ItemData(k)
-                        InsideColorTextTop(y, j, k) = ItemLine(k)
-                    Next k
-                End If
-            Next j
-        Next y
-    End Sub
 End Module
