@@ -4,7 +4,7 @@ Imports RALNONEX
 ''' <summary>RALNONEX's builder, opened as the project window opens it.</summary>
 Public Class RALNONEXTests
 
-    Private Shared Function OpenBuilder() As frmPanelBuilder
+    Friend Shared Function OpenBuilder() As frmPanelBuilder
         Assert.True(StartPB(IO.Path.GetTempPath()))
         Dim f As New frmPanelBuilder
         f.Show()
@@ -12,7 +12,7 @@ Public Class RALNONEXTests
         Return f
     End Function
 
-    Private Shared Sub CloseBuilder(ByVal f As frmPanelBuilder)
+    Friend Shared Sub CloseBuilder(ByVal f As frmPanelBuilder)
         typeChanged = False
         Using a As New Answerer()
             f.Close()

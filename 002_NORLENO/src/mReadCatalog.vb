@@ -2,11 +2,6 @@ Imports System.IO
 Module mReadCatalog
     Public RunCatalog As Boolean
     ''' <summary>
-    ''' GetCatalogReader passes its two temp file paths as pX and pY, then reads the first one back
-    ''' as the reader's output.
-    ''' </summary>
-    Private Declare Function CatalogReader Lib "catalogreaderdll.dll" (ByVal pM As String, ByVal pP As String, ByVal pT1 As String, ByVal pT2 As String, ByVal pT3 As String, ByVal pT4 As String, ByVal pT5 As String, ByVal pZ As String, ByVal pX As String, ByVal pY As String, ByVal bF As Boolean, ByVal bS As Boolean, ByVal pI As String, ByVal nPID As Integer, ByVal bPO As Boolean, ByVal chCallSeelctMfg As String, ByVal chCallSelectPartNum As String) As Long
-    ''' <summary>
     ''' Index picks the slot to fill, and isFrame and isTopTrim choose between cTile(Index),
     ''' cPanel(Index) and cPanel(0). EditOption changes how an empty result is handled. All four are
     ''' forwarded unchanged to ReadCatalogTempFile.

@@ -1,9 +1,9 @@
-Imports System.Data.OleDb
+Imports MySqlConnector
 
 Public Class cXpressPanelTypeData
 
     Private mDataPath As String
-    Private conn As OleDbConnection
+    Private WithEvents conn As MySqlConnection
     ''' <summary>
     ''' Every query fills a differently named table into this same DataSet and returns it. Callers
     ''' therefore receive the shared instance, and each call adds a table alongside those from
@@ -17,27 +17,41 @@ Public Class cXpressPanelTypeData
     Public Shared DataModule As cXpressPanelTypeData
 
     ''' <summary>
-    ''' The path is stored before GetConnection runs, because GetConnection builds the Data Source
-    ''' part of the connection string from it.
+    ''' The path is stored before GetConnection runs, because GetConnection names the database
+    ''' after it.
     ''' </summary>
     Sub New(ByVal sDatapath As String)
         mDataPath = sDatapath
         ' Publishing the instance here lets code elsewhere reach the catalog queries without
         ' holding a reference; constructing a second instance replaces the first.
         DataModule = Me
-        ' The connection is only built here, not opened. OleDbDataAdapter.Fill opens a closed
+        ' The connection is only built here, not opened. The adapter's Fill opens a closed
         ' connection itself and returns it to the closed state when done.
         conn = GetConnection()
     End Sub
 
-    Private Function GetConnection() As OleDbConnection
-        Return New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + mDataPath)
+    ''' <summary>
+    ''' The catalog server (CatalogServer, a setting) and the database named after the chosen .mdb
+    ''' file: ".../catalog.mdb" reads the database catalog.
+    ''' </summary>
+    Private Function GetConnection() As MySqlConnection
+        Dim b As New MySqlConnectionStringBuilder(CatalogServer())
+        b.Database = IO.Path.GetFileNameWithoutExtension(mDataPath)
+        Return New MySqlConnection(b.ConnectionString)
     End Function
 
+    ''' <summary>
+    ''' Every Get method disposes conn when it is done; a new connection takes its place, so the
+    ''' next query still has one.
+    ''' </summary>
+    Private Sub conn_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles conn.Disposed
+        conn = GetConnection()
+    End Sub
+
     Public Function GetPanelTypes() As DataSet
-        ' Uses the catalog code held in mDeclare.CatalogCode, so the result depends on that value
+        ' Uses the catalog code held in CatalogCode, so the result depends on that value
         ' at the moment of the call.
-        Return GetPanelTypes(mDeclare.CatalogCode)
+        Return GetPanelTypes(CatalogCode)
     End Function
 
     Public Function GetPanelTypes(ByVal CateCode As String) As DataSet
@@ -45,11 +59,8 @@ Public Class cXpressPanelTypeData
             ' Selects every header of the catalog whose Type is not 11, sorted by Name. The column
             ' list includes BaseHeight and TotalHeight for each header.
             Dim sql As String = "SELECT TypeHeaders.Name, TypeHeaders.Description, TypeHeaders.Type, TypeHeaders.BaseHeight ,TypeHeaders.TotalHeight FROM Catalogs INNER JOIN TypeHeaders ON Catalogs.ID = TypeHeaders.CatalogID WHERE (TypeHeaders.Type)<>11 AND ((Catalogs.Code)=@code)  ORDER BY TypeHeaders.Name"
-            Dim da As New OleDbDataAdapter(sql, conn)
-            ' OleDb with the Jet provider binds parameters by their order, not by their names.
-            ' Each Add must therefore follow the order in which the placeholders appear in the SQL
-            ' text, and the names passed here need not match the ones in the SQL.
-            da.SelectCommand.Parameters.Add("@code", OleDbType.Char)
+            Dim da As New MySqlDataAdapter(sql, conn)
+            da.SelectCommand.Parameters.Add("@code", MySqlDbType.String)
             da.SelectCommand.Parameters("@code").Value = CateCode
             Try
                 ' Rows land in the "panelTypes" table of the shared DataSet. The method returns
@@ -75,14 +86,12 @@ Public Class cXpressPanelTypeData
             Dim sql As String = "SELECT TypeHeaders.Name, TypeElements.PN, " _
                                     & "TypeElements.Height, TypeElements.Order " _
             & "FROM (Catalogs INNER JOIN TypeHeaders ON Catalogs.ID = TypeHeaders.CatalogID) INNER JOIN TypeElements ON TypeHeaders.ID = TypeElements.TypeID " _
-            & "WHERE (((TypeElements.Height)<>4) AND ((TypeElements.Side)=2) AND ((Catalogs.Code)=[@CatCode])) " _
+            & "WHERE (((TypeElements.Height)<>4) AND ((TypeElements.Side)=2) AND ((Catalogs.Code)=@CatCode)) " _
             & "ORDER BY TypeHeaders.Name, TypeElements.Height"
-            Dim da As New OleDbDataAdapter(sql, conn)
-            da.SelectCommand.Parameters.Add("@CatCode", OleDbType.Char)
+            Dim da As New MySqlDataAdapter(sql, conn)
+            da.SelectCommand.Parameters.Add("@CatCode", MySqlDbType.String)
             da.SelectCommand.Parameters("@CatCode").Value = CatCode
             Try
-                ' Only one parameter is used here, so its position is trivially the one
-                ' placeholder, [@CatCode].
                 da.Fill(ds, "AddOnPanels")
             Finally
                 da.Dispose()
@@ -98,18 +107,18 @@ Public Class cXpressPanelTypeData
         Try
             ' Uses the same element filter as GetAddOnPanels, joined to each element's finish
             ' rows, so an element appears once per finish. Elements with no finishes drop out
-            ' because of the inner join. ON is bracketed because it is a SQL keyword; the aliases
+            ' because of the inner join. ON is quoted because it is a SQL keyword; the aliases
             ' ON, OD, OG and OL carry the finish Code, Description, GroupDescr and Upcharge.
             Dim sql As String = "SELECT TypeHeaders.Name, TypeElements.PN, " _
-                                    & "TypeElemFinishes.Order AS [Option Order], TypeElemFinishes.Code AS [ON], TypeElemFinishes.Description AS OD, " _
+                                    & "TypeElemFinishes.Order AS `Option Order`, TypeElemFinishes.Code AS `ON`, TypeElemFinishes.Description AS OD, " _
                                     & "TypeElemFinishes.GroupDescr AS OG, TypeElemFinishes.Upcharge AS OL, TypeElements.PD, " _
-                                    & "TypeElements.Order AS [VT Order], TypeElemFinishes.Level " _
+                                    & "TypeElements.Order AS `VT Order`, TypeElemFinishes.Level " _
             & "FROM (Catalogs INNER JOIN TypeHeaders ON Catalogs.ID = TypeHeaders.CatalogID) INNER JOIN (TypeElements INNER JOIN TypeElemFinishes ON TypeElements.ID = TypeElemFinishes.Link_ID) " _
                 & "ON TypeHeaders.ID = TypeElements.TypeID " _
-            & "WHERE (((TypeElements.Side)=2) AND ((Catalogs.Code)=[@CatCode]) AND ((TypeElements.Height)<>4)) " _
+            & "WHERE (((TypeElements.Side)=2) AND ((Catalogs.Code)=@CatCode) AND ((TypeElements.Height)<>4)) " _
             & "ORDER BY TypeHeaders.Name, TypeElements.ID, TypeElemFinishes.Level"
-            Dim da As New OleDbDataAdapter(sql, conn)
-            da.SelectCommand.Parameters.Add("@CatCode", OleDbType.Char)
+            Dim da As New MySqlDataAdapter(sql, conn)
+            da.SelectCommand.Parameters.Add("@CatCode", MySqlDbType.String)
             da.SelectCommand.Parameters("@CatCode").Value = CatCode
             Try
                 da.Fill(ds, "AddOnPanelOptions")
@@ -129,13 +138,13 @@ Public Class cXpressPanelTypeData
             ' one row per finish. The ORDER BY keeps each item's finishes together, in Order and
             ' then Level sequence.
             Dim sql As String = "SELECT Items.PanelTypeName, " _
-                                & "Finishes.Code AS [ON], Finishes.Description AS OD, Finishes.Upcharge AS OL, Finishes.Order, " _
+                                & "Finishes.Code AS `ON`, Finishes.Description AS OD, Finishes.Upcharge AS OL, Finishes.Order, " _
                                 & "Finishes.GroupDescr AS OG, Items.Description AS PD, Finishes.Level " _
                         & "FROM (Catalogs INNER JOIN Items ON Catalogs.ID = Items.CatalogID) INNER JOIN Finishes ON Items.ID = Finishes.Link_ID " _
-                        & "WHERE (((Items.Type)<>0 And (Items.Type)<>11) AND ((Catalogs.Code)=[@CatCode])) " _
+                        & "WHERE (((Items.Type)<>0 And (Items.Type)<>11) AND ((Catalogs.Code)=@CatCode)) " _
                         & "ORDER BY Items.PanelTypeName, Items.ID, Finishes.Order, Finishes.Level"
-            Dim da As New OleDbDataAdapter(sql, conn)
-            da.SelectCommand.Parameters.Add("@CatCode", OleDbType.Char)
+            Dim da As New MySqlDataAdapter(sql, conn)
+            da.SelectCommand.Parameters.Add("@CatCode", MySqlDbType.String)
             da.SelectCommand.Parameters("@CatCode").Value = CatCode
             Try
                 da.Fill(ds, "PanelFrameOptions")
@@ -154,10 +163,10 @@ Public Class cXpressPanelTypeData
             ' name, PN and PD.
             Dim sql As String = "SELECT TypeHeaders.Name, TypeElements.PN, TypeElements.PD " _
                                 & "FROM Catalogs INNER JOIN (TypeHeaders INNER JOIN TypeElements ON TypeHeaders.ID = TypeElements.TypeID) ON Catalogs.ID = TypeHeaders.CatalogID " _
-                                & "WHERE (((TypeElements.Side)=2) AND ((Catalogs.Code)=[@CatCode]) AND ((TypeElements.Height)=4)) " _
+                                & "WHERE (((TypeElements.Side)=2) AND ((Catalogs.Code)=@CatCode) AND ((TypeElements.Height)=4)) " _
                                 & "ORDER BY TypeHeaders.Name"
-            Dim da As New OleDbDataAdapter(sql, conn)
-            da.SelectCommand.Parameters.Add("@CatCode", OleDbType.Char)
+            Dim da As New MySqlDataAdapter(sql, conn)
+            da.SelectCommand.Parameters.Add("@CatCode", MySqlDbType.String)
             da.SelectCommand.Parameters("@CatCode").Value = CatCode
             Try
                 da.Fill(ds, "Toptrim")
@@ -179,10 +188,10 @@ Public Class cXpressPanelTypeData
                                     & "TypeElemFinishes.Description, TypeElemFinishes.GroupDescr, TypeElemFinishes.Upcharge, TypeElements.PD, TypeElemFinishes.Level " _
             & "FROM (Catalogs INNER JOIN TypeHeaders ON Catalogs.ID = TypeHeaders.CatalogID) INNER JOIN (TypeElements INNER JOIN TypeElemFinishes ON TypeElements.ID = TypeElemFinishes.Link_ID) " _
                                 & "ON TypeHeaders.ID = TypeElements.TypeID " _
-            & "WHERE (((TypeElements.Side)=2) AND ((Catalogs.Code)=[@CatCode]) AND ((TypeElements.Height)=4)) " _
+            & "WHERE (((TypeElements.Side)=2) AND ((Catalogs.Code)=@CatCode) AND ((TypeElements.Height)=4)) " _
             & "ORDER BY TypeHeaders.Name, TypeElements.ID, TypeElemFinishes.Order, TypeElemFinishes.Level"
-            Dim da As New OleDbDataAdapter(sql, conn)
-            da.SelectCommand.Parameters.Add("@CatCode", OleDbType.Char)
+            Dim da As New MySqlDataAdapter(sql, conn)
+            da.SelectCommand.Parameters.Add("@CatCode", MySqlDbType.String)
             da.SelectCommand.Parameters("@CatCode").Value = CatCode
             Try
                 da.Fill(ds, "ToptrimOptions")
@@ -209,22 +218,18 @@ Public Class cXpressPanelTypeData
             Dim sql As String = "SELECT TypeHeaders.Name, TypeElements.Order, TypeElements.Side, TypeElements.Height, " _
                                 & "TypeElements.PN, TypeElements.PD, TypeElements.ID AS ElementID " _
                                 & "FROM (Catalogs INNER JOIN TypeHeaders ON Catalogs.ID = TypeHeaders.CatalogID) INNER JOIN TypeElements ON TypeHeaders.ID = TypeElements.TypeID " _
-                                & "WHERE (((TypeElements.Side)<>2) AND ((TypeElements.PN)<>[@PlaceHold0] And (TypeElements.PN)<>[@placeHold1] And (TypeElements.PN)<>[@placeHold2] And (TypeElements.PN)<>[@placeHold3]) AND ((Catalogs.Code)=[@CatCode]) AND ((TypeHeaders.BaseHeight)<>15 And (TypeHeaders.BaseHeight)<>6)) " _
+                                & "WHERE (((TypeElements.Side)<>2) AND ((TypeElements.PN)<>@PlaceHold0 And (TypeElements.PN)<>@placeHold1 And (TypeElements.PN)<>@placeHold2 And (TypeElements.PN)<>@placeHold3) AND ((Catalogs.Code)=@CatCode) AND ((TypeHeaders.BaseHeight)<>15 And (TypeHeaders.BaseHeight)<>6)) " _
                                 & "ORDER BY TypeHeaders.Name, TypeElements.Order, TypeElements.Side"
-            Dim da As New OleDbDataAdapter(sql, conn)
-            ' The parameters are added in the same order as the placeholders in the WHERE clause:
-            ' the four part numbers first, the catalog code last. Since binding is by position,
-            ' swapping any two Adds would compare against the wrong value, whatever names are
-            ' used.
-            da.SelectCommand.Parameters.Add("@placeHold0", OleDbType.Char)
+            Dim da As New MySqlDataAdapter(sql, conn)
+            da.SelectCommand.Parameters.Add("@placeHold0", MySqlDbType.String)
             da.SelectCommand.Parameters("@placeHold0").Value = PlaceHold0
-            da.SelectCommand.Parameters.Add("@placeHold1", OleDbType.Char)
+            da.SelectCommand.Parameters.Add("@placeHold1", MySqlDbType.String)
             da.SelectCommand.Parameters("@placeHold1").Value = placeHold1
-            da.SelectCommand.Parameters.Add("@placeHold2", OleDbType.Char)
+            da.SelectCommand.Parameters.Add("@placeHold2", MySqlDbType.String)
             da.SelectCommand.Parameters("@placeHold2").Value = placeHold2
-            da.SelectCommand.Parameters.Add("@placeHold3", OleDbType.Char)
+            da.SelectCommand.Parameters.Add("@placeHold3", MySqlDbType.String)
             da.SelectCommand.Parameters("@placeHold3").Value = placeHold3
-            da.SelectCommand.Parameters.Add("@CatCode", OleDbType.Char)
+            da.SelectCommand.Parameters.Add("@CatCode", MySqlDbType.String)
             da.SelectCommand.Parameters("@CatCode").Value = CatCode
             Try
                 da.Fill(ds, "TypeElements")
@@ -244,27 +249,25 @@ Public Class cXpressPanelTypeData
             ' per element finish. TypeElements.ID is selected twice, once under the alias
             ' ElementID. The last two ORDER BY keys only break ties left by the earlier ones.
             Dim sql As String = "SELECT TypeHeaders.Name, TypeElements.ID, TypeElements.PN, " _
-                                & "TypeElemFinishes.Order AS OptionOrder, TypeElemFinishes.Code AS [ON], TypeElemFinishes.Description AS OD, TypeElemFinishes.GroupDescr AS OG, TypeElemFinishes.Upcharge AS OL, " _
+                                & "TypeElemFinishes.Order AS OptionOrder, TypeElemFinishes.Code AS `ON`, TypeElemFinishes.Description AS OD, TypeElemFinishes.GroupDescr AS OG, TypeElemFinishes.Upcharge AS OL, " _
                 & "TypeElements.ID AS ElementID, TypeElements.PD, TypeElemFinishes.Level " _
             & "FROM (Catalogs INNER JOIN TypeHeaders ON Catalogs.ID = TypeHeaders.CatalogID) INNER JOIN (TypeElements INNER JOIN TypeElemFinishes ON TypeElements.ID = TypeElemFinishes.Link_ID) " _
                                 & "ON TypeHeaders.ID = TypeElements.TypeID " _
-                & "WHERE (((TypeElements.PN)<>[@placeHold0] And " _
-                                & "(TypeElements.PN)<>[@placeHold1] And " _
-                                & "(TypeElements.PN)<>[@placeHold2] And " _
-                                & "(TypeElements.PN)<>[@placeHold3]) AND ((TypeElements.Side)<>2) AND ((Catalogs.Code)=[@CatCode])) " _
+                & "WHERE (((TypeElements.PN)<>@placeHold0 And " _
+                                & "(TypeElements.PN)<>@placeHold1 And " _
+                                & "(TypeElements.PN)<>@placeHold2 And " _
+                                & "(TypeElements.PN)<>@placeHold3) AND ((TypeElements.Side)<>2) AND ((Catalogs.Code)=@CatCode)) " _
                 & "ORDER BY TypeHeaders.Name, TypeElements.ID, TypeElemFinishes.Order, TypeElemFinishes.Level, TypeElements.Order, TypeElements.Side"
-            Dim da As New OleDbDataAdapter(sql, conn)
-            ' Uses the same positional order as GetTypeElements: the four part numbers, then the
-            ' catalog code.
-            da.SelectCommand.Parameters.Add("@placeHold0", OleDbType.Char)
+            Dim da As New MySqlDataAdapter(sql, conn)
+            da.SelectCommand.Parameters.Add("@placeHold0", MySqlDbType.String)
             da.SelectCommand.Parameters("@placeHold0").Value = PlaceHold0
-            da.SelectCommand.Parameters.Add("@placeHold1", OleDbType.Char)
+            da.SelectCommand.Parameters.Add("@placeHold1", MySqlDbType.String)
             da.SelectCommand.Parameters("@placeHold1").Value = placeHold1
-            da.SelectCommand.Parameters.Add("@placeHold2", OleDbType.Char)
+            da.SelectCommand.Parameters.Add("@placeHold2", MySqlDbType.String)
             da.SelectCommand.Parameters("@placeHold2").Value = placeHold2
-            da.SelectCommand.Parameters.Add("@placeHold3", OleDbType.Char)
+            da.SelectCommand.Parameters.Add("@placeHold3", MySqlDbType.String)
             da.SelectCommand.Parameters("@placeHold3").Value = placeHold3
-            da.SelectCommand.Parameters.Add("@CatCode", OleDbType.Char)
+            da.SelectCommand.Parameters.Add("@CatCode", MySqlDbType.String)
             da.SelectCommand.Parameters("@CatCode").Value = CatCode
             Try
                 da.Fill(ds, "TypeElementOptions")

@@ -18,5 +18,18 @@ Public Module mShared
     Public Cancel As Boolean
     ''' <summary>Set by frmPrintSelection: True when types were chosen and OK was pressed.</summary>
     Public SelectionOk As Boolean
+    ''' <summary>The catalog code of the open builder's product line.</summary>
+    Public CatalogCode As String
+
+    ''' <summary>
+    ''' The import (frmImporting): the tables read from the catalog database, the same rows as
+    ''' (column, row) arrays, and the types chosen: ImportPanelTypeName(i) is the name of type i
+    ''' (row i of PanelFrameData) when it was chosen, ImportPanelTypeIndex the last one chosen.
+    ''' </summary>
+    Public dsPanelToptrim, dsPanelElements, dsPanelToptrimOptions, dsPanelFrameOptions, dsTypeElementOptions, dsAddOnPanel, dsAddOnPanelOptions As DataSet
+    Public ImportPanelTypeName() As String
+    Public ImportPanelTypeIndex As Integer = -1
+    Public PanelToptrimData(,), PanelElementData(,), PanelFrameData(,), PanelToptrimOptionData(,), PanelFrameOptionData(,), PanelTypeElementOptionData(,) As String
+    Public PanelAddOnData(,), PanelAddOnOPtionData(,) As String
 
 End Module

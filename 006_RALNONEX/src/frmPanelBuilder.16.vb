@@ -502,15 +502,15 @@ Partial Public Class frmPanelBuilder
                             ' slash. For example, "D:\Types\x.mdb" has its last backslash at 9,
                             ' which gives "D:\Types". That folder is remembered as the next
                             ' starting folder.
-                            lastPart = InStrRev(importFileName, "\")
+                            lastPart = Math.Max(InStrRev(importFileName, "\"), InStrRev(importFileName, "/"))
                             strTheMDBPath = importFileName.Substring(0, lastPart - 1)
 
                             ' The shared DataModule is replaced on every import and opened on the
                             ' chosen file. dsTypes receives its types, and tableRows then counts
                             ' rows in the named table.
                             cXpressPanelTypeData.DataModule = New cXpressPanelTypeData(importFileName)
-                            dsTypes = cXpressPanelTypeData.DataModule.GetTypes()
-                            Rows = tableRows("Types")
+                            dsTypes = cXpressPanelTypeData.DataModule.GetPanelTypes()
+                            Rows = tableRows("panelTypes")
                             If Rows > 0 Then
                                 ' The modal importing dialog reports back only through
                                 ' ImportPanelTypeIndex and Cancel.
@@ -530,7 +530,7 @@ Partial Public Class frmPanelBuilder
                             Else
                                 Me.Cursor = Cursors.WaitCursor
                                 Wait = True
-                                Rows = tableRows("Types")
+                                Rows = tableRows("panelTypes")
                                 ' RowKeys bounds the scan over the TypeElements table further
                                 ' down.
                                 RowKeys = tableRows("TypeElements")

@@ -31,20 +31,9 @@ Module mDeclare
     Public Text_Notes(,) As String
 
     Public dsTypes As DataSet
-    Public dsPanelToptrim As DataSet
-    Public dsPanelElements As DataSet
-    Public dsPanelToptrimOptions, dsPanelFrameOptions, dsTypeElementOptions As DataSet
 
     Public ImportingWidth As String
     Public ImportingIndex As Integer
-    Public ImportPanelTypeName() As String
-    Public ImportPanelTypeIndex As Integer
-    Public PanelToptrimData(,) As String
-    Public PanelElementData(,) As String
-    Public PanelFrameData(,) As String
-    Public PanelToptrimOptionData(,) As String
-    Public PanelFrameOptionData(,) As String
-    Public PanelTypeElementOptionData(,) As String
 
     Public OptionGridData(,,) As String
     Public OptionGridRows() As Integer
@@ -75,7 +64,6 @@ Module mDeclare
     ''' StartPB writes into.
     ''' </summary>
     Public iniFileName As String = "PPRIE"
-    Public CatalogCode As String = "OBRELIA"
     ''' <summary>
     ''' Upper bound 255 gives 256 entries, indexes 0 through 255.
     ''' </summary>

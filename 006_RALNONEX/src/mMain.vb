@@ -33,6 +33,7 @@ Module mMain
 
 
             mDeclare.sTempfilePath = tmpPath
+            CatalogCode = "OBRELIA"
 
             ' The INI path must be set before the INI_Write calls below use it.
             mDeclare.strPathINI = mComm.GetWinPath() & "\" & mDeclare.iniFileName & ".ini"

@@ -14,12 +14,6 @@ Imports System.Windows.Forms
 ''' </summary>
 Module mReadCatalog
 
-    ''' <summary>
-    ''' Native entry point using ANSI strings. The ninth and tenth arguments receive the names of
-    ''' the files the reader writes its output to.
-    ''' </summary>
-    Private Declare Ansi Function CatalogReader Lib "catalogreaderdll.dll" (ByVal pM As String, ByVal pP As String, ByVal pT1 As String, ByVal pT2 As String, ByVal pT3 As String, ByVal pT4 As String, ByVal pT5 As String, ByVal pZ As String, ByVal pX As String, ByVal pY As String, ByVal bF As Boolean, ByVal bS As Boolean, ByVal pI As String, ByVal nPID As Integer, ByVal bPO As Boolean, ByVal chCallSeelctMfg As String, ByVal chCallSelectPartNum As String) As Long
-
     Public Sub GetCatalogReader(ByVal Index As Integer, ByVal sP As String, ByVal sW As String, Optional ByVal isFrame As Boolean = False, Optional ByVal EditOption As Boolean = False)
         Dim hr As Long
         Dim sTempfilenameX, sTempfilenameY As String

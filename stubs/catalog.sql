@@ -1,0 +1,67 @@
+-- Sample catalog database (stand-in for the manufacturer's catalog and its .mdb export): the
+-- catalogs of each product line, their parts with options (Items, Finishes: what the catalog
+-- reader stand-in, stubs/CatalogReader.vb, reads) and a few panel types (TypeHeaders,
+-- TypeElements, TypeElemFinishes, and the type's frame in Items: what the import reads).
+-- Load it with: mariadb < stubs/catalog.sql. The database is "catalog": Import reads it when
+-- stubs/catalog.mdb (an empty file, named after it) is chosen.
+CREATE DATABASE IF NOT EXISTS catalog;
+CREATE USER IF NOT EXISTS 'panelbuilder'@'localhost' IDENTIFIED BY 'panelbuilder';
+GRANT SELECT ON *.* TO 'panelbuilder'@'localhost';
+USE catalog;
+DROP TABLE IF EXISTS Catalogs, TypeHeaders, TypeElements, TypeElemFinishes, Items, Finishes;
+CREATE TABLE Catalogs (ID INT PRIMARY KEY, Code VARCHAR(20));
+CREATE TABLE TypeHeaders (ID INT PRIMARY KEY, CatalogID INT, Name VARCHAR(30), Description VARCHAR(80), Type INT, BaseHeight INT, TotalHeight INT);
+CREATE TABLE TypeElements (ID INT PRIMARY KEY, TypeID INT, PN VARCHAR(30), PD VARCHAR(80), `Order` INT, Side INT, Height INT);
+CREATE TABLE TypeElemFinishes (Link_ID INT, `Order` INT, Code VARCHAR(20), Description VARCHAR(80), GroupDescr VARCHAR(40), Upcharge VARCHAR(10), Level INT);
+-- Type 0: a part of the catalog; any other Type: the frame of the panel type PanelTypeName.
+CREATE TABLE Items (ID INT PRIMARY KEY, CatalogID INT, PN VARCHAR(30), PanelTypeName VARCHAR(30), Type INT, Width INT, Height INT, Description VARCHAR(80));
+-- A finish with Level 0 starts a group of options (GroupDescr); Order numbers them.
+CREATE TABLE Finishes (Link_ID INT, Code VARCHAR(20), Description VARCHAR(80), Upcharge VARCHAR(10), `Order` INT, GroupDescr VARCHAR(40), Level INT);
+
+INSERT INTO Catalogs VALUES (6, 'OBRELIA');
+
+-- OBRELIA (006_RALNONEX): screen assemblies JX<height><width>, screens JC<type><height><width>, beams JFY<width>.
+INSERT INTO Items VALUES
+ (601, 6, 'JX2318', NULL, 0, 18, 23, 'Screen assembly 23"H x 18"W'),
+ (602, 6, 'JX4318', NULL, 0, 18, 43, 'Screen assembly 43"H x 18"W'),
+ (603, 6, 'JX5118', NULL, 0, 18, 51, 'Screen assembly 51"H x 18"W'),
+ (604, 6, 'JX6318', NULL, 0, 18, 63, 'Screen assembly 63"H x 18"W'),
+ (605, 6, 'JCL1418', NULL, 0, 18, 14, 'Laminate screen 14"H x 18"W'),
+ (606, 6, 'JCL2018', NULL, 0, 18, 20, 'Laminate screen 20"H x 18"W'),
+ (607, 6, 'JCF2018', NULL, 0, 18, 20, 'Fabric screen 20"H x 18"W'),
+ (608, 6, 'JCF4018', NULL, 0, 18, 40, 'Fabric screen 40"H x 18"W'),
+ (609, 6, 'JCM1418', NULL, 0, 18, 14, 'Metal screen 14"H x 18"W'),
+ (610, 6, 'JFY18', NULL, 0, 18, 3, 'Beam 18"W'),
+ (611, 6, 'JX2336', '23A', 1, 36, 23, 'Screen assembly 23"H x 36"W'),
+ (612, 6, 'JX4336', '43B', 1, 36, 43, 'Screen assembly 43"H x 36"W');
+INSERT INTO Finishes VALUES
+ (601, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0), (601, 'LG', 'Leveling glides', '5', 2, 'Glides', 0),
+ (602, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0), (602, 'LG', 'Leveling glides', '5', 2, 'Glides', 0),
+ (603, 'PT2', 'Paint, black', '', 1, 'Frame finish', 0), (603, 'LG', 'Leveling glides', '5', 2, 'Glides', 0),
+ (604, 'PT2', 'Paint, black', '', 1, 'Frame finish', 0),
+ (605, 'LM1', 'Laminate, grey', '', 1, 'Laminate', 0),
+ (606, 'LM2', 'Laminate, maple', '10', 1, 'Laminate', 0),
+ (607, 'F01', 'Fabric, blue', '', 1, 'Fabric', 0), (607, 'PT1', 'Paint, titanium', '', 2, 'Trim', 0),
+ (608, 'F02', 'Fabric, sand', '', 1, 'Fabric', 0), (608, 'PT1', 'Paint, titanium', '', 2, 'Trim', 0),
+ (609, 'PT1', 'Paint, titanium', '', 1, 'Metal finish', 0),
+ (610, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
+ (611, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0), (611, 'LG', 'Leveling glides', '5', 2, 'Glides', 0),
+ (612, 'PT2', 'Paint, black', '', 1, 'Frame finish', 0);
+INSERT INTO TypeHeaders VALUES
+ (601, 6, '23A', '23" laminate screen', 1, 23, 23),
+ (602, 6, '43B', '43" laminate and fabric screens', 1, 43, 43);
+-- Order is the level, Side 0 the outside (the inside copies follow), Height in inches.
+INSERT INTO TypeElements VALUES
+ (601, 601, 'JFY36', 'Beam 36"W', 1, 0, 3), (602, 601, 'JCL1436', 'Laminate screen 14"H', 2, 0, 14),
+ (603, 601, 'JFY36', 'Beam 36"W', 4, 0, 3),
+ (604, 602, 'JFY36', 'Beam 36"W', 1, 0, 3), (605, 602, 'JCL1436', 'Laminate screen 14"H', 2, 0, 14),
+ (606, 602, 'JFY36', 'Beam 36"W', 4, 0, 3), (607, 602, 'JCF2036', 'Fabric screen 20"H', 5, 0, 20),
+ (608, 602, 'JFY36', 'Beam 36"W', 6, 0, 3);
+INSERT INTO TypeElemFinishes VALUES
+ (601, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0), (602, 1, 'LM1', 'Laminate, grey', 'Laminate', '', 0),
+ (603, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0), (604, 1, 'PT2', 'Paint, black', 'Finish', '', 0),
+ (605, 1, 'LM2', 'Laminate, maple', 'Laminate', '10', 0), (606, 1, 'PT2', 'Paint, black', 'Finish', '', 0),
+ (607, 1, 'F01', 'Fabric, blue', 'Fabric', '', 0), (607, 2, 'PT2', 'Paint, black', 'Trim', '', 0),
+ (608, 1, 'PT2', 'Paint, black', 'Finish', '', 0);
+INSERT INTO TypeElements SELECT ID + 50, TypeID, PN, PD, `Order`, 1, Height FROM TypeElements WHERE TypeID BETWEEN 601 AND 602;
+INSERT INTO TypeElemFinishes SELECT Link_ID + 50, `Order`, Code, Description, GroupDescr, Upcharge, Level FROM TypeElemFinishes WHERE Link_ID BETWEEN 601 AND 608;
