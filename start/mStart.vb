@@ -8,6 +8,8 @@ Module mStart
         Application.EnableVisualStyles()
         LANLADOR.strPathINI = RALNONEX.GetWinPath() & "\" & LANLADOR.inifileName & ".ini"
         With RALNONEX.frmProjectBuilt.Builders
+            .Add(New KeyValuePair(Of String, Func(Of Form))("LANLADOR", _
+                Function() If(LANLADOR.StartPB(), New LANLADOR.frmPanelBuilder, Nothing)))
             .Add(New KeyValuePair(Of String, Func(Of Form))("RALNONEX", _
                 Function() If(RALNONEX.StartPB(IO.Path.GetTempPath()), New RALNONEX.frmPanelBuilder, Nothing)))
         End With

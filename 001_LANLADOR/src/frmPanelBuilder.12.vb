@@ -104,7 +104,7 @@ Partial Public Class frmPanelBuilder
             ' a block is later skipped.
             PrintLine(1, "NumSym=" & vtPosCount)
             PrintLine(1, "IF=TOS")
-            PrintLine(1, "TY=" & mDeclare.strPanelTypeName)
+            PrintLine(1, "TY=" & strPanelTypeName)
             PrintLine(1, "MF=BELTARA")
             PrintLine(1, "SS= ")
             PrintLine(1, "SL=-TSSMT.SYL")

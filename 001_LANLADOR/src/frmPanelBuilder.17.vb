@@ -1,4 +1,4 @@
-Imports TOSPAD
+Imports LANLADOR.TOSPAD
 
 Partial Public Class frmPanelBuilder
     Inherits System.Windows.Forms.Form

@@ -679,8 +679,8 @@ Partial Public Class frmPanelBuilder
         ' bool_TAG1 are the new state.
         mnuSIFTag1.Checked = Not mnuSIFTag1.Checked
         ' CStr of a Boolean gives "True" or "False". That text is saved under the key "TAG 1" in
-        ' the "Options" section of the INI file at mDeclare.strPathINI.
-        mComm.INI_Write("Options", "TAG 1", CStr(mnuSIFTag1.Checked), mDeclare.strPathINI)
+        ' the "Options" section of the INI file at strPathINI.
+        mComm.INI_Write("Options", "TAG 1", CStr(mnuSIFTag1.Checked), strPathINI)
         ' Keeps the form-level flag in step with the menu tick, so other code can read bool_TAG1
         ' without looking at the menu.
         bool_TAG1 = CBool(mnuSIFTag1.Checked)
@@ -727,8 +727,8 @@ Partial Public Class frmPanelBuilder
                     ' which the extension test below then rejects.
                     .FileName = ""
                     .Filter = "pty files (*.pty)|*.pty|All files (*.*)|*.*"
-                    ' Starts browsing in mDeclare.strTheProjectPath.
-                    .InitialDirectory = mDeclare.strTheProjectPath
+                    ' Starts browsing in strTheProjectPath.
+                    .InitialDirectory = strTheProjectPath
                     If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                         'GET THE FILE NAME START AND RETURN IF THE FILE IS NOT A PTY FILE.
                         '-------------------------------------------------------------------------------------------------------------------
@@ -754,15 +754,15 @@ Partial Public Class frmPanelBuilder
                                 ' drops the four characters of ".pty". For example "C:\p\A.pty"
                                 ' has length 10 with its last backslash at 5, so ToCharArray(5, 1)
                                 ' yields "A".
-                                If IntPointLast > 0 Then mDeclare.strPanelTypeName = selectOpenDialog.FileName.ToCharArray(IntPointLast, selectOpenDialog.FileName.Length - IntPointLast - 4)
+                                If IntPointLast > 0 Then strPanelTypeName = selectOpenDialog.FileName.ToCharArray(IntPointLast, selectOpenDialog.FileName.Length - IntPointLast - 4)
                                 'THIS WILL SHOW THE FILE NAME IN THE TOP DROP-DOWN MENU
                                 '-------------------------------------------------------------------------------------------------------------------
                                 PicturePanelType()
 
                             Else    'IF THE PNTYPE IS NOT MATCHED THEN GET PNTYPE.
                                 ' When Load_PTY returns False, the panel type name is not updated
-                                ' and mDeclare.SelectedListIndex is set back to 0.
-                                mDeclare.SelectedListIndex = 0
+                                ' and SelectedListIndex is set back to 0.
+                                SelectedListIndex = 0
                             End If
                             ' Closed on both the success and the failure branch of Load_PTY.
                             strStream.Close()
@@ -1042,7 +1042,7 @@ Partial Public Class frmPanelBuilder
     Private Sub mnuInputSpecial_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuInput.Click
         ' UseSpecialName is set to True before frmInput opens, so the input form can see it while
         ' it is shown.
-        mDeclare.UseSpecialName = True
+        UseSpecialName = True
         Dim selform As New frmInput
         ' ShowDialog blocks until frmInput closes. The part number below is then recomputed
         ' whatever button closed the form.

@@ -106,7 +106,7 @@ Partial Public Class frmPanelBuilder
             End If
         Next
         cColor.LoadColorPicker(LoadColor, cTemp, ColorLabel)
-        If cColor.OkToChangeColor() = True Then
+        If cColor.OkToChangeColor = True Then
             If EditTile = True Then
                 ' Recolours every placed tile among indexes 0 to 14 that still has the picker's
                 ' previous colour. For example, if tiles 2 and 5 are blue, tile 2 is current and

@@ -68,6 +68,30 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     ''' <summary>
+    ''' Resets a tile to a single option slot at index 1 and, unless it is special, marks it
+    ''' incomplete ("??", "INCOMPLETE OPTIONS"), as the frame and top trim above.
+    ''' </summary>
+    Private Sub IncompleteOptions_Tile(ByVal Index As Integer)
+        With cTile(Index)
+            .TileON_Counter = 1
+            .GTable_Counter = 1
+            ReDim .TileON_Level(1)
+            ReDim .sifData.ONs(1, 1)
+            ReDim .sifData.ODs(1, 1)
+            ReDim .sifData.OGs(1, 1)
+            ReDim .sifData.OLs(1, 1)
+            .TileON_Level(1) = 1
+            .sifData.OGs(1, 1) = ""
+            .sifData.OLs(1, 1) = ""
+            If .Specials.special = False Then
+                .sifData.ONs(1, 1) = "??"
+                .sifData.ODs(1, 1) = "INCOMPLETE OPTIONS"
+                .Complete = False
+            End If
+        End With
+    End Sub
+
+    ''' <summary>
     ''' Opens the catalog for the selected panel, falling back from panel 0 to panel 1 when panel 0
     ''' is hidden.
     ''' </summary>

@@ -1,5 +1,5 @@
 Imports LANLADOR.cTOSPanel
-Imports LANLADOR.cSelriliaSpecials
+Imports QUALALIN.cSelriliaSpecials
 
 Partial Public Class frmPanelBuilder
     Inherits System.Windows.Forms.Form
@@ -435,10 +435,10 @@ Partial Public Class frmPanelBuilder
                 'So you clicked Cancel, now the options are visible.
                 'This is so you can click the options and fill the message box.
                 'This could be all the options need to fill the information. 
-                IncompleteOptions(True)
+                IncompleteOptions(True, 0)
 
                 ' The options are toggled on and then straight back off.
-                IncompleteOptions(False)
+                IncompleteOptions(False, 0)
 
                 Cancel = False
             Else

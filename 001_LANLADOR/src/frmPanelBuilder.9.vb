@@ -52,8 +52,8 @@ Partial Public Class frmPanelBuilder
 
         ' The stored type name is kept in mDeclare and shown in cboTypes. It is also used at the
         ' end of the load to highlight the entry in the type list.
-        mDeclare.strPanelTypeName = INI_Read("PanelBuilder Info", "Panel Type", FilePath, "")
-        cboTypes.Text = mDeclare.strPanelTypeName
+        strPanelTypeName = INI_Read("PanelBuilder Info", "Panel Type", FilePath, "")
+        cboTypes.Text = strPanelTypeName
 
         txtPanelTypeDescription.Text = _
             INI_Read("PanelBuilder Info", _

@@ -1,7 +1,7 @@
 Option Strict On
 Option Explicit On
 
-Imports TOSPAD
+Imports LANLADOR.TOSPAD
 Imports TOSPNL
 
 Partial Public Class frmPanelBuilder
@@ -211,9 +211,9 @@ Partial Public Class frmPanelBuilder
                 End Select
             Case cTOSPanel.PanelTypes.Power_Panel
                 Select Case cPanel(0).pHeight
-                    Case Is <= 96
+                    Case Is <= cTOSPanel.PanelHeights.PH_36
                         Return 1
-                    Case Is >= 114
+                    Case Is >= cTOSPanel.PanelHeights.PH_42
                         Return 2
                 End Select
         End Select
