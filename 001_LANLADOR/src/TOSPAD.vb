@@ -95,7 +95,6 @@ Public Class TOSPAD
     Private Tile_Image As Image
     Private Tile_Complete As Boolean
     Private Tile_Placeable As PlacementConstants
-    Private Tile_StackOnLevel As Short
 
     Public sifData As New cSifDataStructure.SIFDataStructure
     Public Specials As cSelriliaSpecials.OblaNia
@@ -115,6 +114,7 @@ Public Class TOSPAD
     Public Property Caption As String
     Public Property Index As Short
     Public Property Level As Short
+    Public Property StackOnLevel As Short
     Public Property PlacedLevel As Short
     Public Property PartNumber As String
     Public Property Placed As Boolean
@@ -207,19 +207,10 @@ Public Class TOSPAD
         End Get
     End Property
 
-    Public Property StackOnLevel() As Short
-        Get
-            Return Tile_StackOnLevel
-        End Get
-        Set(ByVal Value As Short)
-            Tile_StackOnLevel = Value
-        End Set
-    End Property
-
     ''' <summary>"Base" for the base frame, else "Add-On n".</summary>
     Public ReadOnly Property tStackOnLevelSTR() As String
         Get
-            Return If(Tile_StackOnLevel = 0, "Base", "Add-On " & CStr(Tile_StackOnLevel))
+            Return If(StackOnLevel = 0, "Base", "Add-On " & CStr(StackOnLevel))
         End Get
     End Property
 

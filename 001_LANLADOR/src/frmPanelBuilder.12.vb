@@ -508,7 +508,7 @@ Partial Public Class frmPanelBuilder
                 ' InStrRev gives the 1-based position of the last backslash, which equals the
                 ' 0-based index of the first character after it. For "C:\p\ABC.pty" it returns 5,
                 ' and Substring(5) is "ABC.pty". Trimming four characters then leaves "ABC".
-                iLastSlash = InStrRev(.FileName, "\")
+                iLastSlash = Math.Max(InStrRev(.FileName, "\"), InStrRev(.FileName, "/"))
                 strPanelTypeName = .FileName.Substring(iLastSlash)
                 'Remove the extension
                 strPanelTypeName = strPanelTypeName.Substring(0, strPanelTypeName.Length - 4)

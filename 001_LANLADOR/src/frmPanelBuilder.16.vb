@@ -38,7 +38,7 @@ Partial Public Class frmPanelBuilder
         ' ImageFormat.ToString gives the format name, so a filePath of "C:\Proj\Type1" is saved as
         ' "C:\Proj\Type1.Jpeg".
         Dim imageFileName As String = filePath & "." & imageType.ToString
-        bmpPanelType.Save(imageFileName, imageType)
+        bmpPanelType.Save(imageFileName.Replace("\"c, IO.Path.DirectorySeparatorChar), imageType)
     End Sub
 
     ''' <summary>

@@ -748,7 +748,7 @@ Partial Public Class frmPanelBuilder
 
                                 ' Position of the last backslash, 1-based, or 0 when there is
                                 ' none; in that case the panel type name is left unchanged.
-                                IntPointLast = InStrRev(selectOpenDialog.FileName, "\")
+                                IntPointLast = Math.Max(InStrRev(selectOpenDialog.FileName, "\"), InStrRev(selectOpenDialog.FileName, "/"))
                                 ' The 1-based position of the backslash, used as a 0-based start
                                 ' index, lands on the first character after it, and the count
                                 ' drops the four characters of ".pty". For example "C:\p\A.pty"

@@ -170,6 +170,10 @@ Partial Public Class frmPanelBuilder
                     End If
                     .Type = ConvertPanelType_STR_PT(ConvertStrToInt(sStr))
                     .pHeight = ConvertPanelHeight_STR_PH(INI_Read("Panels", p & "_pHeightSTR", FilePath, ""))
+                    If p = 0 And .Type = cTOSPanel.PanelTypes.Door_Panel Then
+                        .DoorSwingRight = ConvertStrToBool(INI_Read("Panels", "0_pDoorSwingRight", FilePath, ""))
+                        .DoorHandle = ConvertStrToInt(INI_Read("Panels", "0_pDoorHandle", FilePath, "3"))
+                    End If
 
                     If UCase(INI_Read("Panels", p & "_Special", FilePath, "")) = "TRUE" Then
                         .Special.special = True
