@@ -2,7 +2,7 @@
 ''' Provides shared helpers for the panel tool: reading and writing INI settings through the
 ''' kernel32 profile calls, filling a width into a part number template, scaling bitmaps, and
 ''' deleting a panel type's files along with its ListBox entry. DeletPanelTypeSelected passes the
-''' folder paths of the current project to Delete_PanelType, so those paths must be set before it runs.
+''' folder paths held in mDeclare to Delete_PanelType, so those paths must be set before it runs.
 ''' The string helpers turn text into numbers or Booleans, falling back to zero or False, and they
 ''' find or replace characters that cannot appear in file names. SaveAs and ReplaceExitingFile share
 ''' two module fields and keep at most one of them True.
