@@ -104,7 +104,7 @@ Partial Public Class frmPanelBuilder
             ' a block is later skipped.
             PrintLine(1, "NumSym=" & vtPosCount)
             PrintLine(1, "IF=TOS")
-            PrintLine(1, "TY=" & mDeclare.strPanelTypeName)
+            PrintLine(1, "TY=" & strPanelTypeName)
             PrintLine(1, "MF=BELTARA")
             PrintLine(1, "SS= ")
             PrintLine(1, "SL=-TSSMT.SYL")
@@ -508,7 +508,7 @@ Partial Public Class frmPanelBuilder
                 ' InStrRev gives the 1-based position of the last backslash, which equals the
                 ' 0-based index of the first character after it. For "C:\p\ABC.pty" it returns 5,
                 ' and Substring(5) is "ABC.pty". Trimming four characters then leaves "ABC".
-                iLastSlash = InStrRev(.FileName, "\")
+                iLastSlash = Math.Max(InStrRev(.FileName, "\"), InStrRev(.FileName, "/"))
                 strPanelTypeName = .FileName.Substring(iLastSlash)
                 'Remove the extension
                 strPanelTypeName = strPanelTypeName.Substring(0, strPanelTypeName.Length - 4)

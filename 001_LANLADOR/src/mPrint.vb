@@ -1,32 +1,4 @@
 Friend Module mPrint
-    Structure PanelOptionPreviewType
-        Dim ItemCount As Integer
-        Dim PN As String()
-        Dim OC As String()
-        Dim OD As String()
-        Dim UL As String()
-        Dim Side As String()
-        Dim IndexLevel As Integer()
-    End Structure
-#Region "VARIABLES TO BE DECLARED"
-
-    ''' <summary>
-    ''' Holds one PanelOptionPreviewType for each index m passed to SetupPanelOptionStructure.
-    ''' </summary>
-    Public PanelOptionPreview As PanelOptionPreviewType()
-    ''' <summary>
-    ''' Indexed as (panel, side, item). GetColorText fills only side 0 in the Outside arrays and
-    ''' only side 1 in the Inside arrays, with items 0 to 9.
-    ''' </summary>
-    Public InsideColorTextLabel(,,) As String
-    Public OutsideColorTextLabel(,,) As String
-    Public InsideColorTextTop(,,) As String
-    Public OutsideColorTextTop(,,) As String
-    Public PanelTypeDocument() As System.Drawing.Bitmap
-    Public CurrentPage As Integer
-
-#End Region
-
 #Region "ENUMS"
 
 #End Region
