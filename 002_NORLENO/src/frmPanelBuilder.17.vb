@@ -460,10 +460,10 @@ Partial Public Class frmPanelBuilder
             .FileName = strPanelTypeName & ".pty"
 
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                ' InStrRev gives the 1-based position of the last backslash, which is the 0-based
-                ' start of the name after it: "dir\Wall.pty" gives 4, and Substring(4) is
-                ' "Wall.pty".
-                intDirect = InStrRev(.FileName, "\")
+                ' InStrRev gives the 1-based position of the last backslash (or slash), which is
+                ' the 0-based start of the name after it: "dir\Wall.pty" gives 4, and Substring(4)
+                ' is "Wall.pty".
+                intDirect = Math.Max(InStrRev(.FileName, "\"), InStrRev(.FileName, "/"))
                 strPanelTypeName = .FileName.Substring(intDirect)
                 ' Drops the last four characters, ".pty", leaving "Wall".
                 strPanelTypeName = strPanelTypeName.Substring(0, strPanelTypeName.Length - 4)

@@ -128,7 +128,7 @@ Partial Public Class frmPanelBuilder
         Dim ImageFileType As ImageFormat = ImageFormat.Jpeg
         PicturePanelType()
         Dim filename As String = filePath & "." & ImageFileType.ToString
-        bmpPanelType.Save(filename, ImageFileType)
+        bmpPanelType.Save(filename.Replace("\"c, IO.Path.DirectorySeparatorChar), ImageFileType)
     End Sub
 
     ''' <summary>

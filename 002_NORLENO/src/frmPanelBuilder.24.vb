@@ -1,4 +1,4 @@
-Imports TLEPAD
+Imports NORLENO.TLEPAD
 
 Partial Public Class frmPanelBuilder
     Inherits System.Windows.Forms.Form

@@ -9,7 +9,7 @@ Partial Public Class frmPanelBuilder
         ' glazing are looked at only inside the branches that need them. A height with no Case
         ' below reaches End Function without a Return, so the function yields False and such a
         ' tile is always refused.
-        Dim m_tileHeight As TLEPAD.TileHeights = cTile.Item(index).TileHeight
+        Dim m_tileHeight As TLEPAD.TileHeights = cTile(index).TileHeight
 
         Select Case m_tileHeight
 
@@ -24,29 +24,29 @@ Partial Public Class frmPanelBuilder
                 ' A StackOnLevel above zero marks the tile as stacked on a lower level. Such a
                 ' tile goes to the add-on checker, which is passed that level; zero or less uses
                 ' the base placement checker.
-                If cTile.Item(index).StackOnLevel > 0 Then
-                    Return Check9HeightTilePlacement_AddOn(index, cTile.Item(index).StackOnLevel) ' 15-Inch Baseboard 1&2 Only Tile Placement Rules - 1.0110.02
+                If cTile(index).StackOnLevel > 0 Then
+                    Return Check9HeightTilePlacement_AddOn(index, cTile(index).StackOnLevel) ' 15-Inch Baseboard 1&2 Only Tile Placement Rules - 1.0110.02
                 Else
                     Return Check9HeightTilePlacement(index) ' 15-Inch Baseboard 1&2 Only Tile Placement Rules - 1.0110.02
                 End If
             Case TLEPAD.TileHeights.TH_12 ' 12" High Tile
                 ' StackOnLevel is passed even when it is zero, so the 12-inch checker must handle
                 ' both floor-level and stacked tiles itself.
-                Return Check12HeightTilePlacement(index, cTile.Item(index).StackOnLevel) ' 12-Inch High Tile Placement Rules - 1.0052.02
+                Return Check12HeightTilePlacement(index, cTile(index).StackOnLevel) ' 12-Inch High Tile Placement Rules - 1.0052.02
             Case TLEPAD.TileHeights.TH_15 '15" High Tile (6 already done, Must note "Top_Tiles_Only")
-                If cTile.Item(index).StackOnLevel > 0 Then
-                    Return Check15HeightTilePlacement_AddOn(index, cTile.Item(index).StackOnLevel) ' 15-Inch High Tile 2 or 3 Tile High Add On Level Placement Rules - 1.0054.02
+                If cTile(index).StackOnLevel > 0 Then
+                    Return Check15HeightTilePlacement_AddOn(index, cTile(index).StackOnLevel) ' 15-Inch High Tile 2 or 3 Tile High Add On Level Placement Rules - 1.0054.02
                 Else
                     ' Floor-level 15-inch tiles are judged inline here, and only against
-                    ' cPanel.Item(0). If the panel type is none of the four tested below, the If
+                    ' cPanel(0). If the panel type is none of the four tested below, the If
                     ' chain falls through and the function returns False.
-                    If cPanel.Item(0).Type = cTLEPanel.PanelTypes.Standard Then
+                    If cPanel(0).Type = cTLEPanel.PanelTypes.Standard Then
                         ' On a Standard panel, only the PH_51 height allows a floor-level 15-inch
                         ' tile; every other Standard height is refused outright.
-                        If cPanel.Item(0).pHeight = cTLEPanel.PanelHeights.PH_51 Then
+                        If cPanel(0).pHeight = cTLEPanel.PanelHeights.PH_51 Then
                             ' The window is half-open: a Top equal to Tile_Level2 passes, but a
                             ' Top equal to Tile_Level1 - 3 fails.
-                            If cTile.Item(index).Top >= Tile_Level2 And cTile.Item(index).Top < Tile_Level1 - 3 Then
+                            If cTile(index).Top >= Tile_Level2 And cTile(index).Top < Tile_Level1 - 3 Then
                                 Return True
                             Else
                                 Return False
@@ -54,36 +54,36 @@ Partial Public Class frmPanelBuilder
                         Else
                             Return False
                         End If
-                    ElseIf cPanel.Item(0).Type = cTLEPanel.PanelTypes.SegmentedRail Then
+                    ElseIf cPanel(0).Type = cTLEPanel.PanelTypes.SegmentedRail Then
                         ' Both SegmentedRail tests share the upper bound Tile_Level2 - 3. Together
                         ' they accept any Top at or above the lower of Tile_Level3 and
                         ' Tile_Level4, and below that bound.
-                        If cTile.Item(index).Top >= Tile_Level3 And cTile.Item(index).Top < Tile_Level2 - 3 Then
+                        If cTile(index).Top >= Tile_Level3 And cTile(index).Top < Tile_Level2 - 3 Then
                             Return True
                         End If
-                        If cTile.Item(index).Top >= Tile_Level4 And cTile.Item(index).Top < Tile_Level2 - 3 Then
+                        If cTile(index).Top >= Tile_Level4 And cTile(index).Top < Tile_Level2 - 3 Then
                             Return True
                         End If
                         Return False
-                    ElseIf cPanel.Item(0).Type = cTLEPanel.PanelTypes.Semi_Segmented Then
-                        If cTile.Item(index).Top >= Tile_Level3 And cTile.Item(index).Top < Tile_Level1 - 3 Then
+                    ElseIf cPanel(0).Type = cTLEPanel.PanelTypes.Semi_Segmented Then
+                        If cTile(index).Top >= Tile_Level3 And cTile(index).Top < Tile_Level1 - 3 Then
                             Return True
                         Else
                             Return False
                         End If
-                    ElseIf cPanel.Item(0).Type = cTLEPanel.PanelTypes.Segmented Then
+                    ElseIf cPanel(0).Type = cTLEPanel.PanelTypes.Segmented Then
                         ' Segmented panels have only a lower bound on Top. PH_42 needs Tile_Level2
                         ' - 3 and PH_30 needs Tile_Level1 - 3; every other Segmented height
                         ' accepts the tile at any position.
-                        Select Case cPanel.Item(0).pHeight
+                        Select Case cPanel(0).pHeight
                             Case cTLEPanel.PanelHeights.PH_42
-                                If cTile.Item(index).Top >= Tile_Level2 - 3 Then
+                                If cTile(index).Top >= Tile_Level2 - 3 Then
                                     Return True
                                 Else
                                     Return False
                                 End If
                             Case cTLEPanel.PanelHeights.PH_30
-                                If cTile.Item(index).Top >= Tile_Level1 - 3 Then
+                                If cTile(index).Top >= Tile_Level1 - 3 Then
                                     Return True
                                 Else
                                     Return False
@@ -96,16 +96,16 @@ Partial Public Class frmPanelBuilder
             Case TLEPAD.TileHeights.TH_20
                 Return Check20HeightTilePlacement(index)
             Case TLEPAD.TileHeights.TH_21 '21" High Tile  Tiles must be placed at Base Wall Level 3 or on another 21h tile for short straight panels 42 and shorter
-                Return Check21HeightTilePlacement(index, cTile.Item(index).StackOnLevel) ' 21-Inch High Tile Add On Placement Rules - 1.0068.01
+                Return Check21HeightTilePlacement(index, cTile(index).StackOnLevel) ' 21-Inch High Tile Add On Placement Rules - 1.0068.01
             Case TLEPAD.TileHeights.TH_24 ' 24" High Tile
-                Return Check24HeightTilePlacement(index, cTile.Item(index).StackOnLevel) ' 24-Inch High Tile Placement Rules - 1.0051.02
+                Return Check24HeightTilePlacement(index, cTile(index).StackOnLevel) ' 24-Inch High Tile Placement Rules - 1.0051.02
             Case TLEPAD.TileHeights.TH_29
                 Return Check29HeightTilePlacement(index) ' 10-Inch Baseboard 3 High Tile Placement Rules - 1.0041.05
             Case TLEPAD.TileHeights.TH_30  '30" High Tile
-                If cTile.Item(index).StackOnLevel > 0 Then
+                If cTile(index).StackOnLevel > 0 Then
                     ' From here on the branch reads the collections through mDeclare and indexes
                     ' them directly, but it still judges against panel 0 only.
-                    Return Check30HeightTilePlacement_AddOn(index, cTile.Item(index).StackOnLevel) ' 30-Inch High Tile Add On Placement Rules - 1.0051.05
+                    Return Check30HeightTilePlacement_AddOn(index, cTile(index).StackOnLevel) ' 30-Inch High Tile Add On Placement Rules - 1.0051.05
                 ElseIf mDeclare.cPanel(0).Type = cTLEPanel.PanelTypes.Standard Then
                     ' On a Standard panel, a PH_66 height passes if either test holds. Any height
                     ' whose enum value exceeds 73 passes only on the Top test, and any other

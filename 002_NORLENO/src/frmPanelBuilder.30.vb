@@ -1,6 +1,7 @@
 Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
+Imports NORLENO.TLEPAD
 
 Partial Public Class frmPanelBuilder
 	Inherits System.Windows.Forms.Form

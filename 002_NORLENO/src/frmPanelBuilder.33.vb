@@ -115,7 +115,7 @@ Partial Class frmPanelBuilder
                             ' Load_PTY is given the file name, not the stream; the stream is
                             ' closed afterwards in either outcome of the load.
                             If Load_PTY(.FileName) Then
-                                Dim i As Integer = InStrRev(.FileName, "\")
+                                Dim i As Integer = Math.Max(InStrRev(.FileName, "\"), InStrRev(.FileName, "/"))
                                 If i > 0 Then
                                     ' The type name is the text between the last backslash and the
                                     ' four-character ".pty" suffix. For "C:\P\A66.pty" (12 chars),
@@ -210,6 +210,12 @@ Partial Class frmPanelBuilder
         ' The form leaves always-on-top after the path dialog; boolAlwaysOnTop itself is not
         ' changed, so the next AllWaysOnTop call reapplies the saved choice.
         Me.TopMost = False
+    End Sub
+
+    ''' <summary>Shows the project path window (frmProjectExplorer), modal.</summary>
+    Private Sub ShowProjectpath()
+        Dim frm As New frmProjectExplorer
+        frm.ShowDialog()
     End Sub
 
     Private Sub mnuOnTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOnTop.Click

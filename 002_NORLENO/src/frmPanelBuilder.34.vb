@@ -398,7 +398,6 @@ Partial Public Class frmPanelBuilder
          Next
 
          nPen.Dispose()
-         g.Dispose()
       End If
 
    End Sub

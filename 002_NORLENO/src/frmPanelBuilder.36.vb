@@ -62,6 +62,7 @@ Partial Public Class frmPanelBuilder
         ' The tile is cleared and redrawn before its part number is recomputed, so the number
         ' reflects the cleared state.
         ClearTileSpecials(mTileInfo.IntcurrentTile)
+        cTile(mTileInfo.IntcurrentTile).PartNumber = FindPartNumber_Tile(mTileInfo.IntcurrentTile, ConvertTileHeight_TH_STR(cTile(mTileInfo.IntcurrentTile).TileHeight), "xx")
         cTile(mTileInfo.IntcurrentTile).Refresh()
         AssignTilePartnumber(mTileInfo.IntcurrentTile)
     End Sub

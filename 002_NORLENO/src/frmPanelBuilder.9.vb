@@ -21,7 +21,7 @@ Partial Public Class frmPanelBuilder
     ''' also blanks the top trim picture while the first panel has trim N.
     ''' </summary>
     Private Sub Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer.Tick
-        Me.Text = "ProjectPanel for Selrilia " & IIf(mDeclare.CatalogCode = "TQL", mDeclare.CatalogCode & " Express", mDeclare.CatalogCode) & " Leverage - Panel Builder [" & mDeclare.strTheProjectName & " - " & mDeclare.strPanelTypeName & ".pty]"
+        Me.Text = "ProjectPanel for Selrilia " & IIf(mDeclare.CatalogCode = "TQL", mDeclare.CatalogCode & " Express", mDeclare.CatalogCode) & " Leverage - Panel Builder [" & strTheProjectName & " - " & strPanelTypeName & ".pty]"
         If (cPanel(0).TopTrim = cTLEPanel.PanelTopTrim.N) Then picTopTrimOption.Image = Nothing
     End Sub
 
@@ -40,7 +40,7 @@ Partial Public Class frmPanelBuilder
         ' print again.
         If mDeclare.bPrint Then
             mDeclare.bPrint = False
-            Call SetPrintVariables(mDeclare.TotalPanelType, mDeclare.SelectedTypes)
+            Call SetPrintVariables(TotalPanelType, SelectedTypes)
         End If
     End Sub
 
@@ -158,10 +158,10 @@ Partial Public Class frmPanelBuilder
         If typeChanged = True Then
             ' "Untitled" is used only in the prompt text and is reset to empty straight after, so
             ' an unnamed type still goes to SaveAs.
-            If mDeclare.strPanelTypeName = "" Then mDeclare.strPanelTypeName = "Untitled"
-            intR = MsgBox("Do you want to save changes to """ & mDeclare.strPanelTypeName & """ ?", _
+            If strPanelTypeName = "" Then strPanelTypeName = "Untitled"
+            intR = MsgBox("Do you want to save changes to """ & strPanelTypeName & """ ?", _
             MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation)
-            If mDeclare.strPanelTypeName = "Untitled" Then mDeclare.strPanelTypeName = ""
+            If strPanelTypeName = "Untitled" Then strPanelTypeName = ""
 
             Select Case intR
                 Case MsgBoxResult.Cancel
@@ -174,7 +174,7 @@ Partial Public Class frmPanelBuilder
                 ' Yes saves under the current name, or asks for one through SaveAs when there is
                 ' none, then lets the caller continue.
                 Case Else
-                    If mDeclare.strPanelTypeName = "" Then
+                    If strPanelTypeName = "" Then
                         Call SaveAs()
                     Else
                         Call SaveFiles(False)

@@ -186,6 +186,7 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private newType As Boolean
     Private CurrentSelectedType As String     'used for the title text in the save type to panel label
+    Private PrePanelFrameStyle As cTLEPanel.PanelFrameStyles     'the frame style before the options dialog
 
     ''' <summary>
     ''' Two stored heights. As Integers they hold 0 until assigned, so using them before that gives

@@ -4,9 +4,6 @@
 ''' </summary>
 Module mDeclare
     Public gMaxRange As Integer = 50
-    Public MainForm As frmMain
-    Public dragform As frmPanelDrag
-    Public mViews As mViewControl
     Public StockOnlyError As Boolean
     Public AddSecondaryKitToOrderGuide As Boolean
     Public LastManufactureString As String
@@ -31,6 +28,42 @@ Module mDeclare
     Public ItemRow As Integer = 0
     Public ItemTwoIndex As Integer = 0
     Public Output As String
+    Public STITLE As String = "ProjectPanel for Selrilia Leverage"
+    Public iniFileName As String = "PPTLE"
+    Public strPathINI As String
+    ''' <summary>
+    ''' cColor comes before NewPanel: a new cTLEPanel reads its default colour from it.
+    ''' </summary>
+    Public cColor As New cACADColor
+    Public cCursors As New cCursor
+    Public cCopy As New cCaptureScreen
+    Public Tile_Level1, Tile_Level2, Tile_Level3, Tile_Level4, Tile_Level5, Tile_Level6 As Integer
+    Public BaseBoardLevel As Integer
+    Public ColorColor(10) As Color, ColorText(10) As String
+    Public boolViewPartNumber As Boolean
+    Public ShowOptionWindow As Boolean = True
+    Public Wait As Boolean = False
+    Public Captured As Boolean
+    Public typeChanged As Boolean
+    Public bPrint As Boolean
+    Public bmpPanelType As Bitmap
+    Public TileColorTextLabel(), TileColorTextLabelTop(), PreviewPanelType(), PreviewPanelTypeDescription() As String
+    Public PanelTypeBitmap() As Bitmap
+    Public strFabricLegend(,), Text_Notes(,) As String
+    Public importFileName As String
+    Public ImportPanelTypeIndex As Integer = -1
+    Public ImportPanelTypeName() As String
+    Public dsPanelTypes, dsPanelToptrim, dsPanelElements, dsPanelToptrimOptions, dsPanelFrameOptions, dsTypeElementOptions, dsAddOnPanel, dsAddOnPanelOptions As DataSet
+    Public PanelFrameData(,), PanelToptrimData(,), PanelElementData(,), PanelToptrimOptionData(,), PanelFrameOptionData(,), PanelTypeElementOptionData(,), PanelAddOnData(,), PanelAddOnOPtionData(,) As String
+    ''' <summary>Indexes of cCursors.customCursors: the drag cursor and the pointer over a tile.</summary>
+    Public Enum CursorContants
+        Place_Tile = 0
+        mDefault = 2
+    End Enum
+    ''' <summary>The cPanel index whose type ConvertPanelHeight_STR_PH reads: the base frame.</summary>
+    Public Enum FractionType
+        Panel = 0
+    End Enum
     ''' <summary>
     ''' NewPanel is created when the module initializes, so it is never Nothing at start. The other
     ''' object fields here stay Nothing until something assigns them.
@@ -74,11 +107,7 @@ Module mDeclare
     Public AddServicePrice As Decimal
     Public ConnectionString As String = ""
     Public AdapterString As String = ""
-    ''' <summary>
-    ''' A new OleDbConnection starts with no connection string, so one must be assigned before Open
-    ''' can succeed.
-    ''' </summary>
-    Public cnDB As New OleDb.OleDbConnection
+    Public cnDB As OleDb.OleDbConnection
     ''' <summary>
     ''' The two DataSets exist from start-up, but their adapters stay Nothing until assigned, so an
     ''' adapter must be set before either DataSet is filled.
@@ -87,11 +116,6 @@ Module mDeclare
     Public daMaterialDB As OleDb.OleDbDataAdapter
     Public dsMaterialDB2 As New DataSet
     Public daMaterialDB2 As OleDb.OleDbDataAdapter
-    ''' <summary>
-    ''' ReadCatalogTempFile sets Cancel to True when the reader wrote nothing for a non-edit
-    ''' request; nothing in that method sets it back to False.
-    ''' </summary>
-    Public Cancel As Boolean
     Public DragItemID As Integer = 0
     Public DragPanelID As Integer = 0
     Public VarGLBatch As String
@@ -117,10 +141,6 @@ Module mDeclare
     ''' options and specials.
     ''' </summary>
     Public cPanel(25) As cTLEPanel
-    ''' <summary>
-    ''' Item holds 201 entries, indices 0 to 200.
-    ''' </summary>
-    Public Item(200) As Item
     ' Selection Controls
     Public selectedCadID As String
     Public selectedTileIndex As Integer

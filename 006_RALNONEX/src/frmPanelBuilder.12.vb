@@ -258,7 +258,7 @@ Partial Public Class frmPanelBuilder
         Application.DoEvents()
         bmpPanelType = cCopy.GetFormImage(pnlType)
 
-        bmpPanelType = mPanelBuilder.ResizedBitmap("0.85", bmpPanelType)
+        bmpPanelType = mComm.ResizedBitmap("0.85", bmpPanelType)
         ' Shows the markers again once the bitmap has been taken.
         OptionCheckMarkerOff(True)
     End Sub

@@ -125,6 +125,14 @@ Public Module mComm
         End If
     End Function
 
+    Function ConvertStrToShort(ByVal str As String) As Short
+        If IsNumeric(str) Then
+            Return CShort(str)
+        Else
+            Return 0
+        End If
+    End Function
+
     ''' <summary>
     ''' Each InStr gives 0 or a 1-based position, and the results are merged with bitwise Or, so 0
     ''' means none of the ten characters occurs and a nonzero value only signals that one does, not
@@ -215,5 +223,154 @@ Public Module mComm
             End If
         End If
     End Sub
+
+#Region " Find the Part Number of the "
+
+
+    ''' <summary>
+    ''' Overwrites the first "xx", in any case, with TheWidth through the Mid statement, which
+    ''' writes at most two characters: "AB-XX-10" with "36" gives "AB-36-10", and a one-character
+    ''' width replaces only the first x. Without "xx" the input comes back unchanged.
+    ''' </summary>
+    Public Function FindPartNumber_Full(ByVal PartNumberToChange As String, ByVal TheWidth As String) As String
+
+        Dim rtnValue As String
+        Dim posPartNumber As Short
+
+        posPartNumber = CShort(InStr(LCase(PartNumberToChange), "xx"))
+        If posPartNumber > 0 Then
+            rtnValue = PartNumberToChange
+            Mid(rtnValue, posPartNumber, 2) = TheWidth
+            Return rtnValue
+        Else
+            Return PartNumberToChange
+        End If
+    End Function
+
+#End Region
+    ''' <summary>
+    ''' Rt is parsed as the scale factor, so a 200 by 100 bitmap with "0.5" becomes 100 by 50; the
+    ''' copy is drawn one pixel larger than the target in each direction.
+    ''' </summary>
+    Public Function ResizedBitmap(ByVal Rt As String, ByVal bmp As Bitmap) As Bitmap
+
+        Dim sngRatio As Single
+        Dim oldBmp, newBmp As Bitmap
+        Dim g As System.Drawing.Graphics
+
+        sngRatio = Single.Parse(Rt)
+        oldBmp = New Bitmap(bmp)
+        newBmp = New Bitmap(CInt(oldBmp.Width * sngRatio), CInt(oldBmp.Height * sngRatio))
+        g = Graphics.FromImage(newBmp)
+        g.DrawImage(oldBmp, 0, 0, newBmp.Width + 1, newBmp.Height + 1)
+
+        Return newBmp
+
+    End Function
+    ''' <summary>
+    ''' Strips everything from the last period, so "Panel1.PTY" becomes "Panel1", then deletes that
+    ''' type's project, image, symbol and data files.
+    ''' </summary>
+    Public Sub Delete_PanelType(ByVal PanelType As String, ByVal strTheProjectPath As String, _
+                                ByVal strThe3DSym_Dir As String, ByVal strTheSIFFiles_Dir As String)
+
+
+        Dim tmpPosPeriod As Integer
+        tmpPosPeriod = InStrRev(PanelType, ".")
+        If tmpPosPeriod > 0 Then PanelType = Left(PanelType, tmpPosPeriod - 1)
+
+        ' A missing file makes Kill fail, and errors are ignored so the remaining deletes still
+        ' run.
+        On Error Resume Next
+        Kill(strTheProjectPath & "\" & PanelType & ".pty")
+        Kill(strTheSIFFiles_Dir & "\" & PanelType & ".Jpeg")
+        Kill(strThe3DSym_Dir & "\" & PanelType & ".msb")
+        ' Kill accepts wildcards, so the two question marks match a file with any two-character
+        ' prefix, for example "ABPanel1.sif".
+        Kill(strTheSIFFiles_Dir & "\" & "??" & PanelType & ".sif")
+
+        Kill(strTheSIFFiles_Dir & "\" & "??" & PanelType & ".typ")
+
+    End Sub
+
+    ''' <summary>
+    ''' Selected names are copied into an array at their list positions first, and the deleting and
+    ''' removing happen in a second pass, because removing items in the first pass would shift the
+    ''' indexes GetSelected reads.
+    ''' </summary>
+    Public Function DeletPanelTypeSelected(ByVal lstBox As ListBox) As Boolean
+        Dim strtmp() As String
+        Dim counter As Integer
+        Dim lst As ListBox
+        If MsgBox("Are you sure you want to delete the panel type(s)?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "  Confirm Delete") = MsgBoxResult.Yes Then
+
+            lst = lstBox
+            ReDim strtmp(lst.Items.Count - 1)
+            For counter = 0 To lst.Items.Count - 1
+                If lst.GetSelected(counter) = True Then
+                    strtmp(counter) = CStr(lst.Items(counter))
+                End If
+            Next counter
+            For counter = 0 To lst.Items.Count - 1
+                If strtmp(counter) IsNot Nothing Then
+                    Delete_PanelType(strtmp(counter), strTheProjectPath, strThe3DSym_Dir, strTheSIFFiles_Dir)
+                    ' Items.Remove takes out the first item equal to the name.
+                    lst.Items.Remove(strtmp(counter))
+                End If
+
+            Next
+            lst = Nothing
+            Return True
+        End If
+
+    End Function
+    ''' <summary>
+    ''' Clears the selection, then selects the first entry equal to pnlName plus fileExt and returns
+    ''' True; with no match it returns False with nothing selected. An empty pnlName returns False
+    ''' before the selection is cleared.
+    ''' </summary>
+    Public Function HightlightPanelTypeList(ByVal lstType As ListBox, ByVal fileExt As String, ByVal pnlName As String) As Boolean
+
+        Dim counter As Integer
+        Dim tmpstr As String
+        Dim lst As ListBox
+
+        If pnlName = "" Then Return False
+        lst = lstType
+        lstType.ClearSelected()
+
+        '================================================================
+        tmpstr = pnlName & fileExt
+
+        For counter = 0 To lst.Items.Count - 1
+            If CStr(lst.Items(counter)) = tmpstr Then
+                lst.SetSelected(counter, True)
+                Return True
+
+            End If
+
+        Next counter
+        lst = Nothing
+
+    End Function
+
+    ' make the options on tooltip in same format.
+
+    Public Function OptionsOnToolTip(ByVal ONCounter As Integer, ByVal sON As String, ByVal sOD As String) As String
+        Dim sTemp As String
+        Dim tab, tmpVal As Integer
+        ' Pads the name to 15 characters before a tab, the description and a carriage return, so
+        ' "AB" gets 13 spaces; an 18-character name gets 3 spaces from the absolute value. A
+        ' counter of zero or less gives an empty string.
+        If ONCounter > 0 Then
+            tab = 15
+            tmpVal = sON.Length()
+            tmpVal = System.Math.Abs(tab - tmpVal)
+            sTemp = sON & Space(tmpVal) & Chr(9) & sOD & Chr(13)
+            Return sTemp
+        Else
+            Return ""
+        End If
+    End Function
 
 End Module
