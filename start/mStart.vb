@@ -11,7 +11,7 @@ Module mStart
             .Add(New KeyValuePair(Of String, Func(Of Form))("RALNONEX", _
                 Function() If(RALNONEX.StartPB(IO.Path.GetTempPath()), New RALNONEX.frmPanelBuilder, Nothing)))
             .Add(New KeyValuePair(Of String, Func(Of Form))("NORLENO", _
-                Function() If(NORLENO.StartPB(IO.Path.GetTempPath()), New NORLENO.frmPanelBuilder, Nothing)))
+                Function() If(NORLENO.StartPB(), New NORLENO.frmPanelBuilder, Nothing)))
         End With
         Dim chooser As New LANLADOR.frmProject
         chooser.ShowDialog()

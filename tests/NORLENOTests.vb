@@ -5,7 +5,7 @@ Imports NORLENO
 Public Class NORLENOTests
 
     Private Shared Function OpenBuilder(Optional ByVal setting As String = "Catalog View") As frmPanelBuilder
-        Assert.True(StartPB(IO.Path.GetTempPath()))
+        Assert.True(StartPB())
         RALNONEX.INI_Write("Options", "Catalog View", "False", strPathINI)
         RALNONEX.INI_Write("Options", setting, "False", strPathINI)
         Dim f As New frmPanelBuilder

@@ -5,7 +5,7 @@
 ''' </summary>
 Module mMain
 
-    Public Function StartPB(ByVal tmpPath As String) As Boolean
+    Public Function StartPB() As Boolean
         For i As Integer = 0 To 25
             cPanel(i) = New cTLEPanel
             cPanel(i).Index = i
