@@ -10,8 +10,8 @@ Module mStart
         With RALNONEX.frmProjectBuilt.Builders
             .Add(New KeyValuePair(Of String, Func(Of Form))("LANLADOR", _
                 Function() If(LANLADOR.StartPB(), New LANLADOR.frmPanelBuilder, Nothing)))
-            .Add(New KeyValuePair(Of String, Func(Of Form))("RALNONEX", _
-                Function() If(RALNONEX.StartPB(IO.Path.GetTempPath()), New RALNONEX.frmPanelBuilder, Nothing)))
+            .Add(New KeyValuePair(Of String, Func(Of Form))("NORLENO", _
+                Function() If(NORLENO.StartPB(), New NORLENO.frmPanelBuilder, Nothing)))
             ' ZenneRex's builder has no close code of its own: the project window comes back on its close
             .Add(New KeyValuePair(Of String, Func(Of Form))("ZenneRex", Function()
                 ZenneRex.StartPB()
@@ -22,6 +22,8 @@ Module mStart
                 End Sub
                 Return f
             End Function))
+            .Add(New KeyValuePair(Of String, Func(Of Form))("RALNONEX", _
+                Function() If(RALNONEX.StartPB(IO.Path.GetTempPath()), New RALNONEX.frmPanelBuilder, Nothing)))
         End With
         Dim chooser As New LANLADOR.frmProject
         chooser.ShowDialog()

@@ -9,7 +9,7 @@ Partial Public Class frmPanelBuilder
     ''' Writes one type file in two parts: a TP section (header, item levels, then the top trim
     ''' levels, closed by END=TP), followed by a PN part list for the frames, tiles and top trim.
     ''' The part list uses MC as the catalog code only for special parts. Standard parts use
-    ''' mDeclare.CatalogCode. Returns False on an empty path or on any exception, and True
+    ''' CatalogCode. Returns False on an empty path or on any exception, and True
     ''' otherwise.
     ''' </summary>
     Private Function Save_TYP_Parts(ByVal fileNumber As Integer, ByVal FileToSave As String, ByVal theWidth As Integer, ByVal MC As String) As Boolean
@@ -212,7 +212,7 @@ Partial Public Class frmPanelBuilder
                             PrintLine(fileNumber, "NL=" & .Special.sSIFNote)
                             PrintLine(fileNumber, "PL=" & .Special.sListPrice)
                         Else
-                            PrintLine(fileNumber, "MC=" & mDeclare.CatalogCode)
+                            PrintLine(fileNumber, "MC=" & CatalogCode)
                             PrintLine(fileNumber, "PL=" & .sifData.PL)
                         End If
                         PrintLine(fileNumber, "PZ=" & .sifData.PZ)
@@ -246,7 +246,7 @@ Partial Public Class frmPanelBuilder
                                 PrintLine(fileNumber, "NL=" & .Specials.sSIFNote)
                                 PrintLine(fileNumber, "PL=" & .Specials.sListPrice)
                             Else
-                                PrintLine(fileNumber, "MC=" & mDeclare.CatalogCode)
+                                PrintLine(fileNumber, "MC=" & CatalogCode)
                                 PrintLine(fileNumber, "PL=" & .sifData.PL)
                             End If
                             PrintLine(fileNumber, "PZ=" & .sifData.PZ)
@@ -277,7 +277,7 @@ Partial Public Class frmPanelBuilder
                         PrintLine(fileNumber, "NL=" & .SpecialTopTrim.sSIFNote)
                         PrintLine(fileNumber, "PL=" & .SpecialTopTrim.sListPrice)
                     Else
-                        PrintLine(fileNumber, "MC=" & mDeclare.CatalogCode)
+                        PrintLine(fileNumber, "MC=" & CatalogCode)
                         PrintLine(fileNumber, "PL=" & .sifData.PL)
                     End If
                     PrintLine(fileNumber, "QT=1")

@@ -64,7 +64,7 @@ Partial Public Class frmPanelBuilder
     ''' glazing. Three of its controls (suffixes 15, 24 and 30) also raise
     ''' Ex_TQLUnavailableTile_MouseMove. That handler affects only hovering: a left press here still
     ''' starts a tile when the catalog code is TQL, because this handler never checks
-    ''' mDeclare.CatalogCode.
+    ''' CatalogCode.
     ''' </summary>
     Private Sub Ex_GlazedCorridor_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_GlazedCorridor24.MouseDown, Ex_GlazedCorridor30.MouseDown, Ex_GlazedCorridor15.MouseDown, Ex_GlazedCorridor21.MouseDown, Ex_GlazedCorridor12.MouseDown
 
@@ -694,7 +694,7 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>
     ''' Hover handler for palette tiles that the TQL catalog does not offer. When
-    ''' mDeclare.CatalogCode is "TQL" it marks the control and stops; otherwise it runs the same
+    ''' CatalogCode is "TQL" it marks the control and stops; otherwise it runs the same
     ''' drag-or-hover logic as Ex_elements_MouseMove.
     ''' </summary>
     Private Sub Ex_TQLUnavailableTile_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_GlazedCorridor15.MouseMove, Ex_GlazedCorridor30.MouseMove, Ex_GlazedCorridor24.MouseMove, _
@@ -705,7 +705,7 @@ Partial Public Class frmPanelBuilder
 
         ' The catalog code is checked on every move, so a change of CatalogCode takes effect on
         ' the next mouse move over these controls.
-        If mDeclare.CatalogCode = "TQL" Then
+        If CatalogCode = "TQL" Then
 
             ' Sets custom cursor index 4 on the hovered control itself. As the control's own
             ' Cursor it outlasts MouseLeave. The non-TQL branch below sets only the form cursor,

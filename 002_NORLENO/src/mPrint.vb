@@ -1,55 +1,6 @@
 Module mPrint
 
     ''' <summary>
-    ''' Filled by GetColorText and indexed as (panel, side, color slot), where the panel index runs
-    ''' from 0 to the passed count minus one, and the color slot runs 0 to 9. Only side 1 is ever
-    ''' written in the Inside arrays.
-    ''' </summary>
-    Public InsideColorTextLabel(,,) As String
-    ''' <summary>
-    ''' Only side 0 is ever written in the Outside arrays, so side 1 stays Nothing there.
-    ''' </summary>
-    Public OutsideColorTextLabel(,,) As String
-    ''' <summary>
-    ''' Holds the value from the Top text at the same (panel, side, slot) position as
-    ''' InsideColorTextLabel, so a label and its top text line up by index.
-    ''' </summary>
-    Public InsideColorTextTop(,,) As String
-    Public OutsideColorTextTop(,,) As String
-    Public CurrentPage As Integer
-
-
-    ''' <summary>
-    ''' One preview entry. Its arrays are parallel: position ItemIndex in Side, PN, OC, OD, UL and
-    ''' IndexLevel describes the same printed row.
-    ''' </summary>
-    Public Structure PanelOptionPreviewType
-
-        ''' <summary>
-        ''' Set to the last filled row index, not a count, so it is -1 when no row was added and 0
-        ''' for a single row.
-        ''' </summary>
-        Dim ItemCount As Integer
-
-        Dim Side() As String
-        Dim PN() As String
-        Dim OC() As String
-        Dim OD() As String
-        Dim UL() As String
-        ''' <summary>
-        ''' Vertical ordering key: 10 for the top trim, 6 to 9 for panels 0 to 3, and the tile's own
-        ''' vertical position for tiles.
-        ''' </summary>
-        Dim IndexLevel() As Integer
-
-    End Structure
-
-    ''' <summary>
-    ''' Outer index is the m passed to SetupPanelOptionStructure.
-    ''' </summary>
-    Public PanelOptionPreview() As PanelOptionPreviewType
-
-    ''' <summary>
     ''' Rebuilds entry m from cPanel and cTile, adding rows in a fixed order: top trim first, then
     ''' panels 3 down to 0, then tiles 0 to 14. ReDim Preserve on the outer array sets its upper
     ''' bound to m, so any entries above m are dropped.
