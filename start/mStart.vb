@@ -10,6 +10,8 @@ Module mStart
         With RALNONEX.frmProjectBuilt.Builders
             .Add(New KeyValuePair(Of String, Func(Of Form))("RALNONEX", _
                 Function() If(RALNONEX.StartPB(IO.Path.GetTempPath()), New RALNONEX.frmPanelBuilder, Nothing)))
+            .Add(New KeyValuePair(Of String, Func(Of Form))("PRIROLIX", _
+                Function() If(PRIROLIX.StartPB(IO.Path.GetTempPath()), New PRIROLIX.frmPanelBuilder, Nothing)))
         End With
         Dim chooser As New LANLADOR.frmProject
         chooser.ShowDialog()

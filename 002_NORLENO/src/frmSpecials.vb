@@ -101,7 +101,7 @@ Public Class frmSpecials
                 ElseIf MakeSpecialItem = cSelriliaSpecials.BeltaraSpecialItems.TopTrim Then
                     ' The top trim takes the new width only if panel 0 has a trim other than N and
                     ' that trim is already special.
-                    If cPanel(0).TopTrim <> cTLEPanel.PanelTopTrim.N And cPanel(0).SpecialTopTrim.special Then
+                    If cPanel(0).TopTrim <> 0 And cPanel(0).SpecialTopTrim.special Then
                         cPanel(0).SpecialTopTrim.sWidth = txtWidth.Text
                     End If
                 End If

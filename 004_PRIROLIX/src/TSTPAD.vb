@@ -388,6 +388,7 @@ Public Class TSTPAD
         TH_45 = 135
         TH_60 = 180
         TH_75 = 225
+        TH_90 = 270
     End Enum
     Public Enum TileAccessDoorStyles
         S = 1

@@ -3,7 +3,7 @@ Option Explicit On
 ''' <summary>
 ''' Copies the settings of mDeclare.cPanel(0) into the option buttons and the checkbox on Load, and
 ''' writes them back to the same panel on OK. The handle and swing groups are shown only for door
-''' panels. The OK flag, set only by btnOK_Click, decides in FormClosing whether mDeclare.Cancel is
+''' panels. The OK flag, set only by btnOK_Click, decides in FormClosing whether Cancel is
 ''' cleared, so every other way of closing the window counts as a cancel.
 ''' </summary>
 Public Class frmOptionsPanel
@@ -113,9 +113,9 @@ Public Class frmOptionsPanel
         ' Cancel, the title-bar close and any other close that does not come from OK all set
         ' Cancel to True.
         If OK Then
-            mDeclare.Cancel = False
+            Cancel = False
         Else
-            mDeclare.Cancel = True
+            Cancel = True
         End If
     End Sub
 End Class

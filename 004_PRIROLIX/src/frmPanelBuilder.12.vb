@@ -1,4 +1,4 @@
-Imports TSTPAD
+Imports PRIROLIX.TSTPAD
 Imports System.Drawing.Drawing2D
 
 Partial Public Class frmPanelBuilder

@@ -95,7 +95,7 @@ Partial Public Class frmPanelBuilder
             PrintLine(1, "NumSym=" & NumbLines)
             PrintLine(1, "IF=" + mDeclare.CatalogCode)
 
-            PrintLine(1, "TY=" + Trim(mDeclare.strPanelTypeName))
+            PrintLine(1, "TY=" + Trim(strPanelTypeName))
 
             PrintLine(1, "MF=BELTARA")
             PrintLine(1, "SS= ")
@@ -146,10 +146,10 @@ Partial Public Class frmPanelBuilder
                     ' adds "-3". Example: width 24 and type "T1" give "24T1" and "24T1-3".
                     If tempWH = "2D" Then
                         'TSMW -> BL= insert before
-                        PrintLine(1, "BL=" & PanelToUse.ToString + Trim(mDeclare.strPanelTypeName))
+                        PrintLine(1, "BL=" & PanelToUse.ToString + Trim(strPanelTypeName))
                     Else
                         'TSMW -> BL= insert before
-                        PrintLine(1, "BL=" & PanelToUse.ToString + Trim(mDeclare.strPanelTypeName) + "-3")
+                        PrintLine(1, "BL=" & PanelToUse.ToString + Trim(strPanelTypeName) + "-3")
                     End If
 
                     PrintLine(1, "IP=" & "0,0,0")
@@ -411,27 +411,27 @@ Partial Public Class frmPanelBuilder
         If cPanel(0).Visible = True Or cPanel(1).Visible = True Then
             dlg = New SaveFileDialog()
             ' The old name is kept so the code can tell whether the user re-chose the same name.
-            nameholder = mDeclare.strPanelTypeName   'Save Panel Name before changing it, in order to know to replace variable
+            nameholder = strPanelTypeName   'Save Panel Name before changing it, in order to know to replace variable
 
             'set the save path for the PTY file
             With dlg
                 .Title = ("Save As")
                 .Filter = ("pty files (*.pty)|*.pty|All files (*.*)|*.*")
                 .DefaultExt = ("pty")
-                .InitialDirectory = mDeclare.strTheProjectPath
-                .FileName = mDeclare.strPanelTypeName + ".pty"
+                .InitialDirectory = strTheProjectPath
+                .FileName = strPanelTypeName + ".pty"
 
                 If .ShowDialog() = DialogResult.OK Then
                     'Get the new part of filename
                     position = InStrRev(.FileName, "\")
-                    mDeclare.strPanelTypeName = .FileName.Substring(position)
-                    mDeclare.strPanelTypeName = mDeclare.strPanelTypeName.Substring(0, mDeclare.strPanelTypeName.Length - 4)
+                    strPanelTypeName = .FileName.Substring(position)
+                    strPanelTypeName = strPanelTypeName.Substring(0, strPanelTypeName.Length - 4)
                     'Replace filename and drop it in the box
-                    cboTypes.Text = mDeclare.strPanelTypeName
+                    cboTypes.Text = strPanelTypeName
 
                     ' Choosing the same name sets ReplaceExistingFile. SaveFiles clears it again
                     ' after a successful save.
-                    If mDeclare.strPanelTypeName = nameholder Then ReplaceExistingFile = True
+                    If strPanelTypeName = nameholder Then ReplaceExistingFile = True
 
                     If SaveFiles() Then
                         Return True
@@ -507,14 +507,14 @@ Partial Public Class frmPanelBuilder
 		maxsize = True
 		
 		'make sure the save file name is not blank
-        If mDeclare.strPanelTypeName = "" Then
+        If strPanelTypeName = "" Then
             Return False
         End If
 		
 		If Not ImportedFile Then
 			
 			'Check validity of the file name
-			nameLength = mDeclare.strPanelTypeName.Length
+			nameLength = strPanelTypeName.Length
 			' Only the length is tested. A name over 20 characters is rejected, and the combo box
 			' is reset to the panel height text.
 			If nameLength > 20 Then
@@ -528,7 +528,7 @@ Partial Public Class frmPanelBuilder
 				Return False
 			End If
 			
-			If mDeclare.strTheProjectPath = "" Then
+			If strTheProjectPath = "" Then
 				MsgBox("There is currently no project path set." & Chr(13) & "Save files are saved to the project directory, so can not continue.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "  No Project Path Specified - Can Not Save")
 				Return False
 			End If
@@ -541,14 +541,14 @@ Partial Public Class frmPanelBuilder
 		mDeclare.Wait = True
 		
 		'first save the PTY and then use that value to save the other
-        If Save_PTY(mDeclare.strTheProjectPath + "\" + mDeclare.strPanelTypeName, False) Then
-            Save_SIF(mDeclare.strTheSIFFiles_Dir)
-            Save_MSB(mDeclare.strThe3DSym_Dir + "\" + mDeclare.strPanelTypeName + ".msb")
-            Save_TYP(mDeclare.strTheSIFFiles_Dir) 'updated typ for single type quote
-            SavePanelBMP(mDeclare.strTheSIFFiles_Dir + "\" + mDeclare.strPanelTypeName) 'when saving panels save a bmp from frmPanelBuilder for quicknav
+        If Save_PTY(strTheProjectPath + "\" + strPanelTypeName, False) Then
+            Save_SIF(strTheSIFFiles_Dir)
+            Save_MSB(strThe3DSym_Dir + "\" + strPanelTypeName + ".msb")
+            Save_TYP(strTheSIFFiles_Dir) 'updated typ for single type quote
+            SavePanelBMP(strTheSIFFiles_Dir + "\" + strPanelTypeName) 'when saving panels save a bmp from frmPanelBuilder for quicknav
             'add to list and select it
             Dim typeFile As String
-            typeFile = mDeclare.strPanelTypeName + ".pty"
+            typeFile = strPanelTypeName + ".pty"
             With lstTypesList
                 ' FindString matches case-insensitively on the start of an item, so an existing
                 ' item beginning with this text counts as present.
@@ -632,7 +632,7 @@ Partial Public Class frmPanelBuilder
 	
 	''' <summary>
 	''' Shows frmPrompt modally with txt as its title and a message naming the current panel type.
-	''' After the dialog closes, it returns False if mDeclare.Cancel is set and True otherwise.
+	''' After the dialog closes, it returns False if Cancel is set and True otherwise.
 	''' </summary>
 	Private Function ConfirmFileOverwrite(ByVal fileName As String, ByVal txt As String) As Boolean
 		
@@ -642,11 +642,11 @@ Partial Public Class frmPanelBuilder
         Dim prompt As frmPrompt = New frmPrompt
         With prompt
             .Text = txt
-            .lblPrompt.Text = ("The file '" & Chr(34) & mDeclare.strPanelTypeName & Chr(34) & " already exists.")
+            .lblPrompt.Text = ("The file '" & Chr(34) & strPanelTypeName & Chr(34) & " already exists.")
             .ShowDialog()
         End With
 
-        If mDeclare.Cancel Then
+        If Cancel Then
             Return False
         Else
             Return True

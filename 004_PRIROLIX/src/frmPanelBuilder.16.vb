@@ -100,7 +100,7 @@ Partial Public Class frmPanelBuilder
             FileClose(FileNumber)
             ' Shows the short message, a carriage return, then the full exception text. The save
             ' then reports False.
-            MsgBox(ex.Message + ControlChars.Return + ex.ToString, MsgBoxStyle.Information, "Save Sif file")
+            MsgBox(ex.Message + ControlChars.Cr + ex.ToString, MsgBoxStyle.Information, "Save Sif file")
             Return False
 
         End Try

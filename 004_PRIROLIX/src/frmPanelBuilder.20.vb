@@ -1,5 +1,7 @@
 Imports REPORT.clsModule_Report
 Imports DATAOBJECTS.clsModule_DataObjects
+Imports PRIROLIX.TSTPAD
+Imports PRIROLIX.cTSTPanel
 
 Partial Public Class frmPanelBuilder
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Imports TSTPADLL.TSTPAD
+Imports PRIROLIX.TSTPAD
 Imports SelriliaUtilities
 Imports SelriliaUtilities.SelriliaUtilities
 

@@ -64,6 +64,29 @@ Module mTileInfo
             .Specials.special = False
         End With
     End Sub
+    ''' <summary>
+    ''' The tile's counterpart of the form's IncompleteOptions: one placeholder option row, "??"
+    ''' and incomplete unless the tile is special.
+    ''' </summary>
+    Public Sub IncompleteOptions_Tile(ByVal Index As Integer)
+        With cTile(Index)
+            .TileON_Counter = 1
+            .GTable_Counter = 1
+            ReDim .TileON_Level(1)
+            ReDim .sifData.ONs(1, 1)
+            ReDim .sifData.ODs(1, 1)
+            ReDim .sifData.OGs(1, 1)
+            ReDim .sifData.OLs(1, 1)
+            .TileON_Level(1) = 1
+            .sifData.OGs(1, 1) = ""
+            .sifData.OLs(1, 1) = ""
+            If Not .Specials.special Then
+                .sifData.ONs(1, 1) = "??"
+                .sifData.ODs(1, 1) = "INCOMPLETE OPTIONS"
+                .Complete = False
+            End If
+        End With
+    End Sub
     Public Function ConvertTileHeight_TH_STR(ByVal TileHeight As TSTPAD.TileHeights) As String
         ' Any height not listed returns Nothing, which callers receive as a null string.
         Select Case TileHeight
