@@ -11,7 +11,7 @@ Module mStart
             .Add(New KeyValuePair(Of String, Func(Of Form))("RALNONEX", _
                 Function() If(RALNONEX.StartPB(IO.Path.GetTempPath()), New RALNONEX.frmPanelBuilder, Nothing)))
             .Add(New KeyValuePair(Of String, Func(Of Form))("PRIROLIX", _
-                Function() If(PRIROLIX.StartPB(IO.Path.GetTempPath()), New PRIROLIX.frmPanelBuilder, Nothing)))
+                Function() If(PRIROLIX.StartPB(), New PRIROLIX.frmPanelBuilder, Nothing)))
         End With
         Dim chooser As New LANLADOR.frmProject
         chooser.ShowDialog()

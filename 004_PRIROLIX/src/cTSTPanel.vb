@@ -11,16 +11,13 @@ Public Class cTSTPanel
     Private Panel_Color As System.Drawing.Color
     Private Panel_ColorACAD As String
     Private Panel_DoorRightSwing As Boolean
-    Private Panel_DoorKnob As Boolean
     Private Panel_Index As Integer
     Private Panel_PartNumber As String
-    Private Panel_TopCap As String
     ''' <summary>
     ''' Backs StackOnCount. Only the base panel's count at cPanel(0) drives AddOn_Add, and that
     ''' count is also the index of the last filled stack-on slot.
     ''' </summary>
     Private StackCount As Integer
-    Private StackOn_Top As Integer
     Private Panel_Complete As Boolean
     ''' <summary>
     ''' For add-on items, cTypeStructure.LoadSpecialType reads its sPartnumber, sSIFNote and
@@ -73,12 +70,6 @@ Public Class cTSTPanel
         Set(ByVal vNewValue As Boolean)
             Panel_TopTrim_Option = vNewValue
         End Set
-    End Property
-    Public ReadOnly Property typeName() As String
-        Get
-            Return strPanelTypeName
-        End Get
-
     End Property
     ''' <summary>The frame code written as TFR= in the .typ header (TFR_Value of the type).</summary>
     Public Property TFR() As String
@@ -216,7 +207,7 @@ Public Class cTSTPanel
             Panel_Type = vNewValue
             ' Setting the type also resets the colour. Modular, modular raceway and the three add-on
             ' types get the default panel colour with code "008", and door panels get the wood
-            ' tile colour with "044". PT_None and Super_Panel leave the colour as it was. Set Type
+            ' tile colour with "044". PT_None and the super panels leave the colour as it was. Set Type
             ' before any custom PanelColor, or the custom colour is overwritten.
             Select Case Panel_Type
                 Case PanelTypes.Modular_Panel, PanelTypes.Modular_Panel_Raceway, PanelTypes.AddOn, PanelTypes.AddOn_LayIn, PanelTypes.AddOn_TPM42
@@ -242,21 +233,12 @@ Public Class cTSTPanel
         Dim TS As Integer = cPanel(0).StackOnCount
         cPanel(TS).Type = PanelType
         cPanel(TS).pHeight = H
-        ' The part number is looked up from the type and the height's text form, with "XX" as the
+        ' The part number is looked up from the type and the height's text form, with "xx" as the
         ' third argument.
-        cPanel(TS).PartNumber = FindPartNumber_Panel(PanelType, ConvertPanelHeight_PH_STR(H, TS), "XX")
+        cPanel(TS).PartNumber = FindPartNumber_Panel(PanelType, ConvertPanelHeight_PH_STR(H, TS), "xx")
         ' typeChanged is set on every add that gets past the four-panel limit.
         typeChanged = True
     End Sub
-    Public Function Find_TotalHeight_StackOns() As PanelHeights
-        Dim Total As Short
-        ' Adds the text heights of stack-on slots 1 and 2 and maps the sum back to an enum value
-        ' through ConvertPanelHeight_STR_PH. Each height's text must parse as a Short, or CShort
-        ' throws.
-        Total = CShort(cPanel(1).pHeightSTR) + CShort(cPanel(2).pHeightSTR)
-        Find_TotalHeight_StackOns = ConvertPanelHeight_STR_PH(Total)
-
-    End Function
     Public Function Find_TotalHeight_StackOnsSTR() As String
         Dim Total As Short
         Dim I As Integer
@@ -304,15 +286,6 @@ Public Class cTSTPanel
             Panel_DoorRightSwing = Value
         End Set
     End Property
-    Public Property DoorKnob() As Boolean
-        Get
-            Return Panel_DoorKnob
-
-        End Get
-        Set(ByVal Value As Boolean)
-            Panel_DoorKnob = Value
-        End Set
-    End Property
     ''' <summary>
     ''' Meaningful on the base panel cPanel(0), where it counts stack-ons from 0 to 4.
     ''' </summary>
@@ -322,14 +295,6 @@ Public Class cTSTPanel
         End Get
         Set(ByVal Value As Integer)
             StackCount = Value
-        End Set
-    End Property
-    Public Property StackOnTop() As Integer
-        Get
-            StackOnTop = StackOn_Top
-        End Get
-        Set(ByVal Value As Integer)
-            StackOn_Top = Value
         End Set
     End Property
     Public Property Index() As Integer

@@ -423,7 +423,7 @@ Partial Public Class frmPanelBuilder
 
                 If .ShowDialog() = DialogResult.OK Then
                     'Get the new part of filename
-                    position = InStrRev(.FileName, "\")
+                    position = Math.Max(InStrRev(.FileName, "\"), InStrRev(.FileName, "/"))
                     strPanelTypeName = .FileName.Substring(position)
                     strPanelTypeName = strPanelTypeName.Substring(0, strPanelTypeName.Length - 4)
                     'Replace filename and drop it in the box

@@ -43,7 +43,7 @@ Partial Public Class frmPanelBuilder
 
         ' The extension is the format's name, so a filePath of "Panel1" is saved as "Panel1.Jpeg".
         fullFilename = filePath & "." & myFormat.ToString
-        bmpPanelType.Save(fullFilename, myFormat)
+        bmpPanelType.Save(fullFilename.Replace("\"c, IO.Path.DirectorySeparatorChar), myFormat)
 
 
     End Sub

@@ -332,7 +332,7 @@ Partial Public Class frmPanelBuilder
                                 ' file name, and the length leaves off four characters for ".pty".
                                 ' For example, "C:\P\Wall.pty" has length 13 and lngName is 5, so
                                 ' Substring(5, 4) gives "Wall".
-                                lngName = InStrRev(.FileName, "\")
+                                lngName = Math.Max(InStrRev(.FileName, "\"), InStrRev(.FileName, "/"))
 
                                 ' If the path has no backslash, strPanelTypeName keeps its
                                 ' previous value, but PicturePanelType still runs.

@@ -108,13 +108,13 @@ Partial Public Class frmPanelBuilder
                         .TopTrimON_Level(j) = ConvertStrToInt(INI_Read("Panels", 0 & "_" & j & "_trON_G_Counter", FilePath, ""))
                     Next j
                 End If
-                .TopTrimOption.PD = INI_Read("Panels", 0 & "_" & j & "_trPD", FilePath, "")
-                .TopTrimOption.PL = INI_Read("Panels", 0 & "_" & j & "_trPL", FilePath, "")
-                .TopTrimOption.WT = INI_Read("Panels", 0 & "_" & j & "_trWT", FilePath, "")
-                .TopTrimOption.PZ = INI_Read("Panels", 0 & "_" & j & "_trPZ", FilePath, "")
-                .TopTrimOption.IM = INI_Read("Panels", 0 & "_" & j & "_trIM", FilePath, "")
-                .TopTrimOption.CG = INI_Read("Panels", 0 & "_" & j & "_trCG", FilePath, "")
-                .TopTrimOption.VO = INI_Read("Panels", 0 & "_" & j & "_trVO", FilePath, "")
+                .TopTrimOption.PD = INI_Read("Panels", 0 & "_0_trPD", FilePath, "")
+                .TopTrimOption.PL = INI_Read("Panels", 0 & "_0_trPL", FilePath, "")
+                .TopTrimOption.WT = INI_Read("Panels", 0 & "_0_trWT", FilePath, "")
+                .TopTrimOption.PZ = INI_Read("Panels", 0 & "_0_trPZ", FilePath, "")
+                .TopTrimOption.IM = INI_Read("Panels", 0 & "_0_trIM", FilePath, "")
+                .TopTrimOption.CG = INI_Read("Panels", 0 & "_0_trCG", FilePath, "")
+                .TopTrimOption.VO = INI_Read("Panels", 0 & "_0_trVO", FilePath, "")
 
                 ' The option arrays are sized by group count and total option count, and the loops
                 ' below start at 1. For example, with 2 groups holding 3 and 1 options, keys

@@ -112,12 +112,12 @@ Module mPanelBuilder
 
         ' Get rid of corresponding files for Panel Type
         ' For both "F" and "R" sides
-        Kill(strTheProjectPath & "\" & PanelType & ".PTY")
+        Kill(strTheProjectPath & "\" & PanelType & ".pty")
         Kill(strTheSIFFiles_Dir & "\" & PanelType & ".Jpeg")
-        Kill(strThe3DSym_Dir & "\" & PanelType & ".MSB")
+        Kill(strThe3DSym_Dir & "\" & PanelType & ".msb")
         ' Each "?" wildcard matches exactly one character, so these two calls delete every SIF or
         ' typ file whose name is any two characters followed by the panel name.
-        Kill(strTheSIFFiles_Dir & "\??" & PanelType & ".SIF")
+        Kill(strTheSIFFiles_Dir & "\??" & PanelType & ".sif")
         Kill(strTheSIFFiles_Dir & "\??" & PanelType & ".typ")
 
     End Sub
