@@ -22,6 +22,8 @@ Module mStart
                 End Sub
                 Return f
             End Function))
+            .Add(New KeyValuePair(Of String, Func(Of Form))("PRIROLIX", _
+                Function() If(PRIROLIX.StartPB(), New PRIROLIX.frmPanelBuilder, Nothing)))
             .Add(New KeyValuePair(Of String, Func(Of Form))("RALNONEX", _
                 Function() If(RALNONEX.StartPB(IO.Path.GetTempPath()), New RALNONEX.frmPanelBuilder, Nothing)))
         End With

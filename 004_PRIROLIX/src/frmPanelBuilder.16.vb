@@ -100,7 +100,7 @@ Partial Public Class frmPanelBuilder
             FileClose(FileNumber)
             ' Shows the short message, a carriage return, then the full exception text. The save
             ' then reports False.
-            MsgBox(ex.Message + ControlChars.Return + ex.ToString, MsgBoxStyle.Information, "Save Sif file")
+            MsgBox(ex.Message + ControlChars.Cr + ex.ToString, MsgBoxStyle.Information, "Save Sif file")
             Return False
 
         End Try
@@ -208,8 +208,8 @@ Partial Public Class frmPanelBuilder
                             Case cTSTPanel.PanelTypes.AddOn_TPM42
                                 PrintLine(fileNumber, "T3=AddOn PE42")
                         End Select
-                        ' MC always comes from mDeclare.CatalogCode for every record type.
-                        PrintLine(fileNumber, "MC=" & mDeclare.CatalogCode) 'changed to current fam code
+                        ' MC always comes from CatalogCode for every record type.
+                        PrintLine(fileNumber, "MC=" & CatalogCode) 'changed to current fam code
                         PrintLine(fileNumber, "QT=1")
                         PrintLine(fileNumber, "WT=" & currentDesingPiece.sifdata.WT)
                         PrintLine(fileNumber, "VO=" & currentDesingPiece.sifdata.VO)
@@ -273,7 +273,7 @@ Partial Public Class frmPanelBuilder
                             End If
 
                         End If
-                        PrintLine(fileNumber, "MC=" & mDeclare.CatalogCode) 'changed to current fam code
+                        PrintLine(fileNumber, "MC=" & CatalogCode) 'changed to current fam code
                         PrintLine(fileNumber, "QT=1")
                         PrintLine(fileNumber, "WT=" & currentTile.sifData.WT)
                         PrintLine(fileNumber, "VO=" & currentTile.sifData.VO)
@@ -336,7 +336,7 @@ Partial Public Class frmPanelBuilder
                     ElseIf cPanel(0).TopTrim = cTSTPanel.TopTrims.S Then
                         PrintLine(fileNumber, "T3=Top Trim - Square")
                     End If
-                    PrintLine(fileNumber, "MC=" & mDeclare.CatalogCode) 'changed to current fam code
+                    PrintLine(fileNumber, "MC=" & CatalogCode) 'changed to current fam code
                     PrintLine(fileNumber, "QT=1")
                     PrintLine(fileNumber, "WT=" & cPanel(0).TopTrimOption.WT)
                     PrintLine(fileNumber, "VO=" & cPanel(0).TopTrimOption.VO)
@@ -368,7 +368,7 @@ Partial Public Class frmPanelBuilder
                 ' its PN is "TPR" plus the width, so 42 gives "TPR42".
                 If cPanel(0).Type = cTSTPanel.PanelTypes.Modular_Panel_Raceway Or cPanel(0).Type = cTSTPanel.PanelTypes.Super_Panel_Raceway Then
                     PrintLine(fileNumber, "PN=" & "TPR" & current)
-                    PrintLine(fileNumber, "MC=" & mDeclare.CatalogCode) 'changed to current fam code
+                    PrintLine(fileNumber, "MC=" & CatalogCode) 'changed to current fam code
                     PrintLine(fileNumber, "QT=1")
                     PrintLine(fileNumber, "T3=" & "Raceway")
                     PrintLine(fileNumber, "GC=" & mDeclare.strTag2)
