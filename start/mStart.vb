@@ -10,6 +10,8 @@ Module mStart
         With RALNONEX.frmProjectBuilt.Builders
             .Add(New KeyValuePair(Of String, Func(Of Form))("RALNONEX", _
                 Function() If(RALNONEX.StartPB(IO.Path.GetTempPath()), New RALNONEX.frmPanelBuilder, Nothing)))
+            .Add(New KeyValuePair(Of String, Func(Of Form))("QUALALIN", _
+                Function() If(QUALALIN.StartPB(IO.Path.GetTempPath()), New QUALALIN.frmPanelBuilder, Nothing)))
         End With
         Dim chooser As New LANLADOR.frmProject
         chooser.ShowDialog()

@@ -82,9 +82,9 @@ Public Class frmSpecials
                 txtWidth.Text = specialWidth
             Else
                 If MakeSpecialItem = cSelriliaSpecials.BeltaraSpecialItems.Element Then
-                    ' Element case: only tiles 0 to 14 that are both placed and already marked
+                    ' Element case: only tiles that are both placed and already marked
                     ' special get the new width.
-                    For t As Integer = 0 To 14
+                    For t As Integer = 0 To UBound(cTile)
                         If cTile(t).Placed = True And cTile(t).Specials.special = True Then
                             cTile(t).Specials.sWidth = txtWidth.Text
                         End If
@@ -101,7 +101,7 @@ Public Class frmSpecials
                 ElseIf MakeSpecialItem = cSelriliaSpecials.BeltaraSpecialItems.TopTrim Then
                     ' The top trim takes the new width only if panel 0 has a trim other than N and
                     ' that trim is already special.
-                    If cPanel(0).TopTrim <> cTLEPanel.PanelTopTrim.N And cPanel(0).SpecialTopTrim.special Then
+                    If cPanel(0).TopTrim.ToString <> "N" And cPanel(0).SpecialTopTrim.special Then
                         cPanel(0).SpecialTopTrim.sWidth = txtWidth.Text
                     End If
                 End If
@@ -148,7 +148,7 @@ Public Class frmSpecials
 
                 '---- set partnumber
                 .PartNumber = FindPartNumber_Panel(.Type, _
-                                                    ConvertPanelHeight_PH_STR(.pHeight, .Type), _
+                                                    .pHeightSTR, _
                                                     .Special.sWidth)
             End With
         ElseIf MakeSpecialItem = cSelriliaSpecials.BeltaraSpecialItems.TopTrim Then

@@ -295,9 +295,11 @@ Module mReadCatalog
                 .GTable_Counter = GTable_Counter
                 ' A whiteboard with the NN option and no options is marked complete here, because
                 ' the loop below runs no iterations that could set Complete.
+#If Not QUALALIN Then ' QUALALIN's tiles (TDIPAD) have no whiteboard option
                 If (OptionTotal = 0 And .Type = TLEPAD.TileTypes.Whiteboard And .WhiteBoardOption = TLEPAD.WhiteBoardOptions.NN) Then
                     .Complete = True
                 End If
+#End If
                 ReDim .TileON_Level(GTable_Counter)
                 ReDim .sifData.ONs(GTable_Counter, OptionTotal)
                 ReDim .sifData.ODs(GTable_Counter, OptionTotal)

@@ -35,9 +35,9 @@ Module mSelriliaSpecials
     End Function
     Public Function MakeElementSpecial() As Boolean
         Dim i As Integer
-        ' Scans all 15 tile slots. A tile flagged special but not placed is ignored, so a cleared
+        ' Scans every tile slot. A tile flagged special but not placed is ignored, so a cleared
         ' tile cannot keep the menu in special mode.
-        For i = 0 To 14
+        For i = 0 To UBound(cTile)
             If cTile(i).Placed And cTile(i).Specials.special Then
                 'if the first tile is marked as special, then user selected
                 MakeElementSpecial = cTile(i).Specials.special
@@ -77,7 +77,7 @@ Module mSelriliaSpecials
             ' sWidth. The same priority applies: tile, then top trim, then add-on.
             If MakeElementSpecial() Then
                 Dim i As Integer
-                For i = 0 To 14
+                For i = 0 To UBound(cTile)
                     If cTile(i).Placed And cTile(i).Specials.special Then
                         'if the first tile is marked as special, then user selected
                         makeSpecialWidth = cTile(i).Specials.sWidth

@@ -73,6 +73,18 @@ Public Class TDIPAD
         PanelOutside = 0
         Panel2sides = 2
     End Enum
+    ''' <summary>
+    ''' The levels that CheckTileLevel gives a placed tile, counted from the floor up.
+    ''' </summary>
+    Enum TileLevels
+        None
+        Floor
+        Upper_1
+        Upper_2
+        Upper_3
+        Upper_4
+        Upper_5
+    End Enum
 
     ''' <summary>
     ''' These are plain backing fields; only Tile_Height and Tile_Type have setters with side

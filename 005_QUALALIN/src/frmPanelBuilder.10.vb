@@ -547,7 +547,7 @@ Partial Public Class frmPanelBuilder
                 .InitialDirectory = strTheProjectPath
                 .FileName = strPanelTypeName & ".pty"
                 If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                    lPos = InStrRev(.FileName, "\")
+                    lPos = InStrRev(.FileName, IO.Path.DirectorySeparatorChar)
                     strPanelTypeName = .FileName.Substring(lPos)
                     strPanelTypeName = strPanelTypeName.Substring(0, strPanelTypeName.Length - 4) 'remove the file extension
 
@@ -638,6 +638,8 @@ Partial Public Class frmPanelBuilder
                        " can not continue.", MsgBoxStyle.Exclamation, "  No Project Path Specified - Can Not Save")
                 Exit Function
             End If
+            'Panel Total Price.
+            ListPriceTotal = TotalListPrice()
         End If
         ' The wait cursor and Wait flag stay set until the end of the function, on both the
         ' success and failure paths.

@@ -85,7 +85,7 @@ Partial Public Class frmPanelBuilder
                 PrintLine(1, "[Panels]")
                 PrintLine(1, "Base Height=" & .pHeightSTR)
                 PrintLine(1, "Total Height=" & .pHeightTotalSTR)
-                PrintLine(1, "Total Stack Height=" & cPanel(1).pHeightTotalSTR)
+                PrintLine(1, "Total Stack Height=" & cPanel(1).pHeightSTR)
                 PrintLine(1, "strSifTag2=" & strsifTag2)
 
                 ' write TOP OPTION STUFF

@@ -83,7 +83,7 @@ Partial Public Class frmPanelBuilder
         ' ImageFormat.Jpeg.ToString() gives "Jpeg", so a path "C:\x\Type1" is saved as
         ' "C:\x\Type1.Jpeg".
         Dim fileName As String = filePath & "." & thePict.ToString()
-        bmpPanelType.Save(fileName, thePict)
+        bmpPanelType.Save(fileName.Replace("\"c, IO.Path.DirectorySeparatorChar), thePict)
 
     End Sub
 

@@ -293,7 +293,7 @@ Partial Public Class frmPanelBuilder
 		End If
 	End Sub
 	''' <summary>
-	''' WhiteboardD is the only type for which the tile menu later shows the tray option.
+	''' Whiteboard dark items; the tray option belongs to the light whiteboard only.
 	''' </summary>
 	Private Sub Ex_WhiteboardD_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_WhiteboardD3.MouseDown, Ex_WhiteboardD2.MouseDown, Ex_WhiteboardD1.MouseDown, Ex_WhiteboardD0.MouseDown
 		If e.Button = System.Windows.Forms.MouseButtons.Left And runcatalog = False Then
@@ -463,7 +463,7 @@ Partial Public Class frmPanelBuilder
 								' extension. For "C:\P\Desk.pty" (length 13), the last "\" is at
 								' position 5, so ToCharArray(5, 4) takes "Desk".
 								If Load_PTY(.FileName) = True Then
-									Dim n As Integer = InStrRev(.FileName, "\")
+									Dim n As Integer = InStrRev(.FileName, IO.Path.DirectorySeparatorChar)
 									If n > 0 Then
 										strPanelTypeName = .FileName.ToCharArray(n, .FileName.Length - n - 4)
 									End If
@@ -711,8 +711,8 @@ Partial Public Class frmPanelBuilder
 		Else
 			mnuPowerCommOption.Visible = False
 		End If
-		' The tray option appears only for WhiteboardD, not for WhiteboardL.
-		If cTile(IntcurrentTile).Type = TDIPAD.TileTypes.WhiteboardD Then
+		' The tray option appears only for WhiteboardL, the whiteboard whose part number carries it.
+		If cTile(IntcurrentTile).Type = TDIPAD.TileTypes.WhiteboardL Then
 			mnuWhiteboardTrayOption.Visible = True
 		Else
 			mnuWhiteboardTrayOption.Visible = False

@@ -131,14 +131,12 @@ Partial Class frmPanelBuilder
         Me.mnuRemoveTop.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
         Me.mnuRemoveTop.Size = New System.Drawing.Size(246, 22)
         Me.mnuRemoveTop.Text = "Remove Top Add-On Frame"
-        Me.mnuRemoveTop.Visible = False
         Me.mnuRemoveAll.Image = CType(resources.GetObject("mnuRemoveAll.Image"), System.Drawing.Image)
         Me.mnuRemoveAll.ImageTransparentColor = System.Drawing.Color.White
         Me.mnuRemoveAll.Name = "mnuRemoveAll"
         Me.mnuRemoveAll.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
         Me.mnuRemoveAll.Size = New System.Drawing.Size(246, 22)
         Me.mnuRemoveAll.Text = "Remove All Add-On Frame"
-        Me.mnuRemoveAll.Visible = False
         Me.mnuClearAll.Image = CType(resources.GetObject("mnuClearAll.Image"), System.Drawing.Image)
         Me.mnuClearAll.ImageTransparentColor = System.Drawing.Color.White
         Me.mnuClearAll.Name = "mnuClearAll"
@@ -199,14 +197,12 @@ Partial Class frmPanelBuilder
         Me.mnuCRemoveTop.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
         Me.mnuCRemoveTop.Size = New System.Drawing.Size(228, 22)
         Me.mnuCRemoveTop.Text = "Remove Top Add-On"
-        Me.mnuCRemoveTop.Visible = False
         Me.mnuCRemoveAll.Image = CType(resources.GetObject("mnuCRemoveAll.Image"), System.Drawing.Image)
         Me.mnuCRemoveAll.ImageTransparentColor = System.Drawing.Color.White
         Me.mnuCRemoveAll.Name = "mnuCRemoveAll"
         Me.mnuCRemoveAll.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
         Me.mnuCRemoveAll.Size = New System.Drawing.Size(228, 22)
         Me.mnuCRemoveAll.Text = "Remove All Add-On"
-        Me.mnuCRemoveAll.Visible = False
         Me.mnuCClearAll.Image = CType(resources.GetObject("mnuCClearAll.Image"), System.Drawing.Image)
         Me.mnuCClearAll.ImageTransparentColor = System.Drawing.Color.White
         Me.mnuCClearAll.Name = "mnuCClearAll"
@@ -396,7 +392,6 @@ Partial Class frmPanelBuilder
         Me.TabG_10.Tag = "10"
         Me.ToolTip.SetToolTip(Me.TabG_10, "Add-On Windows")
         Me.TabG_10.UseVisualStyleBackColor = False
-        Me.TabG_10.Visible = False
         Me.TabG_11.Appearance = System.Windows.Forms.Appearance.Button
         Me.TabG_11.BackColor = System.Drawing.SystemColors.Control
         Me.TabG_11.FlatAppearance.BorderColor = System.Drawing.Color.Purple

@@ -382,23 +382,19 @@ Partial Public Class frmPanelBuilder
         CType(sender, Control).Cursor = Cursors.Hand
         Status_Text_Icon("Click to select a base frame.")
     End Sub
-    ''' <summary>
-    ''' This handler has no Handles clause, so it runs only when attached with AddHandler; the same
-    ''' holds for the next three.
-    ''' </summary>
-    Private Sub Ex_ElevatedDblWindow_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Ex_ElevatedDblWindow_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_ElevatedDblWindow0.MouseMove, Ex_ElevatedDblWindow1.MouseMove, Ex_ElevatedDblWindow2.MouseMove, Ex_ElevatedDblWindow3.MouseMove
         CType(sender, Control).Cursor = Cursors.Hand
         Status_Text_Icon("Click to select a base frame.")
     End Sub
-    Private Sub Ex_ElevatedSglWindow_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Ex_ElevatedSglWindow_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_ElevatedWindow0.MouseMove, Ex_ElevatedWindow1.MouseMove, Ex_ElevatedWindow2.MouseMove, Ex_ElevatedWindow3.MouseMove
         CType(sender, Control).Cursor = Cursors.Hand
         Status_Text_Icon("Click to select a base frame.")
     End Sub
-    Private Sub Ex_FlushDblWindow_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Ex_FlushDblWindow_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_FlushDblWindow0.MouseMove, Ex_FlushDblWindow1.MouseMove, Ex_FlushDblWindow2.MouseMove, Ex_FlushDblWindow3.MouseMove
         CType(sender, Control).Cursor = Cursors.Hand
         Status_Text_Icon("Click to select a base frame.")
     End Sub
-    Private Sub Ex_FlushSglWindow_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Ex_FlushSglWindow_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_FlushSglWindow0.MouseMove, Ex_FlushSglWindow1.MouseMove, Ex_FlushSglWindow2.MouseMove, Ex_FlushSglWindow3.MouseMove
         CType(sender, Control).Cursor = Cursors.Hand
         Status_Text_Icon("Click to select a base frame.")
     End Sub
@@ -406,20 +402,19 @@ Partial Public Class frmPanelBuilder
 
 #Region "Add-On selection and Placement"
     ''' <summary>
-    ''' Also has no Handles clause; it clears the hint when the pointer leaves a single-window
-    ''' add-on picture.
+    ''' Clears the hint when the pointer leaves a single-window add-on picture.
     ''' </summary>
-    Private Sub Ex_AddOnWinSgl_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Ex_AddOnWinSgl_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_AddOnWinSgl_0.MouseLeave, Ex_AddOnWinSgl_1.MouseLeave, Ex_AddOnWinSgl_2.MouseLeave, Ex_AddOnWinSgl_3.MouseLeave, Ex_AddOnWinSgl_4.MouseLeave, Ex_AddOnWinSgl_5.MouseLeave
         Status_Text_Icon("")
     End Sub
 
     ''' <summary>
-    ''' Works out Stack_Ok on hover, and the click handlers read that value. The block happens when
-    ''' no base frame is shown, when an add-on is already stacked, or when the base is a full-height
-    ''' glazed window; in every other case the add-on is allowed. While Wait is set nothing runs, so
-    ''' Stack_Ok keeps its last value.
+    ''' Works out Stack_Ok on hover over a single or double add-on picture, and the click handlers
+    ''' read that value. The block happens when no base frame is shown, when an add-on is already
+    ''' stacked, or when the base is a full-height glazed window; in every other case the add-on is
+    ''' allowed. While Wait is set nothing runs, so Stack_Ok keeps its last value.
     ''' </summary>
-    Private Sub Ex_AddOnWinSgl_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Ex_AddOnWinSgl_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddOnWinSgl_0.MouseMove, Ex_AddOnWinSgl_1.MouseMove, Ex_AddOnWinSgl_2.MouseMove, Ex_AddOnWinSgl_3.MouseMove, Ex_AddOnWinSgl_4.MouseMove, Ex_AddOnWinSgl_5.MouseMove, Ex_AddOnWinDbl_0.MouseMove, Ex_AddOnWinDbl_1.MouseMove, Ex_AddOnWinDbl_2.MouseMove, Ex_AddOnWinDbl_3.MouseMove, Ex_AddOnWinDbl_4.MouseMove, Ex_AddOnWinDbl_5.MouseMove
         Dim strMsg As String = ""
         If Not Wait Then
             If Not Outsidepanel(0).Visible Then
@@ -445,7 +440,7 @@ Partial Public Class frmPanelBuilder
     ''' Acts only if the last hover allowed stacking. The picture's Tag, 0 to 5, picks the height,
     ''' the same order used in AddOn_Remove.
     ''' </summary>
-    Private Sub Ex_AdOnWinSGL_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Ex_AdOnWinSGL_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_AddOnWinSgl_0.Click, Ex_AddOnWinSgl_1.Click, Ex_AddOnWinSgl_2.Click, Ex_AddOnWinSgl_3.Click, Ex_AddOnWinSgl_4.Click, Ex_AddOnWinSgl_5.Click
 
         If Stack_Ok Then
 
@@ -487,7 +482,7 @@ Partial Public Class frmPanelBuilder
     ''' Same flow as the single-window click but with the double-glazed type, and it reads the same
     ''' Stack_Ok.
     ''' </summary>
-    Private Sub Ex_AdOnWindbL_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Ex_AdOnWindbL_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_AddOnWinDbl_0.Click, Ex_AddOnWinDbl_1.Click, Ex_AddOnWinDbl_2.Click, Ex_AddOnWinDbl_3.Click, Ex_AddOnWinDbl_4.Click, Ex_AddOnWinDbl_5.Click
 
         If Stack_Ok Then
 
@@ -510,15 +505,14 @@ Partial Public Class frmPanelBuilder
             runcatalog = False
         End If
     End Sub
-    Private Sub Ex_AdOnWinDbl_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Ex_AdOnWinDbl_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_AddOnWinDbl_0.MouseLeave, Ex_AddOnWinDbl_1.MouseLeave, Ex_AddOnWinDbl_2.MouseLeave, Ex_AddOnWinDbl_3.MouseLeave, Ex_AddOnWinDbl_4.MouseLeave, Ex_AddOnWinDbl_5.MouseLeave
         Status_Text_Icon("")
     End Sub
     ''' <summary>
-    ''' Blocks only when there is no base frame. Otherwise Stack_Ok keeps whatever the last hover or
-    ''' ClearFrame left, for example True after ClearFrame or the value from the single-window
-    ''' hover.
+    ''' Blocks when there is no base frame; the stacking rules of Ex_AddOnWinSgl_MouseMove run on
+    ''' the same hover.
     ''' </summary>
-    Private Sub Ex_AdOnWinDbl_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Ex_AdOnWinDbl_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddOnWinDbl_0.MouseMove, Ex_AddOnWinDbl_1.MouseMove, Ex_AddOnWinDbl_2.MouseMove, Ex_AddOnWinDbl_3.MouseMove, Ex_AddOnWinDbl_4.MouseMove, Ex_AddOnWinDbl_5.MouseMove
         Dim strMsg As String = ""
         If Not Wait Then
             If Not Outsidepanel(0).Visible Then

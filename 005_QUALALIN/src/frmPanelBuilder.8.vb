@@ -353,7 +353,7 @@ Partial Public Class frmPanelBuilder
         ' The tile property display is reset with False and index 0 before the saved type is
         ' highlighted in the list.
         ShowTileProperties(False, 0)
-        mPanelBuilder.HightlightPanelTypeList(lstTypesList, ".pty", mDeclare.strPanelTypeName)
+        mPanelBuilder.HightlightPanelTypeList(lstTypesList, ".pty", strPanelTypeName)
         mDeclare.typeChanged = False
         Me.Cursor = Cursors.Default
         ' This is the only place that returns True, so callers can treat True as a complete load.

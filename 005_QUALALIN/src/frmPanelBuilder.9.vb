@@ -3,6 +3,7 @@ Option Explicit On
 Imports System.Windows.Forms
 Imports System.IO
 Imports System.Data.OleDb
+Imports QUALALIN.TDIPAD
 
 
 Partial Public Class frmPanelBuilder

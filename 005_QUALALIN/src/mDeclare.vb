@@ -56,12 +56,6 @@ Module mDeclare
 
     Public CatalogCode As String = "BELROLIO"
 
-    Public strTheProjectName As String
-    Public strThe3DSym_Dir As String
-    Public strTheSIFFiles_Dir As String
-    Public strTheProjectPath As String
-    Public strTheMDBPath As String
-    Public strTheDrawings_Dir As String
     Public CurrentSelectedType As String
 
     Public Tile_Level0 As Integer
@@ -86,11 +80,8 @@ Module mDeclare
     Public cTile() As TDIPAD
     Public planSymbol2D As String
     Public planName2D As String
-    Public strPanelTypeName As String
-    Public strPanelToptrimDesc As String
     Public bmpPanelType As Bitmap
 
-    Public SelectedTypes() As String
     Public Panel_type As String
     Public str_Prj_Pnl_Name() As String
     Public TypeDescription() As String
@@ -103,23 +94,14 @@ Module mDeclare
     Public ColorLegend_Text(1) As Windows.Forms.Label
     Public PanelTypeBitmap() As Bitmap
     Public strFabricLegend(,) As String
-    Public SelectedListIndex As Integer
     Public bPrint As Boolean
-    Public TotalPanelType As Integer
     Public Text_Notes(,) As String
-    ''' <summary>
-    ''' Filled by StartPB from the executing assembly's version and written to the INI file under
-    ''' the key Version.
-    ''' </summary>
-    Public strVersion As String
     Public Captured As Boolean
     Public strTag2 As String
     ''' <summary>
     ''' Set True by the tray dialog's OK. Nothing shown here resets it, including Cancel.
     ''' </summary>
     Public typeChanged As Boolean
-    Public SpecialTileName As String
-    Public UseSpecialName As Boolean
     Public insidePanelLeft As Integer
     Public outsidePanelLeft As Integer
 
@@ -144,11 +126,6 @@ Module mDeclare
     Public PanelAddOnOPtionData(,) As String
     Public importFileName As String
     Public ImportPanelTypeName() As String
-    ''' <summary>
-    ''' The tray dialog sets this to True on Cancel or Escape and to False on OK.
-    ''' </summary>
-    Public Cancel As Boolean
-    Public ReplaceExistingFile As Boolean
 
     Public ViewOne As Boolean
 

@@ -53,16 +53,6 @@ Module mFont
 
     ' DECLARE WINDOWS API ROUTINES
 
-    Private Declare Function GetTextMetrics Lib "GDI32" Alias "GetTextMetricsA" (ByVal hDC As Integer, ByRef lpMetrics As TEXTMETRIC) As Integer
-    ''' <summary>
-    ''' SetMapMode returns the device context's previous mode, which FindSmallFonts keeps so it can
-    ''' restore it.
-    ''' </summary>
-    Private Declare Function SetMapMode Lib "GDI32" (ByVal hDC As Integer, ByVal nMapMode As Integer) As Integer
-    Private Declare Function GetDesktopWindow Lib "user32" () As Integer
-    Private Declare Function GetWindowDC Lib "user32" (ByVal hwnd As Integer) As Integer
-    Private Declare Function ReleaseDC Lib "user32" (ByVal hwnd As Integer, ByVal hDC As Integer) As Integer
-
     ''' <summary>
     ''' Returns False only when a desktop device context is obtained and its current font reports a
     ''' height above 16 pixels; otherwise it returns True. For example, a height of 16 returns True

@@ -15,21 +15,10 @@ Module mPanelBuilder
     Private F_saveAs As Boolean
     Private F_replace As Boolean
 #Region "API Declarations"
-    Private Declare Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, _
-                   ByVal lpString As String, ByVal lpFileName As String) As Integer
-    Private Declare Function GetPrivateProfileString Lib "kernel32.dll" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, _
-                   ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     Private Declare Function GetTempPath Lib "kernel32.dll" Alias "GetTempPathA" (ByVal nBufferLength As Integer, ByVal lpBuffer As String) As Integer
 
     Private Declare Function CheckAccessCodeVB Lib "pmaccess.dll" (ByVal ProgramCode As Integer) As Integer
 
-    Private Declare Auto Function GetSystemMenu Lib "user32.dll" (ByVal hWnd As IntPtr, _
-    ByVal bRevert As Integer) As IntPtr
-    Private Declare Auto Function GetMenuItemCount Lib "user32.dll" (ByVal hMenu As IntPtr) As Integer
-    Private Declare Auto Function DrawMenuBar Lib "user32.dll" (ByVal hWnd As IntPtr) As Integer
-    Private Declare Auto Function RemoveMenu Lib "user32.dll" (ByVal hMenu As IntPtr, _
-    ByVal nPosition As Integer, _
-    ByVal wFlags As Integer) As Integer
 
     Private Const MF_BYPOSITION As Integer = 1024
     Private Const MF_REMOVE As Integer = 4096
@@ -123,12 +112,12 @@ Module mPanelBuilder
 
         ' Get rid of corresponding files for Panel Type
         ' For both "F" and "R" sides
-        Kill(strTheProjectPath & "\" & PanelType & ".PTY")
+        Kill(strTheProjectPath & "\" & PanelType & ".pty")
         Kill(strTheSIFFiles_Dir & "\" & PanelType & ".Jpeg")
-        Kill(strThe3DSym_Dir & "\" & PanelType & ".MSB")
+        Kill(strThe3DSym_Dir & "\" & PanelType & ".msb")
         ' Each "?" wildcard matches exactly one character, so these two calls delete every SIF or
         ' typ file whose name is any two characters followed by the panel name.
-        Kill(strTheSIFFiles_Dir & "\??" & PanelType & ".SIF")
+        Kill(strTheSIFFiles_Dir & "\??" & PanelType & ".sif")
         Kill(strTheSIFFiles_Dir & "\??" & PanelType & ".typ")
 
     End Sub
@@ -149,7 +138,7 @@ Module mPanelBuilder
                 ' it, and the array still covers every original index.
                 For i = 0 To .Items.Count - 1
                     If Name(i) IsNot Nothing Then
-                        Delete_PanelType(Name(i), mDeclare.strTheProjectPath, mDeclare.strThe3DSym_Dir, mDeclare.strTheSIFFiles_Dir)
+                        Delete_PanelType(Name(i), strTheProjectPath, strThe3DSym_Dir, strTheSIFFiles_Dir)
                         .Items.Remove(Name(i))
                     End If
                 Next i
