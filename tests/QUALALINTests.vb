@@ -104,7 +104,10 @@ Public Class QUALALINTests
         NewProject("Q3")
         Dim f As frmPanelBuilder = OpenBuilder()
         ChooseFrame(f)
-        Dim t As TDIPAD = Drop(f, 6, TDIPAD.TileTypes.SolidD, Tile_Level2)
+        Dim t As TDIPAD
+        Using a As New Answerer(Answerer.Press("Ok"))
+            t = Drop(f, 6, TDIPAD.TileTypes.SolidPowerD, Tile_Level2)
+        End Using
         Run(f, "cTile_MouseDown", t, RightClick)
         ' popup Insert, Ctrl held, a click on the inside face puts a copy there
         f.mnuInsertTile.PerformClick()
@@ -204,6 +207,7 @@ Public Class QUALALINTests
         Run(f, "mnuPopupTile_Opening", f, New ComponentModel.CancelEventArgs())
         f.munRemoveSpecials.PerformClick()
         Assert.False(w.Specials.special)
+        Assert.Equal("UNEMBT22xx", w.PartNumber)
         ' the top trim's popup makes it special too
         Run(f, "lblTopCap_MouseDown", f.lblToptrim, RightClick)
         Run(f, "mnuPopupPanel_Opened", f, EventArgs.Empty)

@@ -591,6 +591,7 @@ Partial Class frmPanelBuilder
         Me.Controls.Add(Me.mnuMain)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "frmPanelBuilder"
         Me.Text = "frmPanelBuilder"

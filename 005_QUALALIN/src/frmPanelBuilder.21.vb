@@ -193,6 +193,8 @@ Partial Public Class frmPanelBuilder
                 .PowerOutletConfiguration = cTile(Captured_Index).PowerOutletConfiguration
                 .InternationalPowerCutOut = cTile(Captured_Index).InternationalPowerCutOut
                 .PowerCommOrientation = cTile(Captured_Index).PowerCommOrientation
+                .VertPowerCommOrientation = cTile(Captured_Index).VertPowerCommOrientation
+                .WhiteboardTrayOption = cTile(Captured_Index).WhiteboardTrayOption
                 ' Snapping happens before completeness is copied and before the tile is brought
                 ' forward and shown, so it never appears unpositioned.
                 SnapTileIntoPlace(NextIndex, TheLocation)
@@ -279,6 +281,8 @@ Partial Public Class frmPanelBuilder
 
         ' The part number is recomputed after the specials are cleared, so it reflects the plain
         ' tile.
+        cTile(mTileInfo.IntcurrentTile).PartNumber = FindPartNumber_Tile(mTileInfo.IntcurrentTile, _
+            ConvertTileHeight_TH_STR(cTile(mTileInfo.IntcurrentTile).TileHeight), "xx")
         AssignTilePartnumber(mTileInfo.IntcurrentTile)
     End Sub
 
