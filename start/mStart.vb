@@ -24,6 +24,8 @@ Module mStart
             End Function))
             .Add(New KeyValuePair(Of String, Func(Of Form))("PRIROLIX", _
                 Function() If(PRIROLIX.StartPB(), New PRIROLIX.frmPanelBuilder, Nothing)))
+            .Add(New KeyValuePair(Of String, Func(Of Form))("QUALALIN", _
+                Function() If(QUALALIN.StartPB(IO.Path.GetTempPath()), New QUALALIN.frmPanelBuilder, Nothing)))
             .Add(New KeyValuePair(Of String, Func(Of Form))("RALNONEX", _
                 Function() If(RALNONEX.StartPB(IO.Path.GetTempPath()), New RALNONEX.frmPanelBuilder, Nothing)))
         End With

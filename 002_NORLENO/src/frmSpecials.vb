@@ -82,9 +82,9 @@ Public Class frmSpecials
                 txtWidth.Text = specialWidth
             Else
                 If MakeSpecialItem = cSelriliaSpecials.BeltaraSpecialItems.Element Then
-                    ' Element case: only tiles 0 to 14 that are both placed and already marked
+                    ' Element case: only tiles that are both placed and already marked
                     ' special get the new width.
-                    For t As Integer = 0 To 14
+                    For t As Integer = 0 To UBound(cTile)
                         If cTile(t).Placed = True And cTile(t).Specials.special = True Then
                             cTile(t).Specials.sWidth = txtWidth.Text
                         End If

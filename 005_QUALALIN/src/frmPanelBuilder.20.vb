@@ -304,8 +304,8 @@ Partial Public Class frmPanelBuilder
         Dim panelT As String
         Dim Height As String
 
-        panelT = mDeclare.PanelAddOnData(1, r)
-        Height = Trim(mDeclare.PanelAddOnData(2, r))
+        panelT = PanelAddOnData(1, r)
+        Height = Trim(PanelAddOnData(2, r))
 
         ' Rows with no type code are skipped.
         If Not IsNothing(panelT) Then
@@ -473,7 +473,7 @@ Partial Public Class frmPanelBuilder
                                 ClearAllTiles()
                                 ' reload tiles.
                                 For ele = 0 To ElementRow - 1
-                                    If (ImportPanelTypeName(A) = mDeclare.PanelElementData(0, ele)) Then
+                                    If (ImportPanelTypeName(A) = PanelElementData(0, ele)) Then
                                         ' Import element into panel.
                                         mXpressPanelTypeData.ImportingElementType(ele)
                                     End If
@@ -488,7 +488,7 @@ Partial Public Class frmPanelBuilder
                                 If Not (addOnRows <= 0) Then
                                     ' load add on panels
                                     For ao = 0 To addOnRows - 1
-                                        If (ImportPanelTypeName(A) = mDeclare.PanelAddOnData(0, ao)) Then
+                                        If (ImportPanelTypeName(A) = PanelAddOnData(0, ao)) Then
                                             ImportingAddOnFrame(ao)
                                             ImportingAddOnPanelOptions(A, ao)
                                             If cPanel(ao).FrameON_Counter = 0 Then

@@ -63,6 +63,7 @@ Module mMain
             Next i
 
             sTempFilePath = tmpPath
+            CatalogCode = "BELROLIO"
             strPathINI = GetWinPath() & "\" & inifileName & ".ini"
 
             ' The return value is not checked, so startup goes on whichever answer the user gives.
