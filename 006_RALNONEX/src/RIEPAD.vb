@@ -133,11 +133,11 @@ Public Class RIEPAD
         TH_80 = 308
     End Enum
     ''' <summary>
-    ''' Thresholds compared with a tile's Heights value: TH_19 lies four pixels (one inch) below
-    ''' TH_20, so fabric tiles of 20" and taller are at or above it.
+    ''' Thresholds compared with a tile's Heights value: only a 60" H fabric tile is at or above
+    ''' TH_19, the one fabric height that the powered service beam checks keep apart.
     ''' </summary>
     Enum TileHeights
-        TH_19 = 64
+        TH_19 = 228
     End Enum
     ''' <summary>
     ''' Implicit numbering gives Place_NotOK = 1 and Place_OK = 2.

@@ -345,7 +345,7 @@ Partial Public Class frmPanelBuilder
                 ' InStrRev gives the 1-based position of the last backslash, and 0-based Substring
                 ' starting there begins just after it; for "C:\P\Desk1.pty", the position is 5 and
                 ' the result is "Desk1.pty".
-                Dim beginLoc As Integer = InStrRev(.FileName, "\")
+                Dim beginLoc As Integer = InStrRev(.FileName.Replace("/"c, "\"c), "\")
                 strPanelTypeName = .FileName.Substring(beginLoc)
                 ' Drops the last four characters, taking them as ".pty"; "Desk1.pty" becomes
                 ' "Desk1".

@@ -24,7 +24,7 @@ Partial Public Class frmPanelBuilder
         nFileNum = FreeFile()
 
         Try
-            If boolReplaceExistFile = True Then
+            If ReplaceExistingFile = True Then
                 For WidthValue As Integer = 18 To 114 Step 6
                     ' File names join the folder, the width and the panel type name, so a width of
                     ' 24 and a type name of ABC give "24ABC.typ"; stepping by 6 covers 17 widths.
@@ -214,7 +214,7 @@ Partial Public Class frmPanelBuilder
         Dim Tag1 As String = ""
         nFileNum = FreeFile()
         Try
-            If boolReplaceExistFile = True Then
+            If ReplaceExistingFile = True Then
                 For WidthValue As Integer = 18 To 114 Step 6
                     NewDocFile = FilePath & "\" & WidthValue & strPanelTypeName & ".sif"
                     If System.IO.File.Exists(NewDocFile) Then Kill(NewDocFile)

@@ -437,6 +437,7 @@ Partial Public Class frmPanelBuilder
                     cTile(Index).AConfiguration = AccessoryOption
                     cTile(Index).PartNumber = FindPartNumber_Tile(Index, ConvertTileHeight_TH_STR(cTile(Index).TileHeight), "xx")
                 End If
+                AssignTilePartnumber(Index)
             End If
 
             ' New tiles get their part data from the catalog across both faces. Moved tiles
@@ -798,7 +799,7 @@ Partial Public Class frmPanelBuilder
     ''' <summary>
     ''' Draws the caption on every placed tile; tiles of type None_PT are left blank.
     ''' </summary>
-    Private Sub cTile_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Riepad0.Paint, Riepad1.Paint, Riepad2.Paint, Riepad3.Paint, Riepad4.Paint, Riepad5.Paint, Riepad6.Paint, Riepad7.Paint, Riepad8.Paint, Riepad9.Paint, Riepad10.Paint, Riepad11.Paint, Riepad12.Paint, Riepad13.Paint, Riepad14.Paint, Riepad15.Paint, Riepad16.Paint, Riepad17.Paint, Riepad18.Paint, Riepad20.Paint
+    Private Sub cTile_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Riepad0.Paint, Riepad1.Paint, Riepad2.Paint, Riepad3.Paint, Riepad4.Paint, Riepad5.Paint, Riepad6.Paint, Riepad7.Paint, Riepad8.Paint, Riepad9.Paint, Riepad10.Paint, Riepad11.Paint, Riepad12.Paint, Riepad13.Paint, Riepad14.Paint, Riepad15.Paint, Riepad16.Paint, Riepad17.Paint, Riepad18.Paint, Riepad19.Paint, Riepad20.Paint
         Dim Index As Int16 = CType(sender, RIEPAD).Index
         If cTile(Index).Type <> Types.None_PT Then
             RenderText(e, Index)
@@ -827,7 +828,7 @@ Partial Public Class frmPanelBuilder
     ''' A left click without Ctrl starts a drag of the placed tile (TileEvent True). Any other click
     ''' cancels dragging and shows the tile colour menu item only when the tile's Tag is "Fabric".
     ''' </summary>
-    Private Sub cTile_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Riepad0.MouseDown, Riepad1.MouseDown, Riepad2.MouseDown, Riepad3.MouseDown, Riepad4.MouseDown, Riepad5.MouseDown, Riepad6.MouseDown, Riepad7.MouseDown, Riepad8.MouseDown, Riepad9.MouseDown, Riepad10.MouseDown, Riepad11.MouseDown, Riepad12.MouseDown, Riepad13.MouseDown, Riepad14.MouseDown, Riepad15.MouseDown, Riepad16.MouseDown, Riepad17.MouseDown, Riepad18.MouseDown, Riepad20.MouseDown
+    Private Sub cTile_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Riepad0.MouseDown, Riepad1.MouseDown, Riepad2.MouseDown, Riepad3.MouseDown, Riepad4.MouseDown, Riepad5.MouseDown, Riepad6.MouseDown, Riepad7.MouseDown, Riepad8.MouseDown, Riepad9.MouseDown, Riepad10.MouseDown, Riepad11.MouseDown, Riepad12.MouseDown, Riepad13.MouseDown, Riepad14.MouseDown, Riepad15.MouseDown, Riepad16.MouseDown, Riepad17.MouseDown, Riepad18.MouseDown, Riepad19.MouseDown, Riepad20.MouseDown
         intcurrentTile = CType(sender, RIEPAD).Index
 
         If e.Button = Windows.Forms.MouseButtons.Left And CtrL_Down = False Then
@@ -848,7 +849,7 @@ Partial Public Class frmPanelBuilder
     ''' <summary>
     ''' Leaving a placed tile restores the default cursor and sets an empty tooltip on it.
     ''' </summary>
-    Private Sub cTile_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Riepad0.MouseLeave, Riepad1.MouseLeave, Riepad2.MouseLeave, Riepad3.MouseLeave, Riepad4.MouseLeave, Riepad5.MouseLeave, Riepad6.MouseLeave, Riepad7.MouseLeave, Riepad8.MouseLeave, Riepad9.MouseLeave, Riepad10.MouseLeave, Riepad11.MouseLeave, Riepad12.MouseLeave, Riepad13.MouseLeave, Riepad14.MouseLeave, Riepad15.MouseLeave, Riepad16.MouseLeave, Riepad17.MouseLeave, Riepad18.MouseLeave, Riepad20.MouseLeave
+    Private Sub cTile_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Riepad0.MouseLeave, Riepad1.MouseLeave, Riepad2.MouseLeave, Riepad3.MouseLeave, Riepad4.MouseLeave, Riepad5.MouseLeave, Riepad6.MouseLeave, Riepad7.MouseLeave, Riepad8.MouseLeave, Riepad9.MouseLeave, Riepad10.MouseLeave, Riepad11.MouseLeave, Riepad12.MouseLeave, Riepad13.MouseLeave, Riepad14.MouseLeave, Riepad15.MouseLeave, Riepad16.MouseLeave, Riepad17.MouseLeave, Riepad18.MouseLeave, Riepad19.MouseLeave, Riepad20.MouseLeave
         Me.Cursor = Cursors.Default
         SetToolTips(CType(sender, Control), "", "", ToolTipIcon.None)
     End Sub

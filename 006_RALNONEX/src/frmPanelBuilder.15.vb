@@ -20,7 +20,7 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Sub cTile_MouseMove( _
         ByVal sender As Object, _
-        ByVal e As System.Windows.Forms.MouseEventArgs) Handles Riepad0.MouseMove, Riepad1.MouseMove, Riepad2.MouseMove, Riepad3.MouseMove, Riepad4.MouseMove, Riepad5.MouseMove, Riepad6.MouseMove, Riepad7.MouseMove, Riepad8.MouseMove, Riepad9.MouseMove, Riepad10.MouseMove, Riepad11.MouseMove, Riepad12.MouseMove, Riepad13.MouseMove, Riepad14.MouseMove, Riepad15.MouseMove, Riepad16.MouseMove, Riepad17.MouseMove, Riepad18.MouseMove, Riepad20.MouseMove
+        ByVal e As System.Windows.Forms.MouseEventArgs) Handles Riepad0.MouseMove, Riepad1.MouseMove, Riepad2.MouseMove, Riepad3.MouseMove, Riepad4.MouseMove, Riepad5.MouseMove, Riepad6.MouseMove, Riepad7.MouseMove, Riepad8.MouseMove, Riepad9.MouseMove, Riepad10.MouseMove, Riepad11.MouseMove, Riepad12.MouseMove, Riepad13.MouseMove, Riepad14.MouseMove, Riepad15.MouseMove, Riepad16.MouseMove, Riepad17.MouseMove, Riepad18.MouseMove, Riepad19.MouseMove, Riepad20.MouseMove
 
         ' Updated on every move, even when no drag is under way, so a later right click targets
         ' the last tile hovered.
@@ -51,7 +51,7 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Sub cTile_MouseUp( _
          ByVal sender As Object, _
-         ByVal e As System.Windows.Forms.MouseEventArgs) Handles Riepad0.MouseUp, Riepad1.MouseUp, Riepad2.MouseUp, Riepad3.MouseUp, Riepad4.MouseUp, Riepad5.MouseUp, Riepad6.MouseUp, Riepad7.MouseUp, Riepad8.MouseUp, Riepad9.MouseUp, Riepad10.MouseUp, Riepad11.MouseUp, Riepad12.MouseUp, Riepad13.MouseUp, Riepad14.MouseUp, Riepad15.MouseUp, Riepad16.MouseUp, Riepad17.MouseUp, Riepad18.MouseUp, Riepad20.MouseUp
+         ByVal e As System.Windows.Forms.MouseEventArgs) Handles Riepad0.MouseUp, Riepad1.MouseUp, Riepad2.MouseUp, Riepad3.MouseUp, Riepad4.MouseUp, Riepad5.MouseUp, Riepad6.MouseUp, Riepad7.MouseUp, Riepad8.MouseUp, Riepad9.MouseUp, Riepad10.MouseUp, Riepad11.MouseUp, Riepad12.MouseUp, Riepad13.MouseUp, Riepad14.MouseUp, Riepad15.MouseUp, Riepad16.MouseUp, Riepad17.MouseUp, Riepad18.MouseUp, Riepad19.MouseUp, Riepad20.MouseUp
 
         If Dragging And CtrL_Down = False Then
             TileMouseUp(IntcurrentTile, True)
@@ -129,7 +129,7 @@ Partial Public Class frmPanelBuilder
                                     ' 4-character extension. Example: "C:\proj\abc.pty" has 15
                                     ' characters with the last slash at 8, so 15 - 8 - 4 = 3
                                     ' characters are taken from index 8, giving "abc".
-                                    intSlashPos = InStrRev(.FileName, "\")
+                                    intSlashPos = InStrRev(.FileName.Replace("/"c, "\"c), "\")
                                     If intSlashPos > 0 Then
                                         strPanelTypeName = New String(.FileName.ToCharArray(intSlashPos, .FileName.Length - intSlashPos - 4))
                                     End If
@@ -476,6 +476,7 @@ Partial Public Class frmPanelBuilder
 
         'insert beams automatically
         bool_AutoBeam = mnuAutoBeam.Checked
+        INI_Write("Options", "AutoBeam", bool_AutoBeam, strPathINI)
 
     End Sub
 

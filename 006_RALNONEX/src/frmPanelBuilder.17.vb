@@ -250,6 +250,8 @@ Partial Public Class frmPanelBuilder
                 .Enabled = True
                 .Type = cTile(Captured_Index).Type
                 .TileHeight = cTile(Captured_Index).TileHeight
+                .WConfiguration = cTile(Captured_Index).WConfiguration
+                .AConfiguration = cTile(Captured_Index).AConfiguration
                 .ButtonColor = cTile(Captured_Index).ButtonColor
                 .StackOnLevel = cTile(Captured_Index).StackOnLevel
                 ' The level comes from the last mouse move, not the carried tile, so a move with

@@ -167,7 +167,7 @@ Partial Public Class frmPanelBuilder
         cboTypes.Text = strPanelTypeName
     End Sub
 
-    Private Sub Ex_ScreenAssembly_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_ScreenAssembly0.MouseMove, Ex_ScreenAssembly1.MouseMove, Ex_ScreenAssembly2.MouseMove, Ex_ScreenAssembly3.MouseMove
+    Private Sub Ex_ScreenAssembly_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_ScreenAssembly0.MouseMove, Ex_ScreenAssembly1.MouseMove, Ex_ScreenAssembly2.MouseMove, Ex_ScreenAssembly3.MouseMove, Ex_ScreenAssembly4.MouseMove
         CType(sender, Control).Cursor = Cursors.Hand
         Status_Text_Icon("Click to select a base frame.", Nothing)
     End Sub
@@ -218,7 +218,7 @@ Partial Public Class frmPanelBuilder
     ''' <summary>
     ''' Restores the default cursor and clears the status text when the pointer leaves a picker.
     ''' </summary>
-    Private Sub Ex_ScreenAssembly_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_ScreenAssembly0.MouseLeave, Ex_ScreenAssembly1.MouseLeave, Ex_ScreenAssembly2.MouseLeave, Ex_ScreenAssembly3.MouseLeave, Ex_ClampOn0.MouseLeave, Ex_ClampOn1.MouseLeave
+    Private Sub Ex_ScreenAssembly_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_ScreenAssembly0.MouseLeave, Ex_ScreenAssembly1.MouseLeave, Ex_ScreenAssembly2.MouseLeave, Ex_ScreenAssembly3.MouseLeave, Ex_ScreenAssembly4.MouseLeave, Ex_ClampOn0.MouseLeave, Ex_ClampOn1.MouseLeave
         CType(sender, Control).Cursor = Cursors.Default
         Status_Text_Icon("", Nothing)
     End Sub

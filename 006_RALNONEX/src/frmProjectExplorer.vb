@@ -27,8 +27,9 @@ Public Class frmProjectExplorer
     End Sub
 
     Private Sub lblProjectPath_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblProjectPath.MouseDown
-        ' The quotes keep a path with spaces as one argument to explorer.exe.
-        System.Diagnostics.Process.Start("explorer.exe", ControlChars.Quote & strTheProjectPath & ControlChars.Quote)
+        ' The quotes keep a path with spaces as one argument to explorer.exe (xdg-open on Linux).
+        System.Diagnostics.Process.Start(If(Environment.OSVersion.Platform = PlatformID.Unix, "xdg-open", "explorer.exe"), _
+            ControlChars.Quote & strTheProjectPath.Replace("\"c, IO.Path.DirectorySeparatorChar) & ControlChars.Quote)
         Me.Close()
     End Sub
 End Class

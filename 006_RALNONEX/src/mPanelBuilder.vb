@@ -97,14 +97,15 @@ Module mPanelBuilder
         ' A missing file makes Kill fail, and errors are ignored so the remaining deletes still
         ' run.
         On Error Resume Next
-        Kill(strTheProjectPath & "\" & PanelType & ".PTY")
+        Kill(strTheProjectPath & "\" & PanelType & ".pty")
         Kill(strTheSIFFiles_Dir & "\" & PanelType & ".Jpeg")
-        Kill(strThe3DSym_Dir & "\" & PanelType & ".MSB")
-        ' Kill accepts wildcards, so the two question marks match a file with any two-character
-        ' prefix, for example "ABPanel1.SIF".
-        Kill(strTheSIFFiles_Dir & "\" & "??" & PanelType & ".SIF")
+        Kill(strThe3DSym_Dir & "\" & PanelType & ".msb")
+        ' One .sif and one .typ file per width, named as Save_SIF and Save_TYP name them.
+        For WidthValue As Integer = 18 To 114 Step 6
+            Kill(strTheSIFFiles_Dir & "\" & WidthValue & PanelType & ".sif")
 
-        Kill(strTheSIFFiles_Dir & "\" & "??" & PanelType & ".typ")
+            Kill(strTheSIFFiles_Dir & "\" & WidthValue & PanelType & ".typ")
+        Next
 
     End Sub
 
