@@ -5,7 +5,10 @@ Imports RALNONEX
 Public Class RALNONEXTests
 
     Private Shared Function OpenBuilder() As frmPanelBuilder
-        Assert.True(StartPB(IO.Path.GetTempPath()))
+        ' a start that fails says why in a message box, which must not block the run
+        Using a As New Answerer()
+            Assert.True(StartPB(IO.Path.GetTempPath()))
+        End Using
         ' catalog view off (choices are marked incomplete) and part numbers shown
         INI_Write("Options", "Catalog View", "False", strPathINI)
         INI_Write("Options", "Part Number", "True", strPathINI)
