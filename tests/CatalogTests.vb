@@ -7,7 +7,7 @@ Public Class CatalogTests
     <Fact>
     Public Sub ChoosingAFrameReadsItsOptionsAndAPartTheCatalogLacksIsCleared()
         NewProject("C1")
-        Dim f As frmPanelBuilder = RALNONEXTests.OpenBuilder()
+        Dim f As frmPanelBuilder = RALNONEXTests.OpenBuilder(True)
         Run(f, "Ex_ScreenAssembly_MouseDown", f.Ex_ScreenAssembly0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal(2, cPanel(0).FrameON_Counter)
         Assert.Equal("PT1", cPanel(0).sifData.ONs(1, 1))
