@@ -74,7 +74,9 @@ INSERT INTO Items VALUES
  (201, 2, 'KPWT4236', NULL, 0, 36, 42, 'Standard panel 42"H x 36"W'), (202, 2, 'KES1836', NULL, 0, 36, 18, 'Acoustic tile 18"H x 36"W'),
  (203, 2, 'KEN1836', NULL, 0, 36, 18, 'Fabric tile 18"H x 36"W'), (204, 2, 'KPWT4236', '42S', 1, 36, 42, 'Standard panel 42"H x 36"W'),
  (301, 3, 'KPWT4236', NULL, 0, 36, 42, 'Standard panel 42"H x 36"W (express)'), (302, 3, 'KEN1836', NULL, 0, 36, 18, 'Fabric tile 18"H x 36"W (express)'),
- (401, 4, 'THA1836', NULL, 0, 36, 18, 'Acoustic tile 18"H x 36"W'), (402, 4, 'TTA1836', NULL, 0, 36, 18, 'Tackable tile 18"H x 36"W'),
+ (401, 4, 'THA1536', NULL, 0, 36, 15, 'Acoustic tile 15"H x 36"W'), (402, 4, 'TTA1536', NULL, 0, 36, 15, 'Tackable tile 15"H x 36"W'),
+ (403, 4, 'TPMN4236', '42M', 21, 36, 42, 'Modular panel frame 42"H x 36"W'),
+ (404, 4, 'TPM3636', '36R', 9, 36, 36, 'Modular panel frame with raceway 36"H x 36"W'),
  (501, 5, 'UNPFR2336', NULL, 0, 36, 23, 'Flush panel wall 23"H x 36"W'), (502, 5, 'UNESD1336', NULL, 0, 36, 13, 'Solid filler 13"H x 36"W'),
  (503, 5, 'UNELF1336', NULL, 0, 36, 13, 'Tackable filler 13"H x 36"W'), (504, 5, 'UNTT36', NULL, 0, 36, 1, 'Top trim 36"W'),
  (505, 5, 'UNPFR2336', '23F', 1, 36, 23, 'Flush panel wall 23"H x 36"W');
@@ -85,21 +87,26 @@ INSERT INTO Finishes VALUES
  (203, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0), (204, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0),
  (301, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (302, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
  (401, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (402, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0),
+ (403, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (403, 'LG', 'Leveling glides', '5', 2, 'Glides', 0),
+ (404, 'BK', 'Frame, black', '', 1, 'Frame finish', 0),
  (501, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0), (502, 'LM1', 'Laminate, grey', '', 1, 'Surface', 0),
  (503, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (504, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
  (505, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0);
 INSERT INTO TypeHeaders VALUES
  (101, 1, '42P', '42" power panel', 1, 42, 42), (201, 2, '42S', '42" standard panel', 1, 42, 42),
- (401, 4, '36T', '36" tackable panel', 1, 36, 36), (501, 5, '23F', '23" flush panel wall', 67, 23, 23);
+ (401, 4, '36R', '36" raceway panel, tackable', 9, 36, 36), (402, 4, '42M', '42" acoustic and tackable panel', 21, 42, 42),
+ (501, 5, '23F', '23" flush panel wall', 67, 23, 23);
 INSERT INTO TypeElements VALUES
  (101, 101, 'PAA1836', 'Acoustic tile 18"H', 1, 0, 18), (102, 101, 'PTA1836', 'Tackable tile 18"H', 2, 0, 18),
  (201, 201, 'KES1836', 'Acoustic tile 18"H', 1, 0, 18), (202, 201, 'KEN1836', 'Fabric tile 18"H', 2, 0, 18),
- (401, 401, 'THA1836', 'Acoustic tile 18"H', 1, 0, 18), (402, 401, 'TTA1836', 'Tackable tile 18"H', 2, 0, 18),
+ (401, 401, 'TTA15', 'Tackable tile 15"H', 2, 0, 15), (402, 402, 'THA15', 'Acoustic tile 15"H', 2, 0, 15),
+ (403, 402, 'TTA15', 'Tackable tile 15"H', 1, 1, 15),
  (501, 501, 'UNESD13', 'Solid filler 13"H', 1, 0, 13), (502, 501, 'UNELF13', 'Tackable filler 13"H', 2, 0, 13),
  (503, 501, 'UNTT', 'Top trim', 1, 2, 4);
 INSERT INTO TypeElemFinishes VALUES
  (101, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (102, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (201, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (202, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
- (401, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (402, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
+ (401, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0), (402, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0),
+ (403, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (501, 1, 'LM1', 'Laminate, grey', 'Surface', '', 0), (502, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0),
  (503, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0);

@@ -21,4 +21,20 @@ Public Class CatalogTests
         RALNONEXTests.CloseBuilder(f)
     End Sub
 
+    <Fact>
+    Public Sub PRIROLIXFrameAndTilesReadTheirOptionsAndATileTheCatalogLacksIsCleared()
+        NewProject("C4")
+        Dim f As PRIROLIX.frmPanelBuilder = PRIROLIXTests.OpenBuilder(True)
+        PRIROLIXTests.Frame(f, "Ex_BaseFrame_MP_MouseDown", f.Ex_BaseFrame_MP_1, "optNone")
+        Dim a As Integer = PRIROLIXTests.Drop(f, f.Ex_Acoustic1, "Ex_Acoustic_MouseDown", 53, PRIROLIX.Tile_Level2 + 1)
+        Dim t As Integer = PRIROLIXTests.Drop(f, f.Ex_Tackable, "Ex_Tackable_MouseDown", 53, PRIROLIX.Tile_Level1 + 1)
+        Assert.Equal("Glides", PRIROLIX.cPanel(0).sifData.OGs(2, 1))
+        Assert.Equal({"F1", "F2"}, {PRIROLIX.cTile(a).sifData.ONs(1, 1), PRIROLIX.cTile(t).sifData.ONs(1, 1)})
+        ' no 6" acoustic tile in the catalog: the dropped tile is cleared
+        t = PRIROLIXTests.Drop(f, f.Ex_Acoustic0, "Ex_Acoustic_MouseDown", 53, PRIROLIX.Tile_Level3 + 1)
+        Assert.True(Cancel And Not PRIROLIX.cTile(t).Placed)
+        Cancel = False
+        PRIROLIXTests.CloseBuilder(f)
+    End Sub
+
 End Class

@@ -17,35 +17,65 @@ Public Class ImportTests
                End Sub
     End Function
 
-    <Fact>
-    Public Sub RALNONEXImportSavesTheChosenTypesAndOpenShowsOne()
-        Dim dir As String = NewProject("I6")
+    ''' <summary>Imports the first two types that the import window lists for the project's catalog.mdb; the first is this one.</summary>
+    Private Shared Sub ImportTwo(ByVal import As ToolStripMenuItem, ByVal dir As String, ByVal first As String)
         IO.File.WriteAllText(dir & "/catalog.mdb", "")
-        Dim f As frmPanelBuilder = RALNONEXTests.OpenBuilder()
         Using a As New Answerer(Choose(dir & "/catalog.mdb"),
                                 Sub(w As Form)
                                     Dim d As QUALALIN.frmImporting = DirectCast(w, QUALALIN.frmImporting)
-                                    Assert.Equal("23A - 23"" laminate screen", d.lstTypes.Items(0))
+                                    Assert.Equal(first, d.lstTypes.Items(0))
                                     d.lstTypes.SetItemChecked(0, True)
                                     d.lstTypes.SetItemChecked(1, True)
                                     d.cmdOK.PerformClick()
                                 End Sub)
-            f.mnuImport.PerformClick()
+            import.PerformClick()
         End Using
+    End Sub
+
+    ''' <summary>A catalog without types of this product line (catalog code) gets the code's message.</summary>
+    Private Shared Sub NoTypeOfThisProduct(ByVal import As ToolStripMenuItem, ByVal dir As String, ByVal code As String)
+        CatalogCode = "NONE"
+        Using a As New Answerer(Choose(dir & "/catalog.mdb"))
+            import.PerformClick()
+            Assert.Contains("No panel type found", a.Seen(1))
+        End Using
+        CatalogCode = code
+    End Sub
+
+    <Fact>
+    Public Sub RALNONEXImportSavesTheChosenTypesAndOpenShowsOne()
+        Dim dir As String = NewProject("I6")
+        Dim f As frmPanelBuilder = RALNONEXTests.OpenBuilder()
+        ImportTwo(f.mnuImport, dir, "23A - 23"" laminate screen")
         Assert.True(IO.File.Exists(dir & "/43B.pty"))
         Assert.True(IO.File.Exists(dir & "/SIFFILES/3623A.sif"))
         f.lstTypesList.SelectedItem = "23A.pty"
         Run(f, "OpenTypeselected")
         Assert.Equal(cOBRELIAPanel.PanelHeights.PH_23, cPanel(0).pHeight)
         Assert.Equal("LM1", cTile.First(Function(t) t.Placed AndAlso t.Type = RIEPAD.Types.Laminate).sifData.ONs(1, 1))
-        ' a catalog without types of this product line gets the code's message
-        CatalogCode = "NONE"
-        Using a As New Answerer(Choose(dir & "/catalog.mdb"))
-            f.mnuImport.PerformClick()
-            Assert.Contains("No panel type found", a.Seen(1))
-        End Using
-        CatalogCode = "OBRELIA"
+        NoTypeOfThisProduct(f.mnuImport, dir, "OBRELIA")
         RALNONEXTests.CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub PRIROLIXImportSavesTheChosenTypesAndOpenShowsOne()
+        Dim dir As String = NewProject("I4")
+        Dim f As PRIROLIX.frmPanelBuilder = PRIROLIXTests.OpenBuilder()
+        ImportTwo(f.mnuImport, dir, "36R - 36"" raceway panel, tackable")
+        Assert.True(IO.File.Exists(dir & "/42M.pty"))
+        Assert.Contains("PN=TPMN4236", IO.File.ReadAllText(dir & "/SIFFILES/3642M.sif"))
+        f.lstTypesList.SelectedItem = "42M.pty"
+        Run(f, "OpenPanelTypeSelected")
+        Assert.Equal(PRIROLIX.cTSTPanel.PanelHeights.PH_42, PRIROLIX.cPanel(0).pHeight)
+        Dim tile As PRIROLIX.TSTPAD = PRIROLIX.cTile.First(Function(t) t.Placed AndAlso t.Type = PRIROLIX.TSTPAD.TileTypes.Tackable)
+        Assert.Equal({"Tackable tile 15""H", "F2"}, {tile.sifData.PD, tile.sifData.ONs(1, 1)})
+        ' a name without .mdb imports nothing, silently
+        Using a As New Answerer(Choose(dir & "/42M.pty"))
+            f.mnuImport.PerformClick()
+            Assert.Equal(1, a.Seen.Count)
+        End Using
+        NoTypeOfThisProduct(f.mnuImport, dir, "TALNEDOR")
+        PRIROLIXTests.CloseBuilder(f)
     End Sub
 
 End Class

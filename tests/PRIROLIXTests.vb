@@ -2,21 +2,21 @@ Imports Xunit
 Imports PRIROLIX
 Imports RALNONEX.mShared
 
-''' <summary>PRIROLIX's builder, opened as the project window opens it, catalog view off.</summary>
+''' <summary>PRIROLIX's builder, opened as the project window opens it, catalog view off unless asked for.</summary>
 Public Class PRIROLIXTests
 
     Private Shared ReadOnly Left As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
 
-    Private Shared Function OpenBuilder() As frmPanelBuilder
+    Friend Shared Function OpenBuilder(Optional ByVal catalogView As Boolean = False) As frmPanelBuilder
         Assert.True(PRIROLIX.StartPB())
-        INI_Write("Options", "Catalog View", "False", strPathINI)
+        INI_Write("Options", "Catalog View", CStr(catalogView), strPathINI)
         Dim f As New frmPanelBuilder
         f.Show()
         Pump()
         Return f
     End Function
 
-    Private Shared Sub CloseBuilder(ByVal f As frmPanelBuilder)
+    Friend Shared Sub CloseBuilder(ByVal f As frmPanelBuilder)
         typeChanged = False
         Using a As New Answerer()
             f.Close()
@@ -24,7 +24,7 @@ Public Class PRIROLIXTests
     End Sub
 
     ''' <summary>Picks a base frame; the options window that opens gets the given choices.</summary>
-    Private Shared Function Frame(ByVal f As frmPanelBuilder, ByVal handler As String, ByVal pic As PictureBox, ByVal ParamArray opts() As String) As Answerer
+    Friend Shared Function Frame(ByVal f As frmPanelBuilder, ByVal handler As String, ByVal pic As PictureBox, ByVal ParamArray opts() As String) As Answerer
         Dim a As New Answerer(Options(If(opts.Length = 0, {"optRadius"}, opts)))
         Using a
             Run(f, handler, pic, Left)
@@ -43,7 +43,7 @@ Public Class PRIROLIXTests
     End Function
 
     ''' <summary>Drags a tile from a palette picture and drops its top-left corner at (x, y) of the form.</summary>
-    Private Shared Function Drop(ByVal f As frmPanelBuilder, ByVal pic As PictureBox, ByVal handler As String, ByVal x As Integer, ByVal y As Integer) As Integer
+    Friend Shared Function Drop(ByVal f As frmPanelBuilder, ByVal pic As PictureBox, ByVal handler As String, ByVal x As Integer, ByVal y As Integer) As Integer
         Run(f, handler, pic, Left)
         Dim i As Integer = IntcurrentTile
         Cursor.Position = f.PointToScreen(New Point(x - 2, y - 2))

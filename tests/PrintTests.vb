@@ -27,6 +27,38 @@ Public Class PrintTests
                End Sub
     End Function
 
+    ''' <summary>
+    ''' Print with nothing checked prints nothing (OK as Cancel); with all checked, the preview's
+    ''' Print sends the pages to the printer, whose PDF then holds the texts.
+    ''' </summary>
+    Private Shared Sub PrintsOnlyTheSelection(ByVal doPrint As Action, ByVal ParamArray texts() As String)
+        Using a As New Answerer(Presses("Reset", "OK"))
+            doPrint()
+            Pump()
+            Assert.Equal(1, a.Seen.Count)
+        End Using
+        Dim pdf As String = Environment.GetEnvironmentVariable("HOME") & "/PDF"
+        Dim before As Integer = If(IO.Directory.Exists(pdf), IO.Directory.GetFiles(pdf).Length, 0)
+        Using a As New Answerer(Presses("Check All", "OK"), Presses("Print", "Close"))
+            doPrint()
+            Assert.Equal("Print Preview|frmPreview", a.Seen(1))
+        End Using
+        ' the printer writes the PDF a page at a time: read it until all pages are there
+        Dim text As String = ""
+        For waited As Integer = 1 To 60
+            Threading.Thread.Sleep(500)
+            If IO.Directory.Exists(pdf) AndAlso IO.Directory.GetFiles(pdf).Length > before Then
+                Dim newest As String = New IO.DirectoryInfo(pdf).GetFiles().OrderBy(Function(x) x.LastWriteTime).Last().FullName
+                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & newest & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                text = p.StandardOutput.ReadToEnd()
+                If texts.All(Function(t) text.Contains(t)) Then Exit For
+            End If
+        Next
+        For Each t As String In texts
+            Assert.Contains(t, text)
+        Next
+    End Sub
+
     <Fact>
     Public Sub PreviewShowsTheCurrentTypeWithItsPartNumbersAndColourLabels()
         Dim f As frmPanelBuilder = BuilderWithTwoTypes("PV")
@@ -55,33 +87,28 @@ Public Class PrintTests
     <Fact>
     Public Sub PrintOfTheSelectedTypesWritesThemToThePrinter()
         Dim f As frmPanelBuilder = BuilderWithTwoTypes("PR")
-        ' nothing checked: OK prints nothing, as Cancel
-        Using a As New Answerer(Presses("Reset", "OK"))
-            Run(f, "DoPrint")
-            Pump()
-            Assert.Equal(1, a.Seen.Count)
-        End Using
-        Dim pdf As String = Environment.GetEnvironmentVariable("HOME") & "/PDF"
-        Dim before As Integer = If(IO.Directory.Exists(pdf), IO.Directory.GetFiles(pdf).Length, 0)
-        Using a As New Answerer(Presses("Check All", "OK"), Presses("Print", "Close"))
-            Run(f, "DoPrint")
-            Assert.Equal("Print Preview|frmPreview", a.Seen(1))
-        End Using
-        ' the printer writes the PDF a page at a time: read it until both pages are there
-        Dim text As String = ""
-        For waited As Integer = 1 To 60
-            Threading.Thread.Sleep(500)
-            If IO.Directory.Exists(pdf) AndAlso IO.Directory.GetFiles(pdf).Length > before Then
-                Dim newest As String = New IO.DirectoryInfo(pdf).GetFiles().OrderBy(Function(x) x.LastWriteTime).Last().FullName
-                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & newest & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                text = p.StandardOutput.ReadToEnd()
-                If text.Contains("JX23xx") And text.Contains("JX43xx") Then Exit For
-            End If
-        Next
-        For Each s As String In {"T23", "JX23xx", "T43", "JX43xx"}
-            Assert.Contains(s, text)
-        Next
+        PrintsOnlyTheSelection(Sub() Run(f, "DoPrint"), "T23", "JX23xx", "T43", "JX43xx")
         RALNONEXTests.CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub PRIROLIXPreviewAndPrintShowTheSavedTypesWithTheirOptions()
+        NewProject("P4")
+        Dim f As PRIROLIX.frmPanelBuilder = PRIROLIXTests.OpenBuilder(True)
+        For Each n As String In {"T36", "T42"}
+            PRIROLIXTests.Frame(f, If(n = "T36", "Ex_BaseFrame_MPR_MouseDown", "Ex_BaseFrame_MP_MouseDown"), If(n = "T36", f.Ex_BaseFrame_MPR_0, f.Ex_BaseFrame_MP_1), "optNone")
+            f.cboTypes.Text = n
+            f.btnSaveType.PerformClick()
+            Pump()
+        Next
+        Using a As New Answerer()
+            Run(f, "DoPrintPreview")
+            Assert.Equal("Print Preview|frmPreview", a.Seen(0))
+        End Using
+        Assert.Equal({"T42"}, PreviewPanelType)
+        Assert.Equal({"TPMN42xx", "GR" & Environment.NewLine & "LG"}, {PanelOptionPreview(0).PN(0), PanelOptionPreview(0).OC(0)})
+        PrintsOnlyTheSelection(Sub() Run(f, "DoPrint"), "T36", "TPM36xx", "BK", "T42", "TPMN42xx", "GR")
+        PRIROLIXTests.CloseBuilder(f)
     End Sub
 
 End Class

@@ -117,8 +117,8 @@ Partial Public Class frmPanelBuilder
     ''' <history>6/1/06 added multiple sif files according to width like order sheet pdf files</history>
     Private Function Save_SIF_Parts(ByVal fileNumber As Integer, ByVal FileToSave As String, ByVal theWidth As Double, ByVal mc As String) As Boolean
         ' current supplies the width for WidthOK, T1Label, every PN lookup and the raceway part
-        ' number. theWidth is used only for the SN lookups of specials.
-        Dim current As Integer
+        ' number; the SN lookups of specials read theWidth itself.
+        Dim current As Integer = theWidth
         Dim Testext As String = ""
         Dim T1Label As String = ""
         Dim currentDesingPiece As cTSTPanel

@@ -329,6 +329,8 @@ Partial Public Class frmPanelBuilder
         Dim frmSelect As New frmPrintSelection
 
         frmSelect.ShowDialog()
+        ' Activated prints the selection; Mono raises it only under a window manager
+        If bPrint Then OnActivated(EventArgs.Empty)
 
     End Sub
     ''' <summary>

@@ -320,7 +320,7 @@ Partial Public Class frmPanelBuilder
                             tries As Integer, slashPosition As Integer
                         importFileName = OpenFileDialogBox1.FileName
 
-                        slashPosition = InStrRev(importFileName, "\")
+                        slashPosition = Math.Max(InStrRev(importFileName, "\"), InStrRev(importFileName, "/"))
                         ' Remembers the folder for the next dialog. For "C:\data\types.mdb",
                         ' slashPosition is 8 and Substring(0, 7) gives "C:\data".
                         strTheMDBPath = importFileName.Substring(0, slashPosition - 1)

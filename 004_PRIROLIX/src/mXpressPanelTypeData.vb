@@ -411,7 +411,8 @@ Module mXpressPanelTypeData
     End Sub
     ''' <summary>
     ''' Reads panel row r into the shared panel-type globals and cPanel(0): the name and
-    ''' description, the frame kind, the two heights and the matching top trim.
+    ''' description, the frame kind, the two heights, the frame's part number and the matching
+    ''' top trim.
     ''' </summary>
     Sub ImportingPanelFrame(ByVal r As Integer)
         Dim newName As String
@@ -458,6 +459,7 @@ Module mXpressPanelTypeData
             ' conversion.
             .pHeight = ConvertPanelHeight_STR_PH(Trim(PanelFrameData(3, r)))
             .pHeightTotal = ConvertPanelHeight_STR_PH(Trim(PanelFrameData(4, r)))
+            .PartNumber = FindPartNumber_Panel(.Type, ConvertPanelHeight_PH_STR(.pHeight, 0), "xx")
             ' The top trim lookup matches on ImportPanelTypeName(r), not on the possibly renamed
             ' strPanelTypeName, and stops at the first match. "TTTS" gives S, "TTTR" gives R and
             ' any other code gives N. With no match, TopTrim and strPanelToptrimDesc keep their
@@ -484,7 +486,7 @@ Module mXpressPanelTypeData
 
         ' Rows for cTile(Index) must have column 0 equal to PanelElementData(0, er) and column 1
         ' equal to typeID, and both passes use this same pair of tests. The option number is in
-        ' column 3, PD in 8 and the level in 9; the value is in 4, the description in 5, the type
+        ' column 3, PD in 9 and the level in 10; the value is in 4, the description in 5, the type
         ' in 6 and the quantity in 7.
         Dim trows As Integer = tableRows("TypeElementOptions")
         Dim lev, FINDMAXLEV, max As Integer
@@ -501,10 +503,10 @@ Module mXpressPanelTypeData
                 If PanelElementData(0, er) = PanelTypeElementOptionData(0, trow) _
                     AndAlso typeID = PanelTypeElementOptionData(1, trow) Then
                     MaxOptionsTypeElement = PanelTypeElementOptionData(3, trow)
-                    ' PD is overwritten per match, so column 8 of the last matching row wins.
-                    cTile(Index).sifData.PD = PanelTypeElementOptionData(8, trow)
+                    ' PD is overwritten per match, so column 9 of the last matching row wins.
+                    cTile(Index).sifData.PD = PanelTypeElementOptionData(9, trow)
                     If MaxOptionsTypeElement > trowMAX Then
-                        FINDMAXLEV = ConvertStrToInt(PanelTypeElementOptionData(9, trow))
+                        FINDMAXLEV = ConvertStrToInt(PanelTypeElementOptionData(10, trow))
                         ' A level of 0 opens a new group on the tile, added to any it already
                         ' holds.
                         If FINDMAXLEV = 0 Then
