@@ -41,6 +41,8 @@ Public Module User32
     ''' <summary>Fills the tmHeight field of the caller's TEXTMETRIC from the screen's DPI.</summary>
     Public Function GetTextMetrics(Of T)(ByVal hDC As Integer, ByRef lpMetrics As T) As Integer
         Dim boxed As Object = lpMetrics
+        ' opening the screen first lets the drawing below share Windows Forms' display connection
+        Dim unused As Screen = Screen.PrimaryScreen
         Using g As Graphics = Graphics.FromHwnd(IntPtr.Zero)
             boxed.GetType().GetField("tmHeight").SetValue(boxed, CInt(Math.Round(16 * g.DpiY / 96)))
         End Using
