@@ -69,8 +69,9 @@ INSERT INTO TypeElemFinishes SELECT Link_ID + 50, `Order`, Code, Description, Gr
 -- The other product lines (part numbers as their FindPartNumber_* functions build them, width 36):
 -- TOS (001_LANLADOR), TLE and TQL (002_NORLENO), TALNEDOR (004_PRIROLIX), BELROLIO (005_QUALALIN).
 INSERT INTO Items VALUES
- (101, 1, 'PE4236', NULL, 0, 36, 42, 'Power panel 42"H x 36"W'), (102, 1, 'PAA1836', NULL, 0, 36, 18, 'Acoustic tile 18"H x 36"W'),
- (103, 1, 'PTA1836', NULL, 0, 36, 18, 'Tackable tile 18"H x 36"W'), (104, 1, 'PE4236', '42P', 1, 36, 42, 'Power panel 42"H x 36"W'),
+ (101, 1, 'PE3636', '36A', 2, 36, 36, 'Power panel 36"H x 36"W'), (102, 1, 'PAA2636', NULL, 0, 36, 26, 'Acoustic tile 26"H x 36"W'),
+ (103, 1, 'PTA0636', NULL, 0, 36, 6, 'Tackable tile 6"H x 36"W'), (104, 1, 'PE4236', '42P', 2, 36, 42, 'Power panel 42"H x 36"W'),
+ (105, 1, 'TR36', NULL, 0, 36, 4, 'Standard top trim 36"W'),
  (201, 2, 'KPWT4236', NULL, 0, 36, 42, 'Standard panel 42"H x 36"W'), (202, 2, 'KES1836', NULL, 0, 36, 18, 'Acoustic tile 18"H x 36"W'),
  (203, 2, 'KEN1836', NULL, 0, 36, 18, 'Fabric tile 18"H x 36"W'), (204, 2, 'KPWT4236', '42S', 1, 36, 42, 'Standard panel 42"H x 36"W'),
  (301, 3, 'KPWT4236', NULL, 0, 36, 42, 'Standard panel 42"H x 36"W (express)'), (302, 3, 'KEN1836', NULL, 0, 36, 18, 'Fabric tile 18"H x 36"W (express)'),
@@ -79,8 +80,9 @@ INSERT INTO Items VALUES
  (503, 5, 'UNELF1336', NULL, 0, 36, 13, 'Tackable filler 13"H x 36"W'), (504, 5, 'UNTT36', NULL, 0, 36, 1, 'Top trim 36"W'),
  (505, 5, 'UNPFR2336', '23F', 1, 36, 23, 'Flush panel wall 23"H x 36"W');
 INSERT INTO Finishes VALUES
- (101, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (102, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
- (103, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0), (104, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0),
+ (101, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (101, 'LG', 'Leveling glides', '5', 2, 'Glides', 0), (102, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
+ (103, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0), (104, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (104, 'LG', 'Leveling glides', '5', 2, 'Glides', 0),
+ (105, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
  (201, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (202, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
  (203, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0), (204, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0),
  (301, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (302, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
@@ -89,16 +91,21 @@ INSERT INTO Finishes VALUES
  (503, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (504, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
  (505, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0);
 INSERT INTO TypeHeaders VALUES
- (101, 1, '42P', '42" power panel', 1, 42, 42), (201, 2, '42S', '42" standard panel', 1, 42, 42),
+ (101, 1, '42P', '42" power panel', 2, 42, 42), (102, 1, '36A', '36" acoustic panel', 2, 36, 36),
+ (201, 2, '42S', '42" standard panel', 1, 42, 42),
  (401, 4, '36T', '36" tackable panel', 1, 36, 36), (501, 5, '23F', '23" flush panel wall', 67, 23, 23);
 INSERT INTO TypeElements VALUES
- (101, 101, 'PAA1836', 'Acoustic tile 18"H', 1, 0, 18), (102, 101, 'PTA1836', 'Tackable tile 18"H', 2, 0, 18),
+ (101, 101, 'PAA2636', 'Acoustic tile 26"H', 1, 0, 26), (102, 101, 'PTA0636', 'Tackable tile 6"H', 3, 0, 6),
+ (103, 101, 'PAA2636', 'Acoustic tile 26"H', 1, 1, 26), (104, 101, 'TR36', 'Standard top trim', 1, 2, 4),
+ (105, 102, 'PAA2636', 'Acoustic tile 26"H', 1, 0, 26), (106, 102, 'PAA2636', 'Acoustic tile 26"H', 1, 1, 26),
  (201, 201, 'KES1836', 'Acoustic tile 18"H', 1, 0, 18), (202, 201, 'KEN1836', 'Fabric tile 18"H', 2, 0, 18),
  (401, 401, 'THA1836', 'Acoustic tile 18"H', 1, 0, 18), (402, 401, 'TTA1836', 'Tackable tile 18"H', 2, 0, 18),
  (501, 501, 'UNESD13', 'Solid filler 13"H', 1, 0, 13), (502, 501, 'UNELF13', 'Tackable filler 13"H', 2, 0, 13),
  (503, 501, 'UNTT', 'Top trim', 1, 2, 4);
 INSERT INTO TypeElemFinishes VALUES
  (101, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (102, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
+ (103, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0), (104, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0),
+ (105, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0), (106, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0),
  (201, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (202, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (401, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (402, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (501, 1, 'LM1', 'Laminate, grey', 'Surface', '', 0), (502, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0),

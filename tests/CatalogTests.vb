@@ -21,4 +21,25 @@ Public Class CatalogTests
         RALNONEXTests.CloseBuilder(f)
     End Sub
 
+    <Fact>
+    Public Sub LANLADORFrameAndTwoTilesReadTheirOptionsAndATileTheCatalogLacksIsCleared()
+        Dim dir As String = NewProject("C2")
+        Dim f As LANLADOR.frmPanelBuilder = LANLADORTests.OpenBuilder()
+        Run(f, "MnuToolBar_ItemClicked", Nothing, New ToolStripItemClickedEventArgs(f.btCatalogView))
+        Using a As New Answerer(Answerer.Press("OK"))
+            Run(f, "Ex_BaseFrame_P_MouseDown", f.Ex_BaseFrame_P_1, LANLADORTests.Click)
+        End Using
+        Assert.Equal("LG", LANLADOR.cPanel(0).sifData.ONs(2, 1))
+        Assert.Equal("F1", LANLADORTests.DropTile(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic3, f.OutsidePanel_0, LANLADOR.Tile_Level1).sifData.ONs(1, 1))
+        Assert.True(LANLADORTests.DropTile(f, "Ex_Tackable_MouseDown", f.Ex_Tackable1, f.OutsidePanel_0, LANLADOR.Tile_Level3).Complete)
+        f.cboTypes.Text = "C42"
+        f.mnuSave.PerformClick()
+        Assert.Contains("ON=F2", IO.File.ReadAllText(dir & "/SIFFILES/36C42.sif"))
+        ' no flintwood in the catalog: the tile is cleared and the drop cancelled
+        Assert.False(LANLADORTests.DropTile(f, "Ex_Flintwoo_MouseDown", f.Ex_Flintwoo3, f.InsidePanel_0, LANLADOR.Tile_Level1).Placed)
+        Assert.True(Cancel)
+        Cancel = False
+        LANLADORTests.CloseBuilder(f)
+    End Sub
+
 End Class

@@ -7,9 +7,9 @@ Imports LANLADOR
 ''' </summary>
 Public Class LANLADORTests
 
-    Private Shared ReadOnly Click As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
+    Friend Shared ReadOnly Click As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
 
-    Private Shared Function OpenBuilder() As frmPanelBuilder
+    Friend Shared Function OpenBuilder() As frmPanelBuilder
         Assert.True(StartPB())
         INI_Write("Options", "Catalog View", "False", strPathINI)
         Dim f As New frmPanelBuilder
@@ -18,7 +18,7 @@ Public Class LANLADORTests
         Return f
     End Function
 
-    Private Shared Sub CloseBuilder(ByVal f As frmPanelBuilder)
+    Friend Shared Sub CloseBuilder(ByVal f As frmPanelBuilder)
         typeChanged = False
         Using a As New Answerer()
             f.Close()
@@ -36,7 +36,7 @@ Public Class LANLADORTests
     ''' Drags a new tile from a palette box, or a placed tile, and lets it go with its top on the
     ''' given level of a face, as a user does.
     ''' </summary>
-    Private Shared Function DropTile(ByVal f As frmPanelBuilder, ByVal handler As String, ByVal box As Control, ByVal face As Control, ByVal top As Integer) As TOSPAD
+    Friend Shared Function DropTile(ByVal f As frmPanelBuilder, ByVal handler As String, ByVal box As Control, ByVal face As Control, ByVal top As Integer) As TOSPAD
         Run(f, handler, box, Click)
         Dim t As TOSPAD = If(TypeOf box Is TOSPAD, DirectCast(box, TOSPAD), cTile(IntcurrentTile))
         t.Location = New Point(face.Left + f.pnlDesign.Left + f.pnlGroup.Left + f.pnlType.Left + 2, top + 1)

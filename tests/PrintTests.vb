@@ -61,13 +61,24 @@ Public Class PrintTests
             Pump()
             Assert.Equal(1, a.Seen.Count)
         End Using
+        Dim text As String = Printed(Sub() Run(f, "DoPrint"), "JX23xx", "JX43xx")
+        For Each s As String In {"T23", "JX23xx", "T43", "JX43xx"}
+            Assert.Contains(s, text)
+        Next
+        RALNONEXTests.CloseBuilder(f)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the builder's print with all types checked and prints the preview; returns the text of
+    ''' the PDF the printer writes, read a page at a time until both part numbers are there.
+    ''' </summary>
+    Private Shared Function Printed(ByVal doPrint As Action, ByVal first As String, ByVal last As String) As String
         Dim pdf As String = Environment.GetEnvironmentVariable("HOME") & "/PDF"
         Dim before As Integer = If(IO.Directory.Exists(pdf), IO.Directory.GetFiles(pdf).Length, 0)
         Using a As New Answerer(Presses("Check All", "OK"), Presses("Print", "Close"))
-            Run(f, "DoPrint")
+            doPrint()
             Assert.Equal("Print Preview|frmPreview", a.Seen(1))
         End Using
-        ' the printer writes the PDF a page at a time: read it until both pages are there
         Dim text As String = ""
         For waited As Integer = 1 To 60
             Threading.Thread.Sleep(500)
@@ -75,13 +86,38 @@ Public Class PrintTests
                 Dim newest As String = New IO.DirectoryInfo(pdf).GetFiles().OrderBy(Function(x) x.LastWriteTime).Last().FullName
                 Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & newest & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 text = p.StandardOutput.ReadToEnd()
-                If text.Contains("JX23xx") And text.Contains("JX43xx") Then Exit For
+                If text.Contains(first) And text.Contains(last) Then Exit For
             End If
         Next
-        For Each s As String In {"T23", "JX23xx", "T43", "JX43xx"}
-            Assert.Contains(s, text)
+        Return text
+    End Function
+
+    <Fact>
+    Public Sub LANLADORPreviewShowsTheCurrentTypeAndPrintWritesTheSelected()
+        NewProject("PL")
+        Dim f As LANLADOR.frmPanelBuilder = LANLADORTests.OpenBuilder()
+        For Each frame As PictureBox In {f.Ex_BaseFrame_P_0, f.Ex_BaseFrame_P_1}
+            Using a As New Answerer(Answerer.Press("OK"))
+                Run(f, "Ex_BaseFrame_P_MouseDown", frame, LANLADORTests.Click)
+            End Using
+            f.cboTypes.Text = "P" & frame.Tag.ToString()
+            f.mnuSave.PerformClick()
         Next
-        RALNONEXTests.CloseBuilder(f)
+        Using a As New Answerer()
+            Run(f, "DoPrintPreview")
+            Assert.Equal("Print Preview|frmPreview", a.Seen(0))
+        End Using
+        Assert.Equal({"P1"}, PreviewPanelType)
+        Assert.Equal("PE42xx", PanelOptionPreview(0).PN(0))
+        ' nothing checked: OK prints nothing
+        Using a As New Answerer(Presses("Reset", "OK"))
+            Run(f, "DoPrint")
+            Assert.Equal(1, a.Seen.Count)
+        End Using
+        Dim text As String = Printed(Sub() Run(f, "DoPrint"), "PE36xx", "PE42xx")
+        Assert.Contains("P0", text)
+        Assert.Contains("??", text)
+        LANLADORTests.CloseBuilder(f)
     End Sub
 
 End Class

@@ -127,6 +127,7 @@ Partial Public Class frmPanelBuilder
             If PanelFiles.Length > 0 Then
                 Dim pSelection As New frmPrintSelection
                 pSelection.ShowDialog()
+                If bPrint Then OnActivated(EventArgs.Empty)
             End If
         Else
             MsgBox("To print, You must save this panel type.", MsgBoxStyle.Information)

@@ -487,7 +487,7 @@ Partial Public Class frmPanelBuilder
 
                             ' Remembers the folder of the chosen file, so the next dialog opens
                             ' there; "folder\types.mdb" becomes "folder".
-                            Dim temp As Integer = InStrRev(importFileName, "\")
+                            Dim temp As Integer = Math.Max(InStrRev(importFileName, "\"), InStrRev(importFileName, "/"))
                             strTheMDBPath = importFileName.Substring(0, temp - 1)
 
                             ' The shared data module is replaced by one reading the chosen file,

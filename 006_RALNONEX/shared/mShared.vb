@@ -179,4 +179,34 @@ Public Module mShared
     Public PanelToptrimData(,), PanelElementData(,), PanelFrameData(,), PanelToptrimOptionData(,), PanelFrameOptionData(,), PanelTypeElementOptionData(,) As String
     Public PanelAddOnData(,), PanelAddOnOPtionData(,) As String
 
+    ''' <summary>
+    ''' Fills an option grid from the rows of data that match, in table order: each row is one
+    ''' option, and a row whose group start is 0 (or the first) opens the next group. c holds the
+    ''' columns of the option's name, description, group, OL, group start and PD. The names and
+    ''' descriptions are added to options and descriptions, each followed by a space. Returns the
+    ''' number of options.
+    ''' </summary>
+    Public Function ImportingOptions(ByVal data(,) As String, ByVal match As Func(Of Integer, Boolean), ByVal c() As Integer, _
+        ByRef sif As cSifDataStructure.SIFDataStructure, ByRef groups As Integer, ByRef levels() As Integer, ByRef options As String, ByRef descriptions As String) As Integer
+        Dim rows As New List(Of Integer)
+        For r As Integer = 0 To data.GetUpperBound(1)
+            If match(r) Then rows.Add(r)
+        Next
+        groups = 0
+        ReDim levels(rows.Count)
+        ReDim sif.ONs(rows.Count, rows.Count), sif.ODs(rows.Count, rows.Count), sif.OGs(rows.Count, rows.Count), sif.OLs(rows.Count, rows.Count)
+        For Each r As Integer In rows
+            If groups = 0 Or data(c(4), r) = "0" Then groups += 1
+            levels(groups) += 1
+            sif.ONs(groups, levels(groups)) = data(c(0), r)
+            sif.ODs(groups, levels(groups)) = data(c(1), r)
+            sif.OGs(groups, levels(groups)) = data(c(2), r)
+            sif.OLs(groups, levels(groups)) = data(c(3), r)
+            sif.PD = data(c(5), r)
+            options &= data(c(0), r) & " "
+            descriptions &= data(c(1), r) & " "
+        Next
+        Return rows.Count
+    End Function
+
 End Module
