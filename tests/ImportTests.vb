@@ -78,4 +78,25 @@ Public Class ImportTests
         PRIROLIXTests.CloseBuilder(f)
     End Sub
 
+    <Fact>
+    Public Sub LANLADORImportSavesTheChosenTypesAndOpenShowsOne()
+        Dim dir As String = NewProject("I1")
+        Dim f As LANLADOR.frmPanelBuilder = LANLADORTests.OpenBuilder()
+        ImportTwo(f.mnuImport, dir, "36A - 36"" acoustic panel")
+        Assert.True(IO.File.Exists(dir & "/36A.pty"))
+        Assert.Contains("ON=PT1", IO.File.ReadAllText(dir & "/SIFFILES/3642P.sif"))
+        f.lstTypesList.SelectedItem = "36A.pty"
+        Run(f, "OpenPanelTypeSelected")
+        Assert.Equal(LANLADOR.cTOSPanel.PanelHeights.PH_36, LANLADOR.cPanel(0).pHeight)
+        Assert.Equal("F1", LANLADOR.cTile.First(Function(t) t.Placed AndAlso t.PanelLocation = LANLADOR.TOSPAD.PanelLocations.PanelInside).sifData.ONs(1, 1))
+        ' a file that is no .mdb is passed over; a catalog without types of this product line gets the code's message
+        IO.File.WriteAllText(dir & "/catalog.txt", "")
+        Using a As New Answerer(Choose(dir & "/catalog.txt"))
+            f.mnuImport.PerformClick()
+            Assert.Equal(1, a.Seen.Count)
+        End Using
+        NoTypeOfThisProduct(f.mnuImport, dir, "TOS")
+        LANLADORTests.CloseBuilder(f)
+    End Sub
+
 End Class

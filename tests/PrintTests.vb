@@ -92,6 +92,27 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub LANLADORPreviewShowsTheCurrentTypeAndPrintWritesTheSelected()
+        NewProject("PL")
+        Dim f As LANLADOR.frmPanelBuilder = LANLADORTests.OpenBuilder()
+        For Each frame As PictureBox In {f.Ex_BaseFrame_P_0, f.Ex_BaseFrame_P_1}
+            Using a As New Answerer(Answerer.Press("OK"))
+                Run(f, "Ex_BaseFrame_P_MouseDown", frame, LANLADORTests.Click)
+            End Using
+            f.cboTypes.Text = "P" & frame.Tag.ToString()
+            f.mnuSave.PerformClick()
+        Next
+        Using a As New Answerer()
+            Run(f, "DoPrintPreview")
+            Assert.Equal("Print Preview|frmPreview", a.Seen(0))
+        End Using
+        Assert.Equal({"P1"}, PreviewPanelType)
+        Assert.Equal("PE42xx", PanelOptionPreview(0).PN(0))
+        PrintsOnlyTheSelection(Sub() Run(f, "DoPrint"), "P0", "PE36xx", "P1", "PE42xx", "??")
+        LANLADORTests.CloseBuilder(f)
+    End Sub
+
+    <Fact>
     Public Sub PRIROLIXPreviewAndPrintShowTheSavedTypesWithTheirOptions()
         NewProject("P4")
         Dim f As PRIROLIX.frmPanelBuilder = PRIROLIXTests.OpenBuilder(True)
