@@ -71,9 +71,10 @@ INSERT INTO TypeElemFinishes SELECT Link_ID + 50, `Order`, Code, Description, Gr
 INSERT INTO Items VALUES
  (101, 1, 'PE4236', NULL, 0, 36, 42, 'Power panel 42"H x 36"W'), (102, 1, 'PAA1836', NULL, 0, 36, 18, 'Acoustic tile 18"H x 36"W'),
  (103, 1, 'PTA1836', NULL, 0, 36, 18, 'Tackable tile 18"H x 36"W'), (104, 1, 'PE4236', '42P', 1, 36, 42, 'Power panel 42"H x 36"W'),
- (201, 2, 'KPWT4236', NULL, 0, 36, 42, 'Standard panel 42"H x 36"W'), (202, 2, 'KES1836', NULL, 0, 36, 18, 'Acoustic tile 18"H x 36"W'),
- (203, 2, 'KEN1836', NULL, 0, 36, 18, 'Fabric tile 18"H x 36"W'), (204, 2, 'KPWT4236', '42S', 1, 36, 42, 'Standard panel 42"H x 36"W'),
- (301, 3, 'KPWT4236', NULL, 0, 36, 42, 'Standard panel 42"H x 36"W (express)'), (302, 3, 'KEN1836', NULL, 0, 36, 18, 'Fabric tile 18"H x 36"W (express)'),
+ (201, 2, 'KPWT3636', NULL, 0, 36, 36, 'Standard panel 36"H x 36"W'), (202, 2, 'KES3036', NULL, 0, 36, 30, 'Acoustic tile 30"H x 36"W'),
+ (203, 2, 'KEN3036', NULL, 0, 36, 30, 'Fabric tile 30"H x 36"W'), (204, 2, 'KPWT36xx', '36S', 1, 36, 36, 'Standard panel 36"H, conventional'),
+ (205, 2, 'KTR36', NULL, 0, 36, 1, 'Top trim, metal 36"W'), (206, 2, 'KPUT36xx', '36U', 1, 36, 36, 'Standard panel 36"H, universal'),
+ (301, 3, 'KPWT3636', NULL, 0, 36, 36, 'Standard panel 36"H x 36"W (express)'), (302, 3, 'KEN3036', NULL, 0, 36, 30, 'Fabric tile 30"H x 36"W (express)'),
  (401, 4, 'THA1836', NULL, 0, 36, 18, 'Acoustic tile 18"H x 36"W'), (402, 4, 'TTA1836', NULL, 0, 36, 18, 'Tackable tile 18"H x 36"W'),
  (501, 5, 'UNPFR2336', NULL, 0, 36, 23, 'Flush panel wall 23"H x 36"W'), (502, 5, 'UNESD1336', NULL, 0, 36, 13, 'Solid filler 13"H x 36"W'),
  (503, 5, 'UNELF1336', NULL, 0, 36, 13, 'Tackable filler 13"H x 36"W'), (504, 5, 'UNTT36', NULL, 0, 36, 1, 'Top trim 36"W'),
@@ -81,25 +82,29 @@ INSERT INTO Items VALUES
 INSERT INTO Finishes VALUES
  (101, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (102, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
  (103, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0), (104, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0),
- (201, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (202, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
- (203, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0), (204, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0),
+ (201, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (201, 'LG', 'Leveling glides', '5', 2, 'Glides', 0), (202, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
+ (203, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0), (204, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (204, 'LG', 'Leveling glides', '5', 2, 'Glides', 0),
+ (205, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0), (206, 'BK', 'Frame, black', '', 1, 'Frame finish', 0),
  (301, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (302, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
  (401, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (402, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0),
  (501, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0), (502, 'LM1', 'Laminate, grey', '', 1, 'Surface', 0),
  (503, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (504, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
  (505, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0);
 INSERT INTO TypeHeaders VALUES
- (101, 1, '42P', '42" power panel', 1, 42, 42), (201, 2, '42S', '42" standard panel', 1, 42, 42),
- (401, 4, '36T', '36" tackable panel', 1, 36, 36), (501, 5, '23F', '23" flush panel wall', 67, 23, 23);
+ (101, 1, '42P', '42" power panel', 1, 42, 42), (201, 2, '36S', '36" conventional panel', 17, 36, 36),
+ (401, 4, '36T', '36" tackable panel', 1, 36, 36), (501, 5, '23F', '23" flush panel wall', 67, 23, 23),
+ (202, 2, '36U', '36" universal panel', 2, 36, 36);
 INSERT INTO TypeElements VALUES
  (101, 101, 'PAA1836', 'Acoustic tile 18"H', 1, 0, 18), (102, 101, 'PTA1836', 'Tackable tile 18"H', 2, 0, 18),
- (201, 201, 'KES1836', 'Acoustic tile 18"H', 1, 0, 18), (202, 201, 'KEN1836', 'Fabric tile 18"H', 2, 0, 18),
+ (201, 201, 'KES30', 'Acoustic tile 30"H', 0, 0, 30), (202, 201, 'KEN30', 'Fabric tile 30"H', 0, 1, 30), (203, 201, 'KTR', 'Top trim, metal', 0, 2, 4),
+ (204, 202, 'KEN30', 'Fabric tile 30"H', 0, 0, 30), (205, 202, 'KEN30', 'Fabric tile 30"H', 0, 1, 30),
  (401, 401, 'THA1836', 'Acoustic tile 18"H', 1, 0, 18), (402, 401, 'TTA1836', 'Tackable tile 18"H', 2, 0, 18),
  (501, 501, 'UNESD13', 'Solid filler 13"H', 1, 0, 13), (502, 501, 'UNELF13', 'Tackable filler 13"H', 2, 0, 13),
  (503, 501, 'UNTT', 'Top trim', 1, 2, 4);
 INSERT INTO TypeElemFinishes VALUES
  (101, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (102, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
- (201, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (202, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
+ (201, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (202, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0), (203, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0),
+ (204, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0), (205, 1, 'F3', 'Fabric, red', 'Fabric', '', 0),
  (401, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (402, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (501, 1, 'LM1', 'Laminate, grey', 'Surface', '', 0), (502, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0),
  (503, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0);

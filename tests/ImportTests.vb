@@ -17,19 +17,23 @@ Public Class ImportTests
                End Sub
     End Function
 
+    ''' <summary>Answers the import window: it lists two types, this one first, and both are imported.</summary>
+    Private Shared Function ImportTwo(ByVal first As String) As Action(Of Form)
+        Return Sub(w As Form)
+                   Dim d As QUALALIN.frmImporting = DirectCast(w, QUALALIN.frmImporting)
+                   Assert.Equal({first, 2}, {d.lstTypes.Items(0), d.lstTypes.Items.Count})
+                   d.lstTypes.SetItemChecked(0, True)
+                   d.lstTypes.SetItemChecked(1, True)
+                   d.cmdOK.PerformClick()
+               End Sub
+    End Function
+
     <Fact>
     Public Sub RALNONEXImportSavesTheChosenTypesAndOpenShowsOne()
         Dim dir As String = NewProject("I6")
         IO.File.WriteAllText(dir & "/catalog.mdb", "")
         Dim f As frmPanelBuilder = RALNONEXTests.OpenBuilder()
-        Using a As New Answerer(Choose(dir & "/catalog.mdb"),
-                                Sub(w As Form)
-                                    Dim d As QUALALIN.frmImporting = DirectCast(w, QUALALIN.frmImporting)
-                                    Assert.Equal("23A - 23"" laminate screen", d.lstTypes.Items(0))
-                                    d.lstTypes.SetItemChecked(0, True)
-                                    d.lstTypes.SetItemChecked(1, True)
-                                    d.cmdOK.PerformClick()
-                                End Sub)
+        Using a As New Answerer(Choose(dir & "/catalog.mdb"), ImportTwo("23A - 23"" laminate screen"))
             f.mnuImport.PerformClick()
         End Using
         Assert.True(IO.File.Exists(dir & "/43B.pty"))
@@ -46,6 +50,38 @@ Public Class ImportTests
         End Using
         CatalogCode = "OBRELIA"
         RALNONEXTests.CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub NORLENOImportSavesTheChosenTypesAndOpenShowsOne()
+        Dim dir As String = NewProject("I2")
+        IO.File.WriteAllText(dir & "/catalog.mdb", "")
+        Dim f As NORLENO.frmPanelBuilder = NORLENOTests.OpenBuilder()
+        Using a As New Answerer(Choose(dir & "/catalog.mdb"), ImportTwo("36S - 36"" conventional panel"))
+            f.mnuImport.PerformClick()
+        End Using
+        Assert.True(IO.File.Exists(dir & "/36U.pty"))
+        Assert.Contains("ON=F3", IO.File.ReadAllText(dir & "/SIFFILES/3636U.sif"))
+        f.lstTypesList.SelectedItem = "36S.pty"
+        Run(f, "lstTypesList_DoubleClick", f.lstTypesList, EventArgs.Empty)
+        With NORLENO.mDeclare.cPanel(0)
+            Assert.Equal("KPWT36xx", .PartNumber)
+            Assert.Equal("GR", .sifData.ONs(1, 1))
+            Assert.Equal(NORLENO.cTLEPanel.PanelTopTrim.P, .TopTrim)
+        End With
+        Dim t As NORLENO.TLEPAD = NORLENO.mDeclare.cTile.First(Function(c) c.Placed AndAlso c.PanelLocation = NORLENO.TLEPAD.PanelLocations.PanelOutside)
+        Assert.Equal({"KES30xx", "F1", "Fabric"}, {t.PartNumber, t.sifData.ONs(1, 1), t.sifData.OGs(1, 1)})
+        ' a file whose name lacks .mdb is not read; a catalog without types of this line gets the code's message
+        Using a As New Answerer(Choose(dir & "/36S.pty"))
+            f.mnuImport.PerformClick()
+            Assert.Equal(1, a.Seen.Count)
+        End Using
+        CatalogCode = "TQL"
+        Using a As New Answerer(Choose(dir & "/catalog.mdb"))
+            f.mnuImport.PerformClick()
+            Assert.Contains("No panel type found", a.Seen(1))
+        End Using
+        NORLENOTests.CloseBuilder(f)
     End Sub
 
 End Class

@@ -4,7 +4,7 @@ Imports NORLENO
 ''' <summary>NORLENO's builder, opened as the project window opens it, with catalog view off.</summary>
 Public Class NORLENOTests
 
-    Private Shared Function OpenBuilder(Optional ByVal setting As String = "Catalog View") As frmPanelBuilder
+    Friend Shared Function OpenBuilder(Optional ByVal setting As String = "Catalog View") As frmPanelBuilder
         Assert.True(StartPB())
         RALNONEX.INI_Write("Options", "Catalog View", "False", strPathINI)
         RALNONEX.INI_Write("Options", setting, "False", strPathINI)
@@ -14,7 +14,7 @@ Public Class NORLENOTests
         Return f
     End Function
 
-    Private Shared Sub CloseBuilder(ByVal f As frmPanelBuilder)
+    Friend Shared Sub CloseBuilder(ByVal f As frmPanelBuilder)
         typeChanged = False
         Using a As New Answerer()
             f.Close()
@@ -22,7 +22,7 @@ Public Class NORLENOTests
     End Sub
 
     ''' <summary>A frame (a Standard 36" one unless told), its options window answered with OK.</summary>
-    Private Shared Sub Frame(ByVal f As frmPanelBuilder, Optional ByVal handler As String = "Ex_Standard_MouseDown", Optional ByVal pic As PictureBox = Nothing)
+    Friend Shared Sub Frame(ByVal f As frmPanelBuilder, Optional ByVal handler As String = "Ex_Standard_MouseDown", Optional ByVal pic As PictureBox = Nothing)
         Using a As New Answerer(Answerer.Press("OK"))
             Run(f, handler, If(pic, f.Ex_Standard0), New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
             Pump()
@@ -30,7 +30,7 @@ Public Class NORLENOTests
     End Sub
 
     ''' <summary>Drags a palette tile by its own handler to the point (x, y) of a panel face and drops it.</summary>
-    Private Shared Function Drop(ByVal f As frmPanelBuilder, ByVal handler As String, ByVal pic As PictureBox, ByVal face As Control, ByVal x As Integer, ByVal y As Integer) As TLEPAD
+    Friend Shared Function Drop(ByVal f As frmPanelBuilder, ByVal handler As String, ByVal pic As PictureBox, ByVal face As Control, ByVal x As Integer, ByVal y As Integer) As TLEPAD
         Run(f, handler, pic, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Dim t As TLEPAD = cTile(IntcurrentTile)
         Cursor.Position = face.PointToScreen(New Point(x, y))
@@ -47,7 +47,7 @@ Public Class NORLENOTests
         Run(f, "cTile_MouseDown", t, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
     End Sub
 
-    Private Shared Function Acoustic30(ByVal f As frmPanelBuilder) As TLEPAD
+    Friend Shared Function Acoustic30(ByVal f As frmPanelBuilder) As TLEPAD
         Return Drop(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic8, f.OutsidePanel_0, 1, 1)
     End Function
 

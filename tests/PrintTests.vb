@@ -27,6 +27,18 @@ Public Class PrintTests
                End Sub
     End Function
 
+    ''' <summary>A reply that presses these buttons a moment after the window opens: the print selection lists the types while it loads.</summary>
+    Private Shared Function Later(ByVal ParamArray captions() As String) As Action(Of Form)
+        Return Sub(w As Form)
+                   Dim t As New Timer With {.Interval = 500}
+                   AddHandler t.Tick, Sub()
+                                          t.Dispose()
+                                          Presses(captions)(w)
+                                      End Sub
+                   t.Start()
+               End Sub
+    End Function
+
     <Fact>
     Public Sub PreviewShowsTheCurrentTypeWithItsPartNumbersAndColourLabels()
         Dim f As frmPanelBuilder = BuilderWithTwoTypes("PV")
@@ -55,33 +67,82 @@ Public Class PrintTests
     <Fact>
     Public Sub PrintOfTheSelectedTypesWritesThemToThePrinter()
         Dim f As frmPanelBuilder = BuilderWithTwoTypes("PR")
-        ' nothing checked: OK prints nothing, as Cancel
+        PrintNoneThenAll(f, "T23", "JX23xx", "T43", "JX43xx")
+        RALNONEXTests.CloseBuilder(f)
+    End Sub
+
+    ''' <summary>
+    ''' Print in the builder f: OK with nothing checked prints nothing, as Cancel; with every type
+    ''' checked the preview opens, and its Print writes a PDF that holds these texts.
+    ''' </summary>
+    Private Shared Sub PrintNoneThenAll(ByVal f As Form, ByVal ParamArray texts() As String)
         Using a As New Answerer(Presses("Reset", "OK"))
             Run(f, "DoPrint")
             Pump()
             Assert.Equal(1, a.Seen.Count)
         End Using
-        Dim pdf As String = Environment.GetEnvironmentVariable("HOME") & "/PDF"
-        Dim before As Integer = If(IO.Directory.Exists(pdf), IO.Directory.GetFiles(pdf).Length, 0)
-        Using a As New Answerer(Presses("Check All", "OK"), Presses("Print", "Close"))
+        Dim start As Date = Now
+        Using a As New Answerer(Later("Check All", "OK"), Presses("Print", "Close"))
             Run(f, "DoPrint")
             Assert.Equal("Print Preview|frmPreview", a.Seen(1))
         End Using
-        ' the printer writes the PDF a page at a time: read it until both pages are there
-        Dim text As String = ""
+        Assert.True(Printed(start, texts))
+    End Sub
+
+    ''' <summary>
+    ''' Whether a PDF that the printer wrote since start holds all these texts: the printer writes a
+    ''' PDF a page at a time, and other print jobs may land beside it, so each is read until one does.
+    ''' </summary>
+    Private Shared Function Printed(ByVal start As Date, ByVal ParamArray texts() As String) As Boolean
+        Dim pdf As New IO.DirectoryInfo(Environment.GetEnvironmentVariable("HOME") & "/PDF")
         For waited As Integer = 1 To 60
             Threading.Thread.Sleep(500)
-            If IO.Directory.Exists(pdf) AndAlso IO.Directory.GetFiles(pdf).Length > before Then
-                Dim newest As String = New IO.DirectoryInfo(pdf).GetFiles().OrderBy(Function(x) x.LastWriteTime).Last().FullName
-                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & newest & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                text = p.StandardOutput.ReadToEnd()
-                If text.Contains("JX23xx") And text.Contains("JX43xx") Then Exit For
-            End If
+            For Each f As IO.FileInfo In If(pdf.Exists, pdf.GetFiles().Where(Function(x) x.LastWriteTime >= start.AddSeconds(-1)), {})
+                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & f.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim text As String = p.StandardOutput.ReadToEnd()
+                If texts.All(Function(t) text.Contains(t)) Then Return True
+            Next
         Next
-        For Each s As String In {"T23", "JX23xx", "T43", "JX43xx"}
-            Assert.Contains(s, text)
-        Next
-        RALNONEXTests.CloseBuilder(f)
+        Return False
+    End Function
+
+    ''' <summary>NORLENO's builder with two saved types: P1 (an acoustic tile outside) and P2 (a fabric tile inside).</summary>
+    Private Shared Function NORLENOWithTwoTypes(ByVal project As String) As NORLENO.frmPanelBuilder
+        NewProject(project)
+        Dim f As NORLENO.frmPanelBuilder = NORLENOTests.OpenBuilder()
+        NORLENOTests.Frame(f)
+        NORLENOTests.Acoustic30(f)
+        f.cboTypes.Text = "P1"
+        f.btnSaveType.PerformClick()
+        f.mnuNew.PerformClick()
+        NORLENOTests.Frame(f)
+        NORLENOTests.Drop(f, "Ex_Fabric_MouseDown", f.Ex_Fabric8, f.InsidePanel_0, 1, 1)
+        f.cboTypes.Text = "P2"
+        f.btnSaveType.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub NORLENOPreviewShowsTheSelectedTypesWithTheirPartNumbers()
+        Dim f As NORLENO.frmPanelBuilder = NORLENOWithTwoTypes("PV2")
+        f.lstTypesList.SelectedItems.Add("P1.pty")
+        f.lstTypesList.SelectedItems.Add("P2.pty")
+        Using a As New Answerer()
+            f.mnuCPreview.PerformClick()
+            Assert.Equal("Print Preview|frmPreview", a.Seen(0))
+        End Using
+        Assert.Equal(2, PanelTypeDocument.Length)
+        Assert.Equal({"KPWT36xx", "KES30xx"}, PanelOptionPreview(0).PN.Skip(1))
+        Assert.Equal({"KPWT36xx", "KEN30xx"}, PanelOptionPreview(1).PN.Skip(1))
+        Assert.Equal("In", PanelOptionPreview(1).Side(2))
+        NORLENOTests.CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub NORLENOPrintOfTheSelectedTypesWritesThemToThePrinter()
+        Dim f As NORLENO.frmPanelBuilder = NORLENOWithTwoTypes("PR2")
+        PrintNoneThenAll(f, "KES30xx", "Out", "KEN30xx", "In")
+        NORLENOTests.CloseBuilder(f)
     End Sub
 
 End Class

@@ -306,6 +306,8 @@ Partial Public Class frmPanelBuilder
             If pfiles.Length > 0 Then
                 Dim f As New frmPrintSelection
                 f.ShowDialog()
+                ' Activated prints the selection; Mono raises it only under a window manager
+                If bPrint Then OnActivated(EventArgs.Empty)
             End If
 
         Else
@@ -656,8 +658,9 @@ Partial Public Class frmPanelBuilder
         'return the Builder back from hiding
         Me.Visible = False
         ' The builder stays hidden while the preview window is open and is shown again when
-        ' ShowPrintPreview returns; the design images were already captured above.
+        ' it closes; the design images were already captured above.
         ShowPrintPreview(SelectedListIndex)
+        Call New frmPreview().ShowDialog()
         Me.Visible = True
 
         ' End of Preview.

@@ -224,7 +224,7 @@ Partial Public Class frmPanelBuilder
                         ' keeps the folder without it. For "C:\data\x.mdb", a = 8 and the result
                         ' is "C:\data". A name with no backslash gives a length of -1, which
                         ' throws and is reported by the Catch.
-                        a = InStrRev(importFileName, "\")
+                        a = Math.Max(InStrRev(importFileName, "\"), InStrRev(importFileName, "/"))
                         strTheMDBPath = importFileName.Substring(0, a - 1)
 
                         ' Replaces the shared DataModule with one opened on the chosen file before

@@ -84,11 +84,11 @@ Module mXpressPanelTypeData
             ' of panel row pr.
             If ImportPanelTypeName(pr) = PanelFrameOptionData(0, iG) Then
 
-                ' An empty column 8 leaves panelIndex as the previous row set it, so a run of rows
-                ' without a marker follows the last routed row. Any value containing one of the
-                ' four listed substrings selects cPanel(1); any other non-empty value selects
-                ' cPanel(0).
-                If PanelFrameOptionData(8, iG) <> "" Then
+                ' An empty or absent column 8 (the shared catalog query returns none) leaves
+                ' panelIndex as the previous row set it, so a run of rows without a marker follows
+                ' the last routed row. Any value containing one of the four listed substrings
+                ' selects cPanel(1); any other non-empty value selects cPanel(0).
+                If tableColumns("PanelFrameOptions") > 8 AndAlso PanelFrameOptionData(8, iG) <> "" Then
                     If InStr(PanelFrameOptionData(8, iG), "KPOW") > 0 Then
                         panelIndex = 1
                     ElseIf InStr(PanelFrameOptionData(8, iG), "KPOF") > 0 Then
@@ -784,18 +784,18 @@ Module mXpressPanelTypeData
             While iG <= numberONs - 1
                 If PanelElementData(0, er) = PanelTypeElementOptionData(0, iG) AndAlso _
                typeID = PanelTypeElementOptionData(1, iG) Then
-                    ' Option number comes from column 3, PD from column 8 (last matching row
-                    ' wins), and the group-start flag from column 9.
+                    ' Option number comes from column 3, PD from column 9 (last matching row
+                    ' wins), and the group-start flag from column 10.
                     fON = ConvertStrToInt(PanelTypeElementOptionData(3, iG))
 
-                    cTile(Index).sifData.PD = PanelTypeElementOptionData(8, iG)
+                    cTile(Index).sifData.PD = PanelTypeElementOptionData(9, iG)
 
                     ' As with the panels, only strictly rising option numbers add a slot, and a
                     ' flag of 0 opens a new group in TileON_Level.
                     If fON > nOptions Then
 
                         Dim dT As Integer
-                        dT = ConvertStrToInt(PanelTypeElementOptionData(9, iG))
+                        dT = ConvertStrToInt(PanelTypeElementOptionData(10, iG))
                         If dT = 0 Then
                             .GTable_Counter = .GTable_Counter + 1
                             ReDim Preserve .TileON_Level(.GTable_Counter)
@@ -829,8 +829,8 @@ Module mXpressPanelTypeData
                              typeID = PanelTypeElementOptionData(1, iG) Then
                             ONs(iL, jL) = PanelTypeElementOptionData(4, iG)
                             ODs(iL, jL) = PanelTypeElementOptionData(5, iG)
-                            OLs(iL, jL) = PanelTypeElementOptionData(6, iG)
-                            OGs(iL, jL) = PanelTypeElementOptionData(7, iG)
+                            OGs(iL, jL) = PanelTypeElementOptionData(6, iG)
+                            OLs(iL, jL) = PanelTypeElementOptionData(7, iG)
                             jmg = iG + 1
                             Exit For
                         End If
