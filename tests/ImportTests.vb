@@ -99,4 +99,29 @@ Public Class ImportTests
         LANLADORTests.CloseBuilder(f)
     End Sub
 
+    <Fact>
+    Public Sub NORLENOImportSavesTheChosenTypesAndOpenShowsOne()
+        Dim dir As String = NewProject("I2")
+        Dim f As NORLENO.frmPanelBuilder = NORLENOTests.OpenBuilder()
+        ImportTwo(f.mnuImport, dir, "36S - 36"" conventional panel")
+        Assert.True(IO.File.Exists(dir & "/36U.pty"))
+        Assert.Contains("ON=F3", IO.File.ReadAllText(dir & "/SIFFILES/3636U.sif"))
+        f.lstTypesList.SelectedItem = "36S.pty"
+        Run(f, "lstTypesList_DoubleClick", f.lstTypesList, EventArgs.Empty)
+        With NORLENO.mDeclare.cPanel(0)
+            Assert.Equal("KPWT36xx", .PartNumber)
+            Assert.Equal("GR", .sifData.ONs(1, 1))
+            Assert.Equal(NORLENO.cTLEPanel.PanelTopTrim.P, .TopTrim)
+        End With
+        Dim t As NORLENO.TLEPAD = NORLENO.mDeclare.cTile.First(Function(c) c.Placed AndAlso c.PanelLocation = NORLENO.TLEPAD.PanelLocations.PanelOutside)
+        Assert.Equal({"KES30xx", "F1", "Fabric"}, {t.PartNumber, t.sifData.ONs(1, 1), t.sifData.OGs(1, 1)})
+        ' a file whose name lacks .mdb is not read; a catalog without types of this line gets the code's message
+        Using a As New Answerer(Choose(dir & "/36S.pty"))
+            f.mnuImport.PerformClick()
+            Assert.Equal(1, a.Seen.Count)
+        End Using
+        NoTypeOfThisProduct(f.mnuImport, dir, "TLE")
+        NORLENOTests.CloseBuilder(f)
+    End Sub
+
 End Class

@@ -27,37 +27,17 @@ Public Class PrintTests
                End Sub
     End Function
 
-    ''' <summary>
-    ''' Print with nothing checked prints nothing (OK as Cancel); with all checked, the preview's
-    ''' Print sends the pages to the printer, whose PDF then holds the texts.
-    ''' </summary>
-    Private Shared Sub PrintsOnlyTheSelection(ByVal doPrint As Action, ByVal ParamArray texts() As String)
-        Using a As New Answerer(Presses("Reset", "OK"))
-            doPrint()
-            Pump()
-            Assert.Equal(1, a.Seen.Count)
-        End Using
-        Dim pdf As String = Environment.GetEnvironmentVariable("HOME") & "/PDF"
-        Dim before As Integer = If(IO.Directory.Exists(pdf), IO.Directory.GetFiles(pdf).Length, 0)
-        Using a As New Answerer(Presses("Check All", "OK"), Presses("Print", "Close"))
-            doPrint()
-            Assert.Equal("Print Preview|frmPreview", a.Seen(1))
-        End Using
-        ' the printer writes the PDF a page at a time: read it until all pages are there
-        Dim text As String = ""
-        For waited As Integer = 1 To 60
-            Threading.Thread.Sleep(500)
-            If IO.Directory.Exists(pdf) AndAlso IO.Directory.GetFiles(pdf).Length > before Then
-                Dim newest As String = New IO.DirectoryInfo(pdf).GetFiles().OrderBy(Function(x) x.LastWriteTime).Last().FullName
-                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & newest & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                text = p.StandardOutput.ReadToEnd()
-                If texts.All(Function(t) text.Contains(t)) Then Exit For
-            End If
-        Next
-        For Each t As String In texts
-            Assert.Contains(t, text)
-        Next
-    End Sub
+    ''' <summary>A reply that presses these buttons a moment after the window opens: the print selection lists the types while it loads.</summary>
+    Private Shared Function Later(ByVal ParamArray captions() As String) As Action(Of Form)
+        Return Sub(w As Form)
+                   Dim t As New Timer With {.Interval = 500}
+                   AddHandler t.Tick, Sub()
+                                          t.Dispose()
+                                          Presses(captions)(w)
+                                      End Sub
+                   t.Start()
+               End Sub
+    End Function
 
     <Fact>
     Public Sub PreviewShowsTheCurrentTypeWithItsPartNumbersAndColourLabels()
@@ -87,8 +67,82 @@ Public Class PrintTests
     <Fact>
     Public Sub PrintOfTheSelectedTypesWritesThemToThePrinter()
         Dim f As frmPanelBuilder = BuilderWithTwoTypes("PR")
-        PrintsOnlyTheSelection(Sub() Run(f, "DoPrint"), "T23", "JX23xx", "T43", "JX43xx")
+        PrintNoneThenAll(f, "T23", "JX23xx", "T43", "JX43xx")
         RALNONEXTests.CloseBuilder(f)
+    End Sub
+
+    ''' <summary>
+    ''' Print in the builder f: OK with nothing checked prints nothing, as Cancel; with every type
+    ''' checked the preview opens, and its Print writes a PDF that holds these texts.
+    ''' </summary>
+    Private Shared Sub PrintNoneThenAll(ByVal f As Form, ByVal ParamArray texts() As String)
+        Using a As New Answerer(Presses("Reset", "OK"))
+            Run(f, "DoPrint")
+            Pump()
+            Assert.Equal(1, a.Seen.Count)
+        End Using
+        Dim start As Date = Now
+        Using a As New Answerer(Later("Check All", "OK"), Presses("Print", "Close"))
+            Run(f, "DoPrint")
+            Assert.Equal("Print Preview|frmPreview", a.Seen(1))
+        End Using
+        Assert.True(Printed(start, texts))
+    End Sub
+
+    ''' <summary>
+    ''' Whether a PDF that the printer wrote since start holds all these texts: the printer writes a
+    ''' PDF a page at a time, and other print jobs may land beside it, so each is read until one does.
+    ''' </summary>
+    Private Shared Function Printed(ByVal start As Date, ByVal ParamArray texts() As String) As Boolean
+        Dim pdf As New IO.DirectoryInfo(Environment.GetEnvironmentVariable("HOME") & "/PDF")
+        For waited As Integer = 1 To 60
+            Threading.Thread.Sleep(500)
+            For Each f As IO.FileInfo In If(pdf.Exists, pdf.GetFiles().Where(Function(x) x.LastWriteTime >= start.AddSeconds(-1)), {})
+                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & f.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim text As String = p.StandardOutput.ReadToEnd()
+                If texts.All(Function(t) text.Contains(t)) Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
+    ''' <summary>NORLENO's builder with two saved types: P1 (an acoustic tile outside) and P2 (a fabric tile inside).</summary>
+    Private Shared Function NORLENOWithTwoTypes(ByVal project As String) As NORLENO.frmPanelBuilder
+        NewProject(project)
+        Dim f As NORLENO.frmPanelBuilder = NORLENOTests.OpenBuilder()
+        NORLENOTests.Frame(f)
+        NORLENOTests.Acoustic30(f)
+        f.cboTypes.Text = "P1"
+        f.btnSaveType.PerformClick()
+        f.mnuNew.PerformClick()
+        NORLENOTests.Frame(f)
+        NORLENOTests.Drop(f, "Ex_Fabric_MouseDown", f.Ex_Fabric8, f.InsidePanel_0, 1, 1)
+        f.cboTypes.Text = "P2"
+        f.btnSaveType.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub NORLENOPreviewShowsTheSelectedTypesWithTheirPartNumbers()
+        Dim f As NORLENO.frmPanelBuilder = NORLENOWithTwoTypes("PV2")
+        f.lstTypesList.SelectedItems.Add("P1.pty")
+        f.lstTypesList.SelectedItems.Add("P2.pty")
+        Using a As New Answerer()
+            f.mnuCPreview.PerformClick()
+            Assert.Equal("Print Preview|frmPreview", a.Seen(0))
+        End Using
+        Assert.Equal(2, PanelTypeDocument.Length)
+        Assert.Equal({"KPWT36xx", "KES30xx"}, PanelOptionPreview(0).PN.Skip(1))
+        Assert.Equal({"KPWT36xx", "KEN30xx"}, PanelOptionPreview(1).PN.Skip(1))
+        Assert.Equal("In", PanelOptionPreview(1).Side(2))
+        NORLENOTests.CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub NORLENOPrintOfTheSelectedTypesWritesThemToThePrinter()
+        Dim f As NORLENO.frmPanelBuilder = NORLENOWithTwoTypes("PR2")
+        PrintNoneThenAll(f, "KES30xx", "Out", "KEN30xx", "In")
+        NORLENOTests.CloseBuilder(f)
     End Sub
 
     <Fact>
@@ -108,7 +162,7 @@ Public Class PrintTests
         End Using
         Assert.Equal({"P1"}, PreviewPanelType)
         Assert.Equal("PE42xx", PanelOptionPreview(0).PN(0))
-        PrintsOnlyTheSelection(Sub() Run(f, "DoPrint"), "P0", "PE36xx", "P1", "PE42xx", "??")
+        PrintNoneThenAll(f, "P0", "PE36xx", "P1", "PE42xx", "??")
         LANLADORTests.CloseBuilder(f)
     End Sub
 
@@ -128,7 +182,7 @@ Public Class PrintTests
         End Using
         Assert.Equal({"T42"}, PreviewPanelType)
         Assert.Equal({"TPMN42xx", "GR" & Environment.NewLine & "LG"}, {PanelOptionPreview(0).PN(0), PanelOptionPreview(0).OC(0)})
-        PrintsOnlyTheSelection(Sub() Run(f, "DoPrint"), "T36", "TPM36xx", "BK", "T42", "TPMN42xx", "GR")
+        PrintNoneThenAll(f, "T36", "TPM36xx", "BK", "T42", "TPMN42xx", "GR")
         PRIROLIXTests.CloseBuilder(f)
     End Sub
 
