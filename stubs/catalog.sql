@@ -75,9 +75,9 @@ INSERT INTO Items VALUES
  (203, 2, 'KEN1836', NULL, 0, 36, 18, 'Fabric tile 18"H x 36"W'), (204, 2, 'KPWT4236', '42S', 1, 36, 42, 'Standard panel 42"H x 36"W'),
  (301, 3, 'KPWT4236', NULL, 0, 36, 42, 'Standard panel 42"H x 36"W (express)'), (302, 3, 'KEN1836', NULL, 0, 36, 18, 'Fabric tile 18"H x 36"W (express)'),
  (401, 4, 'THA1836', NULL, 0, 36, 18, 'Acoustic tile 18"H x 36"W'), (402, 4, 'TTA1836', NULL, 0, 36, 18, 'Tackable tile 18"H x 36"W'),
- (501, 5, 'UNPFR2336', NULL, 0, 36, 23, 'Flush panel wall 23"H x 36"W'), (502, 5, 'UNESD1336', NULL, 0, 36, 13, 'Solid filler 13"H x 36"W'),
- (503, 5, 'UNELF1336', NULL, 0, 36, 13, 'Tackable filler 13"H x 36"W'), (504, 5, 'UNTT36', NULL, 0, 36, 1, 'Top trim 36"W'),
- (505, 5, 'UNPFR2336', '23F', 1, 36, 23, 'Flush panel wall 23"H x 36"W');
+ (501, 5, 'UNPER2936', '29A', 1, 36, 29, 'Elevated panel wall 29"H x 36"W'), (502, 5, 'UNESD2236', NULL, 0, 36, 22, 'Solid filler 22"H x 36"W'),
+ (503, 5, 'UNELF2236', NULL, 0, 36, 22, 'Tackable filler 22"H x 36"W'), (504, 5, 'UNTT36', NULL, 0, 36, 1, 'Top trim 36"W'),
+ (505, 5, 'UNPFR2936', '29B', 1, 36, 29, 'Flush panel wall 29"H x 36"W');
 INSERT INTO Finishes VALUES
  (101, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (102, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
  (103, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0), (104, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0),
@@ -85,21 +85,23 @@ INSERT INTO Finishes VALUES
  (203, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0), (204, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0),
  (301, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (302, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
  (401, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (402, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0),
- (501, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0), (502, 'LM1', 'Laminate, grey', '', 1, 'Surface', 0),
- (503, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (504, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
- (505, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0);
+ (501, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0), (501, 'LG', 'Leveling glides', '5', 2, 'Glides', 0),
+ (502, 'LM1', 'Laminate, grey', '', 1, 'Surface', 0), (503, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
+ (504, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0), (505, 'PT2', 'Paint, black', '', 1, 'Frame finish', 0);
 INSERT INTO TypeHeaders VALUES
  (101, 1, '42P', '42" power panel', 1, 42, 42), (201, 2, '42S', '42" standard panel', 1, 42, 42),
- (401, 4, '36T', '36" tackable panel', 1, 36, 36), (501, 5, '23F', '23" flush panel wall', 67, 23, 23);
+ (401, 4, '36T', '36" tackable panel', 1, 36, 36), (501, 5, '29A', '29" solid and tackable', 66, 29, 29), (502, 5, '29B', '29" flush, tackable and solid', 67, 29, 29);
 INSERT INTO TypeElements VALUES
  (101, 101, 'PAA1836', 'Acoustic tile 18"H', 1, 0, 18), (102, 101, 'PTA1836', 'Tackable tile 18"H', 2, 0, 18),
  (201, 201, 'KES1836', 'Acoustic tile 18"H', 1, 0, 18), (202, 201, 'KEN1836', 'Fabric tile 18"H', 2, 0, 18),
  (401, 401, 'THA1836', 'Acoustic tile 18"H', 1, 0, 18), (402, 401, 'TTA1836', 'Tackable tile 18"H', 2, 0, 18),
- (501, 501, 'UNESD13', 'Solid filler 13"H', 1, 0, 13), (502, 501, 'UNELF13', 'Tackable filler 13"H', 2, 0, 13),
- (503, 501, 'UNTT', 'Top trim', 1, 2, 4);
+ (501, 501, 'UNESD22', 'Solid filler 22"H', 2, 0, 22), (502, 501, 'UNELF22', 'Tackable filler 22"H', 2, 1, 22),
+ (503, 501, 'UNTT', 'Top trim', 1, 2, 4), (504, 502, 'UNELF22', 'Tackable filler 22"H', 2, 0, 22),
+ (505, 502, 'UNESD22', 'Solid filler 22"H', 2, 1, 22), (506, 502, 'UNTT', 'Top trim', 1, 2, 4);
 INSERT INTO TypeElemFinishes VALUES
  (101, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (102, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (201, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (202, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (401, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (402, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (501, 1, 'LM1', 'Laminate, grey', 'Surface', '', 0), (502, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0),
- (503, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0);
+ (503, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0), (504, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
+ (505, 1, 'LM2', 'Laminate, maple', 'Surface', '10', 0), (506, 1, 'PT2', 'Paint, black', 'Finish', '', 0);

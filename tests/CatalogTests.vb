@@ -21,4 +21,23 @@ Public Class CatalogTests
         RALNONEXTests.CloseBuilder(f)
     End Sub
 
+    <Fact>
+    Public Sub QUALALINFrameTopTrimAndTileReadTheirOptionsAndAPartTheCatalogLacksIsCleared()
+        NewProject("C5")
+        Dim f As QUALALIN.frmPanelBuilder = QUALALINTests.OpenBuilder(True)
+        QUALALINTests.ChooseFrame(f)
+        Assert.Equal("LG", QUALALIN.cPanel(0).sifdata.ONs(2, 1))
+        Assert.Equal("PT1", QUALALIN.cPanel(0).TopTrimOption.ONs(1, 1))
+        Dim t As QUALALIN.TDIPAD = QUALALINTests.Drop(f, 6, QUALALIN.TDIPAD.TileTypes.TackableL, QUALALIN.Tile_Level2)
+        Assert.Equal("F1", t.sifData.ONs(1, 1))
+        Assert.True(t.Complete)
+        ' no framed tackable in the catalog: the tile is cleared and the drop cancelled
+        QUALALIN.cTile(11).Type = QUALALIN.TDIPAD.TileTypes.TackableD
+        QUALALIN.GetCatalogReader(11, "UNEUTR22xx", "36")
+        Assert.True(Cancel)
+        Assert.Equal(QUALALIN.TDIPAD.TileTypes.None_PT, QUALALIN.cTile(11).Type)
+        Cancel = False
+        QUALALINTests.CloseBuilder(f)
+    End Sub
+
 End Class

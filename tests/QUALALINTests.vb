@@ -7,16 +7,16 @@ Public Class QUALALINTests
     Private Shared ReadOnly LeftClick As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
     Private Shared ReadOnly RightClick As New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)
 
-    Private Shared Function OpenBuilder() As frmPanelBuilder
+    Friend Shared Function OpenBuilder(Optional ByVal catalogView As Boolean = False) As frmPanelBuilder
         Assert.True(StartPB(IO.Path.GetTempPath()))
-        INI_Write("Options", "Catalog View", "False", strPathINI)
+        INI_Write("Options", "Catalog View", catalogView.ToString(), strPathINI)
         Dim f As New frmPanelBuilder
         f.Show()
         Pump()
         Return f
     End Function
 
-    Private Shared Sub CloseBuilder(ByVal f As frmPanelBuilder)
+    Friend Shared Sub CloseBuilder(ByVal f As frmPanelBuilder)
         typeChanged = False
         Using a As New Answerer()
             f.Close()
@@ -24,7 +24,7 @@ Public Class QUALALINTests
     End Sub
 
     ''' <summary>Chooses the 29" elevated wall, answering the options window with Standard top trim.</summary>
-    Private Shared Sub ChooseFrame(ByVal f As frmPanelBuilder)
+    Friend Shared Sub ChooseFrame(ByVal f As frmPanelBuilder)
         Using a As New Answerer(Sub(w)
                                     DirectCast(w, frmOptionsPanel).optStandard.Checked = True
                                     Answerer.Press("OK")(w)
@@ -34,7 +34,7 @@ Public Class QUALALINTests
     End Sub
 
     ''' <summary>Drags a new tile from the palette (its Tag picks the height) onto the outside face at top.</summary>
-    Private Shared Function Drop(ByVal f As frmPanelBuilder, ByVal tag As Integer, ByVal type As TDIPAD.TileTypes, ByVal top As Integer) As TDIPAD
+    Friend Shared Function Drop(ByVal f As frmPanelBuilder, ByVal tag As Integer, ByVal type As TDIPAD.TileTypes, ByVal top As Integer) As TDIPAD
         Run(f, "newTile_MouseDown", tag, LeftClick, type)
         Dim i As Integer = IntcurrentTile
         cTile(i).Location = New Point(outsidePanelLeft, top)

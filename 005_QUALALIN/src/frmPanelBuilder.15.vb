@@ -130,6 +130,8 @@ Partial Public Class frmPanelBuilder
             If aryPtyCounted.Length > 0 Then
                 Dim OpenProject As frmPrintSelection = New frmPrintSelection
                 OpenProject.ShowDialog()
+                ' Activated prints the selection; Mono raises it only under a window manager
+                If bPrint Then OnActivated(EventArgs.Empty)
 
             End If
         Else

@@ -386,7 +386,7 @@ Partial Public Class frmPanelBuilder
                         ' k is the 1-based position of the last backslash, so Substring(0, k - 1)
                         ' is the folder without its trailing backslash: "C:\a\b.mdb" gives k = 5
                         ' and "C:\a".
-                        k = InStrRev(importFileName, "\")
+                        k = Math.Max(InStrRev(importFileName, "\"), InStrRev(importFileName, "/"))
 
                         strTheMDBPath = importFileName.Substring(0, k - 1)
 

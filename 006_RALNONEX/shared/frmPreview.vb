@@ -116,7 +116,7 @@ Public Class frmPreview
                             g.DrawString(.OC(r), f, Brushes.Black, area.Left + w * 30, y)
                             g.DrawString(.OD(r), f, Brushes.Black, area.Left + w * 42, y)
                             g.DrawString(.UL(r), f, Brushes.Black, area.Left + w * 85, y)
-                            y = y + h * (Split(.OD(r), vbNewLine).Length + 0.5!)
+                            y = y + h * (Split(.OD(r), vbLf).Length + 0.5!)
                         End If
                     Next r
                 End If
