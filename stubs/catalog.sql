@@ -86,9 +86,11 @@ INSERT INTO Items VALUES
  (402, 4, 'TTA1536', NULL, 0, 36, 15, 'Tackable tile 15"H x 36"W'),
  (403, 4, 'TPMN4236', '42M', 21, 36, 42, 'Modular panel frame 42"H x 36"W'),
  (404, 4, 'TPM3636', '36R', 9, 36, 36, 'Modular panel frame with raceway 36"H x 36"W'),
- (501, 5, 'UNPFR2336', NULL, 0, 36, 23, 'Flush panel wall 23"H x 36"W'), (502, 5, 'UNESD1336', NULL, 0, 36, 13, 'Solid filler 13"H x 36"W'),
- (503, 5, 'UNELF1336', NULL, 0, 36, 13, 'Tackable filler 13"H x 36"W'), (504, 5, 'UNTT36', NULL, 0, 36, 1, 'Top trim 36"W'),
- (505, 5, 'UNPFR2336', '23F', 1, 36, 23, 'Flush panel wall 23"H x 36"W');
+ (501, 5, 'UNPER2936', '29A', 1, 36, 29, 'Elevated panel wall 29"H x 36"W'),
+ (502, 5, 'UNESD2236', NULL, 0, 36, 22, 'Solid filler 22"H x 36"W'),
+ (503, 5, 'UNELF2236', NULL, 0, 36, 22, 'Tackable filler 22"H x 36"W'),
+ (504, 5, 'UNTT36', NULL, 0, 36, 1, 'Top trim 36"W'),
+ (505, 5, 'UNPFR2936', '29B', 1, 36, 29, 'Flush panel wall 29"H x 36"W');
 INSERT INTO Finishes VALUES
  (101, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (101, 'LG', 'Leveling glides', '5', 2, 'Glides', 0),
  (102, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (103, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0),
@@ -102,15 +104,17 @@ INSERT INTO Finishes VALUES
  (401, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (402, 'F2', 'Fabric, sand', '', 1, 'Fabric', 0),
  (403, 'GR', 'Frame, grey', '', 1, 'Frame finish', 0), (403, 'LG', 'Leveling glides', '5', 2, 'Glides', 0),
  (404, 'BK', 'Frame, black', '', 1, 'Frame finish', 0),
- (501, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0), (502, 'LM1', 'Laminate, grey', '', 1, 'Surface', 0),
+ (501, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0),
+ (501, 'LG', 'Leveling glides', '5', 2, 'Glides', 0), (502, 'LM1', 'Laminate, grey', '', 1, 'Surface', 0),
  (503, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (504, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
- (505, 'PT1', 'Paint, titanium', '', 1, 'Frame finish', 0);
+ (505, 'PT2', 'Paint, black', '', 1, 'Frame finish', 0);
 INSERT INTO TypeHeaders VALUES
  (101, 1, '42P', '42" power panel', 2, 42, 42), (102, 1, '36A', '36" acoustic panel', 2, 36, 36),
  (201, 2, '36S', '36" conventional panel', 17, 36, 36), (202, 2, '36U', '36" universal panel', 2, 36, 36),
  (401, 4, '36R', '36" raceway panel, tackable', 9, 36, 36),
  (402, 4, '42M', '42" acoustic and tackable panel', 21, 42, 42),
- (501, 5, '23F', '23" flush panel wall', 67, 23, 23);
+ (501, 5, '29A', '29" solid and tackable', 66, 29, 29),
+ (502, 5, '29B', '29" flush, tackable and solid', 67, 29, 29);
 INSERT INTO TypeElements VALUES
  (101, 101, 'PAA2636', 'Acoustic tile 26"H', 1, 0, 26), (102, 101, 'PTA0636', 'Tackable tile 6"H', 3, 0, 6),
  (103, 101, 'PAA2636', 'Acoustic tile 26"H', 1, 1, 26), (104, 101, 'TR36', 'Standard top trim', 1, 2, 4),
@@ -119,8 +123,10 @@ INSERT INTO TypeElements VALUES
  (203, 201, 'KTR', 'Top trim, metal', 0, 2, 4), (204, 202, 'KEN30', 'Fabric tile 30"H', 0, 0, 30),
  (205, 202, 'KEN30', 'Fabric tile 30"H', 0, 1, 30), (401, 401, 'TTA15', 'Tackable tile 15"H', 2, 0, 15),
  (402, 402, 'THA15', 'Acoustic tile 15"H', 2, 0, 15), (403, 402, 'TTA15', 'Tackable tile 15"H', 1, 1, 15),
- (501, 501, 'UNESD13', 'Solid filler 13"H', 1, 0, 13), (502, 501, 'UNELF13', 'Tackable filler 13"H', 2, 0, 13),
- (503, 501, 'UNTT', 'Top trim', 1, 2, 4);
+ (501, 501, 'UNESD22', 'Solid filler 22"H', 2, 0, 22),
+ (502, 501, 'UNELF22', 'Tackable filler 22"H', 2, 1, 22), (503, 501, 'UNTT', 'Top trim', 1, 2, 4),
+ (504, 502, 'UNELF22', 'Tackable filler 22"H', 2, 0, 22),
+ (505, 502, 'UNESD22', 'Solid filler 22"H', 2, 1, 22), (506, 502, 'UNTT', 'Top trim', 1, 2, 4);
 INSERT INTO TypeElemFinishes VALUES
  (101, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (102, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (103, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0), (104, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0),
@@ -130,4 +136,5 @@ INSERT INTO TypeElemFinishes VALUES
  (205, 1, 'F3', 'Fabric, red', 'Fabric', '', 0), (401, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (402, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (403, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (501, 1, 'LM1', 'Laminate, grey', 'Surface', '', 0), (502, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0),
- (503, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0);
+ (503, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0), (504, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
+ (505, 1, 'LM2', 'Laminate, maple', 'Surface', '10', 0), (506, 1, 'PT2', 'Paint, black', 'Finish', '', 0);

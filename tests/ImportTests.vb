@@ -124,4 +124,25 @@ Public Class ImportTests
         NORLENOTests.CloseBuilder(f)
     End Sub
 
+    <Fact>
+    Public Sub QUALALINImportSavesTheChosenTypesAndOpenShowsOne()
+        Dim dir As String = NewProject("I5")
+        IO.File.WriteAllText(dir & "/catalog.txt", "")
+        Dim f As QUALALIN.frmPanelBuilder = QUALALINTests.OpenBuilder()
+        ImportTwo(f.mnuImport, dir, "29A - 29"" solid and tackable")
+        Assert.True(IO.File.Exists(dir & "/29B.pty"))
+        Assert.Contains("ON=LM2", IO.File.ReadAllText(dir & "/SIFFILES/3629B.sif"))
+        f.lstTypesList.SelectedItem = "29A.pty"
+        Run(f, "OpenPanelTypeSelected")
+        Assert.Equal("UNPER29xx", QUALALIN.cPanel(0).PartNumber)
+        Assert.Equal("F1", QUALALIN.cTile.First(Function(t) t.Placed AndAlso t.Type = QUALALIN.TDIPAD.TileTypes.TackableL).sifData.ONs(1, 1))
+        ' a name without .mdb is passed over
+        Using a As New Answerer(Choose(dir & "/catalog.txt"))
+            f.mnuImport.PerformClick()
+            Assert.Equal(1, a.Seen.Count)
+        End Using
+        NoTypeOfThisProduct(f.mnuImport, dir, "BELROLIO")
+        QUALALINTests.CloseBuilder(f)
+    End Sub
+
 End Class

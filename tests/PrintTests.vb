@@ -186,4 +186,37 @@ Public Class PrintTests
         PRIROLIXTests.CloseBuilder(f)
     End Sub
 
+    ''' <summary>QUALALIN: saves a 29" and a 42" elevated wall, and leaves the builder on the 42" one.</summary>
+    Private Shared Function QUALALINWithTwoTypes(ByVal project As String) As QUALALIN.frmPanelBuilder
+        NewProject(project)
+        Dim f As QUALALIN.frmPanelBuilder = QUALALINTests.OpenBuilder()
+        For Each p As PictureBox In {f.Ex_Elevated_Wall0, f.Ex_Elevated_Wall1}
+            Using a As New Answerer(Answerer.Press("OK"))
+                Run(f, "Ex_Elevated_Wall_MouseDown", p, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            End Using
+            f.btnSaveType.PerformClick()
+            Pump()
+        Next
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub QUALALINPreviewShowsTheCurrentTypeWithItsPartNumbers()
+        Dim f As QUALALIN.frmPanelBuilder = QUALALINWithTwoTypes("PV5")
+        Using a As New Answerer()
+            Run(f, "DoPrintPreview")
+            Assert.Equal("Print Preview|frmPreview", a.Seen(0))
+        End Using
+        Assert.Equal({"42"}, PreviewPanelType)
+        Assert.Equal("UNPER42xx", PanelOptionPreview(0).PN(0))
+        QUALALINTests.CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub QUALALINPrintOfTheSelectedTypesWritesThemToThePrinter()
+        Dim f As QUALALIN.frmPanelBuilder = QUALALINWithTwoTypes("PR5")
+        PrintNoneThenAll(f, "UNPER29xx", "UNPER42xx")
+        QUALALINTests.CloseBuilder(f)
+    End Sub
+
 End Class
