@@ -331,7 +331,13 @@ Public Class RALNONEXTests
         Dim texts As New List(Of String)
         Using a As New Answerer(Sub(d As Form)
                                     texts.Add(DirectCast(d, frmProjectExplorer).lblProjectPath.Text)
-                                    d.Close()
+                                    ' a click on the path opens the folder (xdg-open) and closes the window
+                                    Try
+                                        Run(d, "lblProjectPath_MouseDown", d, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                                    Catch ex As Exception
+                                        texts.Add(ex.InnerException.Message)
+                                        d.Close()
+                                    End Try
                                 End Sub,
                                 Sub(d As Form)
                                     texts.Add(DirectCast(d, frmAbout).lblVersion.Text)
