@@ -6,17 +6,26 @@ Public Class CatalogTests
 
     <Fact>
     Public Sub ChoosingAFrameReadsItsOptionsAndAPartTheCatalogLacksIsCleared()
-        NewProject("C1")
+        Dim dir As String = NewProject("C1")
         Dim f As frmPanelBuilder = RALNONEXTests.OpenBuilder(True)
-        Run(f, "Ex_ScreenAssembly_MouseDown", f.Ex_ScreenAssembly0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Run(f, "Ex_ScreenAssembly_MouseDown", f.Ex_ScreenAssembly1, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal(2, cPanel(0).FrameON_Counter)
         Assert.Equal("PT1", cPanel(0).sifData.ONs(1, 1))
         Assert.Equal("Glides", cPanel(0).sifData.OGs(2, 1))
-        ' no membrane screen in the catalog: the tile is cleared and the drop cancelled
-        cTile(0).Type = RIEPAD.Types.Membrane
-        GetCatalogReader(0, "JCS20xx", "18")
+        ' a powered service beam below a 20" screen is read at the width it asks for, 42: it stays
+        Using a As New Answerer(Answerer.Press("Yes"), RALNONEXTests.Pick("One Side", "OK"))
+            RALNONEXTests.Drop(f, "Ex_Fabric_MouseDown", f.Ex_Fabric4, Tile_Level5)
+        End Using
+        Dim b As RIEPAD = cTile.Single(Function(t) t.Placed AndAlso t.PartNumber = "JFLxxP1")
+        Assert.Equal("PT1", b.sifData.ONs(1, 1))
+        f.cboTypes.Text = "P"
+        f.btnSaveType.PerformClick()
+        Assert.Equal("PT1", INI_Read("Tiles", "Tile_" & b.Index & "_1_1_tON", dir & "/P.pty", ""))
+        Assert.Contains("PD=Service beam, power one side 42""W", IO.File.ReadAllText(dir & "/SIFFILES/42P.sif"))
+        ' no powered beam 18" wide (no palette forms one) in the catalog: the tile is cleared and the drop cancelled
+        GetCatalogReader(b.Index, "JFLxxP1", "18")
         Assert.True(Cancel)
-        Assert.Equal(RIEPAD.Types.None_PT, cTile(0).Type)
+        Assert.Equal(RIEPAD.Types.None_PT, b.Type)
         Cancel = False
         RALNONEXTests.CloseBuilder(f)
     End Sub

@@ -22,7 +22,7 @@ Public Class RALNONEXTests
     ''' Drags a new tile from a palette picture (its MouseDown handler named) onto the outside face
     ''' as the pointer moves it, its top at the given level line, and drops it there.
     ''' </summary>
-    Private Shared Function Drop(ByVal f As frmPanelBuilder, ByVal handler As String, ByVal pic As PictureBox, ByVal top As Integer) As Integer
+    Friend Shared Function Drop(ByVal f As frmPanelBuilder, ByVal handler As String, ByVal pic As PictureBox, ByVal top As Integer) As Integer
         Run(f, handler, pic, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Dim i As Integer = IntcurrentTile
         Cursor.Position = f.PointToScreen(New Point(outsidePanelLeft - 2, top))
@@ -34,7 +34,7 @@ Public Class RALNONEXTests
     End Function
 
     ''' <summary>A reply that checks the option whose text holds the words, then presses the button.</summary>
-    Private Shared Function Pick(ByVal words As String, ByVal button As String) As Action(Of Form)
+    Friend Shared Function Pick(ByVal words As String, ByVal button As String) As Action(Of Form)
         Return Sub(d As Form)
                    Check(d, words)
                    Answerer.Button(d, button).PerformClick()
