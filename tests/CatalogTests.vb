@@ -8,9 +8,9 @@ Public Class CatalogTests
     Public Sub ChoosingAFrameReadsItsOptionsAndAPartTheCatalogLacksIsCleared()
         Dim dir As String = NewProject("C1")
         Dim f As frmPanelBuilder = RALNONEXTests.OpenBuilder(True)
-        Run(f, "Ex_ScreenAssembly_MouseDown", f.Ex_ScreenAssembly1, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Run(f, "Ex_ScreenAssembly_MouseDown", f.Ex_ScreenAssembly2, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal(2, cPanel(0).FrameON_Counter)
-        Assert.Equal("PT1", cPanel(0).sifData.ONs(1, 1))
+        Assert.Equal("PT2", cPanel(0).sifData.ONs(1, 1))
         Assert.Equal("Glides", cPanel(0).sifData.OGs(2, 1))
         ' a powered service beam below a 20" screen is read at the width it asks for, 42: it stays
         Using a As New Answerer(Answerer.Press("Yes"), RALNONEXTests.Pick("One Side", "OK"))

@@ -125,21 +125,11 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     ''' <summary>
-    ''' The catalog view for slot 0 runs before anything changes, and if it sets the shared Cancel
-    ''' flag the click is dropped. Otherwise the frame is cleared, the picker's Tag picks the base
-    ''' height, and SetBaseFrameInfo lays out slot 0.
+    ''' The frame is cleared, the picker's Tag picks the base height, and SetBaseFrameInfo lays out
+    ''' slot 0. The catalog view then reads the chosen frame; if it sets the shared Cancel flag the
+    ''' type name is left as it was.
     ''' </summary>
     Private Sub Ex_ScreenAssembly_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_ScreenAssembly0.MouseDown, Ex_ScreenAssembly1.MouseDown, Ex_ScreenAssembly2.MouseDown, Ex_ScreenAssembly3.MouseDown, Ex_ScreenAssembly4.MouseDown
-        runcatalog = True
-        CatalogView_Panel(0, boolCatalogView, False, False)
-        runcatalog = False
-
-        ' Cancel is reset here so that the next catalog call starts from False.
-        If Cancel = True Then
-            Cancel = False
-            Exit Sub
-        End If
-
         ' The Tag must convert to Integer. A value outside 0 to 4 matches no Case, so pHeight is
         ' not set here.
         Dim Index As Integer = CType(CType(sender, PictureBox).Tag, Integer)
@@ -160,6 +150,16 @@ Partial Public Class frmPanelBuilder
         cPanel(0).Type = cOBRELIAPanel.Types.Screen_Assembly
 
         SetBaseFrameInfo(cPanel(0).Type, False)
+
+        runcatalog = True
+        CatalogView_Panel(0, boolCatalogView, False, False)
+        runcatalog = False
+
+        ' Cancel is reset here so that the next catalog call starts from False.
+        If Cancel = True Then
+            Cancel = False
+            Exit Sub
+        End If
 
         ' SetPanelFrameHeights has already recomputed lblTotalHeight, so the combo shows the new
         ' total.
