@@ -89,12 +89,20 @@ Public Class CatalogTests
         QUALALINTests.ChooseFrame(f)
         Assert.Equal("LG", QUALALIN.cPanel(0).sifdata.ONs(2, 1))
         Assert.Equal("PT1", QUALALIN.cPanel(0).TopTrimOption.ONs(1, 1))
-        Dim t As QUALALIN.TDIPAD = QUALALINTests.Drop(f, 6, QUALALIN.TDIPAD.TileTypes.TackableL, QUALALIN.Tile_Level2)
+        ' a tackable power fascia, left as its power window offers, stays with its catalog option
+        Dim t As QUALALIN.TDIPAD
+        Using a As New Answerer(Sub(x)
+                                    DirectCast(x, QUALALIN.frmPowerOptions).optLeft.Checked = True
+                                    Answerer.Press("Ok")(x)
+                                End Sub)
+            t = QUALALINTests.Drop(f, 6, QUALALIN.TDIPAD.TileTypes.TackablePowerL, QUALALIN.Tile_Level2)
+        End Using
+        Assert.Equal("UNELCF2LB22xx", t.PartNumber)
         Assert.Equal("F1", t.sifData.ONs(1, 1))
         Assert.True(t.Complete)
-        ' no framed tackable in the catalog: the tile is cleared and the drop cancelled
+        ' no 6" framed tackable in the catalog: the tile is cleared and the drop cancelled
         QUALALIN.cTile(11).Type = QUALALIN.TDIPAD.TileTypes.TackableD
-        QUALALIN.GetCatalogReader(11, "UNEUTR22xx", "36")
+        QUALALIN.GetCatalogReader(11, "UNEUTR06xx", "36")
         Assert.True(Cancel)
         Assert.Equal(QUALALIN.TDIPAD.TileTypes.None_PT, QUALALIN.cTile(11).Type)
         Cancel = False

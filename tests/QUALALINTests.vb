@@ -218,6 +218,11 @@ Public Class QUALALINTests
             f.mnuCSpecial.PerformClick()
         End Using
         Assert.Equal("77", f.lblToptrim.Text)
+        ' removing the special rebuilds the plain top trim's part number
+        Run(f, "lblTopCap_MouseDown", f.lblToptrim, RightClick)
+        Run(f, "mnuPopupPanel_Opened", f, EventArgs.Empty)
+        f.mnuCRemoveSpecial.PerformClick()
+        Assert.Equal("UNTTxx", f.lblToptrim.Text)
         CloseBuilder(f)
     End Sub
 

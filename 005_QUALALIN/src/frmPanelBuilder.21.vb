@@ -287,9 +287,10 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub mnuCRemoveSpecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCRemoveSpecial.Click
-        ' The specials are cleared before reassignment so that AssignToptrimPartnumber sees the
-        ' reset values.
+        ' The specials are cleared and the part number is rebuilt with "xx" before reassignment,
+        ' so that AssignToptrimPartnumber shows the plain top trim.
         ClearTopTrimSpecials()
+        cPanel(0).TopTrimPartnumber = FindPartNumber_TopTrim(cPanel(0).TopTrim, "xx")
         AssignToptrimPartnumber()
     End Sub
 
