@@ -38,7 +38,7 @@ Public Class CatalogTests
     End Sub
 
     <Fact>
-    Public Sub LANLADORFrameAndTwoTilesReadTheirOptionsAndATileTheCatalogLacksIsCleared()
+    Public Sub LANLADORFrameAddOnAndTwoTilesReadTheirOptionsAndATileTheCatalogLacksIsCleared()
         Dim dir As String = NewProject("C2")
         Dim f As LANLADOR.frmPanelBuilder = LANLADORTests.OpenBuilder()
         Run(f, "MnuToolBar_ItemClicked", Nothing, New ToolStripItemClickedEventArgs(f.btCatalogView))
@@ -46,14 +46,23 @@ Public Class CatalogTests
             Run(f, "Ex_BaseFrame_P_MouseDown", f.Ex_BaseFrame_P_1, LANLADORTests.Click)
         End Using
         Assert.Equal("LG", LANLADOR.cPanel(0).sifData.ONs(2, 1))
-        Assert.Equal("F1", LANLADORTests.DropTile(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic3, f.OutsidePanel_0, LANLADOR.Tile_Level1).sifData.ONs(1, 1))
+        Dim t As LANLADOR.TOSPAD = LANLADORTests.DropTile(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic3, f.OutsidePanel_0, LANLADOR.Tile_Level1)
+        Assert.Equal("F1", t.sifData.ONs(1, 1))
         Assert.True(LANLADORTests.DropTile(f, "Ex_Tackable_MouseDown", f.Ex_Tackable1, f.OutsidePanel_0, LANLADOR.Tile_Level3).Complete)
+        ' a 15" PE42 add-on, which vanished while the catalog lacked it, stays with its option
+        Run(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame_4, LANLADORTests.Click)
+        Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_4, LANLADORTests.Click)
+        Assert.Equal(1, LANLADOR.cPanel(0).StackOnCount)
         f.cboTypes.Text = "C42"
         f.mnuSave.PerformClick()
-        Assert.Contains("ON=F2", IO.File.ReadAllText(dir & "/SIFFILES/36C42.sif"))
-        ' no flintwood in the catalog: the tile is cleared and the drop cancelled
-        Assert.False(LANLADORTests.DropTile(f, "Ex_Flintwoo_MouseDown", f.Ex_Flintwoo3, f.InsidePanel_0, LANLADOR.Tile_Level1).Placed)
+        Assert.Contains("1_1_1_pON=GR", IO.File.ReadAllText(dir & "/C42.pty"))
+        Dim sif As String = IO.File.ReadAllText(dir & "/SIFFILES/36C42.sif")
+        Assert.Contains("ON=F2", sif)
+        Assert.Matches("PN=PXD1536(\r?\n(?!PN=).*)*\r?\nON=GR", sif)
+        ' no 30" flintwood in the catalog (no palette forms it): the tile is cleared and the lookup cancelled
+        LANLADOR.GetCatalogReader(t.Index, "PVE30xx", "36")
         Assert.True(Cancel)
+        Assert.False(t.Placed)
         Cancel = False
         LANLADORTests.CloseBuilder(f)
     End Sub
