@@ -176,9 +176,13 @@ Public Class LANLADORTests
         Dim t As TOSPAD = FrameWithTile(f)
         IntcurrentTile = t.Index
         f.mnuInsertTile.PerformClick()
-        Run(f, "frmBuilder_KeyDown", f, New KeyEventArgs(Keys.ControlKey))
         Dim panelTop As Integer = CInt(GetType(frmPanelBuilder).GetField("panelTop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-        Run(f, "InsidePanel_MouseMove", f.InsidePanel_0, New MouseEventArgs(MouseButtons.None, 0, 2, Tile_Level1 + 1 - panelTop - f.InsidePanel_0.Top, 0))
+        Dim move As New MouseEventArgs(MouseButtons.None, 0, 2, Tile_Level1 + 1 - panelTop - f.InsidePanel_0.Top, 0)
+        Run(f, "InsidePanel_MouseMove", f.InsidePanel_0, move)
+        ' Ctrl goes to the focused control, as a key press does; the form sees it only by its key preview
+        Dim focused As Control = If(f.ActiveControl, f.InsidePanel_0)
+        Run(focused, "WndProc", Message.Create(focused.Handle, &H100, New IntPtr(Keys.ControlKey), IntPtr.Zero))
+        Run(f, "InsidePanel_MouseMove", f.InsidePanel_0, move)
         Run(f, "InsidePanel_MouseDown", f.InsidePanel_0, Click)
         Dim copy As TOSPAD = cTile.Single(Function(c) c.Placed AndAlso c.PanelLocation = TOSPAD.PanelLocations.PanelInside)
         Assert.Equal("PAA26xx", copy.PartNumber)
@@ -258,7 +262,7 @@ Public Class LANLADORTests
 
     <Fact>
     Public Sub SpecialsAreMadeAndRemoved()
-        NewProject("L13")
+        Dim dir As String = NewProject("L13")
         Dim f As frmPanelBuilder = OpenBuilder()
         Dim t As TOSPAD = FrameWithTile(f)
         IntcurrentTile = t.Index
@@ -274,7 +278,14 @@ Public Class LANLADORTests
         Assert.Equal("PAA2640", t.PartNumber)
         f.munRemoveSpecials.PerformClick()
         Assert.False(t.Specials.special)
-        ' the top trim
+        Assert.Equal("PAA26xx", t.PartNumber)
+        ' the top trim, made standard in the panel options
+        Using a As New Answerer(Sub(w As Form)
+                                    DirectCast(w, frmOptionsPanel).optStandard.Checked = True
+                                    Answerer.Button(w, "OK").PerformClick()
+                                End Sub)
+            f.mnuPanelOptions.PerformClick()
+        End Using
         selectedPanelIndex = 0
         Using a As New Answerer(fill)
             Run(f, "mnuCSpecial_Click", Nothing, EventArgs.Empty)
@@ -282,6 +293,13 @@ Public Class LANLADORTests
         Assert.True(cPanel(0).SpecialTopTrim.special)
         Run(f, "mnuCRemoveSpecial_Click", Nothing, EventArgs.Empty)
         Assert.False(cPanel(0).SpecialTopTrim.special)
+        Assert.Equal("TRxx", f.lblToptrim.Text)
+        ' every width's files hold the plain part number (the .typ without width)
+        SaveAs(f, "R1")
+        For Each w As String In {"24", "30", "36", "42", "48", "54", "60"}
+            Assert.Contains("PN=PAA26" & w, IO.File.ReadAllText(dir & "/SIFFILES/" & w & "R1.sif"))
+            Assert.Matches("ITP=PAA26\r?\n", IO.File.ReadAllText(dir & "/SIFFILES/" & w & "R1.typ"))
+        Next
         CloseBuilder(f)
     End Sub
 

@@ -649,9 +649,11 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub munRemoveSpecials_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles munRemoveSpecials.Click
-        ' Clears the tile's specials, repaints it, and recomputes its part number.
+        ' Clears the tile's specials, repaints it, and recomputes its part number with the plain
+        ' width "xx", which frmSpecials had replaced by the special width.
         ClearTileSpecials(IntcurrentTile)
         cTile(IntcurrentTile).Refresh()
+        cTile(IntcurrentTile).PartNumber = FindPartNumber_Tile(IntcurrentTile, ConvertTileHeight_TH_STR(cTile(IntcurrentTile).TileHeight), "xx")
         AssignTilePartnumber(IntcurrentTile)
     End Sub
 
@@ -659,6 +661,7 @@ Partial Public Class frmPanelBuilder
         ' Uses the same index rule as mnuCSpecial_Click: 0 or below targets the top trim.
         If selectedPanelIndex <= 0 Then
             ClearTopTrimSpecials()
+            cPanel(0).TopTrimPartnumber = FindPartNumber_TopTrim(cPanel(0).TopTrim, "xx")
         Else
             ClearAddOnSpecials(selectedPanelIndex)
         End If

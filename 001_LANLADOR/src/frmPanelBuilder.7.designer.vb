@@ -295,6 +295,7 @@ Partial Class frmPanelBuilder
         Me.Controls.Add(Me.mnuMain)
         Me.Controls.Add(Me.MnuToolBar)
         Me.Controls.Add(Me.StatusBar)
+        Me.KeyPreview = True
         Me.Name = "frmPanelBuilder"
         Me.Text = "frmPanelBuilder"
         Me.mnuMain.ResumeLayout(False)

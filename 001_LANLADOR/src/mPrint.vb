@@ -173,6 +173,101 @@ Friend Module mPrint
         PanelOptionPreview(m).ItemCount = I
     End Sub
 
+    'Show print preview of the panel selected
+    Public Sub ShowPrintPreview(ByVal pnlIndex As Integer)
+        Dim ctp As String
+        Dim ctplt As String
+        Dim j As Integer
+        Try
+            ctp = ""
+            ctplt = ""
+            ' Joins TileColorTextLabel and TileColorTextLabelTop entries 1 to pnlIndex with ";" in
+            ' matching order, so entries "A" and "B" give "A;B". GetColorText later splits them
+            ' back by position.
+            For j = 1 To pnlIndex
+                If ctp = "" Then
+                    ctp = TileColorTextLabel(j)
+                    ctplt = TileColorTextLabelTop(j)
+                Else
+                    ctp = ctp & ";" & TileColorTextLabel(j)
+                    ctplt = ctplt & ";" & TileColorTextLabelTop(j)
+                End If
+            Next
+            GetColorText(ctp, ctplt, pnlIndex)
+        Catch ex As Exception
+            ' Any error from building or splitting the colour text, such as an entry with too few
+            ' parts, is shown in a message box instead of being raised.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Print Preview - Error")
+        End Try
+    End Sub
+
+    'Populate TileColorText() 
+    Private Sub GetColorText(ByVal colorText As String, ByVal colorTextLabelTop As String, ByVal typeIndex As Integer)
+        Dim temp(1) As String
+        Dim i, cnt As Integer
+        Dim lowerBound, upperBound, j As Integer
+        Dim temp2(1) As String
+        Dim templabeltext(), templabeltop(), frontback() As String
+        Dim templabeltext1(), templabeltop1() As String
+        Dim tempsplittext(), tempsplittop() As String
+
+        ' cnt fixes the third bound at 9, so each side holds at most ten comma-separated items,
+        ' and an eleventh raises an out-of-range error. Each ReDim also discards the earlier
+        ' contents of the four shared arrays.
+        cnt = 9
+        ReDim templabeltext(typeIndex - 1), templabeltop(typeIndex - 1)
+        ReDim OutsideColorTextLabel(typeIndex - 1, 1, cnt)
+        ReDim OutsideColorTextTop(typeIndex - 1, 1, cnt)
+        ReDim InsideColorTextLabel(typeIndex - 1, 1, cnt)
+        ReDim InsideColorTextTop(typeIndex - 1, 1, cnt)
+        ' With several panels, the joined text is split back into one entry per panel. With no
+        ' ";", the single entry goes to index 0, because i still holds its initial 0.
+        If InStr(colorText, ";") > 0 Then
+            templabeltext1 = Split(colorText, ";")
+            templabeltop1 = Split(colorTextLabelTop, ";")
+            For i = 0 To typeIndex - 1
+                templabeltext(i) = templabeltext1(i)
+                templabeltop(i) = templabeltop1(i)
+            Next
+        Else
+            templabeltext(i) = colorText
+            templabeltop(i) = colorTextLabelTop
+        End If
+
+        For i = 0 To typeIndex - 1
+            ' Each entry must hold front and back parts split by "|": part 0 goes to the Outside
+            ' arrays and part 1 to the Inside arrays. templabeltext1 is reused here for the top
+            ' text's parts.
+            frontback = Split(templabeltext(i), "|")
+            templabeltext1 = Split(templabeltop(i), "|")
+            j = 0
+            Do While j < 2
+                temp(j) = frontback(j)
+                temp2(j) = templabeltext1(j)
+                ' Label and top text are split on "," and read with the same index, so the top
+                ' text needs at least as many items as the label text in each part. For example,
+                ' "Red,Blue|Grey" sets OutsideColorTextLabel(0,0,0) to "Red", (0,0,1) to "Blue"
+                ' and InsideColorTextLabel(0,1,0) to "Grey".
+                tempsplittext = Split(temp(j), ",")
+                tempsplittop = Split(temp2(j), ",")
+                lowerBound = LBound(tempsplittext)
+                upperBound = UBound(tempsplittext)
+                If j = 0 Then
+                    For self As Integer = lowerBound To upperBound
+                        OutsideColorTextLabel(i, j, self) = tempsplittext(self)
+                        OutsideColorTextTop(i, j, self) = tempsplittop(self)
+                    Next
+                Else
+                    For self As Integer = lowerBound To upperBound
+                        InsideColorTextLabel(i, j, self) = tempsplittext(self)
+                        InsideColorTextTop(i, j, self) = tempsplittop(self)
+                    Next
+                End If
+                j = j + 1
+            Loop
+        Next
+    End Sub
+
 #End Region
 
 #Region "FUNCTIONS"
