@@ -294,6 +294,16 @@ Public Class LANLADORTests
         Run(f, "mnuCRemoveSpecial_Click", Nothing, EventArgs.Empty)
         Assert.False(cPanel(0).SpecialTopTrim.special)
         Assert.Equal("TRxx", f.lblToptrim.Text)
+        ' an add-on
+        Run(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame_1, Click)
+        Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_1, Click)
+        selectedPanelIndex = 1
+        Using a As New Answerer(fill)
+            Run(f, "mnuCSpecial_Click", Nothing, EventArgs.Empty)
+        End Using
+        Assert.EndsWith("40", cPanel(1).PartNumber)
+        Run(f, "mnuCRemoveSpecial_Click", Nothing, EventArgs.Empty)
+        Assert.EndsWith("xx", cPanel(1).PartNumber)
         ' every width's files hold the plain part number (the .typ without width)
         SaveAs(f, "R1")
         For Each w As String In {"24", "30", "36", "42", "48", "54", "60"}

@@ -664,6 +664,7 @@ Partial Public Class frmPanelBuilder
             cPanel(0).TopTrimPartnumber = FindPartNumber_TopTrim(cPanel(0).TopTrim, "xx")
         Else
             ClearAddOnSpecials(selectedPanelIndex)
+            cPanel(selectedPanelIndex).PartNumber = FindPartNumber_Panel(cPanel(selectedPanelIndex).Type, ConvertPanelHeight_PH_STR(cPanel(selectedPanelIndex).pHeight), "xx")
         End If
         ' AssignPanelPartnumber is called after either branch.
         AssignPanelPartnumber(selectedPanelIndex)
