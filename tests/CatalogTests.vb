@@ -22,16 +22,28 @@ Public Class CatalogTests
     End Sub
 
     <Fact>
-    Public Sub PRIROLIXFrameAndTilesReadTheirOptionsAndATileTheCatalogLacksIsCleared()
-        NewProject("C4")
+    Public Sub PRIROLIXFrameTopTrimAddOnAndTilesReadTheirOptionsAndATileTheCatalogLacksIsCleared()
+        Dim dir As String = NewProject("C4")
         Dim f As PRIROLIX.frmPanelBuilder = PRIROLIXTests.OpenBuilder(True)
-        PRIROLIXTests.Frame(f, "Ex_BaseFrame_MP_MouseDown", f.Ex_BaseFrame_MP_1, "optNone")
+        PRIROLIXTests.Frame(f, "Ex_BaseFrame_MP_MouseDown", f.Ex_BaseFrame_MP_1)
         Dim a As Integer = PRIROLIXTests.Drop(f, f.Ex_Acoustic1, "Ex_Acoustic_MouseDown", 53, PRIROLIX.Tile_Level2 + 1)
         Dim t As Integer = PRIROLIXTests.Drop(f, f.Ex_Tackable, "Ex_Tackable_MouseDown", 53, PRIROLIX.Tile_Level1 + 1)
         Assert.Equal("Glides", PRIROLIX.cPanel(0).sifData.OGs(2, 1))
+        Assert.Equal("PT1", PRIROLIX.cPanel(0).TopTrimOption.ONs(1, 1))
         Assert.Equal({"F1", "F2"}, {PRIROLIX.cTile(a).sifData.ONs(1, 1), PRIROLIX.cTile(t).sifData.ONs(1, 1)})
-        ' no 6" acoustic tile in the catalog: the dropped tile is cleared
-        t = PRIROLIXTests.Drop(f, f.Ex_Acoustic0, "Ex_Acoustic_MouseDown", 53, PRIROLIX.Tile_Level3 + 1)
+        ' the add-on stays, with its option
+        Dim click As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
+        Run(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame5, click)
+        Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame5, click)
+        f.cboTypes.Text = "C57"
+        f.btnSaveType.PerformClick()
+        Assert.Contains("1_1_1_pON=GR", IO.File.ReadAllText(dir & "/C57.pty"))
+        Assert.Contains("0_1_1_trON=PT1", IO.File.ReadAllText(dir & "/C57.pty"))
+        Dim sif As String = IO.File.ReadAllText(dir & "/SIFFILES/36C57.sif")
+        Assert.Contains("PD=Add-on module frame TPM42 15""H x 36""W", sif)
+        Assert.Contains("PD=Radius top trim 36""W", sif)
+        ' no 6" whiteboard in the catalog: the tile is cleared
+        PRIROLIX.GetCatalogReader(t, "TWENN06xx", "36")
         Assert.True(Cancel And Not PRIROLIX.cTile(t).Placed)
         Cancel = False
         PRIROLIXTests.CloseBuilder(f)
