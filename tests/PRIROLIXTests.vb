@@ -273,12 +273,12 @@ Public Class PRIROLIXTests
 
     <Fact>
     Public Sub B13_SpecialsAreMadeAndRemoved()
-        NewProject("B13")
+        Dim dir As String = NewProject("B13")
         Dim f As frmPanelBuilder = OpenBuilder()
         Dim t As Integer = Panel42(f)
         Dim special As Action(Of Form) = Sub(o As Form)
                                               o.Controls.Find("txtcustomerRequest", True)(0).Text = "SPX1"
-                                              o.Controls.Find("txtWidth", True)(0).Text = "36"
+                                              o.Controls.Find("txtWidth", True)(0).Text = "40"
                                               Answerer.Button(o, "OK").PerformClick()
                                           End Sub
         IntcurrentTile = t
@@ -297,6 +297,11 @@ Public Class PRIROLIXTests
         Assert.True(cPanel(0).SpecialTopTrim.special)
         f.mnuCRemoveSpecial.PerformClick()
         Assert.False(cPanel(0).SpecialTopTrim.special)
+        ' both take their plain part numbers again
+        Assert.Equal("TTTRxx", f.lblTopTrim.Text)
+        f.cboTypes.Text = "S42"
+        f.btnSaveType.PerformClick()
+        Assert.Contains("PN=THA1536", IO.File.ReadAllText(dir & "/SIFFILES/36S42.typ"))
         CloseBuilder(f)
     End Sub
 
@@ -355,6 +360,12 @@ Public Class PRIROLIXTests
         Assert.True(IO.File.Exists(dir & "/SIFFILES/S42.Jpeg"))
         Assert.Equal(8, IO.Directory.GetFiles(dir & "/SIFFILES", "*S42.sif").Length)
         Assert.Equal(8, IO.Directory.GetFiles(dir & "/SIFFILES", "*S42.typ").Length)
+        ' each width's file holds that width's part numbers
+        For Each typ As String In IO.Directory.GetFiles(dir & "/SIFFILES", "*S42.typ")
+            Dim w As String = IO.Path.GetFileName(typ).Substring(0, 2)
+            Assert.Contains("PN=THA15" & w, IO.File.ReadAllText(typ))
+            Assert.Contains("PN=TTTR" & w, IO.File.ReadAllText(typ))
+        Next
         Using a As New Answerer()
             f.mnuSave.PerformClick()
             Assert.Equal("frmPrompt", a.Seen(0).Split("|"c)(1))

@@ -19,7 +19,7 @@ Partial Public Class frmPanelBuilder
     Private Function Save_TYP_Parts(ByVal fileNumber As Integer, ByVal FileToSave As String, ByVal theWidth As Integer, ByVal MC As String) As Boolean
         'This function saves the current config to a .TYP file ConVis 10 Import to SIF Dialog
 
-        Dim thePPTSTPAD As Integer, ix As Integer, iy As Integer, iz As Integer
+        Dim thePPTSTPAD As Integer = theWidth, ix As Integer, iy As Integer, iz As Integer
         Dim iCount As Integer
 
         Try

@@ -121,6 +121,7 @@ Partial Public Class frmPanelBuilder
         ' with its special data removed; Refresh redraws the tile in between.
         ClearTileSpecials(mTileInfo.intCurrentTile)
         cTile(CInt(mTileInfo.intCurrentTile)).Refresh()
+        cTile(CInt(mTileInfo.intCurrentTile)).PartNumber = FindPartNumber_Tile(mTileInfo.intCurrentTile, ConvertTileHeight_TH_STR(cTile(CInt(mTileInfo.intCurrentTile)).TileHeight), "xx")
         AssignTilePartnumber(mTileInfo.intCurrentTile)
 
     End Sub
@@ -128,6 +129,7 @@ Partial Public Class frmPanelBuilder
     Private Sub mnuCRemoveSpecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCRemoveSpecial.Click
         If selectedPanelIndex <= 0 Then
             ClearTopTrimSpecials()
+            cPanel(0).TopTrimPartnumber = FindPartNumber_TopTrim(cPanel(0).TopTrim, "xx")
         Else
             ClearAddOnSpecials(selectedPanelIndex)
         End If
