@@ -297,7 +297,17 @@ Public Class PRIROLIXTests
         Assert.True(cPanel(0).SpecialTopTrim.special)
         f.mnuCRemoveSpecial.PerformClick()
         Assert.False(cPanel(0).SpecialTopTrim.special)
-        ' both take their plain part numbers again
+        ' an add-on
+        Run(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame5, Left)
+        Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame5, Left)
+        selectedPanelIndex = 1
+        Using a As New Answerer(special)
+            f.mnuCSpecial.PerformClick()
+        End Using
+        Assert.EndsWith("40", cPanel(1).PartNumber)
+        f.mnuCRemoveSpecial.PerformClick()
+        ' all take their plain part numbers again
+        Assert.Equal("TPXD15xx", cPanel(1).PartNumber)
         Assert.Equal("TTTRxx", f.lblTopTrim.Text)
         f.cboTypes.Text = "S42"
         f.btnSaveType.PerformClick()

@@ -132,6 +132,7 @@ Partial Public Class frmPanelBuilder
             cPanel(0).TopTrimPartnumber = FindPartNumber_TopTrim(cPanel(0).TopTrim, "xx")
         Else
             ClearAddOnSpecials(selectedPanelIndex)
+            cPanel(selectedPanelIndex).PartNumber = FindPartNumber_Panel(cPanel(selectedPanelIndex).Type, ConvertPanelHeight_PH_STR(cPanel(selectedPanelIndex).pHeight, selectedPanelIndex), "xx")
         End If
 
         ' The part number is reassigned after clearing, so it reflects the standard item again.
