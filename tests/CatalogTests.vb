@@ -72,10 +72,16 @@ Public Class CatalogTests
         Dim t As NORLENO.TLEPAD = NORLENOTests.Acoustic30(f)
         Assert.Equal("F1", t.sifData.ONs(1, 1))
         Assert.Equal("F2", NORLENOTests.Drop(f, "Ex_Fabric_MouseDown", f.Ex_Fabric8, f.InsidePanel_0, 1, 1).sifData.ONs(1, 1))
+        ' an add-on frame (it vanished when the sample catalog lacked it) stays with its options
+        Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.Equal("GR", NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1))
         f.btnSaveType.PerformClick()
-        Assert.Contains("ON=F2", IO.File.ReadAllText(dir & "/SIFFILES/3636.sif"))
-        ' no 24" whiteboard in the catalog: the tile is cleared and the drop cancelled
-        NORLENO.GetCatalogReader(t.Index, "KEWNN24xx", "36")
+        Assert.Equal("GR", RALNONEX.INI_Read("Panels", "1_1_1_pON", dir & "/51.pty"))
+        Dim sif As String = IO.File.ReadAllText(dir & "/SIFFILES/3651.sif")
+        Assert.Contains("ON=F2", sif)
+        Assert.Contains("PD=Non-symmetric add-on frame 15""H", sif)
+        ' no 27" whiteboard in the catalog (no palette forms one): the tile is cleared and the drop cancelled
+        NORLENO.GetCatalogReader(t.Index, "KEWNN27xx", "36")
         Assert.True(Cancel)
         Assert.False(t.Placed)
         Cancel = False
