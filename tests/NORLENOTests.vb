@@ -147,7 +147,8 @@ Public Class NORLENOTests
         Dim t As TLEPAD = Drop(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic3, f.OutsidePanel_0, 1, 1)
         Pick(f, t)
         f.mnuInsertTile.PerformClick()
-        Run(f, "frmBuilder_KeyDown", f, New KeyEventArgs(Keys.ControlKey))
+        ' Ctrl goes down as the keyboard sends it: to the focused control (the type list); the form sees it first only with KeyPreview
+        Run(f.lstTypesList, "WndProc", Message.Create(f.lstTypesList.Handle, &H100, New IntPtr(Keys.ControlKey), IntPtr.Zero))
         Dim click As New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)
         Run(f, "InsidePanel_MouseMove", f.InsidePanel_0, click)
         Run(f, "InsidePanel_MouseDown", f.InsidePanel_0, click)
@@ -260,6 +261,8 @@ Public Class NORLENOTests
             f.mnuCSpecial.PerformClick()
         End Using
         Assert.Equal("KTR40", cPanel(0).TopTrimPartnumber)
+        f.mnuCRemoveSpecial.PerformClick()
+        Assert.Equal("KTRxx", f.lblTopTrim.Text)
         CloseBuilder(f)
     End Sub
 

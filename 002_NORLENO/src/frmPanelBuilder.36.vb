@@ -70,6 +70,7 @@ Partial Public Class frmPanelBuilder
     Private Sub mnuCRemoveSpecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCRemoveSpecial.Click
         If selectedPanelIndex <= 0 Then
             ClearTopTrimSpecials()
+            cPanel(0).TopTrimPartnumber = FindPartNumber_TopTrim(cPanel(0).TopTrim, "xx")
         Else
             ClearAddOnSpecials(selectedPanelIndex)
         End If

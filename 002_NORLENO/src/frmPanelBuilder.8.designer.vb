@@ -513,6 +513,7 @@ Partial Public Class frmPanelBuilder
         Me.Controls.Add(Me.mnuMain)
         Me.Controls.Add(Me.pnlGroup)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "frmPanelBuilder"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
