@@ -263,6 +263,15 @@ Public Class NORLENOTests
         Assert.Equal("KTR40", cPanel(0).TopTrimPartnumber)
         f.mnuCRemoveSpecial.PerformClick()
         Assert.Equal("KTRxx", f.lblTopTrim.Text)
+        ' an add-on's special
+        Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        selectedPanelIndex = 1
+        Using a As New Answerer(fill)
+            f.mnuCSpecial.PerformClick()
+        End Using
+        Assert.EndsWith("40", cPanel(1).PartNumber)
+        f.mnuCRemoveSpecial.PerformClick()
+        Assert.EndsWith("xx", cPanel(1).PartNumber)
         CloseBuilder(f)
     End Sub
 

@@ -73,6 +73,7 @@ Partial Public Class frmPanelBuilder
             cPanel(0).TopTrimPartnumber = FindPartNumber_TopTrim(cPanel(0).TopTrim, "xx")
         Else
             ClearAddOnSpecials(selectedPanelIndex)
+            cPanel(selectedPanelIndex).PartNumber = FindPartNumber_Panel(cPanel(selectedPanelIndex).Type, cPanel(selectedPanelIndex).pHeightSTR, "xx")
         End If
         ' The part number is recomputed for the selected index in both branches.
         AssignPanelPartnumber(selectedPanelIndex)
