@@ -70,7 +70,10 @@ Public Class CatalogTests
         Dim t As LANLADOR.TOSPAD = LANLADORTests.DropTile(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic3, f.OutsidePanel_0, LANLADOR.Tile_Level1)
         Assert.Equal("F1", t.sifData.ONs(1, 1))
         Assert.True(LANLADORTests.DropTile(f, "Ex_Tackable_MouseDown", f.Ex_Tackable1, f.OutsidePanel_0, LANLADOR.Tile_Level3).Complete)
-        ' a 15" PE42 add-on, which vanished while the catalog lacked it, stays with its option
+        ' a 15" PE42 add-on, which vanished while the catalog lacked it, stays with its option,
+        ' also after a top trim popup closed with no action (Escape)
+        Dim right As New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)
+        Run(f, "lblTopCap_MouseDown", f.lblToptrim, right)
         Run(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame_4, LANLADORTests.Click)
         Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_4, LANLADORTests.Click)
         Assert.Equal(1, LANLADOR.cPanel(0).StackOnCount)
@@ -85,6 +88,12 @@ Public Class CatalogTests
         Assert.True(Cancel)
         Assert.False(t.Placed)
         Cancel = False
+        ' so does a new base frame
+        Run(f, "lblTopCap_MouseDown", f.lblToptrim, right)
+        Using a As New Answerer(Answerer.Press("OK"))
+            Run(f, "Ex_BaseFrame_P_MouseDown", f.Ex_BaseFrame_P_1, LANLADORTests.Click)
+        End Using
+        Assert.Equal("LG", LANLADOR.cPanel(0).sifData.ONs?(2, 1))
         LANLADORTests.CloseBuilder(f)
     End Sub
 

@@ -291,9 +291,13 @@ Public Class LANLADORTests
             Run(f, "mnuCSpecial_Click", Nothing, EventArgs.Empty)
         End Using
         Assert.True(cPanel(0).SpecialTopTrim.special)
+        Run(f, "lblTopCap_MouseDown", f.lblToptrim, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
         Run(f, "mnuCRemoveSpecial_Click", Nothing, EventArgs.Empty)
         Assert.False(cPanel(0).SpecialTopTrim.special)
         Assert.Equal("TRxx", f.lblToptrim.Text)
+        ' the popup then offers no top trim special at index 0, as after Make Special
+        Run(f, "mnuPopupPanel_Opened", Nothing, EventArgs.Empty)
+        Assert.False(f.mnuCSpecial.Enabled)
         ' an add-on
         Run(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame_1, Click)
         Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_1, Click)

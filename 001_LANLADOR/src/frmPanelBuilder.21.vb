@@ -526,6 +526,8 @@ Partial Public Class frmPanelBuilder
             cboTypes.Text = strPanelTypeName
             ' runcatalog is held True only around CatalogView_Panel, so any CheckOkPlaceAddOn call
             ' in that window sets the default cursor instead of the hand or refusal cursor.
+            ' Clears TopTrimOption, which a top trim popup closed with no action leaves set.
+            TopTrimOption = False
             runcatalog = True
             CatalogView_Panel(cPanel(0).StackOnCount, boolCatalogView, False)
             runcatalog = False

@@ -668,6 +668,8 @@ Partial Public Class frmPanelBuilder
         End If
         ' AssignPanelPartnumber is called after either branch.
         AssignPanelPartnumber(selectedPanelIndex)
+        ' Like Make Special and the catalog view, this resets TopTrimOption.
+        TopTrimOption = False
     End Sub
     ''' <summary>
     ''' Puts the add-on special back to its empty values (width "xx", price "0.00"), and special =

@@ -420,6 +420,8 @@ Partial Public Class frmPanelBuilder
             strPanelTypeName = lblTotalHeight.Text
             cboTypes.Text = strPanelTypeName
 
+            ' Clears TopTrimOption, which a top trim popup closed with no action leaves set.
+            TopTrimOption = False
             ' runcatalog is True only for the duration of the CatalogView_Panel call.
             runcatalog = True
 
