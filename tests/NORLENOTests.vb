@@ -341,11 +341,20 @@ Public Class NORLENOTests
         Dim f As frmPanelBuilder = OpenBuilder()
         Frame(f)
         Acoustic30(f)
+        ' two add-ons (KPOF15, KPOW30) and a tile on the upper one
+        For Each pic As PictureBox In {f.Ex_AddFrame_0, f.Ex_AddFrame_5}
+            Run(f, "Ex_AddFrame_MouseDown", pic, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Next
+        Drop(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic8, f.OutsidePanel_2, 1, 1)
+        Dim top As Integer = f.OutsidePanel_2.Top
         f.btnSaveType.PerformClick()
         f.mnuNew.PerformClick()
         Assert.False(TilePlaced())
-        f.lstTypesList.SelectedItem = "36.pty"
+        f.lstTypesList.SelectedItem = "81.pty"
         Run(f, "lstTypesList_DoubleClick", f.lstTypesList, EventArgs.Empty)
+        ' the upper add-on is drawn where it was, on the lower one, and its tile stays on it
+        Assert.Equal({top, top}, {f.OutsidePanel_2.Top, f.InsidePanel_2.Top})
+        Assert.Contains(cTile, Function(c) c.Placed AndAlso c.StackOnLevel = 2)
         Assert.Equal(cTLEPanel.PanelHeights.PH_36, cPanel(0).pHeight)
         Assert.Contains(cTile, Function(c) c.Placed AndAlso c.PartNumber = "KES30xx")
         ' a file of another program is refused with the code's message

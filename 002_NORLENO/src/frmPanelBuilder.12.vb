@@ -373,8 +373,10 @@ Partial Public Class frmPanelBuilder
         Else
             Insidepanel(index).Left = Insidepanel(0).Left
             Insidepanel(index).Visible = True
+            Insidepanel(index).Top = t
             Outsidepanel(index).Left = Outsidepanel(0).Left
             Outsidepanel(index).Visible = True
+            Outsidepanel(index).Top = t
         End If
 
         ' With no base type, the previous base-height text is kept and still counts toward the
