@@ -105,6 +105,13 @@ Public Class CatalogTests
         ' an add-on frame (it vanished when the sample catalog lacked it) stays with its options
         Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal("GR", NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1))
+        ' after a right click on the top trim and Remove Special, the add-on's catalog view reads the add-on
+        Run(f, "lblTopTrim_MouseDown", f.lblTopTrim, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+        f.mnuCRemoveSpecial.PerformClick()
+        NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1) = "XX"
+        Run(f, "outsidePic_MouseMove", f.outsidePic_1, New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
+        f.mnuCatalogView_Panel.PerformClick()
+        Assert.Equal("GR", NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1))
         f.btnSaveType.PerformClick()
         Assert.Equal("GR", RALNONEX.INI_Read("Panels", "1_1_1_pON", dir & "/51.pty"))
         Dim sif As String = IO.File.ReadAllText(dir & "/SIFFILES/3651.sif")

@@ -77,6 +77,7 @@ Partial Public Class frmPanelBuilder
         End If
         ' The part number is recomputed for the selected index in both branches.
         AssignPanelPartnumber(selectedPanelIndex)
+        TopTrimOption = False
     End Sub
 
 End Class
