@@ -40,7 +40,15 @@ Public Class CatalogTests
         Assert.Equal("Glides", PRIROLIX.cPanel(0).sifData.OGs(2, 1))
         Assert.Equal("PT1", PRIROLIX.cPanel(0).TopTrimOption.ONs(1, 1))
         Assert.Equal({"F1", "F2"}, {PRIROLIX.cTile(a).sifData.ONs(1, 1), PRIROLIX.cTile(t).sifData.ONs(1, 1)})
-        ' the add-on stays, with its option
+        ' after the top trim's Remove Special the frame's popup offers no trim Make Special
+        Dim right As New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)
+        Run(f, "pnlTopTrim_MouseMove", Nothing, right)
+        Run(f, "lblTopTrim_MouseDown", f.lblTopTrim, right)
+        Run(f, "mnuCRemoveSpecial_Click", Nothing, EventArgs.Empty)
+        Run(f, "mnuPopupPanel_Opened", Nothing, EventArgs.Empty)
+        Assert.False(f.mnuCSpecial.Enabled)
+        ' the add-on, placed after a dismissed top-trim popup, stays with its option
+        Run(f, "lblTopTrim_MouseDown", f.lblTopTrim, right)
         Dim click As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
         Run(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame5, click)
         Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame5, click)
@@ -55,6 +63,10 @@ Public Class CatalogTests
         PRIROLIX.GetCatalogReader(t, "TWENN06xx", "36")
         Assert.True(Cancel And Not PRIROLIX.cTile(t).Placed)
         Cancel = False
+        ' a new frame without top trim, placed after a dismissed top-trim popup, reads its own options
+        Run(f, "lblTopTrim_MouseDown", f.lblTopTrim, right)
+        PRIROLIXTests.Frame(f, "Ex_BaseFrame_MP_MouseDown", f.Ex_BaseFrame_MP_1, "optNone")
+        Assert.Equal("Glides", PRIROLIX.cPanel(0).sifData.OGs(2, 1))
         PRIROLIXTests.CloseBuilder(f)
     End Sub
 

@@ -672,6 +672,7 @@ Partial Public Class frmPanelBuilder
     Private Sub Ex_AddFrame_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddFrame0.MouseDown, Ex_AddFrame1.MouseDown, Ex_AddFrame2.MouseDown, Ex_AddFrame3.MouseDown, Ex_AddFrame4.MouseDown, Ex_AddFrame5.MouseDown, Ex_AddFrame6.MouseDown
 
         If Stack_Ok = False Then Exit Sub
+        TopTrimOption = False
         Dim nIndex As Integer = CType(sender, PictureBox).Tag
         Select Case nIndex
             Case 6

@@ -137,6 +137,7 @@ Partial Public Class frmPanelBuilder
 
         ' The part number is reassigned after clearing, so it reflects the standard item again.
         AssignPanelPartnumber(selectedPanelIndex)
+        Me.TopTrimOption = False
     End Sub
 
 

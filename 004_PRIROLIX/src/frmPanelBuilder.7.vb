@@ -659,6 +659,7 @@ Partial Public Class frmPanelBuilder
 
         specialWidth = ""
         MakeSpecialItem = cSelriliaSpecials.BeltaraSpecialItems.None
+        TopTrimOption = False
 
         pnlDesign.Refresh()
 
