@@ -292,6 +292,7 @@ Partial Public Class frmPanelBuilder
         ClearTopTrimSpecials()
         cPanel(0).TopTrimPartnumber = FindPartNumber_TopTrim(cPanel(0).TopTrim, "xx")
         AssignToptrimPartnumber()
+        TopTrimOption = False
     End Sub
 
     Private Sub mnuMakeSpecials_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMakeSpecials.Click

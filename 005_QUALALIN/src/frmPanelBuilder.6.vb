@@ -473,6 +473,7 @@ Partial Public Class frmPanelBuilder
     ''' number to the list at the same position.
     ''' </summary>
     Public Sub AddOn_Added(ByVal index As Integer)
+        TopTrimOption = False ' the add-on reads its own options, even after a dismissed top trim popup
         SetPanelFrameHeights(cPanel(0).StackOnCount, cPanel(cPanel(0).StackOnCount).pHeight)
         SetExFrameImage(cPanel(cPanel(0).StackOnCount).Type)
         SetAddOnInfo(index, cPanel(0).StackOnCount)

@@ -53,6 +53,7 @@ Partial Public Class frmPanelBuilder
             ' combo text take the current total height string.
             strPanelTypeName = lblTotalHeight.Text
             cboTypes.Text = strPanelTypeName
+            TopTrimOption = False ' the frame reads its own options, even after a dismissed top trim popup
             ' runcatalog is raised only for the duration of the catalog call so cursor feedback
             ' stays on the default cursor while it runs.
             runcatalog = True
