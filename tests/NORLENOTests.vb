@@ -352,8 +352,8 @@ Public Class NORLENOTests
         Assert.False(TilePlaced())
         f.lstTypesList.SelectedItem = "81.pty"
         Run(f, "lstTypesList_DoubleClick", f.lstTypesList, EventArgs.Empty)
-        ' the upper add-on is drawn where it was, on the lower one, and its tile stays on it
-        Assert.Equal({top, top}, {f.OutsidePanel_2.Top, f.InsidePanel_2.Top})
+        ' the upper add-on and its label are drawn where they were, on the lower one, and its tile stays on it
+        Assert.Equal({top, top, top}, {f.OutsidePanel_2.Top, f.InsidePanel_2.Top, f.pnlLablel2.Top})
         Assert.Contains(cTile, Function(c) c.Placed AndAlso c.StackOnLevel = 2)
         Assert.Equal(cTLEPanel.PanelHeights.PH_36, cPanel(0).pHeight)
         Assert.Contains(cTile, Function(c) c.Placed AndAlso c.PartNumber = "KES30xx")

@@ -399,8 +399,8 @@ Partial Public Class frmPanelBuilder
         For i As Integer = 0 To 3
             Outsidepanel(i).Anchor = tmpPanelAnchor
             Insidepanel(i).Anchor = tmpPanelAnchor
-            pnlLabel(i).Top = Outsidepanel(i).Top
             pnlLabel(i).Visible = Outsidepanel(i).Visible
+            pnlLabel(i).Top = Outsidepanel(i).Top
             pnlLabel(i).Anchor = tmpPanelAnchor
         Next i
 
