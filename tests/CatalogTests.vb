@@ -170,24 +170,8 @@ Public Class CatalogTests
         Assert.True(Cancel)
         Assert.Equal(QUALALIN.TDIPAD.TileTypes.None_PT, QUALALIN.cTile(11).Type)
         Cancel = False
-        ' the top trim made special, then Remove Special: the frame's popup offers no top trim item
-        Dim r As New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)
-        For Each item As ToolStripMenuItem In {f.mnuCSpecial, f.mnuCRemoveSpecial}
-            Run(f, "lblTopCap_MouseDown", f.lblToptrim, r)
-            Run(f, "mnuPopupPanel_Opened", f, EventArgs.Empty)
-            Using a As New Answerer(Sub(x)
-                                        DirectCast(x, QUALALIN.frmSpecials).txtWidth.Text = "40"
-                                        DirectCast(x, QUALALIN.frmSpecials).txtcustomerRequest.Text = "77"
-                                        Answerer.Press("OK")(x)
-                                    End Sub)
-                item.PerformClick()
-            End Using
-        Next
-        Assert.Equal("UNTTxx", f.lblToptrim.Text)
-        Run(f, "pnlDesign_MouseDown", f.pnlDesign, r)
-        Run(f, "mnuPopupPanel_Opened", f, EventArgs.Empty)
-        Assert.False(f.mnuCSpecial.Enabled)
         ' after a dismissed top trim popup a new frame and an add-on window still read their own options
+        Dim r As New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)
         Run(f, "lblTopCap_MouseDown", f.lblToptrim, r)
         QUALALINTests.ChooseFrame(f)
         Assert.Equal("LG", QUALALIN.cPanel(0).sifdata.ONs?(2, 1))

@@ -223,6 +223,10 @@ Public Class QUALALINTests
         Run(f, "mnuPopupPanel_Opened", f, EventArgs.Empty)
         f.mnuCRemoveSpecial.PerformClick()
         Assert.Equal("UNTTxx", f.lblToptrim.Text)
+        ' the frame's popup then offers no top trim special
+        Run(f, "pnlDesign_MouseDown", f.pnlDesign, RightClick)
+        Run(f, "mnuPopupPanel_Opened", f, EventArgs.Empty)
+        Assert.False(f.mnuCSpecial.Enabled)
         CloseBuilder(f)
     End Sub
 
