@@ -67,6 +67,13 @@ Public Class CatalogTests
         Run(f, "lblTopTrim_MouseDown", f.lblTopTrim, right)
         PRIROLIXTests.Frame(f, "Ex_BaseFrame_MP_MouseDown", f.Ex_BaseFrame_MP_1, "optNone")
         Assert.Equal("Glides", PRIROLIX.cPanel(0).sifData.OGs(2, 1))
+        ' and the frame's own popup, opened after a dismissed top trim popup
+        RightClickOn(f.lblTopTrim)
+        f.lblTopTrim.ContextMenuStrip.Close() ' Escape
+        PRIROLIX.cPanel(0).sifData.OGs(2, 1) = "XX"
+        RightClickOn(f.lblPanelOut0)
+        f.mnuCatalogView_Panel.PerformClick()
+        Assert.Equal("Glides", PRIROLIX.cPanel(0).sifData.OGs(2, 1))
         PRIROLIXTests.CloseBuilder(f)
     End Sub
 
@@ -106,6 +113,13 @@ Public Class CatalogTests
             Run(f, "Ex_BaseFrame_P_MouseDown", f.Ex_BaseFrame_P_1, LANLADORTests.Click)
         End Using
         Assert.Equal("LG", LANLADOR.cPanel(0).sifData.ONs?(2, 1))
+        ' and the frame's own popup, opened after a dismissed top trim popup
+        RightClickOn(f.lblToptrim)
+        f.lblToptrim.ContextMenuStrip.Close() ' Escape
+        LANLADOR.cPanel(0).sifData.ONs(2, 1) = "XX"
+        RightClickOn(f.OutsidePanel_0)
+        f.mnuCatalogView_Panel.PerformClick()
+        Assert.Equal("LG", LANLADOR.cPanel(0).sifData.ONs(2, 1))
         LANLADORTests.CloseBuilder(f)
     End Sub
 
@@ -131,6 +145,13 @@ Public Class CatalogTests
         f.mnuCRemoveSpecial.PerformClick()
         NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1) = "XX"
         Run(f, "outsidePic_MouseMove", f.outsidePic_1, New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
+        f.mnuCatalogView_Panel.PerformClick()
+        Assert.Equal("GR", NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1))
+        ' and so does the add-on's own popup, opened after a dismissed top trim popup
+        RightClickOn(f.lblTopTrim)
+        f.lblTopTrim.ContextMenuStrip.Close() ' Escape
+        NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1) = "XX"
+        RightClickOn(f.lblPanelPartnumber1)
         f.mnuCatalogView_Panel.PerformClick()
         Assert.Equal("GR", NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1))
         f.btnSaveType.PerformClick()
@@ -179,6 +200,13 @@ Public Class CatalogTests
         Run(f.Ex_AddOnWinSgl_3, "OnMouseMove", r)
         Run(f.Ex_AddOnWinSgl_3, "OnClick", EventArgs.Empty)
         Assert.Equal("PT1", QUALALIN.cPanel(1).sifdata.ONs?(1, 1))
+        ' so does the frame's own popup, opened after a dismissed top trim popup
+        RightClickOn(f.lblToptrim)
+        f.lblToptrim.ContextMenuStrip.Close() ' Escape
+        QUALALIN.cPanel(0).sifdata.ONs(2, 1) = "XX"
+        RightClickOn(f.OutsidePanel_0)
+        f.mnuCatalogView_Panel.PerformClick()
+        Assert.Equal("LG", QUALALIN.cPanel(0).sifdata.ONs(2, 1))
         QUALALINTests.CloseBuilder(f)
     End Sub
 

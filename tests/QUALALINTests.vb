@@ -209,8 +209,7 @@ Public Class QUALALINTests
         Assert.False(w.Specials.special)
         Assert.Equal("UNEMBT22xx", w.PartNumber)
         ' the top trim's popup makes it special too
-        Run(f, "lblTopCap_MouseDown", f.lblToptrim, RightClick)
-        Run(f, "mnuPopupPanel_Opened", f, EventArgs.Empty)
+        RightClickOn(f.lblToptrim)
         Using a As New Answerer(Sub(x)
                                     DirectCast(x, frmSpecials).txtcustomerRequest.Text = "77"
                                     Answerer.Press("OK")(x)
@@ -219,13 +218,11 @@ Public Class QUALALINTests
         End Using
         Assert.Equal("77", f.lblToptrim.Text)
         ' removing the special rebuilds the plain top trim's part number
-        Run(f, "lblTopCap_MouseDown", f.lblToptrim, RightClick)
-        Run(f, "mnuPopupPanel_Opened", f, EventArgs.Empty)
+        RightClickOn(f.lblToptrim)
         f.mnuCRemoveSpecial.PerformClick()
         Assert.Equal("UNTTxx", f.lblToptrim.Text)
         ' the frame's popup then offers no top trim special
-        Run(f, "pnlDesign_MouseDown", f.pnlDesign, RightClick)
-        Run(f, "mnuPopupPanel_Opened", f, EventArgs.Empty)
+        RightClickOn(f.pnlDesign)
         Assert.False(f.mnuCSpecial.Enabled)
         CloseBuilder(f)
     End Sub
@@ -233,7 +230,7 @@ Public Class QUALALINTests
     <Fact>
     Public Sub SaveOverwriteOpenAndDeleteTheType()
         Dim dir As String = NewProject("Q6")
-        Dim f As frmPanelBuilder = OpenBuilder()
+        Dim f As frmPanelBuilder = OpenBuilder(True)
         ChooseFrame(f)
         Drop(f, 6, TDIPAD.TileTypes.SolidD, Tile_Level2)
         Run(f.Ex_AddOnWinSgl_3, "OnMouseMove", LeftClick)
@@ -245,7 +242,8 @@ Public Class QUALALINTests
         Assert.True(IO.File.Exists(dir & "/WALL1.pty"))
         Assert.True(IO.File.Exists(dir & "/3DSYM/WALL1.msb"))
         Assert.True(IO.File.Exists(dir & "/SIFFILES/WALL1.Jpeg"))
-        Assert.True(IO.File.Exists(dir & "/SIFFILES/36WALL1.typ"))
+        ' the .typ lists the add-on window with its option
+        Assert.Matches("ITP=UNPWSN22(\r?\n(?!IT=).*)*\r?\nION=PT1", IO.File.ReadAllText(dir & "/SIFFILES/36WALL1.typ"))
         Dim sif As String = IO.File.ReadAllText(dir & "/SIFFILES/36WALL1.sif")
         Assert.Contains("TL=0.00", sif)
         Assert.Contains("PN=UNPWSN2236", sif)

@@ -83,6 +83,15 @@ Public Module UI
         Return RALNONEX.strTheProjectPath.Replace("\", "/")
     End Function
 
+    ''' <summary>A right click as the mouse sends it: the control's MouseDown handlers run, then the popup it
+    ''' carries opens with the control as its source.</summary>
+    Public Sub RightClickOn(ByVal c As Control)
+        For Each msg As Integer In {&H204, &H205}
+            Run(c, "WndProc", Message.Create(c.Handle, msg, New IntPtr(2), New IntPtr(&H50005)))
+        Next
+        Pump()
+    End Sub
+
     Public Sub Pump()
         For i As Integer = 1 To 5
             Application.DoEvents()

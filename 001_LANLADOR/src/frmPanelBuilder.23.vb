@@ -614,6 +614,9 @@ Partial Public Class frmPanelBuilder
     ''' only when a special exists.
     ''' </summary>
     Private Sub mnuPopupPanel_Opened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPopupPanel.Opened
+        ' A popup opened from anything but the top trim acts on the frame or add-on, even after a
+        ' top trim popup that was closed unused.
+        If mnuPopupPanel.SourceControl IsNot lblToptrim AndAlso mnuPopupPanel.SourceControl IsNot picTopTrimOption Then TopTrimOption = False
         'for every case, the item should show the desired option, enabled, and visable.
         'an "Undo" option should be made visable if the panel has a special on it.
         If selectedPanelIndex = 0 Then

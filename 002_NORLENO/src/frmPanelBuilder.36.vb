@@ -28,6 +28,9 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub mnuPopupPanel_Opened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPopupPanel.Opened
+        ' A popup opened from anything but the top trim acts on the frame or add-on, even after a
+        ' top trim popup that was closed unused.
+        If mnuPopupPanel.SourceControl IsNot lblTopTrim AndAlso mnuPopupPanel.SourceControl IsNot picTopTrimOption Then TopTrimOption = False
         ' Only index 0 counts as the top trim here, so a top trim of N disables both entries even
         ' when TopTrimOption is True.
         If selectedPanelIndex = 0 Then

@@ -84,6 +84,9 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub mnuPopupPanel_Opened(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuPopupPanel.Opened
+        ' A popup opened from anything but the top trim acts on the frame or add-on, even after a
+        ' top trim popup that was closed unused.
+        If mnuPopupPanel.SourceControl IsNot lblTopTrim AndAlso mnuPopupPanel.SourceControl IsNot picTopTrimOption Then TopTrimOption = False
         ' Panel 0 stands for the top trim: Make Special needs trim installed and TopTrimOption
         ' set, and Remove also needs the trim already flagged special.
         If selectedPanelIndex = 0 Then

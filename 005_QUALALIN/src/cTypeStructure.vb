@@ -196,7 +196,8 @@ Public Class cTypeStructure
 
     ''' <summary>
     ''' With Stacking False, it returns the largest TileON_Counter among placed tiles in cTile(0) to
-    ''' cTile(11). The result is 0 when no tile is placed or none has options.
+    ''' cTile(11); with Stacking True, the add-on window cPanel(1)'s FrameON_Counter when it is
+    ''' visible. The result is 0 when nothing placed has options.
     ''' </summary>
     Public Function SLTableCounter(Optional ByVal Stacking As Boolean = False) As Integer
         Dim i As Integer
@@ -212,6 +213,12 @@ Public Class cTypeStructure
                     End If
                 End With
             Next
+        Else
+            With cPanel(1)
+                If .Visible Then
+                    If .FrameON_Counter > highest Then highest = .FrameON_Counter
+                End If
+            End With
         End If
         Return highest
     End Function

@@ -250,6 +250,9 @@ Partial Public Class frmPanelBuilder
 
 
     Private Sub mnuPopupPanel_Opened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPopupPanel.Opened
+        ' A popup opened from anything but the top trim acts on the frame or add-on, even after a
+        ' top trim popup that was closed unused.
+        If mnuPopupPanel.SourceControl IsNot lblToptrim AndAlso mnuPopupPanel.SourceControl IsNot picTopTrimOption Then TopTrimOption = False
         ' Both items stay disabled unless top trim options apply and the trim is not N. Remove is
         ' enabled only when the trim is already special.
         If TopTrimOption Then
