@@ -68,11 +68,8 @@ Public Class CatalogTests
         PRIROLIXTests.Frame(f, "Ex_BaseFrame_MP_MouseDown", f.Ex_BaseFrame_MP_1, "optNone")
         Assert.Equal("Glides", PRIROLIX.cPanel(0).sifData.OGs(2, 1))
         ' and the frame's own popup, opened after a dismissed top trim popup
-        RightClickOn(f.lblTopTrim)
-        f.lblTopTrim.ContextMenuStrip.Close() ' Escape
         PRIROLIX.cPanel(0).sifData.OGs(2, 1) = "XX"
-        RightClickOn(f.lblPanelOut0)
-        f.mnuCatalogView_Panel.PerformClick()
+        CatalogViewAfterDismissedTopTrimPopup(f.lblTopTrim, f.lblPanelOut0, f.mnuCatalogView_Panel)
         Assert.Equal("Glides", PRIROLIX.cPanel(0).sifData.OGs(2, 1))
         PRIROLIXTests.CloseBuilder(f)
     End Sub
@@ -114,11 +111,8 @@ Public Class CatalogTests
         End Using
         Assert.Equal("LG", LANLADOR.cPanel(0).sifData.ONs?(2, 1))
         ' and the frame's own popup, opened after a dismissed top trim popup
-        RightClickOn(f.lblToptrim)
-        f.lblToptrim.ContextMenuStrip.Close() ' Escape
         LANLADOR.cPanel(0).sifData.ONs(2, 1) = "XX"
-        RightClickOn(f.OutsidePanel_0)
-        f.mnuCatalogView_Panel.PerformClick()
+        CatalogViewAfterDismissedTopTrimPopup(f.lblToptrim, f.OutsidePanel_0, f.mnuCatalogView_Panel)
         Assert.Equal("LG", LANLADOR.cPanel(0).sifData.ONs(2, 1))
         LANLADORTests.CloseBuilder(f)
     End Sub
@@ -148,11 +142,8 @@ Public Class CatalogTests
         f.mnuCatalogView_Panel.PerformClick()
         Assert.Equal("GR", NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1))
         ' and so does the add-on's own popup, opened after a dismissed top trim popup
-        RightClickOn(f.lblTopTrim)
-        f.lblTopTrim.ContextMenuStrip.Close() ' Escape
         NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1) = "XX"
-        RightClickOn(f.lblPanelPartnumber1)
-        f.mnuCatalogView_Panel.PerformClick()
+        CatalogViewAfterDismissedTopTrimPopup(f.lblTopTrim, f.lblPanelPartnumber1, f.mnuCatalogView_Panel)
         Assert.Equal("GR", NORLENO.mDeclare.cPanel(1).sifData.ONs(1, 1))
         f.btnSaveType.PerformClick()
         Assert.Equal("GR", RALNONEX.INI_Read("Panels", "1_1_1_pON", dir & "/51.pty"))
@@ -201,11 +192,8 @@ Public Class CatalogTests
         Run(f.Ex_AddOnWinSgl_3, "OnClick", EventArgs.Empty)
         Assert.Equal("PT1", QUALALIN.cPanel(1).sifdata.ONs?(1, 1))
         ' so does the frame's own popup, opened after a dismissed top trim popup
-        RightClickOn(f.lblToptrim)
-        f.lblToptrim.ContextMenuStrip.Close() ' Escape
         QUALALIN.cPanel(0).sifdata.ONs(2, 1) = "XX"
-        RightClickOn(f.OutsidePanel_0)
-        f.mnuCatalogView_Panel.PerformClick()
+        CatalogViewAfterDismissedTopTrimPopup(f.lblToptrim, f.OutsidePanel_0, f.mnuCatalogView_Panel)
         Assert.Equal("LG", QUALALIN.cPanel(0).sifdata.ONs(2, 1))
         QUALALINTests.CloseBuilder(f)
     End Sub

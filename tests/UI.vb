@@ -92,6 +92,15 @@ Public Module UI
         Pump()
     End Sub
 
+    ''' <summary>Right-clicks the top trim and closes its popup unused (Escape), then right-clicks the source
+    ''' and chooses Catalog View on its popup.</summary>
+    Public Sub CatalogViewAfterDismissedTopTrimPopup(ByVal topTrim As Control, ByVal source As Control, ByVal catalogView As ToolStripItem)
+        RightClickOn(topTrim)
+        topTrim.ContextMenuStrip.Close() ' Escape
+        RightClickOn(source)
+        catalogView.PerformClick()
+    End Sub
+
     Public Sub Pump()
         For i As Integer = 1 To 5
             Application.DoEvents()
