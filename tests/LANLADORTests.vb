@@ -109,6 +109,7 @@ Public Class LANLADORTests
         Next
         Assert.Equal(2, cPanel(0).StackOnCount)
         Assert.Equal(cTOSPanel.PanelTypes.AddOn, cPanel(2).Type)
+        Assert.StartsWith("Add-On Module Frame, ", cPanel(2).sifData.PD)
         Assert.True(f.OutsidePanel_2.Visible)
         Run(f, "mnuRemoveTop_Click", Nothing, EventArgs.Empty)
         Assert.Equal(1, cPanel(0).StackOnCount)

@@ -41,9 +41,8 @@ Partial Public Class frmPanelBuilder
             Else 'its a frame
                 .FrameON_Counter = 1
                 .GTable_Counter = 1
-                ' The description is built from panel 0's Type and height string, whatever Index
-                ' is passed.
-                .sifData.PD = PanelDescriptionToolTip(cPanel(0).Type, cPanel(0).pHeightSTR, "36")
+                ' The description is built from the panel's own Type and height string.
+                .sifData.PD = PanelDescriptionToolTip(cPanel(Index).Type, cPanel(Index).pHeightSTR, "36")
                 ReDim .FrameON_Level(1)
                 ReDim .sifData.ONs(1, 1)
                 ReDim .sifData.ODs(1, 1)
