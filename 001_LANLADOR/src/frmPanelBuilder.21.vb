@@ -524,10 +524,10 @@ Partial Public Class frmPanelBuilder
             If cPanel(cPanel(0).StackOnCount).Type = cTOSPanel.PanelTypes.AddOn_LayIn Then boolLayIn = True
             strPanelTypeName = lblTotalHeight.Text
             cboTypes.Text = strPanelTypeName
-            ' runcatalog is held True only around CatalogView_Panel, so any CheckOkPlaceAddOn call
-            ' in that window sets the default cursor instead of the hand or refusal cursor.
             ' Clears TopTrimOption, which a top trim popup closed with no action leaves set.
             TopTrimOption = False
+            ' runcatalog is held True only around CatalogView_Panel, so any CheckOkPlaceAddOn call
+            ' in that window sets the default cursor instead of the hand or refusal cursor.
             runcatalog = True
             CatalogView_Panel(cPanel(0).StackOnCount, boolCatalogView, False)
             runcatalog = False
