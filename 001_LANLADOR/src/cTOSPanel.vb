@@ -249,10 +249,12 @@ Public Class cTOSPanel
     End Sub
     Public Function Find_TotalHeight_StackOns() As PanelHeights
         Dim Total As Short
-        ' Adds the text heights of stack-on slots 1 and 2 and maps the sum back to an enum value
-        ' through ConvertPanelHeight_STR_PH. Each height's text must parse as a Short, or CShort
-        ' throws.
+        ' Adds the text heights of stack-on slots 1 and 2, plus slots 3 and 4 when the base panel
+        ' holds them, and maps the sum back to an enum value through ConvertPanelHeight_STR_PH.
+        ' Each height's text must parse as a Short, or CShort throws.
         Total = CShort(cPanel(1).pHeightSTR) + CShort(cPanel(2).pHeightSTR)
+        If cPanel(0).StackOnCount >= 3 Then Total = Total + CShort(cPanel(3).pHeightSTR)
+        If cPanel(0).StackOnCount >= 4 Then Total = Total + CShort(cPanel(4).pHeightSTR)
         Find_TotalHeight_StackOns = ConvertPanelHeight_STR_PH(Total)
 
     End Function
