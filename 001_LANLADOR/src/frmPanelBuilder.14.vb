@@ -151,7 +151,13 @@ Partial Public Class frmPanelBuilder
                             Case cTOSPanel.PanelTypes.AddOn_PE42
                                 PrintLine(fileNumber, "T3=AddOn PE42")
                         End Select
-                        PrintLine(fileNumber, "MC=" & CatalogCode)
+                        ' A special part takes the mc argument ("SPC" for a special width, else
+                        ' CatalogCode), as in the .typ file; a standard part takes CatalogCode.
+                        If .Special.special = True Then
+                            PrintLine(fileNumber, "MC=" & mc)
+                        Else
+                            PrintLine(fileNumber, "MC=" & CatalogCode)
+                        End If
                         PrintLine(fileNumber, "QT=1")
                         PrintLine(fileNumber, "WT=" & .sifData.WT)
                         PrintLine(fileNumber, "VO=" & .sifData.VO)
@@ -212,7 +218,11 @@ Partial Public Class frmPanelBuilder
                         Else
                             PrintLine(fileNumber, "T3=" & strPanelTypeName & "O" & .Level)
                         End If
-                        PrintLine(fileNumber, "MC=" & CatalogCode)
+                        If .Specials.special = True Then
+                            PrintLine(fileNumber, "MC=" & mc)
+                        Else
+                            PrintLine(fileNumber, "MC=" & CatalogCode)
+                        End If
                         PrintLine(fileNumber, "QT=1")
                         PrintLine(fileNumber, "WT=" & .sifData.WT)
                         PrintLine(fileNumber, "VO=" & .sifData.VO)
@@ -261,7 +271,11 @@ Partial Public Class frmPanelBuilder
                     PrintLine(fileNumber, "T3=Strait Top Trim - Square")
                 End If
 
-                PrintLine(fileNumber, "MC=" & CatalogCode)
+                If cPanel(0).SpecialTopTrim.special = True Then
+                    PrintLine(fileNumber, "MC=" & mc)
+                Else
+                    PrintLine(fileNumber, "MC=" & CatalogCode)
+                End If
                 PrintLine(fileNumber, "QT=1")
                 PrintLine(fileNumber, "WT=" & cPanel(0).TopTrimOption.WT)
                 PrintLine(fileNumber, "VO=" & cPanel(0).TopTrimOption.VO)
@@ -308,6 +322,7 @@ Partial Public Class frmPanelBuilder
             .lblPrompt.Text = "The file '" & """" & strPanelTypeName & """" & " already exists."
             x.ShowDialog()
         End With
+        x.Dispose()
         x = Nothing
         If Cancel = True Then Return False Else Return True
 
