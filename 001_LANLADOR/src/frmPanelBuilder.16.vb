@@ -18,8 +18,10 @@ Partial Public Class frmPanelBuilder
     Private Sub PicturePanelType()
         OptionCheckMarkerOff(False)
         Application.DoEvents()
-        bmpPanelType = cCopy.GetFormImage(pnlType)
-        bmpPanelType = ResizedBitmap("0.85", bmpPanelType)
+        Dim captured As Bitmap = cCopy.GetFormImage(pnlType)
+        If bmpPanelType IsNot Nothing Then bmpPanelType.Dispose()
+        bmpPanelType = ResizedBitmap("0.85", captured)
+        If captured IsNot bmpPanelType Then captured.Dispose()
         OptionCheckMarkerOff(True)
     End Sub
 
@@ -315,6 +317,9 @@ Partial Public Class frmPanelBuilder
 
         ' This stores the last used row index, not the number of rows. A top trim plus two tiles
         ' gives 2, and an item with no option tables gives -1.
+        If PanelOptionPreview Is Nothing OrElse PanelOptionPreview.Length <= m Then
+            ReDim Preserve PanelOptionPreview(m)
+        End If
         PanelOptionPreview(m).ItemCount = index
 
     End Sub
@@ -499,11 +504,13 @@ Partial Public Class frmPanelBuilder
         Dim previewForm As frmPreview
         previewForm = New frmPreview
         previewForm.ShowDialog()
+        previewForm.Dispose()
         Me.Visible = True
         Preview = False
         Exit Sub
 
 printCancelled:
+        Preview = False
     End Sub
 
     ''' <summary>
