@@ -159,9 +159,10 @@ Partial Public Class frmPanelBuilder
     ''' Returns True when any other placed tile overlaps this one. Vertically, an edge only counts
     ''' as overlapping once it is more than 3 pixels inside the other tile. Horizontally, the test
     ''' passes when either of this tile's edges lies within the other's span, with both ends
-    ''' inclusive. Example: the other tile spans Top 100 to Bottom 150. This tile with Top 148 fails
-    ''' the first test (148 &gt; 147). With height 50 its bottom is 198, so it fails the second test
-    ''' too. Its Top is not at or above 100, so it fails the third, and the two do not overlap.
+    ''' inclusive, or when this tile spans the other's full width. Example: the other tile spans
+    ''' Top 100 to Bottom 150. This tile with Top 148 fails the first test (148 &gt; 147). With
+    ''' height 50 its bottom is 198, so it fails the second test too. Its Top is not at or above
+    ''' 100, so it fails the third, and the two do not overlap.
     ''' </summary>
     Private Function CheckIfTileOverTile(ByVal Index As Integer) As Boolean
         For I As Integer = 0 To 14
@@ -183,6 +184,8 @@ Partial Public Class frmPanelBuilder
                             Return True
                         ElseIf thisTile_Right <= itsTile_Right And thisTile_Right >= itsTile_Left Then
                             Return True
+                        ElseIf thisTile_Left <= itsTile_Left And thisTile_Right >= itsTile_Right Then
+                            Return True
                         End If
                     ElseIf thisTile_Bottom >= itsTile_Top + 3 And thisTile_Bottom <= itsTile_Bottom Then
                         'thisTile.bottom is in between ti-bottom and ti-top 3 pixel
@@ -190,12 +193,16 @@ Partial Public Class frmPanelBuilder
                             Return True
                         ElseIf thisTile_Right <= itsTile_Right And thisTile_Right >= itsTile_Left Then
                             Return True
+                        ElseIf thisTile_Left <= itsTile_Left And thisTile_Right >= itsTile_Right Then
+                            Return True
                         End If
                     ElseIf thisTile_Top <= itsTile_Top And thisTile_Bottom >= itsTile_Bottom Then
                         'thisTile.top <= ti-top and thisTile.bottom >= ti-bottom
                         If thisTile_Left >= itsTile_Left And thisTile_Left <= itsTile_Right Then
                             Return True
                         ElseIf thisTile_Right <= itsTile_Right And thisTile_Right >= itsTile_Left Then
+                            Return True
+                        ElseIf thisTile_Left <= itsTile_Left And thisTile_Right >= itsTile_Right Then
                             Return True
                         End If
                     End If
