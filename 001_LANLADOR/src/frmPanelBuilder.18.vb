@@ -146,16 +146,15 @@ Partial Public Class frmPanelBuilder
 						CheckTilePlacement = False
 					End If
 				Case TOSPAD.TileHeights.TH_30 'this one can be applied to Power Panel on Level 3, or Super Panel on Level 4
-					' Here the slack is added rather than subtracted, so the Top must lie at least
-					' 3 pixels below the chosen level line; with Tile_Level4 = 200 the Top must be
-					' 203 or more.
+					' Allows 3 pixels of slack above the chosen level line; with Tile_Level4 = 200
+					' the Top must be 197 or more.
 					If cPanel(0).Type = cTOSPanel.PanelTypes.Modular_Power_Panel Or cPanel(0).Type = cTOSPanel.PanelTypes.Super_Panel Then
 						If cTile(I).Type = TOSPAD.TileTypes.Special Then
-							If cTile(I).Top >= (Tile_Level6 + 3) And cTile(I).Bottom <= Tile_Level2 + 3 Then
+							If cTile(I).Top >= (Tile_Level6 - 3) And cTile(I).Bottom <= Tile_Level2 + 3 Then
 								CheckTilePlacement = True
-							ElseIf cTile(I).Top >= (Tile_Level5 + 3) And cTile(I).Bottom <= Tile_Level2 + 3 Then
+							ElseIf cTile(I).Top >= (Tile_Level5 - 3) And cTile(I).Bottom <= Tile_Level2 + 3 Then
 								CheckTilePlacement = True
-							ElseIf cTile(I).Top >= (Tile_Level4 + 3) And cTile(I).Bottom <= Tile_Level2 + 3 Then
+							ElseIf cTile(I).Top >= (Tile_Level4 - 3) And cTile(I).Bottom <= Tile_Level2 + 3 Then
 								CheckTilePlacement = True
 							Else
 								CheckTilePlacement = False
