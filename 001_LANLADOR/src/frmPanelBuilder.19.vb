@@ -210,6 +210,7 @@ Partial Public Class frmPanelBuilder
                         'get special name
                         Dim input As New frmInput
                         input.ShowDialog()
+                        input.Dispose()
                     Else
                         ' Drops the last four characters. For example, a 10-character part number
                         ' keeps its first 6. The part number needs at least four characters, or
@@ -328,6 +329,7 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Sub PlaceGlazeOpenBack(ByVal Index As Integer)
         Dim tempIndex As Short = FindAvailableTileIndex()
+        If tempIndex = 100 Then Return
 
         With cTile(tempIndex)
             .Enabled = False                                                    'So open back won't be able to be accessed
@@ -469,7 +471,7 @@ Partial Public Class frmPanelBuilder
         ' 100 means every tile slot is in use, so the method exits before any tile is touched.
         If IntcurrentTile = 100 Then
             Dim Msg As String = "Error - Ran out of Tiles to place."
-            MsgBox(Msg, MsgBoxStyle.Question Or MsgBoxStyle.Information, "  ProjectPanel - Error")
+            MsgBox(Msg, MsgBoxStyle.Information, "  ProjectPanel - Error")
             Exit Sub
         End If
 
