@@ -310,15 +310,16 @@ Partial Public Class frmPanelBuilder
     'MANAGE THE MOUSE POINTER
     '-------------------------------------------------------------------------------------------------------------------
     '-------------------------------------------------------------------------------------------------------------------
-    Private Sub Glazed_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_Glazed2.MouseLeave, _
+    Private Sub Glazed_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_Glazed1.MouseLeave, _
+                                                                                           Ex_Glazed2.MouseLeave, _
                                                                                            Ex_Glazed3.MouseLeave, _
                                                                                            Ex_Glazed4.MouseLeave, _
                                                                                            Ex_Glazed5.MouseLeave, _
                                                                                            Ex_Glazed6.MouseLeave, _
                                                                                            Ex_Glazed7.MouseLeave, _
                                                                                            Ex_Glazed8.MouseLeave
-        ' Only the Ex_Glazed2 to Ex_Glazed8 leave events are wired here, so leaving Ex_Glazed1
-        ' does not run this reset.
+        ' The Ex_Glazed1 to Ex_Glazed8 leave events are all wired here, so leaving any glazed
+        ' picture runs this reset.
         Cursor = Windows.Forms.Cursors.Default
     End Sub
     '-------------------------------------------------------------------------------------------------------------------
@@ -414,8 +415,9 @@ Partial Public Class frmPanelBuilder
                                                                                                     Ex_Tackable9.MouseLeave, _
                                                                                                     Ex_Tackable10.MouseLeave, _
                                                                                                     Ex_Tackable11.MouseLeave, _
+                                                                                                    Ex_Tackable12.MouseLeave, _
                                                                                                     PictureBox3.MouseLeave
-        ' Ex_Tackable12 is not in this leave list, although its move and release events are wired.
+        ' Ex_Tackable12 is in this leave list, as its move and release events are wired.
         Cursor = Windows.Forms.Cursors.Default
     End Sub
     '-------------------------------------------------------------------------------------------------------------------
@@ -732,7 +734,7 @@ Partial Public Class frmPanelBuilder
                     If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                         'GET THE FILE NAME START AND RETURN IF THE FILE IS NOT A PTY FILE.
                         '-------------------------------------------------------------------------------------------------------------------
-                        IntPointStart = InStrRev(.FileName, ".pty")
+                        IntPointStart = InStrRev(.FileName, ".pty", -1, CompareMethod.Text)
                         ' InStrRev returns the 1-based position of the last ".pty", or 0 when it
                         ' is absent. A file chosen through "All files" without that text therefore
                         ' ends the sub here, before anything is opened.
@@ -810,10 +812,9 @@ Partial Public Class frmPanelBuilder
     Private Sub mnuPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPath.Click
         'Make sure you looked atn this form It makes a difference.
         Dim frm As New frmProjectExplorer
-        ' The explorer is modal. After it closes, TopMost is turned off whatever boolAlwaysOnTop
-        ' holds, so the form and that flag can disagree until the next OnTop toggle.
+        ' The explorer is modal. After it closes, TopMost is restored from boolAlwaysOnTop.
         frm.ShowDialog()
-        Me.TopMost = False
+        Me.TopMost = boolAlwaysOnTop
 
     End Sub
 
@@ -853,8 +854,8 @@ Partial Public Class frmPanelBuilder
     '-------------------------------------------------------------------------------------------------------------------
     Private Sub mnuSIFTAG2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTAG2.Click
         Dim strtext As String
-        ' TopMost is turned off while the input box is open and set to True once it closes. The
-        ' form ends up topmost after this menu item whatever boolAlwaysOnTop held.
+        ' TopMost is turned off while the input box is open and set from boolAlwaysOnTop once it
+        ' closes.
         Me.TopMost = False
         ' InputBox returns an empty string both on Cancel and when OK is pressed with nothing
         ' typed, so both leave the current tag unchanged.
@@ -869,8 +870,8 @@ Partial Public Class frmPanelBuilder
             If txtTag2.TextLength > 20 Then txtTag2.Text = strtext.Substring(0, 20)
             txtTag2.Focus()
         End If
-        ' Restores topmost unconditionally after the prompt.
-        Me.TopMost = True
+        ' Restores the always-on-top setting after the prompt.
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
     '-------------------------------------------------------------------------------------------------------------------
