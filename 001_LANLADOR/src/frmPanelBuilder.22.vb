@@ -260,7 +260,10 @@ Partial Public Class frmPanelBuilder
             Dim aFrameLineColor As New System.Drawing.Pen(Color.DeepSkyBlue, 1)
             aFrameLineColor.DashStyle = Drawing2D.DashStyle.Dash
             myGraphics.DrawLine(aFrameLineColor, 0, 85, 400, 85)
-            myGraphics.DrawString("Max Height", New Font("Arial", 8), Brushes.DeepSkyBlue, 280, 88)
+            Using maxFont As New Font("Arial", 8)
+                myGraphics.DrawString("Max Height", maxFont, Brushes.DeepSkyBlue, 280, 88)
+            End Using
+            aFrameLineColor.Dispose()
         End If
         Dim pY As Integer
 
@@ -291,7 +294,7 @@ Partial Public Class frmPanelBuilder
             If cPanel(0).Type = cTOSPanel.PanelTypes.Door_Panel Then
                 myGraphics.DrawLine(panelPen, 5, panelTop, 5, panelTop + CInt((Outsidepanel(0).Height / 2) - 5))
                 myGraphics.DrawLine(panelPen, 5, panelTop + CInt((Outsidepanel(0).Height / 2) + 5), 5, heighttop - 12)
-                myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 1, panelTop + CInt((Outsidepanel(0).Height / 2) - 5))
+                myGraphics.DrawString(strPP, myFont, myBrush, 1, panelTop + CInt((Outsidepanel(0).Height / 2) - 5))
                 myGraphics.DrawLine(panelPen, 1, heighttop - 12, 34, heighttop - 12)
                 myGraphics.DrawLine(panelPen, 1, panelTop, 34, panelTop)
             ElseIf Outsidepanel(0).Visible Then
@@ -299,7 +302,7 @@ Partial Public Class frmPanelBuilder
                 ' right starting at y 293: 6", 26" and a 4" section ending at heighttop.
                 myGraphics.DrawLine(panelPen, 5, panelTop, 5, panelTop + CInt((Outsidepanel(0).Height / 2) - 3))
                 myGraphics.DrawLine(panelPen, 5, heighttop - CInt((Outsidepanel(0).Height / 2) - 3), 5, heighttop)
-                myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 1, panelTop + CInt((Outsidepanel(0).Height / 2) + 1))
+                myGraphics.DrawString(strPP, myFont, myBrush, 1, panelTop + CInt((Outsidepanel(0).Height / 2) + 1))
 
                 myGraphics.DrawLine(panelPen, 1, heighttop, 34, heighttop)
                 myGraphics.DrawLine(panelPen, 1, panelTop, 34, panelTop)
@@ -307,18 +310,18 @@ Partial Public Class frmPanelBuilder
                 ' Worked for y 293: the 6" label sits at 298, the 26" line runs 311 to 335 with
                 ' its label at 335, and the line resumes at 346 down to heighttop - 12.
                 myGraphics.DrawLine(panelPen, 24, PanelDistance, 24, PanelDistance + 4)
-                myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, PanelDistance + 5)
+                myGraphics.DrawString(strPP, myFont, myBrush, 18, PanelDistance + 5)
                 myGraphics.DrawLine(panelPen, 24, PanelDistance + 15, 24, PanelDistance + 18)
 
                 myGraphics.DrawLine(panelPen, 22, PanelDistance + 18, 26, PanelDistance + 18)
                 strPP = "26" & Chr(34)
                 myGraphics.DrawLine(panelPen, 24, PanelDistance + 18, 24, PanelDistance + 42)
-                myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, PanelDistance + 42)
+                myGraphics.DrawString(strPP, myFont, myBrush, 18, PanelDistance + 42)
                 myGraphics.DrawLine(panelPen, 24, PanelDistance + 53, 24, heighttop - 12)
                 myGraphics.DrawLine(panelPen, 22, heighttop - 12, 26, heighttop - 12)
                 strPP = "4" & Chr(34)
                 myGraphics.DrawLine(panelPen, 24, heighttop - 12, 24, heighttop - 10)
-                myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, heighttop - 10)
+                myGraphics.DrawString(strPP, myFont, myBrush, 18, heighttop - 10)
                 myGraphics.DrawLine(panelPen, 24, heighttop - 2, 24, heighttop)
 
 
@@ -331,7 +334,7 @@ Partial Public Class frmPanelBuilder
                         strPP = CInt(ConvertPanelHeight_PH_STR(cPanel(0).pHeight)) - 36 & Chr(34)
                         myGraphics.DrawLine(panelPen, 18, PanelDistance, 34, PanelDistance)
                         myGraphics.DrawLine(panelPen, 24, panelTop, 24, panelTop + CInt((PanelDistance - panelTop) / 2 - 5))
-                        myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, panelTop + CInt((PanelDistance - panelTop) / 2 - 4))
+                        myGraphics.DrawString(strPP, myFont, myBrush, 18, panelTop + CInt((PanelDistance - panelTop) / 2 - 4))
                         myGraphics.DrawLine(panelPen, 24, PanelDistance - CInt((PanelDistance - panelTop) / 2 - 5), 24, PanelDistance)
                     End If
                 Else
@@ -344,31 +347,31 @@ Partial Public Class frmPanelBuilder
                         myGraphics.DrawLine(panelPen, 18, PanelDistance, 34, PanelDistance)
                         myGraphics.DrawLine(panelPen, 24, panelTop, 24, panelTop + 19)
 
-                        myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, panelTop + 19)
+                        myGraphics.DrawString(strPP, myFont, myBrush, 18, panelTop + 19)
                         myGraphics.DrawLine(panelPen, 24, panelTop + 29, 24, PanelDistance)
                     ElseIf cPanel(0).pHeight = cTOSPanel.PanelHeights.PH_66 Then
                         strPP = "15" & Chr(34)
                         myGraphics.DrawLine(panelPen, 18, PanelDistance, 34, PanelDistance)
                         myGraphics.DrawLine(panelPen, 24, panelTop, 24, panelTop + 19)
-                        myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, panelTop + 19)
+                        myGraphics.DrawString(strPP, myFont, myBrush, 18, panelTop + 19)
                         myGraphics.DrawLine(panelPen, 24, panelTop + 28, 24, PanelDistance - 45)
                         myGraphics.DrawLine(panelPen, 18, panelTop + 45, 34, panelTop + 45)
                         myGraphics.DrawLine(panelPen, 24, panelTop + 45, 24, panelTop + 62)
-                        myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, panelTop + 63)
+                        myGraphics.DrawString(strPP, myFont, myBrush, 18, panelTop + 63)
                         myGraphics.DrawLine(panelPen, 24, panelTop + 73, 24, PanelDistance)
                     ElseIf cPanel(0).pHeight = cTOSPanel.PanelHeights.PH_81 Then
                         strPP = "15" & Chr(34)
                         myGraphics.DrawLine(panelPen, 24, panelTop, 24, panelTop + 19)
-                        myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, panelTop + 19)
+                        myGraphics.DrawString(strPP, myFont, myBrush, 18, panelTop + 19)
                         myGraphics.DrawLine(panelPen, 24, panelTop + 28, 24, panelTop + 45)
                         myGraphics.DrawLine(panelPen, 18, panelTop + 45, 34, panelTop + 45)
                         myGraphics.DrawLine(panelPen, 18, PanelDistance, 34, PanelDistance)
                         myGraphics.DrawLine(panelPen, 24, panelTop + 45, 24, panelTop + 64)
-                        myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, panelTop + 64)
+                        myGraphics.DrawString(strPP, myFont, myBrush, 18, panelTop + 64)
                         myGraphics.DrawLine(panelPen, 24, panelTop + 71, 24, panelTop + 90)
                         myGraphics.DrawLine(panelPen, 18, panelTop + 90, 34, panelTop + 90)
                         myGraphics.DrawLine(panelPen, 24, panelTop + 90, 24, panelTop + 110)
-                        myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, panelTop + 109)
+                        myGraphics.DrawString(strPP, myFont, myBrush, 18, panelTop + 109)
                         myGraphics.DrawLine(panelPen, 24, panelTop + 118, 24, PanelDistance)
                     End If
                 End If
@@ -391,12 +394,12 @@ Partial Public Class frmPanelBuilder
                 myGraphics.DrawLine(panelPen, 18, pY, 34, pY) 'draws open back line
 
                 myGraphics.DrawLine(panelPen, 24, pY, 24, pY + CInt(Outsidepanel(i).Height / 2 - 4))
-                myGraphics.DrawString(strPP, New Font("Arial", 6.75), myBrush, 18, pY + CInt(Outsidepanel(i).Height / 2 - 4))
+                myGraphics.DrawString(strPP, myFont, myBrush, 18, pY + CInt(Outsidepanel(i).Height / 2 - 4))
                 myGraphics.DrawLine(panelPen, 24, pY + CInt((Outsidepanel(i).Height / 2) + 5), 24, pY + Outsidepanel(i).Height)
             End If
         Next
         panelPen.Dispose()
-        myGraphics.Dispose()
+        myFont.Dispose()
     End Sub
 
 
@@ -463,7 +466,7 @@ Partial Public Class frmPanelBuilder
     Private Sub mnuImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuImport.Click
         Try
 
-            Dim openDialogBox As New Windows.Forms.OpenFileDialog
+            Using openDialogBox As New Windows.Forms.OpenFileDialog
 
             With openDialogBox
                 ' Set the filter property to control what type files are to be shown
@@ -480,7 +483,7 @@ Partial Public Class frmPanelBuilder
                         Dim j, m, te1, te2, t As Integer
                         ' Only names containing ".mdb" are imported; any other chosen file just
                         ' clears importFileName.
-                        Dim Count As Integer = InStrRev(.FileName, ".mdb")
+                        Dim Count As Integer = InStrRev(.FileName, ".mdb", -1, CompareMethod.Text)
                         If Count > 0 Then
                             importFileName = .FileName
 
@@ -501,6 +504,7 @@ Partial Public Class frmPanelBuilder
                                 ' so the next import starts cleared.
                                 Dim ImportP_T As New frmImporting
                                 ImportP_T.ShowDialog()
+                                ImportP_T.Dispose()
                             Else
                                 MsgBox("No panel type found in the file - '" & importFileName & "'", MsgBoxStyle.Critical, "Importing panel types")
                                 Exit Sub
@@ -628,6 +632,7 @@ Partial Public Class frmPanelBuilder
                     End If
                 End If
             End With
+            End Using
 
         Catch ex As Exception
 
