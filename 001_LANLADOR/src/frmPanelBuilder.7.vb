@@ -250,11 +250,12 @@ Partial Public Class frmPanelBuilder
     Private Function PromptForSaving() As Boolean
         Dim iAnswer As MsgBoxResult
         If typeChanged Then
-            If strPanelTypeName = "" Then strPanelTypeName = "Untitled"
+            Dim bUntitled As Boolean = (strPanelTypeName = "")
+            If bUntitled Then strPanelTypeName = "Untitled"
             iAnswer = MsgBox("Do you want to save changes to " & Chr(34) & strPanelTypeName & Chr(34) & " ?", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Information, "Save Changes")
             ' "Untitled" is only a display placeholder. It is turned back to empty so that the Yes
             ' branch still routes an unnamed type to SaveAs.
-            If strPanelTypeName = "Untitled" Then strPanelTypeName = ""
+            If bUntitled Then strPanelTypeName = ""
             If iAnswer = MsgBoxResult.Cancel Then
                 PromptForSaving = True
             ElseIf iAnswer = MsgBoxResult.No Then
@@ -283,11 +284,11 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Sub CloseBuilder()
         Me.Hide()
-        Me.Close()
         bool6InchAdded = False
 
         Dim frmProjectBuilt As New frmProjectBuilt
         frmProjectBuilt.ShowDialog()
+        frmProjectBuilt.Dispose()
     End Sub
     Private Sub frmBuilder_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         CloseBuilder()
