@@ -11,10 +11,9 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Function Load_PTY(ByVal FilePath As String) As Boolean
 
-        ' Under this handler, a runtime error in any statement moves on to the next statement
-        ' instead of ending the function. A malformed file can therefore still end with a True
-        ' result and partly restored data.
-        On Error Resume Next
+        ' Under this handler, a runtime error in any statement jumps to LoadError, which reports
+        ' the error, resets the cursor and returns False.
+        On Error GoTo LoadError
 
         Dim s As Short, p As Short, t As Short, i As Integer, j As Integer
         Dim sTypeStr As String, sStr As String
@@ -157,8 +156,8 @@ Partial Public Class frmPanelBuilder
             If INI_Read("Panels", p & "_Visible", FilePath, "") = "True" Then
                 With cPanel(p)
                     sStr = INI_Read("Panels", p & "_pType", FilePath, "")
-                    ' Exit Do abandons the panel loop at this slot. This slot and every later slot
-                    ' are not loaded, and if it is slot 0 the base panel itself stays unset.
+                    ' Continue Do skips this slot and moves on to the next one. This slot is not
+                    ' loaded, and if it is slot 0 the base panel itself stays unset.
                     ' ReSaveFile makes the function write the file back once everything else has
                     ' been loaded.
                     If sStr = "7" Then ' Over Panel
@@ -166,7 +165,8 @@ Partial Public Class frmPanelBuilder
                                "It must be ordered as normal line item away from Panel Matrix.", _
                                MsgBoxStyle.Information, "Over Panel has been removed from panel matrix")
                         ReSaveFile = True
-                        Exit Do
+                        p += 1
+                        Continue Do
                     End If
                     .Type = ConvertPanelType_STR_PT(ConvertStrToInt(sStr))
                     .pHeight = ConvertPanelHeight_STR_PH(INI_Read("Panels", p & "_pHeightSTR", FilePath, ""))
@@ -457,6 +457,12 @@ Partial Public Class frmPanelBuilder
 
         Cursor = Cursors.Default
         Return True
+
+LoadError:
+        MsgBox(FilePath & vbCr & "This file could not be loaded." & vbCr & Err.Description, _
+                   vbExclamation, "  Load Error")
+        Cursor = Cursors.Default
+        Return False
 
     End Function
 
