@@ -164,6 +164,8 @@ Partial Public Class frmPanelBuilder
                     Else
                         Return .HeightSTR
                     End If
+                Else
+                    Return .HeightSTR
                 End If
             ElseIf .Type = TileTypes.Acoustic_Base Or .Type = TileTypes.Acoustic_Base_Square Then
                 ' Don't display 32" baseboard as the actual 32" board
@@ -176,8 +178,7 @@ Partial Public Class frmPanelBuilder
                 Return .HeightSTR
             End If
         End With
-        ' Reached only by Whiteboard or Special tiles on a Power_Panel base, whose inner If has no
-        ' Else branch.
+        ' Not reached: every branch above returns a value.
         Return ""
     End Function
     ''' <summary>
@@ -238,14 +239,14 @@ Partial Public Class frmPanelBuilder
                     boolOffSet = 3
                 End If
             Case cTOSPanel.PanelTypes.Modular_Power_Panel, cTOSPanel.PanelTypes.Super_Panel
-                ' Heights not listed here, such as PH_42 or PH_72, leave the count at 0, so only
+                ' Heights not listed here, such as PH_60, leave the count at 0, so only
                 ' visible add-ons add levels.
                 Select Case cPanel(0).pHeight
                     Case cTOSPanel.PanelHeights.PH_36
                         boolOffSet = 2
-                    Case cTOSPanel.PanelHeights.PH_51
+                    Case cTOSPanel.PanelHeights.PH_42, cTOSPanel.PanelHeights.PH_51
                         boolOffSet = 3
-                    Case cTOSPanel.PanelHeights.PH_66
+                    Case cTOSPanel.PanelHeights.PH_66, cTOSPanel.PanelHeights.PH_72
                         boolOffSet = 4
                     Case cTOSPanel.PanelHeights.PH_81
                         boolOffSet = 5
