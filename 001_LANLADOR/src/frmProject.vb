@@ -217,14 +217,14 @@ Get_New_Project_Name:
                                  vbCr & "(  i.e.  -  'My Project'  )" & vbCr & vbCr & _
                                  "* NOTE - Project name length limit = 75 characters", "  Enter The Project Name", "My Project")
 
-            ' An empty name asks for confirmation. Yes redisplays this dialog and stops; No keeps
+            ' An empty name asks for confirmation. Yes returns to this dialog and stops; No keeps
             ' the name empty so the GoTo below asks again.
             If mTheProject = "" Then
                 Ans = MsgBox("Are you sure you do not want to create new project?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Cancel Input New Project")
                 If Ans = MsgBoxResult.Yes Then
                     mTheProject = ""
-                    ' TopMost stays off on this path; the Activated handler turns it back on.
-                    ShowDialog()
+                    ' Restores the top-most state turned off for the name prompt.
+                    TopMost = True
                     Exit Sub
                 Else
                     mTheProject = ""
