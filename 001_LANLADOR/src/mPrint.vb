@@ -170,6 +170,9 @@ Friend Module mPrint
 
         ' Stores the last row index, so the row count is ItemCount + 1. It stays -1 when no trim,
         ' panel or tile qualified.
+        If PanelOptionPreview Is Nothing OrElse PanelOptionPreview.Length <= m Then
+            ReDim Preserve PanelOptionPreview(m)
+        End If
         PanelOptionPreview(m).ItemCount = I
     End Sub
 
