@@ -127,7 +127,7 @@ Module mTileInfo
             Case LANLADOR.TOSPAD.TileTypes.Access_Cover
                 ConvertTileType_TT_STR = "Access Cover"
             Case LANLADOR.TOSPAD.TileTypes.Communications
-                ConvertTileType_TT_STR = "Communictions"
+                ConvertTileType_TT_STR = "Communications"
             Case LANLADOR.TOSPAD.TileTypes.Power_Square
                 ConvertTileType_TT_STR = "Power - Square"
             Case LANLADOR.TOSPAD.TileTypes.Communications_Square
