@@ -2,7 +2,7 @@ Public Class frmInput
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         ' An empty box keeps the dialog open with a warning, so the shared name is not changed.
-        If txtInput.Text = "" Then
+        If Trim(txtInput.Text) = "" Then
             MsgBox("Please Enter Name for the Special Element.", MsgBoxStyle.Exclamation)
         Else
             SpecialTileName = Trim(txtInput.Text)
@@ -11,10 +11,11 @@ Public Class frmInput
     End Sub
 
     Private Sub txtInput_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInput.TextChanged
-        ' Assigning Text moves the caret to the start, so the End key is sent to put it back after
-        ' the last typed character.
+        ' Assigning Text moves the caret to the start, so its position is saved and put back after
+        ' the assignment.
+        Dim caretPos As Integer = txtInput.SelectionStart
         txtInput.Text = UCase(txtInput.Text)
-        System.Windows.Forms.SendKeys.Send("{END}")
+        txtInput.SelectionStart = caretPos
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
@@ -33,6 +34,7 @@ Public Class frmInput
         chkName.Checked = UseSpecialName
         With txtInput
             .Text = UCase(SpecialTileName)
+            .SelectionStart = .TextLength
             .Focus()
         End With
 
