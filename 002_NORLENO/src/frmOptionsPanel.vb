@@ -162,6 +162,8 @@ Public Class frmOptionsPanel
                 optLeverDeadbolt.Checked = True
             ElseIf cPanel(0).DoorHandle = cTLEPanel.DoorHandles.Lever_NoLock Then
                 optLeverNoLock.Checked = True
+            ElseIf cPanel(0).DoorHandle = cTLEPanel.DoorHandles.Ball Then
+                optBall.Checked = True
             End If
         Else
             ' If nothing matches, the designer default optConventional stays checked.
