@@ -18,14 +18,13 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     ''' <summary>
-    ''' Hides and closes the builder, clears the 24 and 30 inch flags, then opens frmProjectBuilt as
+    ''' Hides the builder, clears the 24 and 30 inch flags, then opens frmProjectBuilt as
     ''' a modal dialog. The caller, here the FormClosed handler, does not get control back until
     ''' that dialog is dismissed.
     ''' </summary>
     Private Sub CloseBuilder()
 
         Me.Hide()
-        Me.Close()
 
         Dim strPanelType As String
         strPanelType = strPanelTypeName
@@ -286,6 +285,7 @@ Partial Public Class frmPanelBuilder
 
 
         ' set the # of option in panelOptionpreview.
+        ReDim Preserve PanelOptionPreview(pnlPrintIndex)
         PanelOptionPreview(pnlPrintIndex).ItemCount = pnlIndex
 
     End Sub
@@ -610,8 +610,9 @@ Partial Public Class frmPanelBuilder
                     & "\" & pnlTypeName(index)
 
                 ' A failed load jumps to NoType at the end, so later names are not tried, no
-                ' preview is shown and Preview stays True.
+                ' preview is shown and Preview is set back to False.
                 If Not Load_PTY(slFullProjectPath) Then
+                    Preview = False
                     GoTo NoType
                 End If
 
