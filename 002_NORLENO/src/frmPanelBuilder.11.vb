@@ -14,7 +14,7 @@ Partial Public Class frmPanelBuilder
         Pages(1) = TabG_1
         Pages(2) = TabG_2
         Pages(3) = TabG_3
-        Pages(4) = TabG_16
+        Pages(4) = TabG_4
         Pages(5) = TabG_5
         Pages(6) = TabG_6
         Pages(7) = TabG_7
@@ -211,7 +211,7 @@ Partial Public Class frmPanelBuilder
                                 Case 24, 30, 36, 42, 48
                                     WidthOK = True
                                 Case Else
-                                    WidthOK = False
+                                    Return False
                             End Select
                         Case TLEPAD.TileTypes.Acoustic_Corridor, TLEPAD.TileTypes.Acoustic, TLEPAD.TileTypes.Fabric, TLEPAD.TileTypes.Fabric_Corridor
                             ' TileHeight is compared by its underlying enum value. Acoustic and
@@ -221,7 +221,7 @@ Partial Public Class frmPanelBuilder
                                 If TheWidth <= 48 Then
                                     WidthOK = True
                                 Else
-                                    WidthOK = False
+                                    Return False
                                 End If
                             Else
                                 Return True
