@@ -62,6 +62,10 @@ Partial Public Class frmPanelBuilder
         Ex_AddFrame(3).Image = My.Resources.Add_On_15
         Ex_AddFrame(4).Image = My.Resources.Add_On_24
         Ex_AddFrame(5).Image = My.Resources.Add_On_30
+        Ex_AddFrame(6).Image = My.Resources.Add_On_15
+        Ex_AddFrame(7).Image = My.Resources.Add_On_24
+        Ex_AddFrame(8).Image = My.Resources.Add_On_15
+        Ex_AddFrame(9).Image = My.Resources.Add_On_24
         Ex_AddFrame(10).Image = My.Resources.Add_On_6
         Ex_AddFrame(11).Image = My.Resources.Add_On_6
         '-------------------------------------------------- segmented
