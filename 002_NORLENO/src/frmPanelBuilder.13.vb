@@ -32,8 +32,8 @@ Partial Public Class frmPanelBuilder
         'If showing the option screens then don't show then oiin the one shot load
         If ShowOptionWindow = True Then
             ' The flag is saved and switched off so the add-on and base-frame setup calls below
-            ' run without it. It is put back only after the frame loop, just before
-            ' SetListPanelPartnumber.
+            ' run without it. It is put back after the frame loop, just before
+            ' SetListPanelPartnumber, or before returning when the file is rejected.
             tempBoolean = ShowOptionWindow
             ShowOptionWindow = False
         End If
@@ -41,6 +41,7 @@ Partial Public Class frmPanelBuilder
         If FilePath = "" Then
             MsgBox("No file path specified to load from.", MsgBoxStyle.Exclamation, "  No Load Path Specified")
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+            ShowOptionWindow = tempBoolean
             Exit Function
         End If
 
@@ -48,12 +49,14 @@ Partial Public Class frmPanelBuilder
         If System.IO.File.Exists(FilePath) = False Then
             MsgBox(FilePath & vbCr & "This file could not be located to load.", MsgBoxStyle.Exclamation, "  File Not Found")
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+            ShowOptionWindow = tempBoolean
             Exit Function
         End If
         'Verify type of file
         If INI_Read("PanelBuilder Info", "Name", FilePath, "") <> "ProjectPanel for Selrilia Leverage" Then
             MsgBox(FilePath & vbCr & "The selected file is not a valid ProjectPanel for Selrilia Leverage.", MsgBoxStyle.Exclamation, "  Invalid File")
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+            ShowOptionWindow = tempBoolean
             Exit Function
         End If
 
