@@ -440,10 +440,12 @@ Partial Public Class frmPanelBuilder
 					End If
 				Else
 					If cPanel(0).StackOnCount > 0 Then
-						' A StackOnCount of exactly 2 lists three heights. Any other positive
-						' count lists only cPanel(0) and cPanel(1).
+						' A StackOnCount of exactly 2 lists three heights, and 3 lists four. Any
+						' other positive count lists only cPanel(0) and cPanel(1).
 						If cPanel(0).StackOnCount = 2 Then
 							sAttrVal = cPanel(0).pHeightSTR & "+" & cPanel(1).pHeightSTR & "+" & cPanel(2).pHeightSTR & "/" & CStr(iWid)
+						ElseIf cPanel(0).StackOnCount = 3 Then
+							sAttrVal = cPanel(0).pHeightSTR & "+" & cPanel(1).pHeightSTR & "+" & cPanel(2).pHeightSTR & "+" & cPanel(3).pHeightSTR & "/" & CStr(iWid)
 						Else
 							sAttrVal = cPanel(0).pHeightSTR & "+" & cPanel(1).pHeightSTR & "/" & CStr(iWid)
 						End If
