@@ -365,6 +365,9 @@ Partial Public Class frmPanelBuilder
                         ' and Sym_4 use 30. Width 60 is never raised past 60.
                         If Not MakeSpecial() = True Then
                             If CharHold < 60 Then CharHold = CharHold + 6
+                            Do While CharHold < 60 And Not WidthOK(CharHold)
+                                CharHold = CharHold + 6
+                            Loop
                         End If
                     End If
 
@@ -493,14 +496,14 @@ Partial Public Class frmPanelBuilder
         Dim dblPriceHold As Double
         Dim dblTempPrice As Double
 
-        ' Each visible entry among Outsidepanel 0 to 3 adds the price of cPanel(0), so two visible
-        ' panels add that price twice.
+        ' Each visible entry among Outsidepanel 0 to 3 adds the price of the cPanel with the same
+        ' index.
         For intCount = 0 To 3
             If Outsidepanel(intCount).Visible = True Then
-                If Not cPanel(0).sifData.PL = "" Then
+                If Not cPanel(intCount).sifData.PL = "" Then
                     ' PL is text; an empty value counts as 0 and any other value is converted to
                     ' Double here, so a value that is not numeric raises an error.
-                    dblTempPrice = cPanel(0).sifData.PL
+                    dblTempPrice = cPanel(intCount).sifData.PL
                 Else
                     dblTempPrice = 0.0
                 End If
