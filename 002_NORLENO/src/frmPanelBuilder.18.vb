@@ -293,7 +293,6 @@ Partial Public Class frmPanelBuilder
                     PrintLine(fileNumber, "T1=" & t1)
                     PrintLine(fileNumber, "T2=" & strsifTag2)
 
-                    PrintLine(fileNumber, "T1=" & t1)
                     ' Only the W and P trim values write a T3 line.
                     If .TopTrim = cTLEPanel.PanelTopTrim.W Then PrintLine(fileNumber, "T3=Top Trim - Wood")
                     If .TopTrim = cTLEPanel.PanelTopTrim.P Then PrintLine(fileNumber, "T3=Top Trim - Metal")
@@ -383,10 +382,11 @@ Partial Public Class frmPanelBuilder
 
         With frmP
             .Text = txt
-            .lblPrompt.Text = "The file '" & Chr(34) & strPanelTypeName & Chr(34) & " already exists."
+            .lblPrompt.Text = "The file " & Chr(34) & fileName & Chr(34) & " already exists."
             .ShowDialog()
 
         End With
+        frmP.Dispose()
 
         ' Cancel is not set here, so the result depends on what the prompt or other code leaves in
         ' it.
