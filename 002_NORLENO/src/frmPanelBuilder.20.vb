@@ -211,11 +211,11 @@ Partial Public Class frmPanelBuilder
                 End If
             End If
         ElseIf L = 3 Then
-            ' Standard PH_36 reads add-on 2 for row 3, while every other Standard height reads
-            ' add-on 1.
+            ' Standard PH_30 and PH_36 read add-on 2 for row 3, while every other Standard height
+            ' reads add-on 1.
             If cPanel(0).Type = cTLEPanel.PanelTypes.Standard Then
                 Select Case cPanel(0).pHeight
-                    Case (cTLEPanel.PanelHeights.PH_36)
+                    Case cTLEPanel.PanelHeights.PH_30, cTLEPanel.PanelHeights.PH_36
                         If (Outsidepanel(2).Visible = True) Then
                             If cPanel(2).pHeight = cTLEPanel.PanelHeights.PHA_15 Then
                                 Return TLEPAD.TileHeights.TH_15
