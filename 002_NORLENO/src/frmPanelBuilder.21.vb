@@ -287,14 +287,14 @@ Partial Public Class frmPanelBuilder
         End With
         Dim StartCount As Integer
         ' Add-on listing starts at slot 1 when cPanel(0) has a type and at slot 2 when it is
-        ' PT_None. Only slots 1 and 2 are listed here, though slot 3 still counted toward
+        ' PT_None. Slots up to 3 are listed here, matching the slots counted toward
         ' ElementCount.
         If cPanel(0).Type <> cTLEPanel.PanelTypes.PT_None Then
             StartCount = 1
         Else
             StartCount = 2
         End If
-        For i As Integer = StartCount To 2
+        For i As Integer = StartCount To 3
             If Outsidepanel(i).Visible Then
                 ' The add-on row passes the panel index i rather than a tile index, uses panel
                 ' location 2 and sits at FindAddOnTopLevel(i). The last two characters of the part
