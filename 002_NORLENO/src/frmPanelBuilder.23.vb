@@ -113,8 +113,14 @@ Partial Public Class frmPanelBuilder
     Private Sub PicturePanelType()
         OptionCheckMarkerOff(False)
         Application.DoEvents()
+        If bmpPanelType IsNot Nothing Then
+            bmpPanelType.Dispose()
+            bmpPanelType = Nothing
+        End If
         bmpPanelType = cCopy.GetFormImage(pnlType)
+        Dim captured As Image = bmpPanelType
         bmpPanelType = ResizedBitmap(0.85, bmpPanelType)
+        If captured IsNot bmpPanelType Then captured.Dispose()
         OptionCheckMarkerOff(True)
     End Sub
 
