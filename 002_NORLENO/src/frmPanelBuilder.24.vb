@@ -104,12 +104,15 @@ Partial Public Class frmPanelBuilder
                     ' once the vertical test has passed.
                     If T2_Left >= T1_Left And T2_Left <= T1_Right Then Return True 'If yes, dectected as tile over tile, return True
                     If T2_Right <= T1_Right And T2_Right >= T1_Left Then Return True 'Check remaining conditions
+                    If T2_Left <= T1_Left And T2_Right >= T1_Right Then Return True
                 ElseIf T2_Bottom >= T1_Top + 3 And T2_Bottom <= T1_Bottom Then  'Check to see if T2 bottom-left corner is on T1
                     If T2_Left >= T1_Left And T2_Left <= T1_Right Then Return True
                     If T2_Right <= T1_Right And T2_Right >= T1_Left Then Return True
+                    If T2_Left <= T1_Left And T2_Right >= T1_Right Then Return True
                 ElseIf T2_Top <= T1_Top And T2_Bottom >= T1_Bottom Then 'Check to see if T2 completely surround T1
                     If T2_Left >= T1_Left And T2_Left <= T1_Right Then Return True
                     If T2_Right <= T1_Right And T2_Right >= T1_Left Then Return True
+                    If T2_Left <= T1_Left And T2_Right >= T1_Right Then Return True
                 End If
             End If
         Next
@@ -352,14 +355,14 @@ Partial Public Class frmPanelBuilder
                 Return False
             ElseIf cPanel(0).Type = cTLEPanel.PanelTypes.Standard Then
                 ' On a Standard base only PH_30 is handled, and other heights give False. The type
-                ' list here leaves out Glazed and Glazed_Corridor, so those two reach the Top
+                ' list here refuses all eight glazed types before the Top
                 ' test.
                 If cPanel(0).pHeight = cTLEPanel.PanelHeights.PH_30 Then
                     'Base Level is at the top of the Base Panel
                     If cTile(index).Type = TileTypes.Architectural_Glazed Or _
                         cTile(index).Type = TileTypes.Architectural_Glazed_Corridor Or _
-                        cTile(index).Type = TileTypes.Architectural_Glazed Or _
-                        cTile(index).Type = TileTypes.Architectural_Glazed_Corridor Or _
+                        cTile(index).Type = TileTypes.Glazed Or _
+                        cTile(index).Type = TileTypes.Glazed_Corridor Or _
                         cTile(index).Type = TileTypes.Double_Architectural_Glazed Or _
                         cTile(index).Type = TileTypes.Double_Architectural_Glazed_Corridor Or _
                         cTile(index).Type = TileTypes.Double_Glazed Or _
@@ -373,8 +376,8 @@ Partial Public Class frmPanelBuilder
                     'Base Level is at the top of the Base Panel
                     If cTile(index).Type = TileTypes.Architectural_Glazed Or _
                         cTile(index).Type = TileTypes.Architectural_Glazed_Corridor Or _
-                        cTile(index).Type = TileTypes.Architectural_Glazed Or _
-                        cTile(index).Type = TileTypes.Architectural_Glazed_Corridor Or _
+                        cTile(index).Type = TileTypes.Glazed Or _
+                        cTile(index).Type = TileTypes.Glazed_Corridor Or _
                         cTile(index).Type = TileTypes.Double_Architectural_Glazed Or _
                         cTile(index).Type = TileTypes.Double_Architectural_Glazed_Corridor Or _
                         cTile(index).Type = TileTypes.Double_Glazed Or _
