@@ -177,10 +177,10 @@ Partial Public Class frmPanelBuilder
                                         End If
                                     End If
                                 Case Else
-                                    ' Both bands end before Tile_Level2 minus 18. A Top at or
-                                    ' beyond that value is refused whichever lower bound it
-                                    ' clears, and no hint is shown, whatever the panel height.
-                                    If (cTile(index).Top >= Tile_Level3) And (cTile(index).Top < Tile_Level2 - 18) Then
+                                    ' The first band ends before Tile_Level2 minus 3 and the
+                                    ' second before Tile_Level2 minus 18. A Top outside both is
+                                    ' refused, and no hint is shown, whatever the panel height.
+                                    If (cTile(index).Top >= Tile_Level3) And (cTile(index).Top < Tile_Level2 - 3) Then
                                         Return True
                                     ElseIf (cTile(index).Top >= Tile_Level4) And (cTile(index).Top < Tile_Level2 - 18) Then
                                         Return True
