@@ -131,9 +131,9 @@ Partial Public Class frmPanelBuilder
                         ElseIf cPanel(0).Type = cTLEPanel.PanelTypes.Semi_Segmented Then
 
                             ' Semi_Segmented applies one rule to every tile type. The lower bound
-                            ' is strict, so a Top exactly at Tile_Level3 is refused, unlike the >=
+                            ' is inclusive, so a Top exactly at Tile_Level3 is accepted, like the >=
                             ' tests used elsewhere. The upper bound is 18 short of Tile_Level1.
-                            If cTile(index).Top > Tile_Level3 And cTile(index).Top < Tile_Level1 - 18 Then
+                            If cTile(index).Top >= Tile_Level3 And cTile(index).Top < Tile_Level1 - 18 Then
                                 Return (True)
                             Else
                                 ' The status message is set before returning False, so the user
