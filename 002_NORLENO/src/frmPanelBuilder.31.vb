@@ -246,6 +246,7 @@ Partial Public Class frmPanelBuilder
                     If TileEvent = False Then
                         Dim o As New frmTileOptions
                         o.ShowDialog()
+                        o.Dispose()
                     End If
 
                 End If
@@ -321,6 +322,7 @@ Partial Public Class frmPanelBuilder
 
 
         i = FindAvailableTileIndex()
+        If i = 100 Then Exit Sub
 
         With cTile(i)
             ' The slot is hidden while its properties are copied and shown again once they are
@@ -405,6 +407,7 @@ Partial Public Class frmPanelBuilder
                 cTile(Index).Type = TLEPAD.TileTypes.Double_Architectural_Glazed Or _
             cTile(Index).Type = TLEPAD.TileTypes.Double_Architectural_Glazed_Corridor Or _
             cTile(Index).Type = TLEPAD.TileTypes.Double_Glaze_Corridor_Back Or _
+            cTile(Index).Type = TLEPAD.TileTypes.Double_Glazed_Corridor Or _
             cTile(Index).Type = TLEPAD.TileTypes.Double_Glazed Or _
             cTile(Index).Type = TLEPAD.TileTypes.Architectural_Glazed Or _
             cTile(Index).Type = TLEPAD.TileTypes.Architectural_Glazed_Corridor Then
@@ -470,7 +473,7 @@ Partial Public Class frmPanelBuilder
         IntcurrentTile = FindAvailableTileIndex()
         If IntcurrentTile = 100 Then
             MsgBox("Error - Ran out of Tiles to place.", _
-                       MsgBoxStyle.Question Or MsgBoxStyle.Information, _
+                       MsgBoxStyle.Information, _
                        "  ProjectPanel - Error")
         Else
             ' The option values go onto the slot before TileMouseDown runs, because that method
