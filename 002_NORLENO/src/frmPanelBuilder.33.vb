@@ -105,7 +105,7 @@ Partial Class frmPanelBuilder
                         ' InStrRev returns 0 when ".pty" does not occur anywhere in the chosen
                         ' path, so a file picked through the "All files" filter without that
                         ' extension is ignored and nothing is loaded.
-                        Dim intGetValue As Integer = InStrRev(.FileName, ".pty")
+                        Dim intGetValue As Integer = InStrRev(.FileName, ".pty", -1, CompareMethod.Text)
                         If intGetValue <= 0 Then
                             Exit Sub
                         End If
@@ -357,9 +357,10 @@ Partial Class frmPanelBuilder
     End Sub
 
     Private Sub MnuToolBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MnuToolBar.ItemClicked
-        ' Any error in this handler is skipped rather than raised, including a toolbar item whose
-        ' Tag is Nothing.
+        ' Errors in this handler are not raised. A toolbar item whose Tag is Nothing is skipped
+        ' silently; any other error is reported to the user after the action.
         On Error Resume Next
+        Err.Clear()
         ' Tags mostly match the keys Menu_Click expects. "Status" maps to "StatusBar", while "Tip"
         ' and "Catalog" are handled inline.
         Select Case e.ClickedItem.Tag.ToString()
@@ -397,6 +398,9 @@ Partial Class frmPanelBuilder
                 boolCatalogView = btCatalogView.Checked
                 INI_Write("Options", "Catalog View", boolCatalogView, strPathINI)
         End Select
+        If Err.Number <> 0 AndAlso e.ClickedItem.Tag IsNot Nothing Then
+            MsgBox("The action could not be completed: " & Err.Description)
+        End If
     End Sub
 
     'Color Tile Editing Part-----------------------------------------------------------------------------
