@@ -50,17 +50,16 @@ Partial Public Class frmPanelBuilder
                 End If
             End If
         Else
-            ' Here the image always ends as Incomplete, because the assignment after
-            ' IncompleteOptions overwrites the Complete image that a special panel or trim would
-            ' have received.
+            ' Here a non-special panel or trim ends as Incomplete, while a special one keeps the
+            ' Complete image that IncompleteOptions gives it.
             If isTopTrim Then
                 IncompleteOptions(False, 0)
-                Me.picTopTrimOption.Image = My.Resources.Incomplete
+                If Not cPanel(0).SpecialTopTrim.special Then Me.picTopTrimOption.Image = My.Resources.Incomplete
             Else
                 IncompleteOptions(True, index)
-                cPanel(index).Complete = False
+                If Not cPanel(index).Special.special Then cPanel(index).Complete = False
 
-                Me.outsidePic(index).Image = My.Resources.Incomplete
+                If Not cPanel(index).Special.special Then Me.outsidePic(index).Image = My.Resources.Incomplete
             End If
         End If
     End Sub
@@ -213,9 +212,9 @@ Partial Public Class frmPanelBuilder
 
                 If .ShowDialog = DialogResult.OK Then
                     If .FileName = "" Then Exit Sub
-                    ' InStrRev gives the 1-based position of the last ".mdb", or 0 when absent. A
-                    ' name without ".mdb" is not imported, and importFileName is cleared.
-                    ext = InStrRev(.FileName, "." + "mdb") 'Validate file type - mdb file only for importing
+                    ' InStrRev gives the 1-based position of the last ".mdb" in any letter case, or 0 when
+                    ' absent. A name without ".mdb" is not imported, and importFileName is cleared.
+                    ext = InStrRev(.FileName, "." + "mdb", -1, CompareMethod.Text) 'Validate file type - mdb file only for importing
 
                     If ext > 0 Then
                         importFileName = .FileName
@@ -280,10 +279,10 @@ Partial Public Class frmPanelBuilder
                                 mXpressPanelTypeData.ImportingPanelFrameOptions(i)
 
                                 ' With no base frame, the add-on part number comes from cPanel(1)
-                                ' and its height from PanelFrameData(3, 0), which is always column
-                                ' 0 whatever i is.
+                                ' and its height from PanelFrameData(3, i), the column of the
+                                ' imported type.
                                 If cPanel(0).Type = cTLEPanel.PanelTypes.PT_None Then
-                                    ImportingAddOnFrame(0, cPanel(1).PartNumber, PanelFrameData(3, 0).Trim)
+                                    ImportingAddOnFrame(0, cPanel(1).PartNumber, PanelFrameData(3, i).Trim)
 
                                     ' Any frame whose import produced no option numbers gets the
                                     ' placeholder options, so it shows as incomplete instead of
@@ -481,10 +480,10 @@ Partial Public Class frmPanelBuilder
         Top_Y2 = Top_Y1 + cTile(Captured_Index).Height
 
         Bottom_YY1 = Insidepanel(index).Top + panelTop
-        ' The face's Bottom (Top plus Height) is added, not its Height. With Top 20 and Height
-        ' 300, Bottom_YY1 = 120 and Bottom_Y2 = 440, so the example tile fits because 150 > 120
-        ' and 210 <= 440.
-        Bottom_Y2 = Bottom_YY1 + Insidepanel(index).Bottom
+        ' The face's Height is added, so Bottom_Y2 is the face's bottom. With Top 20 and Height
+        ' 300, Bottom_YY1 = 120 and Bottom_Y2 = 420, so the example tile fits because 150 > 120
+        ' and 210 <= 420.
+        Bottom_Y2 = Bottom_YY1 + Insidepanel(index).Height
 
         Dim X2 As Integer
         Dim X1 As Integer
@@ -585,7 +584,7 @@ Partial Public Class frmPanelBuilder
         Top_Y1 = ey + 0 + Outsidepanel(index).Top + panelTop
         Top_Y2 = Top_Y1 + cTile(Captured_Index).Height
         Bottom_YY1 = Outsidepanel(index).Top + panelTop
-        Bottom_Y2 = Bottom_YY1 + Outsidepanel(index).Bottom
+        Bottom_Y2 = Bottom_YY1 + Outsidepanel(index).Height
 
 
         Dim X2 As Integer
@@ -688,7 +687,7 @@ Partial Public Class frmPanelBuilder
                 ' TileT 200, a new span from 190 to 230 conflicts, while 190 to 215 does not,
                 ' because it must reach more than 20 past the placed tile's top.
                 If X1 <= TileR And X1 >= TileL - 20 Then
-                    If Y1 <= TileT And Y2 > TileT + 20 Then
+                    If (Y1 <= TileT And Y2 > TileT + 20) Or (Y1 > TileT And Y1 < TileB) Then
                         Return True
                     End If
                 End If
