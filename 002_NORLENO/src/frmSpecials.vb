@@ -24,13 +24,16 @@ Public Class frmSpecials
         Dim b As Boolean
 
         ' Ok is raised before validation because the save runs in FormClosing, which only happens
-        ' when Me.Close below is reached. A failed check exits before the close.
+        ' when Me.Close below is reached. A failed check clears it again and exits before the
+        ' close, so a later close by the title bar saves nothing.
         Ok = True
 
 
         ' Width must be present and within (0, 60]. With MaxLength 2, "45" passes, "0" fails the
         ' second test and "75" fails the third.
         If Len(txtWidth.Text) = 0 Then
+            b = True
+        ElseIf Not IsNumeric(txtWidth.Text) Then
             b = True
         ElseIf CDbl(txtWidth.Text) <= 0 Then
             b = True
@@ -42,12 +45,14 @@ Public Class frmSpecials
             ' ChrW(34) is a double-quote character, used here as an inch mark after the number.
             MsgBox("Width cannot larger than 60" & ChrW(34) & _
               " or less than 0.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, Me.Text)
+            Ok = False
             Exit Sub
         End If
         ' check customer request...field cannot be left blank or null.
         If Len(txtcustomerRequest.Text) = 0 Then
             ' The designer preloads "00", so this only fires when the user clears the box.
             MsgBox("Customer Request Number cannot be null.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, Me.Text)
+            Ok = False
             Exit Sub
         End If
         Me.Close()
@@ -76,7 +81,7 @@ Public Class frmSpecials
                                 "previously." & vbCr & vbCr & _
                                    "Do you wish to replace the width " & specialWidth & _
                                    ChrW(34) & " with " & txtWidth.Text & ChrW(34) & " ? ", _
-                                   CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, MsgBoxStyle), Me.Text)
+                                   CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), Me.Text)
 
             If MsgResult = MsgBoxResult.No Then
                 txtWidth.Text = specialWidth
