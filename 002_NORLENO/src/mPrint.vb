@@ -17,6 +17,8 @@ Module mPrint
         ' Starts at -1 so the first increment gives row 0. The same counter runs across all three
         ' sources, so their rows follow each other without gaps.
         Dim ItemIndex As Integer = -1
+        ReDim Preserve PanelOptionPreview(m)
+        PanelOptionPreview(m) = New PanelOptionPreviewType
 
         ' Both conditions are always evaluated because And does not short-circuit. The top trim
         ' gets a row only when it has table entries and its trim is not N.
