@@ -215,18 +215,18 @@ Module mReadCatalog
                     ReDim .TopTrimOption.ODs(GTable_Counter, OptionTotal)
                     ReDim .TopTrimOption.OGs(GTable_Counter, OptionTotal)
                     ReDim .TopTrimOption.OLs(GTable_Counter, OptionTotal)
+                    .TopTrimOptions = ""
+                    .TopTrimOptiondescriptions = ""
+                    If OptionTotal > 0 Then .TopTrimOptionComplete = True
                     For GTable = 1 To .TopTrim_Gtable_Counter
                         .TopTrimON_Level(GTable) = GTableONCtr(GTable)
                         For ONIndex = 1 To .TopTrimON_Level(GTable)
                             .TopTrimOption.ONs(GTable, ONIndex) = ONsDesc(GTable, ONIndex)
-                            ' Each option overwrites TopTrimOptionComplete, so only the last
-                            ' option copied decides it: the codes A1, ??, B2 leave it True. A code
-                            ' of ? or ?? marks it incomplete, and with no options the flag is left
-                            ' unchanged.
+                            ' TopTrimOptionComplete starts True when there are options, and any
+                            ' code of ? or ?? marks it incomplete: the codes A1, ??, B2 leave it
+                            ' False. With no options the flag is left unchanged.
                             If .TopTrimOption.ONs(GTable, ONIndex) = "??" Or .TopTrimOption.ONs(GTable, ONIndex) = "?" Then
                                 .TopTrimOptionComplete = False
-                            Else
-                                .TopTrimOptionComplete = True
                             End If
                             .TopTrimOption.ODs(GTable, ONIndex) = ODs(GTable, ONIndex)
                             .TopTrimOption.OGs(GTable, ONIndex) = OGs(GTable, ONIndex)
@@ -255,16 +255,16 @@ Module mReadCatalog
                     ReDim .sifData.ODs(GTable_Counter, OptionTotal)
                     ReDim .sifData.OGs(GTable_Counter, OptionTotal)
                     ReDim .sifData.OLs(GTable_Counter, OptionTotal)
+                    .FrameOptions = ""
+                    .FrameOptionDescriptions = ""
+                    If OptionTotal > 0 Then .Complete = True
                     For GTable = 1 To .GTable_Counter
                         .FrameON_Level(GTable) = GTableONCtr(GTable)
                         For ONIndex = 1 To .FrameON_Level(GTable)
                             .sifData.ONs(GTable, ONIndex) = ONsDesc(GTable, ONIndex)
-                            ' As with the top trim, Complete ends up reflecting only the last
-                            ' option's code.
+                            ' As with the top trim, any unresolved option's code clears Complete.
                             If .sifData.ONs(GTable, ONIndex) = "??" Or .sifData.ONs(GTable, ONIndex) = "?" Then
                                 .Complete = False
-                            Else
-                                .Complete = True
                             End If
                             .sifData.ODs(GTable, ONIndex) = ODs(GTable, ONIndex)
                             '************* Added code to have Options show up on combobox.
@@ -300,6 +300,9 @@ Module mReadCatalog
                 ReDim .sifData.ODs(GTable_Counter, OptionTotal)
                 ReDim .sifData.OGs(GTable_Counter, OptionTotal)
                 ReDim .sifData.OLs(GTable_Counter, OptionTotal)
+                .TileOptions = ""
+                .TileOptionDescriptions = ""
+                If OptionTotal > 0 Then .Complete = True
                 For GTable = 1 To .GTable_Counter
                     .TileON_Level(GTable) = GTableONCtr(GTable)
                     For ONIndex = 1 To GTableONCtr(GTable)
@@ -307,8 +310,6 @@ Module mReadCatalog
                         .sifData.ONs(GTable, ONIndex) = ONsDesc(GTable, ONIndex)
                         If .sifData.ONs(GTable, ONIndex) = "??" Or .sifData.ONs(GTable, ONIndex) = "?" Then
                             .Complete = False
-                        Else
-                            .Complete = True
                         End If
                         .sifData.ODs(GTable, ONIndex) = ODs(GTable, ONIndex)
                         .sifData.OLs(GTable, ONIndex) = OLs(GTable, ONIndex)
