@@ -39,7 +39,7 @@ Public IntcurrentTile As Int16
                 Case TLEPAD.InternationalPowerConfigurations.PowerCutOut_4_1Comm
                     strcommonterms_Int_pwr_comm = "4 Power Cut-Out, 1 Communication Cut-Out, " & CorrectedString
                 Case TLEPAD.InternationalPowerConfigurations.Comm_1_CutOut
-                    strcommonterms_Int_pwr_comm = "1 Communication Cut-Out" & CorrectedString
+                    strcommonterms_Int_pwr_comm = "1 Communication Cut-Out, " & CorrectedString
                 Case TLEPAD.InternationalPowerConfigurations.Power_2_CutOut
                     strcommonterms_Int_pwr_comm = "2 Power Cut-Out, " & CorrectedString
                 Case TLEPAD.InternationalPowerConfigurations.Times_2_PowerCutOut_2
@@ -229,7 +229,7 @@ Public IntcurrentTile As Int16
             Case TLEPAD.TileTypes.Architectural_Glazed : Return "Arch. Glazed"
             Case TLEPAD.TileTypes.Architectural_Glazed_Corridor : Return "Arch. Glazed-Corridor"
             Case TLEPAD.TileTypes.Double_Architectural_Glazed : Return "Arch. Dbl Gazed"
-            Case TLEPAD.TileTypes.Double_Architectural_Glazed_Corridor : Return "Arch. Glazed-Corridor"
+            Case TLEPAD.TileTypes.Double_Architectural_Glazed_Corridor : Return "Arch. DblGlazed-Corridor"
             Case TLEPAD.TileTypes.Architectural : Return "Architectural"
             Case TLEPAD.TileTypes.Architectural_Corridor : Return "Architectural-Corridor"
             Case TLEPAD.TileTypes.Architectural_FloorFlush : Return "Architectural FloorFlush"
