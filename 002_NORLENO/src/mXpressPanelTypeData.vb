@@ -132,9 +132,11 @@ Module mXpressPanelTypeData
             iG = iG + 1
         End While
 
-        ' After the scan, fOn holds the option number of the last matching row (0 if nothing
-        ' matched), and panelIndex is whatever the last routing left, so the grid is written to
-        ' that panel.
+        ' After the scan, fOn holds the highest option number seen (0 if nothing matched), and
+        ' panelIndex is whatever the last routing left, so the grid is written to that panel.
+        If nOptions > fOn Then
+            fOn = nOptions
+        End If
         With cPanel(panelIndex)
 
             ' Complete is set here only when at least one option number is positive; pass three
@@ -144,7 +146,7 @@ Module mXpressPanelTypeData
             End If
 
             ' The second dimension of every grid is fOn, so a group whose slot count exceeds the
-            ' last option number would index past the end of the staging arrays.
+            ' highest option number would index past the end of the staging arrays.
             .FrameON_Counter = fOn
             ' ReDim without Preserve gives fresh arrays whose String elements are Nothing, and
             ' VB's = treats Nothing as equal to "", so a slot that pass two never fills counts as
@@ -195,7 +197,7 @@ Module mXpressPanelTypeData
             For iL = 1 To .GTable_Counter
                 numberON = .FrameON_Level(iL)
                 For jL = 1 To numberON
-                    ' The slot whose position equals the last option number is the final one; an
+                    ' The slot whose position equals the highest option number is the final one; an
                     ' empty name there is marked "??" with the description "INCOMPLETE OPTIONS",
                     ' while any other empty slot gets "?" and "------ UNSELECTED ------".
                     If jL = fOn Then
@@ -301,6 +303,9 @@ Module mXpressPanelTypeData
                 iG = iG + 1
             End While
 
+            If nOptions > fOn Then
+                fOn = nOptions
+            End If
             ' Complete starts true only when an option number above 0 was seen; empty slot names
             ' in pass three clear it again.
             If fOn > 0 Then
@@ -319,10 +324,10 @@ Module mXpressPanelTypeData
                 jL = 1
                 While jL <= numberON
 
-                    ' Pass two matches on the type name alone, without the add-on key, so it takes
-                    ' the next rows for this panel type in table order from jG onward.
+                    ' Pass two matches on the type name and the add-on key, so it takes the next
+                    ' rows for this add-on in table order from jG onward.
                     For iG = jG To numberONs - 1
-                        If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, iG) Then
+                        If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, iG) AndAlso PanelAddOnData(3, ar) = PanelAddOnOPtionData(8, iG) Then
                             ' Columns 3, 4, 6 and 5 supply the name, description, OLs and OGs; OLs
                             ' comes from column 6 and OGs from column 5.
                             ONs(iL, jL) = PanelAddOnOPtionData(3, iG)
@@ -348,7 +353,7 @@ Module mXpressPanelTypeData
             For iL = 1 To .GTable_Counter
                 numberON = .FrameON_Level(iL)
                 For jL = 1 To numberON
-                    ' The final slot, where jL equals the last option number, gets "??" and
+                    ' The final slot, where jL equals the highest option number, gets "??" and
                     ' "INCOMPLETE OPTIONS" when empty; earlier empty slots get "?" and the
                     ' unselected text, and both clear Complete.
                     If jL = fOn Then
@@ -450,6 +455,9 @@ Module mXpressPanelTypeData
                 iG = iG + 1
             End While
 
+            If nOptions > fOn Then
+                fOn = nOptions
+            End If
             ' TopTrimOptionComplete is raised only when a positive option number was seen and is
             ' cleared below for any empty slot name.
             If fOn > 0 Then
@@ -553,7 +561,7 @@ Module mXpressPanelTypeData
         Dim ER As Integer = CheckSpecialChar(strPanelTypeName)
         If ER > 0 Then
             Dim futureChar As String = FindreplaceSpecialChar(strPanelTypeName)
-            Dim ans As MsgBoxResult = MsgBox("A panel type name cannot contain space  or any of the following characters: " & Chr(13) & "\ / : * ? '< > |" & Chr(13) & "That will be replaced by underscore." & Chr(13) & Chr(13) & "Do you want to replace " & strPanelTypeName & " by " & futureChar, MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, sTitle)
+            Dim ans As MsgBoxResult = MsgBox("A panel type name cannot contain space  or any of the following characters: " & Chr(13) & "\ / : * ? '< > |" & Chr(13) & "That will be replaced by underscore." & Chr(13) & Chr(13) & "Do you want to replace " & strPanelTypeName & " by " & futureChar, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sTitle)
 
             ' Cancel sets the shared Cancel flag, empties strPanelTypeName and leaves before
             ' anything is written to cPanel, so the caller can test either to stop the import.
@@ -734,8 +742,8 @@ Module mXpressPanelTypeData
         If NumberRecord > 0 Then
             j1 = 0
             iL = 0
-            ' Both branches leave the loop, so only the first Toptrim row is examined: it sets the
-            ' trim when it names this panel type, and otherwise the trim is N.
+            ' A row naming this panel type sets the trim and leaves the loop; a row that does not
+            ' match sets the trim to N and the scan goes on to the next row.
             While iL <= NumberRecord - 1
                 If ImportPanelTypeName(r) = PanelToptrimData(0, iL) Then
                     ' The trim code in column 1 is trimmed and upper-cased before comparison, so
@@ -753,7 +761,6 @@ Module mXpressPanelTypeData
                     Exit While
                 Else
                     cPanel(j1).TopTrim = cTLEPanel.PanelTopTrim.N
-                    Exit While
                 End If
                 iL = iL + 1
             End While
@@ -809,8 +816,11 @@ Module mXpressPanelTypeData
                 iG = iG + 1 'added on oct 8 '08
             End While
 
-            ' The staging grids are sized by the last option number fON; when no row matched, fON
-            ' is 0 and the grids hold only index 0.
+            ' The staging grids are sized by the highest option number fON; when no row matched,
+            ' fON is 0 and the grids hold only index 0.
+            If nOptions > fON Then
+                fON = nOptions
+            End If
             ReDim ONs(.GTable_Counter, fON)
             ReDim ODs(.GTable_Counter, fON)
             ReDim OLs(.GTable_Counter, fON)
@@ -841,8 +851,8 @@ Module mXpressPanelTypeData
                 iL = iL + 1
             End While
             ' With no positive option number the tile keeps its previous counter, Complete flag
-            ' and sifData. Unlike the panel routines, empty slots below get placeholders but do
-            ' not clear Complete.
+            ' and sifData. As in the panel routines, empty slots below get placeholders and
+            ' clear Complete.
             If fON > 0 Then
                 .TileON_Counter = fON
                 .Complete = True
@@ -859,6 +869,7 @@ Module mXpressPanelTypeData
                         If jL = fON Then
                             If ONs(iL, jL) = "" Then
                                 .sifData.ONs(iL, jL) = "??"
+                                .Complete = False
                             Else
                                 .sifData.ONs(iL, jL) = ONs(iL, jL)
                             End If
@@ -874,6 +885,7 @@ Module mXpressPanelTypeData
                         Else
                             If ONs(iL, jL) = "" Then
                                 .sifData.ONs(iL, jL) = "?"
+                                .Complete = False
                             Else
                                 .sifData.ONs(iL, jL) = ONs(iL, jL)
                             End If
@@ -1246,7 +1258,7 @@ Module mXpressPanelTypeData
                         .Patterns = TLEPAD.TilePatterns.SquareSolo
 
 
-                    Case "KEGSD401"
+                    Case "KEGDS401", "KEGSD401"
 
                         .Type = TLEPAD.TileTypes.Double_Architectural_Glazed
                         .TileFrameStyle = TLEPAD.TileFrameStyles.S
