@@ -276,8 +276,8 @@ Public Class cTypeStructure
 			'Start index at 2 if no Panel is Selected, 1 if there is a Panel selected in the Type dropdown list
 			If cPanel(0).Type <> cTLE_EuroPanel.PanelTypes.PT_None Then Start = 1 Else Start = 2
 
-			' Panel slot 0 is included only when its Type is not PT_None, and the loop never goes
-			' past slot 2.
+			' Panel slot 0, the base frame, is never counted; slot 1 counts only when slot 0's Type
+			' is not PT_None, and the loop never goes past slot 2.
 			For Index = Start To 2
 				With cPanel(Index)
 					'Compare Option Totals
