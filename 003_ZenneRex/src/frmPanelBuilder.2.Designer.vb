@@ -111,7 +111,7 @@ Partial Class frmPanelBuilder
         Me.mnuClose.Image = CType(resources.GetObject("mnuClose.Image"), System.Drawing.Image)
         Me.mnuClose.ImageTransparentColor = System.Drawing.Color.White
         Me.mnuClose.Name = "mnuClose"
-        Me.mnuClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.mnuClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F4), System.Windows.Forms.Keys)
         Me.mnuClose.Size = New System.Drawing.Size(206, 22)
         Me.mnuClose.Tag = "Close"
         Me.mnuClose.Text = "&Close"
