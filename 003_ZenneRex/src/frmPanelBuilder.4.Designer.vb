@@ -1028,7 +1028,7 @@ Partial Class frmPanelBuilder
         Me.Ex_Glazed2.Size = New System.Drawing.Size(115, 36)
         Me.Ex_Glazed2.StackOnLevel = 0
         Me.Ex_Glazed2.TabIndex = 119
-        Me.Ex_Glazed2.Tag = "1"
+        Me.Ex_Glazed2.Tag = "2"
         Me.Ex_Glazed2.TileBottom = 0
         Me.Ex_Glazed2.TileFrameStyle = MELNORA_EuroPad.TileFrameStyles.N
         Me.Ex_Glazed2.TileHeight = MELNORA_EuroPad.TileHeights.TH_30
