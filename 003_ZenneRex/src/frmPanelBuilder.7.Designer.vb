@@ -967,7 +967,7 @@ Partial Class frmPanelBuilder
         Me.TabPage23.Size = New System.Drawing.Size(285, 349)
         Me.TabPage23.TabIndex = 1
         Me.TabPage23.Text = "MKEGW"
-        Me.TabPage23.ToolTipText = "Architectural Glazed Elements (MKEGS)"
+        Me.TabPage23.ToolTipText = "Symmetric Architectural Glazed Elements (MKEGW)"
         Me.TabPage23.UseVisualStyleBackColor = True
         '
         'Label33
