@@ -511,7 +511,7 @@ Partial Public Class frmPanelBuilder
                                     ' PH_30 gives levels 2 and 3; cPanel(2) PH_30 gives levels 2
                                     ' and 3; any other combination gives only level 3. Reading
                                     ' cPanel(StackOnLevel - 1) needs StackOnLevel of at least 1.
-                                    If cPanel(.StackOnLevel).pHeight = cTALNEDORPanel.PanelHeights.PH_15 Then
+                                    If .StackOnLevel > 0 AndAlso cPanel(.StackOnLevel).pHeight = cTALNEDORPanel.PanelHeights.PH_15 Then
                                         If cPanel(.StackOnLevel - 1).pHeight = cTALNEDORPanel.PanelHeights.PH_15 Then
                                             TileOn_InsideLevel(2) = True
                                             TileOn_InsideLevel(1) = True
@@ -558,7 +558,7 @@ Partial Public Class frmPanelBuilder
                                     ' Same height combinations as the inside 45 case decide
                                     ' whether levels 1 and 2, level 2 alone, or neither are
                                     ' flagged.
-                                    If cPanel(.StackOnLevel).pHeight = cTALNEDORPanel.PanelHeights.PH_15 Then
+                                    If .StackOnLevel > 0 AndAlso cPanel(.StackOnLevel).pHeight = cTALNEDORPanel.PanelHeights.PH_15 Then
                                         If cPanel(.StackOnLevel - 1).pHeight = cTALNEDORPanel.PanelHeights.PH_15 Then
                                             TileOn_OutsideLevel(2) = True
                                             TileOn_OutsideLevel(1) = True
@@ -621,11 +621,11 @@ Partial Public Class frmPanelBuilder
             If .TopTrim <> cTALNEDORPanel.TopTrims.N Then PCount += 1
         End With
 
-        ' Each placed entry in cTile 0 to 14 adds one piece, as the type condition passes for
-        ' every placed tile.
+        ' Each placed entry in cTile 0 to 14 adds one piece, unless its type is one of the back
+        ' tile types.
         For ctr = 0 To 14
             With cTile(ctr)
-                If .Placed = True AndAlso ((.Type <> TSTPAD.TileTypes.Glazed_Back) Or (.Type <> TSTPAD.TileTypes.Open_Back) Or (.Type <> TSTPAD.TileTypes.Architectural_Glazed_Back)) Then PCount += 1
+                If .Placed = True AndAlso ((.Type <> TSTPAD.TileTypes.Glazed_Back) AndAlso (.Type <> TSTPAD.TileTypes.Open_Back) AndAlso (.Type <> TSTPAD.TileTypes.Architectural_Glazed_Back)) Then PCount += 1
             End With
         Next
         Return PCount
