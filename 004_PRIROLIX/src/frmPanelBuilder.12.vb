@@ -91,9 +91,9 @@ Partial Public Class frmPanelBuilder
 
     Private Function Symbol3DName(ByVal PWidth As Integer, ByVal AddOnCounter As Integer) As String
 
-        ' Uses the height string of the panel at index StackOnCount, which is the topmost stacked
-        ' panel; with two add-ons and height string "15", width 30 gives "-1530S_3".
-        Return "-" & cPanel(cPanel(0).StackOnCount).pHeightSTR & PWidth & "S_3"
+        ' Uses the height string of the panel at index AddOnCounter, which is the add-on being
+        ' named; with height string "15", width 30 gives "-1530S_3".
+        Return "-" & cPanel(AddOnCounter).pHeightSTR & PWidth & "S_3"
 
 
     End Function
