@@ -123,12 +123,17 @@ Partial Public Class frmPanelBuilder
                 End If
 
                 'Write out Sym sections
+                If Not mSelriliaSpecials.MakeSpecial Then
+                    Do While Not WidthOK(PanelToUse) And PanelToUse < 60
+                        PanelToUse = PanelToUse + 6
+                    Loop
+                End If
                 If WidthOK(PanelToUse) Then
 
                     'Find total number of insert and attribute present in the current configuration
                     PrintLine(1, "")
-                    ' If WidthOK rejects PanelToUse, no section is written for this index at all,
-                    ' and PanelToUse is not advanced.
+                    ' For standard panels a rejected width is first moved up to the next accepted
+                    ' one. If WidthOK still rejects PanelToUse, no section is written for this index.
                     PrintLine(1, "[Sym_" & TileNumber & "]")
                     PrintLine(1, "NumComp=" & NC)
                     PrintLine(1, "NumAttr=" & NumAttr)
@@ -235,41 +240,41 @@ Partial Public Class frmPanelBuilder
                                         Case cTSTPanel.PanelTypes.AddOn
                                             ' The slot number chooses which of AddOnIPZ's four
                                             ' flags is True, so each module's Z comes from its own
-                                            ' stack position. Symbol3DName receives StackOnCount
-                                            ' rather than the module type, so every module in the
-                                            ' stack uses the same symbol name for that count.
+                                            ' stack position. Symbol3DName receives the slot number
+                                            ' rather than the module type, so each module's symbol
+                                            ' name carries its own height.
                                             Select Case i2
                                                 Case 1
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn", 0, "0,0," & AddOnIPZ(True, False, False, False), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn", 0, "0,0," & AddOnIPZ(True, False, False, False), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                                 Case 2
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn", 0, "0,0," & AddOnIPZ(False, True, False, False), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn", 0, "0,0," & AddOnIPZ(False, True, False, False), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                                 Case 3
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn", 0, "0,0," & AddOnIPZ(False, False, True, False), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn", 0, "0,0," & AddOnIPZ(False, False, True, False), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                                 Case 4
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn", 0, "0,0," & AddOnIPZ(False, False, False, True), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn", 0, "0,0," & AddOnIPZ(False, False, False, True), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                             End Select
                                         Case cTSTPanel.PanelTypes.AddOn_LayIn
                                             Select Case i2
                                                 Case 1
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - LayIn", 0, "0,0," & AddOnIPZ(True, False, False, False), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - LayIn", 0, "0,0," & AddOnIPZ(True, False, False, False), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                                 Case 2
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - LayIn", 0, "0,0," & AddOnIPZ(False, True, False, False), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - LayIn", 0, "0,0," & AddOnIPZ(False, True, False, False), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                                 Case 3
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - LayIn", 0, "0,0," & AddOnIPZ(False, False, True, False), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - LayIn", 0, "0,0," & AddOnIPZ(False, False, True, False), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                                 Case 4
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - LayIn", 0, "0,0," & AddOnIPZ(False, False, False, True), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - LayIn", 0, "0,0," & AddOnIPZ(False, False, False, True), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                             End Select
                                         Case cTSTPanel.PanelTypes.AddOn_TPM42
                                             'StackOnModules
                                             Select Case i2
                                                 Case 1
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - PE42", 0, "0,0," & AddOnIPZ(True, False, False, False), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - PE42", 0, "0,0," & AddOnIPZ(True, False, False, False), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                                 Case 2
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - PE42", 0, "0,0," & AddOnIPZ(False, True, False, False), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - PE42", 0, "0,0," & AddOnIPZ(False, True, False, False), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                                 Case 3
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - PE42", 0, "0,0," & AddOnIPZ(False, False, True, False), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - PE42", 0, "0,0," & AddOnIPZ(False, False, True, False), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                                 Case 4
-                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - PE42", 0, "0,0," & AddOnIPZ(False, False, False, True), Symbol3DName(PanelToUse, cPanel(0).StackOnCount), "Panel_201-001")
+                                                    WriteSymbol_3D(i, TileNumber, PanelToUse, "AddOn - PE42", 0, "0,0," & AddOnIPZ(False, False, False, True), Symbol3DName(PanelToUse, i2), "Panel_201-001")
                                             End Select
                                     End Select
                                 End If
@@ -460,10 +465,10 @@ Partial Public Class frmPanelBuilder
 		For wLoop = 0 To 4
 			'Checking for visibility of outside panel
 			If Outsidepanel(wLoop).Visible = True Then
-				If cPanel(0).sifdata.PL = "" Then
+				If cPanel(wLoop).sifdata.PL = "" Then
 					listValue = 0
 				Else
-					listValue = cPanel(0).sifdata.PL
+					listValue = cPanel(wLoop).sifdata.PL
 				End If
 				tileList = tileList + listValue
 			End If
@@ -645,6 +650,7 @@ Partial Public Class frmPanelBuilder
             .lblPrompt.Text = ("The file '" & Chr(34) & strPanelTypeName & Chr(34) & " already exists.")
             .ShowDialog()
         End With
+        prompt.Dispose()
 
         If Cancel Then
             Return False
