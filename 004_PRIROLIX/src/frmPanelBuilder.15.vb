@@ -278,7 +278,7 @@ Partial Public Class frmPanelBuilder
             ' selected. Here QT comes after the price lines, while in panel and tile blocks it
             ' comes before them.
             If cPanel(0).TopTrim <> cTALNEDORPanel.TopTrims.N Then
-                PrintLine(fileNumber, "PN=" & mPanelInfo.FindPartNumber_TopTrim(cPanel(0).TopTrim, thePPTSTPAD))
+                PrintLine(fileNumber, "PN=" & mPanelInfo.FindPartNumber_TopTrim(cPanel(0).TopTrim, theWidth))
 
                 If cPanel(0).SpecialTopTrim.special Then
                     PrintLine(fileNumber, "MC=" & MC)
