@@ -28,7 +28,7 @@ Partial Public Class frmPanelBuilder
 
         Try
 
-            If SavePath = "" Then
+            If FilePath = "" Then
                 MsgBox("No file path specified to save to.", MsgBoxStyle.Exclamation, "  No Save Path Specified")
 
                 Cursor = Cursors.Default
