@@ -320,6 +320,7 @@ Partial Public Class frmPanelBuilder
         Next PrintLevelIndex
 
         ' Stores the last item index rather than the number of items, so three items give 2.
+        ReDim Preserve PanelOptionPreview(m)
         PanelOptionPreview(m).ItemCount = Item_Index
 
     End Sub
@@ -507,9 +508,12 @@ Partial Public Class frmPanelBuilder
         For index = 0 To pnlIndex
             If pnlTypeName(index) <> "" Then
 
-                ' A failed load ends the sub at once, before any preview is shown and while
-                ' Preview is still True.
-                If Load_PTY(strTheProjectPath & "\" & pnlTypeName(index)) = False Then Exit Sub
+                ' A failed load ends the sub at once, before any preview is shown, and sets
+                ' Preview back to False.
+                If Load_PTY(strTheProjectPath & "\" & pnlTypeName(index)) = False Then
+                    Preview = False
+                    Exit Sub
+                End If
 
                 ' Lets pending messages, including paint, run so the loaded design is drawn before
                 ' pnlDesign is captured.
@@ -553,6 +557,7 @@ Partial Public Class frmPanelBuilder
 
 
         Previewfrm.ShowDialog()
+        Previewfrm.Dispose()
 
         Me.Visible = True
         Preview = False
