@@ -413,7 +413,7 @@ Partial Public Class frmPanelBuilder
                     End Select
 
                 Case TileHeights.TH_30
-                    Dim mPfTop As Integer
+                    Dim mPfTop As Integer = Outsidepanel(cTile(I).StackOnLevel).Top + panelTop
                     Select Case cTile(I).Type
 
                         Case TileTypes.Glazed , TileTypes.Open , TileTypes.Architectural_Glazed
