@@ -263,6 +263,7 @@ Partial Public Class frmPanelBuilder
                     If Not TileEvent And Not UseSpecialName Then 'its single click on empty space
                         Dim txt As New frmInput
                         txt.ShowDialog()
+                        txt.Dispose()
                     Else
                         'its drag and its self catalog view
                         SpecialTileName = cTile(Index).PartNumber.Substring(0, cTile(Index).PartNumber.Length - 4)
@@ -488,7 +489,7 @@ Partial Public Class frmPanelBuilder
         ' successful drop.
         IntcurrentTile = FindAvailableTileIndex()
         If IntcurrentTile = 100 Then
-            MsgBox("Run out of index.", MsgBoxStyle.Information Or MsgBoxStyle.Question, "ProjectPanel for Selrilia - Transit")
+            MsgBox("Run out of index.", MsgBoxStyle.Information, "ProjectPanel for Selrilia - Transit")
             Exit Sub
         End If
 
