@@ -317,7 +317,7 @@ Partial Public Class frmPanelBuilder
                         ' InStrRev gives the 1-based position of the last ".pty" in the chosen
                         ' path, or 0 if there is none. A path without it ends the method before
                         ' any file is opened or loaded.
-                        lngCount = InStrRev(.FileName, ".pty")
+                        lngCount = InStrRev(.FileName, ".pty", , CompareMethod.Text)
                         If lngCount <= 0 Then Exit Sub
 
                         ' The stream is used here only as a check that the file could be opened.
@@ -379,15 +379,14 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     ''' <summary>
-    ''' Shows the project explorer modally. After it closes, TopMost is set to False whatever it was
-    ''' before.
+    ''' Shows the project explorer modally. After it closes, TopMost is set from boolAlwaysOnTop.
     ''' </summary>
     Private Sub mnuPath_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuPath.Click
         Dim objProjectPath As New frmProjectExplorer
 
         objProjectPath.ShowDialog()
 
-        Me.TopMost = False
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
     Private Sub mnuOnTop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuOnTop.Click
@@ -425,8 +424,8 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     ''' <summary>
-    ''' TopMost is cleared while the input box is open and set to True when the method ends. This
-    ''' happens on every path, so a form that was not on top before becomes topmost afterwards.
+    ''' TopMost is cleared while the input box is open and set from boolAlwaysOnTop when the method
+    ''' ends. This happens on every path, so the form returns to the always-on-top setting afterwards.
     ''' </summary>
     Private Sub mnuSIFTAG2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSIFTAG2.Click
         Dim strEntry As String
@@ -450,7 +449,7 @@ Partial Public Class frmPanelBuilder
             txtTag2.Focus()
         End If
 
-        Me.TopMost = True
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
     ''' <summary>
