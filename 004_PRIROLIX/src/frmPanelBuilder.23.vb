@@ -612,7 +612,7 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub Ex_BaseFrame_S_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) _
-    Handles Ex_BaseFrame_S0.MouseLeave, Ex_BaseFrame_S1.Leave, Ex_BaseFrame_S2.Leave, Ex_BaseFrame_S3.Leave, Ex_BaseFrame_S4.Leave,
+    Handles Ex_BaseFrame_S0.MouseLeave, Ex_BaseFrame_S1.MouseLeave, Ex_BaseFrame_S2.MouseLeave, Ex_BaseFrame_S3.MouseLeave, Ex_BaseFrame_S4.MouseLeave,
           Ex_BaseFrame_SR0.MouseLeave, Ex_BaseFrame_SR1.MouseLeave, Ex_BaseFrame_SR2.MouseLeave, Ex_BaseFrame_SR3.MouseLeave, _
           Ex_BaseFrame_SR4.MouseLeave
 
