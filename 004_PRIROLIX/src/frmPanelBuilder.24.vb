@@ -226,8 +226,8 @@ Partial Public Class frmPanelBuilder
     ''' <summary>
     ''' Applies the verdict to the hovered control and the status bar. A refusal sets
     ''' customCursors(6), or Default when runcatalog is True, and shows the red button icon. An
-    ''' approval ends with the Hand cursor and the green icon. The message is shown in both cases,
-    ''' so an empty one blanks the status text.
+    ''' approval sets Hand, or Default when runcatalog is True, and shows the green icon. The
+    ''' message is shown in both cases, so an empty one blanks the status text.
     ''' </summary>
     Private Sub CheckOkPlaceAddOn(ByVal sender As System.Object, ByVal Ok As Boolean, ByVal msg As String)
         If Ok = False Then
@@ -244,7 +244,6 @@ Partial Public Class frmPanelBuilder
         Else
             DirectCast(sender, Control).Cursor = Cursors.Default
         End If
-        DirectCast(sender, Control).Cursor = Cursors.Hand
         Status_Text_Icon(msg, My.Resources.Resources.Button_Green)
     End Sub
 
@@ -427,6 +426,8 @@ Partial Public Class frmPanelBuilder
             Graphic.DrawLine(cPen1, 0, 80, 365, 80)
             Dim font_panel As New Font("Arial", 8)
             Graphic.DrawString("Max Height", font_panel, Brushes.DeepSkyBlue, 300, 66)
+            font_panel.Dispose()
+            cPen1.Dispose()
         End If
         If Outsidepanel(0).Visible Then
 
@@ -451,13 +452,13 @@ Partial Public Class frmPanelBuilder
                 ' bottom tick 18 pixels above dy.
                 Graphic.DrawLine(cPen, 5, y1, 5, y1 + CInt(Outsidepanel(0).Height / 2 - 5))
                 Graphic.DrawLine(cPen, 5, y1 + CInt(Outsidepanel(0).Height / 2 + 5), 5, dy - 18)
-                Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 1, y1 + CInt(Outsidepanel(0).Height / 2 - 5))
+                Graphic.DrawString(H, font, sBrush, 1, y1 + CInt(Outsidepanel(0).Height / 2 - 5))
                 Graphic.DrawLine(cPen, 1, dy - 18, 34, dy - 18)
                 Graphic.DrawLine(cPen, 1, y1, 34, y1)
             Else
                 Graphic.DrawLine(cPen, 5, y1, 5, y1 + CInt(Outsidepanel(0).Height / 2 - 5))
                 Graphic.DrawLine(cPen, 5, y1 + CInt(Outsidepanel(0).Height / 2 + 5), 5, dy - 1)
-                Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 1, y1 + CInt(Outsidepanel(0).Height / 2 - 5))
+                Graphic.DrawString(H, font, sBrush, 1, y1 + CInt(Outsidepanel(0).Height / 2 - 5))
                 Graphic.DrawLine(cPen, 1, dy - 1, 34, dy - 1)
 
                 Graphic.DrawLine(cPen, 1, y1, 34, y1)
@@ -465,12 +466,12 @@ Partial Public Class frmPanelBuilder
                 ' 15 inch segment from Right to Right+46.
                 H = "6" & Chr(34)
                 Graphic.DrawLine(cPen, 24, dy - 18, 24, dy - 14)
-                Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, dy - 14)
+                Graphic.DrawString(H, font, sBrush, 18, dy - 14)
 
                 Graphic.DrawLine(cPen, 24, dy - 4, 24, dy - 1)
                 H = "15" & Chr(34)
                 Graphic.DrawLine(cPen, 24, Right, 24, Right + 18)
-                Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, Right + 18)
+                Graphic.DrawString(H, font, sBrush, 18, Right + 18)
                 Graphic.DrawLine(cPen, 24, Right + 29, 24, Right + 45)
                 Graphic.DrawLine(cPen, 18, Right + 46, 34, Right + 46)
                 ' The upper part of the column depends on the height. PH_42 gets a 6 inch label.
@@ -479,39 +480,39 @@ Partial Public Class frmPanelBuilder
                 If cPanel(0).pHeight = cTSTPanel.PanelHeights.PH_42 Then
                     H = "6" & Chr(34)
                     Graphic.DrawLine(cPen, 24, y1, 24, y1 + 4)
-                    Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, y1 + 4)
+                    Graphic.DrawString(H, font, sBrush, 18, y1 + 4)
 
                     Graphic.DrawLine(cPen, 24, y1 + 14, 24, Right)
                     Graphic.DrawLine(cPen, 18, Right, 34, Right)
                 ElseIf cPanel(0).pHeight = cTSTPanel.PanelHeights.PH_51 Then
                     Graphic.DrawLine(cPen, 24, y1, 24, y1 + 18)
-                    Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, y1 + 18)
+                    Graphic.DrawString(H, font, sBrush, 18, y1 + 18)
                     Graphic.DrawLine(cPen, 24, y1 + 27, 24, Right)
                     Graphic.DrawLine(cPen, 18, Right, 34, Right)
                 ElseIf cPanel(0).pHeight = cTSTPanel.PanelHeights.PH_66 Then
 
                     Graphic.DrawLine(cPen, 24, y1, 24, y1 + 18)
-                    Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, y1 + 18)
+                    Graphic.DrawString(H, font, sBrush, 18, y1 + 18)
                     Graphic.DrawLine(cPen, 24, y1 + 27, 24, Right - 45)
                     Graphic.DrawLine(cPen, 18, y1 + 45, 34, y1 + 45)
                     Graphic.DrawLine(cPen, 24, y1 + 45, 24, y1 + 63)
-                    Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, y1 + 63)
+                    Graphic.DrawString(H, font, sBrush, 18, y1 + 63)
 
                     Graphic.DrawLine(cPen, 24, y1 + 72, 24, Right)
                     Graphic.DrawLine(cPen, 18, Right, 34, Right)
                 ElseIf cPanel(0).pHeight = cTSTPanel.PanelHeights.PH_81 Then
                     Graphic.DrawLine(cPen, 24, y1, 24, y1 + 18)
-                    Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, y1 + 18)
+                    Graphic.DrawString(H, font, sBrush, 18, y1 + 18)
                     Graphic.DrawLine(cPen, 24, y1 + 27, 24, Right - 45)
                     Graphic.DrawLine(cPen, 18, y1 + 45, 34, y1 + 45)
                     Graphic.DrawLine(cPen, 24, y1 + 45, 24, y1 + 63)
-                    Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, y1 + 63)
+                    Graphic.DrawString(H, font, sBrush, 18, y1 + 63)
 
                     Graphic.DrawLine(cPen, 24, y1 + 72, 24, Right)
 
                     Graphic.DrawLine(cPen, 18, y1 + 90, 34, y1 + 90)
                     Graphic.DrawLine(cPen, 24, y1 + 90, 24, y1 + 108)
-                    Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, y1 + 108)
+                    Graphic.DrawString(H, font, sBrush, 18, y1 + 108)
                     Graphic.DrawLine(cPen, 24, y1 + 117, 24, Right)
                     Graphic.DrawLine(cPen, 18, Right, 34, Right)
                 End If
@@ -519,7 +520,7 @@ Partial Public Class frmPanelBuilder
                 ' across x 22 to 26 at dy-18.
                 H = "15" & Chr(34)
                 Graphic.DrawLine(cPen, 24, dy - 60, 24, dy - 45)
-                Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, dy - 45)
+                Graphic.DrawString(H, font, sBrush, 18, dy - 45)
 
                 Graphic.DrawLine(cPen, 24, dy - 34, 24, dy - 16)
                 Graphic.DrawLine(cPen, 22, dy - 18, 26, dy - 18)
@@ -542,12 +543,12 @@ Partial Public Class frmPanelBuilder
                 H = ConvertPanelHeight_PH_STR(cPanel(counter).pHeight, counter) & Chr(34)
                 Graphic.DrawLine(cPen, 18, y1, 34, y1)
                 Graphic.DrawLine(cPen, 24, y1, 24, y1 + CInt(Outsidepanel(counter).Height / 2 - 4))
-                Graphic.DrawString(H, New Font("Arial", 6.75), sBrush, 18, y1 + CInt(Outsidepanel(counter).Height / 2 - 4))
+                Graphic.DrawString(H, font, sBrush, 18, y1 + CInt(Outsidepanel(counter).Height / 2 - 4))
                 Graphic.DrawLine(cPen, 24, y1 + CInt(Outsidepanel(counter).Height / 2 + 5), 24, y1 + Outsidepanel(counter).Height)
             End If
         Next
         cPen.Dispose()
-        Graphic.Dispose()
+        font.Dispose()
     End Sub
 
     ''' <summary>
@@ -656,7 +657,8 @@ Partial Public Class frmPanelBuilder
     ''' runs for the top trim of cPanel(0) when TopTrimOption is set, and otherwise for
     ''' cPanel(index)'s part number. The picture shows Complete only when the relevant ON counter is
     ''' above zero and the matching complete flag is set; a zero counter also clears the flag.
-    ''' Without CatalogView, the options are marked incomplete through IncompleteOptions.
+    ''' Without CatalogView, the options are marked incomplete through IncompleteOptions; a special
+    ''' panel or top trim keeps the Complete picture that IncompleteOptions gives it.
     ''' </summary>
     Private Sub CatalogView_Panel(ByVal index As Integer, Optional ByVal CatalogView As Boolean = True, Optional ByVal edition As Boolean = False)
         If CatalogView Then
@@ -696,11 +698,13 @@ Partial Public Class frmPanelBuilder
             ' panel's index for a frame.
             If TopTrimOption Then
                 IncompleteOptions(False, 0)
-                picTopTrimOption.Image = My.Resources.Resources.Incomplete
+                If Not cPanel(0).SpecialTopTrim.special Then picTopTrimOption.Image = My.Resources.Resources.Incomplete
             Else
                 IncompleteOptions(True, index)
-                cPanel(index).Complete = False
-                outsidePic(index).Image = My.Resources.Resources.Incomplete
+                If Not cPanel(index).Special.special Then
+                    cPanel(index).Complete = False
+                    outsidePic(index).Image = My.Resources.Resources.Incomplete
+                End If
             End If
         End If
     End Sub
