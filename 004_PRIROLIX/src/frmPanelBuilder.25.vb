@@ -65,15 +65,16 @@ Partial Public Class frmPanelBuilder
                 ReDim .sifdata.OLs(1, 1)
 
                 .FrameON_Level(1) = 1
-                ' Complete is cleared before the special test. A special panel therefore leaves
-                ' here with Complete False while its picture shows Complete, and the import
-                ' colouring pass later repaints the picture from Complete.
+                ' Complete is cleared before the special test. A special panel sets it again
+                ' below, so the import colouring pass, which repaints the picture from Complete,
+                ' keeps it Complete.
                 .Complete = False
 
                 .sifdata.OGs(1, 1) = ""
                 .sifdata.OLs(1, 1) = ""
 
                 If .Special.special Then
+                    .Complete = True
                     outsidePic(Index).Image = My.Resources.Complete
                 Else
                     .sifdata.ONs(1, 1) = "??"
@@ -309,10 +310,10 @@ Partial Public Class frmPanelBuilder
             If OpenFileDialogBox1.ShowDialog = DialogResult.OK Then
                 If OpenFileDialogBox1.FileName <> "" Then
 
-                    ' The chosen name must contain ".mdb" (case-sensitive). Otherwise
+                    ' The chosen name must contain ".mdb" (in any case). Otherwise
                     ' importFileName is cleared and nothing is imported.
                     Dim FilePosition As Integer = _
-                        InStrRev(OpenFileDialogBox1.FileName, ".mdb")
+                        InStrRev(OpenFileDialogBox1.FileName, ".mdb", -1, CompareMethod.Text)
 
                     If FilePosition > 0 Then
 
@@ -339,6 +340,7 @@ Partial Public Class frmPanelBuilder
                             ' After the modal selection dialog closes, the choice is read back
                             ' from ImportPanelTypeIndex and Cancel.
                             ImportPanelSelectDlg.ShowDialog()
+                            ImportPanelSelectDlg.Dispose()
 
                         Else
                             MsgBox("No panel type found in file - '" & _
@@ -481,8 +483,8 @@ Partial Public Class frmPanelBuilder
                         '-----Do the panel Coloring -----------
                         For idx = 0 To 4
                             ' Each of the five panels is repainted from FrameON_Counter and
-                            ' Complete. Because IncompleteOptions leaves Complete False, a
-                            ' placeholder panel ends as Incomplete here even when it is special.
+                            ' Complete. IncompleteOptions leaves Complete False for a
+                            ' placeholder panel unless it is special.
                             If cPanel(idx).FrameON_Counter > 0 And _
                                cPanel(idx).Complete Then
 
@@ -592,9 +594,10 @@ Partial Public Class frmPanelBuilder
             ' Get the boundaries of the back panel that the
             ' tile is being moved in front of.
             yPT1 = Insidepanel(index).Top + panelTop
-            ' yPT2 adds the panel's Bottom to yPT1. With Top 20, Bottom 250 and panelTop 10, yPT1
-            ' is 30 and yPT2 is 280.
-            yPT2 = yPT1 + Insidepanel(index).Bottom
+            ' yPT2 adds the panel's Height and 3 pixels of slack to yPT1, as a tile on the lowest
+            ' level ends just below the panel. With Top 20, Height 230 and panelTop 10, yPT1 is 30
+            ' and yPT2 is 263.
+            yPT2 = yPT1 + Insidepanel(index).Height + 3
             xPT1 = Insidepanel(index).Left + panelLeft
             xPT2 = xPT1 + Insidepanel(index).Width
 
@@ -606,7 +609,7 @@ Partial Public Class frmPanelBuilder
                 Status_Text_Icon(Insert_Level, Nothing)
 
                 ' The tile must start strictly below yPT1 and end at or above yPT2; for example,
-                ' 45 > 30 and 145 <= 280 passes. No horizontal bounds test is made here, and
+                ' 45 > 30 and 145 <= 263 passes. No horizontal bounds test is made here, and
                 ' BadInsertionPoint checks X1 only against placed tiles.
                 If yTarget1 > yPT1 And yTarget2 <= yPT2 Then
                     ' Status item 2 shows the level and item 1 the face; KeyUp clears both.
@@ -750,7 +753,7 @@ Partial Public Class frmPanelBuilder
             ' Get the boundaries of the back panel that the
             ' tile is being moved in front of.
             yPT1 = Outsidepanel(index).Top + panelTop
-            yPT2 = yPT1 + Outsidepanel(index).Bottom
+            yPT2 = yPT1 + Outsidepanel(index).Height + 3
             xPT1 = Outsidepanel(index).Left + panelLeft
             xPT2 = xPT1 + Outsidepanel(index).Width
 
