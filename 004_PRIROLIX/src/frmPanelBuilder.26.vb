@@ -139,7 +139,11 @@ Partial Public Class frmPanelBuilder
         End If
 
         ' The part number is reassigned after clearing, so it reflects the standard item again.
-        AssignPanelPartnumber(selectedPanelIndex)
+        If selectedPanelIndex <= 0 Then
+            AssignToptrimPartnumber()
+        Else
+            AssignPanelPartnumber(selectedPanelIndex)
+        End If
         Me.TopTrimOption = False
     End Sub
 
