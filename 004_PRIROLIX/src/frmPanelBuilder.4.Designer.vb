@@ -326,7 +326,7 @@ Partial Class frmPanelBuilder
         Me.Label91.Name = "Label91"
         Me.Label91.Size = New System.Drawing.Size(85, 13)
         Me.Label91.TabIndex = 42
-        Me.Label91.Text = "15"" Square Solo"
+        Me.Label91.Text = "30"" Square Solo"
         '
         'Label108
         '
@@ -346,7 +346,7 @@ Partial Class frmPanelBuilder
         Me.Label84.Name = "Label84"
         Me.Label84.Size = New System.Drawing.Size(110, 13)
         Me.Label84.TabIndex = 38
-        Me.Label84.Text = "15"" Square Collective"
+        Me.Label84.Text = "30"" Square Collective"
         '
         'Label85
         '
