@@ -180,13 +180,15 @@ Partial Public Class frmPanelBuilder
         Dim Response As MsgBoxResult
 
         If typeChanged = True Then
-            ' "Untitled" is used only for the prompt text. The name is set back to empty straight
-            ' after, so the save step below can still tell an unnamed type and call SaveAs.
-            If strPanelTypeName = "" Then
+            ' "Untitled" is used only for the prompt text of an unnamed type. The name is set back
+            ' to empty straight after, so the save step below can still tell an unnamed type and
+            ' call SaveAs, while a type really named "Untitled" keeps its name.
+            Dim bUntitled As Boolean = (strPanelTypeName = "")
+            If bUntitled Then
                 strPanelTypeName = "Untitled"
             End If
             Response = MsgBox("Do you want to save changes to " & Chr(34) & strPanelTypeName & Chr(34) & " ?", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Information, "ProjectPanel for Selrilia - Transit")
-            If strPanelTypeName = "Untitled" Then
+            If bUntitled Then
                 strPanelTypeName = ""
             End If
             If Response = MsgBoxResult.Cancel Then
@@ -218,14 +220,13 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     ''' <summary>
-    ''' Hides and closes the builder and resets the 6 and 30 inch add-on flags. It then opens
+    ''' Hides the builder and resets the 6 and 30 inch add-on flags. It then opens
     ''' frmProjectBuilt modally, and ShowDialog waits until that form is closed.
     ''' </summary>
     Private Sub CloseBuilder()
         Dim FORM As frmProjectBuilt
 
         Me.Hide()
-        Me.Close()
 
         bool6inchadded = False
         bool30inchadded = False
