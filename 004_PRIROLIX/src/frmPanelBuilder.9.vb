@@ -42,7 +42,7 @@ Partial Public Class frmPanelBuilder
         Call ClearAll()
 
         ' The global option-window flag is saved and switched off while panels are restored. It is
-        ' put back only in the base-panel branch, when panel 0 is marked visible.
+        ' put back once the panels are restored, or when a file check stops loading early.
         If mDeclare.ShowOptionWindow = True Then
             ShowOptionWindow = mDeclare.ShowOptionWindow
             mDeclare.ShowOptionWindow = False
@@ -51,18 +51,21 @@ Partial Public Class frmPanelBuilder
         'Start loading panels
         If FilePath = "" Then
             MsgBox("No file path specified to load from.", MsgBoxStyle.Exclamation, "  No Load Path Specified")
+            mDeclare.ShowOptionWindow = ShowOptionWindow
             Me.Cursor = Cursors.Default
             Load_PTY = False
             Exit Function
         ElseIf Dir(FilePath) = "" Then
             MsgBox(FilePath & vbCr & _
             "This file could not be located to load.", MsgBoxStyle.Exclamation, "  File Not Found")
+            mDeclare.ShowOptionWindow = ShowOptionWindow
             Me.Cursor = Cursors.Default
             Load_PTY = False
             Exit Function
         ElseIf INI_Read("PanelBuilder Info", "Name", FilePath, "") <> "ProjectPanel for Selrilia Transit" Then
             MsgBox(FilePath & vbCr & _
             "The selected file is not a valid ProjectPanel for Selrilia Transit.", MsgBoxStyle.Exclamation, "  Invalid File")
+            mDeclare.ShowOptionWindow = ShowOptionWindow
             Me.Cursor = Cursors.Default
             Load_PTY = False
             Exit Function
@@ -279,6 +282,7 @@ Partial Public Class frmPanelBuilder
                     End If
                 End If
             Next n
+            mDeclare.ShowOptionWindow = ShowOptionWindow
             ' The base panel's total height comes from the label text loaded from "Total Height".
             ' Panel heights are not added up here.
             cPanel(0).pHeightTotal = mPanelInfo.ConvertPanelHeight_STR_PH(lblTotalHeight.Text)
