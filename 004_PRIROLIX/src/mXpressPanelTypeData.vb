@@ -244,10 +244,10 @@ Module mXpressPanelTypeData
             For max = 1 To .GTable_Counter
                 For lev = 1 To .FrameON_Level(max)
                     For trow = FindMaxColumnIndex To trows - 1
-                        ' The copy pass matches on the type name only, without the column 8 add-on
-                        ' test used when counting. It takes the value from column 3, the
+                        ' The copy pass matches on the type name and the column 8 add-on code,
+                        ' as when counting. It takes the value from column 3, the
                         ' description from 4, the type from 5 and the quantity from 6.
-                        If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, trow) Then
+                        If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, trow) AndAlso PanelAddOnData(3, ar) = PanelAddOnOPtionData(8, trow) Then
                             TempOPVAL(max, lev) = PanelAddOnOPtionData(3, trow)
                             descriptions(max, lev) = PanelAddOnOPtionData(4, trow)
                             Qty(max, lev) = PanelAddOnOPtionData(6, trow)
@@ -429,7 +429,7 @@ Module mXpressPanelTypeData
             response = MsgBox("A panel type name cannot contain space  or any of the following characters: " & Chr(13) _
                 & "\ / : * ? '< > |" & Chr(13) _
                 & "That will be replaced by undersore." & Chr(13) & Chr(13) & _
-                "Do you want to replace " & strPanelTypeName & " by " & newName, MsgBoxStyle.Critical + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, STITLE)
+                "Do you want to replace " & strPanelTypeName & " by " & newName, MsgBoxStyle.OkCancel + MsgBoxStyle.Question, STITLE)
             ' Cancelling sets the shared Cancel flag, clears strPanelTypeName and leaves before
             ' the kind, heights or top trim are set. cPanel(0) then holds only this row's
             ' TypeDescription.
