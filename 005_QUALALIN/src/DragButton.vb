@@ -111,19 +111,20 @@
         Set(ByVal value As PlacementConstants)
             ' Place_Default restores the remembered ButtonColor. The other two states paint fixed
             ' light red or light green and drop the background picture so it cannot hide the tint.
-            ' Returning to Place_Default does not bring the picture back. RGB(255, 128, 128) packs
+            ' Returning to Place_Default brings the picture back. RGB(255, 128, 128) packs
             ' red in the low byte: 255 + 128*256 + 128*65536 = 8421631, which FromOle reads back
             ' as R255 G128 B128.
             Tile_Placeable = value
             Select Case value
                 Case PlacementConstants.Place_Default
                     Me.BackColor = Me.ButtonColor
+                    Me.BackgroundImage = Me.Picture
                 Case PlacementConstants.Place_NotOK
                     Me.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 128, 128))
-                    Me.Picture = Nothing
+                    Me.BackgroundImage = Nothing
                 Case PlacementConstants.Place_OK
                     Me.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(128, 255, 128))
-                    Me.Picture = Nothing
+                    Me.BackgroundImage = Nothing
             End Select
         End Set
     End Property
@@ -454,6 +455,7 @@
         If Me.Placed = True Then
             RenderText(e)
         End If
+        RaiseEvent Paint(sender, e)
     End Sub
 
     Private Sub RenderText(ByVal e As System.Windows.Forms.PaintEventArgs)
