@@ -334,6 +334,7 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Function Save_SIF(ByVal FilePath As String) As Boolean
         Dim i As Integer
+        Dim saveFailed As Boolean = False
 
         Dim FileToSave As String
         FileToSave = ""
@@ -363,12 +364,13 @@ Partial Public Class frmPanelBuilder
                 For i = 24 To 60 Step 6
 
                     ' The candidates are 24, 30, 36, 42, 48, 54 and 60. For 36 the file is
-                    ' FilePath\36 followed by strPanelTypeName and .sif. Each assignment to
-                    ' Save_SIF overwrites the one before, so the result reflects the last width
-                    ' written. It stays False if no width passes WidthOK.
+                    ' FilePath\36 followed by strPanelTypeName and .sif. Once any width fails,
+                    ' Save_SIF stays False even if later widths are written. It stays False if no
+                    ' width passes WidthOK.
                     If WidthOK(i) Then
                         FileToSave = FilePath & "\" & CStr(i) & strPanelTypeName & ".sif"
-                        Save_SIF = Save_SIF_Parts(fileNumber, FileToSave, i, CatalogCode)
+                        Save_SIF = Save_SIF_Parts(fileNumber, FileToSave, i, CatalogCode) AndAlso Not saveFailed
+                        If Not Save_SIF Then saveFailed = True
 
                     End If
 
