@@ -221,13 +221,14 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>
     ''' Shows frmPrompt modally with txt as its title and returns True when the user allows the
-    ''' overwrite. The message names strPanelTypeName.
+    ''' overwrite. The message names fileName.
     ''' </summary>
     Private Function ConfirmFileOverwrite(ByVal fileName As String, ByVal txt As String) As Boolean
         With New frmPrompt
             .Text = txt
-            .lblPrompt.Text = "The file '""" & strPanelTypeName & """" & " already exists."
+            .lblPrompt.Text = "The file '""" & fileName & """" & " already exists."
             .ShowDialog()
+            .Dispose()
         End With
         ' Cancel is read only after ShowDialog returns, so its value at that moment decides the
         ' result: True refuses the overwrite.
