@@ -207,9 +207,9 @@ Partial Public Class frmPanelBuilder
             If cPanel(i).Visible = True Then
 
                 If cPanel(i).GTable_Counter > 0 Then
-                    ' The row is advanced only when a top trim exists, so with top trim N the
-                    ' first panel row reuses index 0.
-                    If cPanel(0).TopTrim <> cBELROLIOPanel.TopTrims.N Then TotalOptionCount = TotalOptionCount + 1
+                    ' The row is advanced when a top trim exists or for panel 1, so with top trim N
+                    ' panel 0 takes index 0.
+                    If cPanel(0).TopTrim <> cBELROLIOPanel.TopTrims.N Or i > 0 Then TotalOptionCount = TotalOptionCount + 1
 
                     ReDim Preserve PanelOptionPreview(m)
                     ReDim Preserve PanelOptionPreview(m).PN(TotalOptionCount)
@@ -314,6 +314,7 @@ Partial Public Class frmPanelBuilder
         Next i
         ' Itemcount holds the last row index used, not the number of rows. Example: top trim,
         ' panel 0 and one tile with options give rows 0, 1 and 2, so Itemcount is 2.
+        ReDim Preserve PanelOptionPreview(m)
         PanelOptionPreview(m).Itemcount = TotalOptionCount
     End Sub
 
@@ -468,6 +469,7 @@ Partial Public Class frmPanelBuilder
             If pnlTypeName(i) <> "" Then
                 ' A type that fails to load ends the whole routine before any preview is shown.
                 If Load_PTY(strTheProjectPath & "\" & pnlTypeName(i)) = False Then
+                    Preview = False
                     Exit Sub 'problem leave
                 End If
                 ' Lets the loaded panel draw before its labels and picture are taken from the
