@@ -551,12 +551,24 @@ Partial Public Class frmPanelBuilder
 
                 ' Any overlapping tile that is not a glazed backing rejects the window, even when
                 ' it sits at another horizontal position.
-                If cTile(IndexOppositeSide).Type <> TDIPAD.TileTypes.SingleGlazed_BK And cTile(IndexOppositeSide).Type <> TDIPAD.TileTypes.DoubleGlazed_BK Then
-                    Status_Text_Icon("Glazed Fascia cannot placed on the side of another Fascia.", My.Resources.Button_Red)
-                    Return True
-                End If
+                For i As Integer = IndexOppositeSide To 11
+                    If i <> Index AndAlso cTile(i).Placed AndAlso TileOverlapsVertically(Index, i) Then
+                        If cTile(i).Type <> TDIPAD.TileTypes.SingleGlazed_BK And cTile(i).Type <> TDIPAD.TileTypes.DoubleGlazed_BK Then
+                            Status_Text_Icon("Glazed Fascia cannot placed on the side of another Fascia.", My.Resources.Button_Red)
+                            Return True
+                        End If
+                    End If
+                Next
         End Select
 
+    End Function
+
+    Private Function TileOverlapsVertically(ByVal Index As Integer, ByVal i As Integer) As Boolean
+        Dim Top1 As Integer = cTile(Index).Top
+        Dim Bottom1 As Integer = cTile(Index).Top + cTile(Index).Height
+        Dim Top2 As Integer = cTile(i).Top
+        Dim Bottom2 As Integer = cTile(i).Top + cTile(i).Height
+        Return (Top1 <= Bottom2 - 3 And Bottom1 >= Bottom2) Or (Top1 >= Top2 And Bottom1 <= Bottom2) Or (Bottom1 >= Top2 + 3 And Bottom1 <= Bottom2)
     End Function
 
 #End Region
