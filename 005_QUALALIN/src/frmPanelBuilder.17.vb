@@ -564,6 +564,7 @@ Partial Public Class frmPanelBuilder
 
                         Dim frmP As New frmPowerOptions
                         frmP.ShowDialog()
+                        frmP.Dispose()
 
                     End If
 
@@ -660,7 +661,12 @@ Partial Public Class frmPanelBuilder
                 'Selecting the back glazed back tile 
                 If cTile(Index).Type = TDIPAD.TileTypes.WindowDoubleD Or cTile(Index).Type = TDIPAD.TileTypes.WindowDoubleL Or _
                cTile(Index).Type = TDIPAD.TileTypes.WindowSingleD Or cTile(Index).Type = TDIPAD.TileTypes.WindowSingleL Then
-                    If GlazedBackIndex = 100 Then PlaceGlazeOpenBack(Index)
+                    If TileEvent And GlazedBackIndex <> 100 Then
+                        ClearTile(GlazedBackIndex)
+                        PlaceGlazeOpenBack(Index)
+                    ElseIf GlazedBackIndex = 100 Then
+                        PlaceGlazeOpenBack(Index)
+                    End If
                 End If
 
                 ShowPropertyWindow(True)
