@@ -61,7 +61,10 @@ Partial Public Class frmPanelBuilder
 
             Linepen.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
             graph.DrawLine(Linepen, 0, 176, 290, 176)
-            graph.DrawString("Max Height 66""", New Font("Arial", 8), Brushes.DeepSkyBlue, 10, 144)
+            Dim maxFont As Font = New Font("Arial", 8)
+            graph.DrawString("Max Height 66""", maxFont, Brushes.DeepSkyBlue, 10, 144)
+            maxFont.Dispose()
+            Linepen.Dispose()
         End If
 
         ' Every height marking, and any change to the MarkOutside/MarkInside labels, depends on
@@ -133,7 +136,7 @@ Partial Public Class frmPanelBuilder
             ' Tick at the panel bottom with the 6" label beneath it, marking the band between the
             ' panel bottom and the raceway bottom.
             graph.DrawLine(mypen, 18, BottomFP, 34, BottomFP)
-            graph.DrawString(txt, New Font("Arial", 6.75!), mybrush, 18, BottomFP + 4)
+            graph.DrawString(txt, Font, mybrush, 18, BottomFP + 4)
 
             ' Bottom of raceway
             graph.DrawLine(mypen, 24, BottomTrimP - 4, 24, BottomTrimP)
@@ -149,7 +152,7 @@ Partial Public Class frmPanelBuilder
                 ' starts at TopFP + 66 and the label is drawn at TopFP + 54.
                 graph.DrawLine(mypen, 5, TopFP, 5, TopFP + CInt((Outsidepanel(0).Height / 2) - 6))
                 graph.DrawLine(mypen, 5, TopFP + CInt((Outsidepanel(0).Height / 2) + 6), 5, BottomTrimP)
-                graph.DrawString(txt, New Font("Arial", 6.75!), mybrush, 1, TopFP + CInt((Outsidepanel(0).Height / 2) - 6))
+                graph.DrawString(txt, Font, mybrush, 1, TopFP + CInt((Outsidepanel(0).Height / 2) - 6))
 
                 graph.DrawLine(mypen, 1, BottomTrimP, 34, BottomTrimP)
 
@@ -163,7 +166,7 @@ Partial Public Class frmPanelBuilder
                 graph.DrawLine(mypen, 24, TopFP, 24, TopFP + CInt((Outsidepanel(0).Height / 2) - 6))
                 graph.DrawLine(mypen, 24, TopFP + CInt((Outsidepanel(0).Height / 2) + 6), 24, BottomFP)
 
-                graph.DrawString(txt, New Font("Arial", 6.75!), mybrush, 18, TopFP + CInt((Outsidepanel(0).Height / 2) - 6))
+                graph.DrawString(txt, Font, mybrush, 18, TopFP + CInt((Outsidepanel(0).Height / 2) - 6))
 
             ElseIf (Outsidepanel(0).Visible) Then
 
@@ -175,7 +178,7 @@ Partial Public Class frmPanelBuilder
                 graph.DrawLine(mypen, 5, TopFP, 5, TopFP + LineMid - 5)
 
                 graph.DrawLine(mypen, 1, TopFP, 34, TopFP)
-                graph.DrawString(txt, New Font("Arial", 6.75!), mybrush, 1, TopFP + LineMid - 5)
+                graph.DrawString(txt, Font, mybrush, 1, TopFP + LineMid - 5)
 
                 ' Bottom of raceway
                 graph.DrawLine(mypen, 1, BottomTrimP, 34, BottomTrimP)
@@ -187,7 +190,7 @@ Partial Public Class frmPanelBuilder
                 txt = "22"""
 
                 graph.DrawLine(mypen, 24, bottomToptrimPanel, 24, bottomToptrimPanel + 29)
-                graph.DrawString(txt, New Font("Arial", 6.75!), mybrush, 18, bottomToptrimPanel + 29)
+                graph.DrawString(txt, Font, mybrush, 18, bottomToptrimPanel + 29)
 
                 ' Bottom of outside panel
 
@@ -200,7 +203,7 @@ Partial Public Class frmPanelBuilder
                     txt = "13"""
 
                     graph.DrawLine(mypen, 24, bottomToptrimPanel, 24, bottomToptrimPanel - 16)
-                    graph.DrawString(txt, New Font("Arial", 6.75!), mybrush, 18, bottomToptrimPanel - 26)
+                    graph.DrawString(txt, Font, mybrush, 18, bottomToptrimPanel - 26)
                     graph.DrawLine(mypen, 24, bottomToptrimPanel - 13 - 26, 24, bottomToptrimPanel - 26)
 
                     Me.MarkOutside(1).Visible = True
@@ -221,7 +224,7 @@ Partial Public Class frmPanelBuilder
                     ' Top of outside panel
 
                     graph.DrawLine(mypen, 24, TopFP, 24, TopFP + 28)
-                    graph.DrawString(txt, New Font("Arial", 6.75!), mybrush, 18, TopFP + 28)
+                    graph.DrawString(txt, Font, mybrush, 18, TopFP + 28)
 
                     graph.DrawLine(mypen, 24, TopFP + 38, 24, bottomToptrimPanel)
                     Me.MarkOutside(1).Visible = True
@@ -241,7 +244,7 @@ Partial Public Class frmPanelBuilder
                     ' Top of outside panel
 
                     graph.DrawLine(mypen, 24, TopFP, 24, TopFP + 53)
-                    graph.DrawString(txt, New Font("Arial", 6.75!), mybrush, 18, TopFP + 53)
+                    graph.DrawString(txt, Font, mybrush, 18, TopFP + 53)
 
                     graph.DrawLine(mypen, 24, TopFP + 63, 24, bottomToptrimPanel - 3)
 
@@ -264,14 +267,15 @@ Partial Public Class frmPanelBuilder
                 txt = ConvertPanelHeight_PH_STR(cPanel(1).pHeight) & """"
                 graph.DrawLine(mypen, 18, t, 34, t)
                 graph.DrawLine(mypen, 24, t, 24, t + CInt((Outsidepanel(1).Height / 2) - 4))
-                graph.DrawString(txt, New Font("Arial", 6.75!), mybrush, 18, t + CInt((Outsidepanel(1).Height / 2) - 4))
+                graph.DrawString(txt, Font, mybrush, 18, t + CInt((Outsidepanel(1).Height / 2) - 4))
                 graph.DrawLine(mypen, 24, t + CInt((Outsidepanel(1).Height / 2) + 5), 24, t + Outsidepanel(1).Height)
 
             End If
 
         End If
         mypen.Dispose()
-        graph.Dispose()
+        custpen.Dispose()
+        Font.Dispose()
     End Sub
 
     ''' <summary>
@@ -379,7 +383,7 @@ Partial Public Class frmPanelBuilder
                 If .ShowDialog() = DialogResult.OK AndAlso theDialog.FileName <> "" Then
                     Dim startMdbPath As Integer
 
-                    startMdbPath = InStrRev(theDialog.FileName, ".mdb")
+                    startMdbPath = InStrRev(theDialog.FileName, ".mdb", -1, CompareMethod.Text)
 
                     If (startMdbPath > 0) Then
                         importFileName = theDialog.FileName
@@ -406,6 +410,7 @@ Partial Public Class frmPanelBuilder
                             ' The modal picker's result is read afterwards through
                             ' ImportPanelTypeIndex and Cancel.
                             importTarget.ShowDialog()
+                            importTarget.Dispose()
                         Else
                             MsgBox("No panel type found in file - '" & importFileName & "'", MsgBoxStyle.Critical, "Importing panel types")
                             Exit Sub
@@ -769,9 +774,9 @@ Partial Public Class frmPanelBuilder
                     Dim ibottom As Integer = itop + cTile(Captured_Index).Height
 
                     ' With Top 20, Height 100 and panelTop 10, insideTop is 30 and insideBottom is
-                    ' 30 + 120 + 18 = 168.
+                    ' 30 + 100 + 18 = 148.
                     Dim insideTop As Integer = Insidepanel(index).Top + panelTop
-                    Dim insideBottom As Integer = insideTop + (Insidepanel(index).Bottom + 18)
+                    Dim insideBottom As Integer = insideTop + (Insidepanel(index).Height + 18)
                     Dim insideLeft As Integer = Insidepanel(index).Left + panelLeft
                     Dim insideRight As Integer = insideLeft + Insidepanel(index).Width
 
