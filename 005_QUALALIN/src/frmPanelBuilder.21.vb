@@ -31,10 +31,10 @@ Partial Public Class frmPanelBuilder
         RatY1 = ey + Outsidepanel(index).Top + panelTop
         RatY2 = RatY1 + cTile(Captured_Index).Height
 
-        ' The valid vertical band runs from RatUL to RatLL, where RatLL adds the panel's Bottom
+        ' The valid vertical band runs from RatUL to RatLL, where RatLL adds the panel's Height
         ' plus 18 to RatUL. RatLeft and RatRight are computed but the band test uses only Y.
         RatUL = Outsidepanel(index).Top + panelTop
-        RatLL = RatUL + Outsidepanel(index).Bottom + 18
+        RatLL = RatUL + Outsidepanel(index).Height + 18
         RatLeft = Outsidepanel(index).Left + panelLeft
         RatRight = RatLeft + Outsidepanel(index).Width
         ' Only while Control is held is the level tracked and the drop validated. Otherwise the
