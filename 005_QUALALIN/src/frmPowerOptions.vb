@@ -57,14 +57,14 @@ Public Class frmPowerOptions
                 opt2duplex.Checked = True
         End Select
 
-        ' Two_Cut_Out and Two_Cut_Out_One_Data both check optInt2.
+        ' Two_Cut_Out checks optInt2 and Two_Cut_Out_One_Data checks optInt3.
         Select Case cTile(mTileInfo.IntcurrentTile).InternationalPowerCutOut
             Case TDIPAD.InternationalPowerCutOuts.Four_Cut_Out
                 optInt4.Checked = True
             Case TDIPAD.InternationalPowerCutOuts.Two_Cut_Out
                 optInt2.Checked = True
             Case TDIPAD.InternationalPowerCutOuts.Two_Cut_Out_One_Data
-                optInt2.Checked = True
+                optInt3.Checked = True
 
         End Select
 
