@@ -91,6 +91,8 @@ Module mPanelBuilder
         objbitmap = New System.Drawing.Bitmap(CInt(objbitmap2.Width * sngRatio), CInt(objbitmap2.Height * sngRatio))
         objGraphics = System.Drawing.Graphics.FromImage(objbitmap)
         objGraphics.DrawImage(objbitmap2, 0, 0, objbitmap.Width + 1, objbitmap.Height + 1)
+        objGraphics.Dispose()
+        objbitmap2.Dispose()
         Return objbitmap
     End Function
 
