@@ -88,6 +88,8 @@ Module mTileInfo
                 Return "37"
             Case TDIPAD.TileHeights.TH_41
                 Return "41"
+            Case TDIPAD.TileHeights.TH_42
+                Return "42"
             Case Else
                 Return Nothing
         End Select
@@ -114,6 +116,8 @@ Module mTileInfo
                 Return TDIPAD.TileHeights.TH_15
             Case "22"
                 Return TDIPAD.TileHeights.TH_22
+            Case "23"
+                Return TDIPAD.TileHeights.TH_23
             Case "24"
                 Return TDIPAD.TileHeights.TH_24
             Case "28"
