@@ -341,12 +341,12 @@ Module mXpressPanelTypeData
             ReDim TempONL(.GTable_Counter, Value), ODs(.GTable_Counter, Value)
             ReDim OLs(.GTable_Counter, Value), OGs(.GTable_Counter, Value)
             ' Here i is the group, j the line and k the scanned row, unlike the other importers.
-            ' This pass checks only the panel type name, not the add-on key in column 8, when it
+            ' This pass checks both the panel type name and the add-on key in column 8 when it
             ' takes the next row.
             For i = 1 To .GTable_Counter
                 For j = 1 To .FrameON_Level(i)
                     For k = TempRow To RowCounter - 1
-                        If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, k) Then
+                        If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, k) AndAlso PanelAddOnData(3, ar) = PanelAddOnOPtionData(8, k) Then
                             TempONL(i, j) = PanelAddOnOPtionData(3, k)
                             ODs(i, j) = PanelAddOnOPtionData(4, k)
                             OLs(i, j) = PanelAddOnOPtionData(6, k)
@@ -433,7 +433,7 @@ Module mXpressPanelTypeData
             ' accept the replacement before the import goes on.
             If TypeNameRightFormat > 0 Then
                 NewTypeName = FindreplaceSpecialChar(strPanelTypeName)
-                TypeNameReponse = MsgBox("A panel type name cannot contain space  or any of the following characters: " & vbCr & "\ / : * ? '< > |" & vbCr & "That will be replaced by undersore." & vbCr & vbCr & "Do you want to replace " & strPanelTypeName & " by " & NewTypeName, MsgBoxStyle.Critical + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, STITLE)
+                TypeNameReponse = MsgBox("A panel type name cannot contain space  or any of the following characters: " & vbCr & "\ / : * ? '< > |" & vbCr & "That will be replaced by undersore." & vbCr & vbCr & "Do you want to replace " & strPanelTypeName & " by " & NewTypeName, MsgBoxStyle.OkCancel + MsgBoxStyle.Question, STITLE)
                 ' On Cancel, the shared Cancel flag is set and the name is cleared. The sub
                 ' returns before the description, TFR, type and height are read, so the caller has
                 ' to check Cancel.
@@ -505,8 +505,8 @@ Module mXpressPanelTypeData
             ReDim OLs(.GTable_Counter, Value), OGs(.GTable_Counter, Value)
             For i = 1 To .GTable_Counter
                 For j = 1 To .TileON_Level(i)
-                    ' Unlike the add-on importer, this pass checks both the element ID and the
-                    ' typeID, so it consumes the same rows the first pass saw.
+                    ' This pass checks both the element ID and the typeID, so it consumes the
+                    ' same rows the first pass saw.
                     For k = TempRow To RowCounter - 1
                         If PanelElementData(0, er) = PanelTypeElementOptionData(0, k) AndAlso typeID = PanelTypeElementOptionData(1, k) Then
                             TempONL(i, j) = PanelTypeElementOptionData(4, k)
@@ -531,11 +531,12 @@ Module mXpressPanelTypeData
                 For i = 1 To .GTable_Counter
                     For j = 1 To .TileON_Level(i)
                         If j = Value Then
-                            ' Empty names still get the "??" or "?" markers, but unlike the panel
-                            ' importers, Complete is not cleared here, so a tile with missing
-                            ' options stays Complete.
+                            ' Empty names still get the "??" or "?" markers and, as in the panel
+                            ' importers, Complete is cleared, so a tile with missing options is
+                            ' not Complete.
                             If TempONL(i, j) = "" Then
                                 .sifData.ONs(i, j) = "??"
+                                .Complete = False
                             Else
                                 .sifData.ONs(i, j) = TempONL(i, j)
                             End If
@@ -548,6 +549,7 @@ Module mXpressPanelTypeData
                         Else
                             If TempONL(i, j) = "" Then
                                 .sifData.ONs(i, j) = "?"
+                                .Complete = False
                             Else
                                 .sifData.ONs(i, j) = TempONL(i, j)
                             End If
@@ -607,13 +609,13 @@ Module mXpressPanelTypeData
                     ' .Type.
                     If sstrTypeTemp.Contains("UNEUTR") Then 'Tackable Filler dual power
                         .Type = TDIPAD.TileTypes.TackableD
-                    ElseIf sstrTypeTemp.Contains("UNELF") Then 'tackable filler left power
+                    ElseIf sstrTypeTemp.Contains("UNELF") AndAlso Not sstrTypeTemp.Contains("UNELFB") Then 'tackable filler left power
                         .Type = TDIPAD.TileTypes.TackableL
                     ElseIf sstrTypeTemp.Contains("UNESD") Then 'solid filler dual power
                         .Type = TDIPAD.TileTypes.SolidD
                     ElseIf sstrTypeTemp.Contains("UNESF") Then 'solid full dual power
                         .Type = TDIPAD.TileTypes.FullHeightSolidD
-                    ElseIf sstrTypeTemp.Contains("UNELM") Then 'MetaL filler
+                    ElseIf sstrTypeTemp.Contains("UNELM") AndAlso Not sstrTypeTemp.Contains("UNELMB") Then 'MetaL filler
                         .Type = TDIPAD.TileTypes.MetalL
                     ElseIf sstrTypeTemp.Contains("UNEUWR") Then 'Whiteboard filler/ dual power
                         .Type = TDIPAD.TileTypes.WhiteboardD
