@@ -239,6 +239,7 @@ Public Class cOBRELIAPanel
 #Disable Warning BC42105 ' Function ' Find_TotalHeight_StackOns' doesn't return a value on all code paths. Are you missing a ' Return ' statement?
 #Disable Warning BC42105 ' Function ' Find_TotalHeight_StackOns' doesn't return a value on all code paths. Are you missing a ' Return ' statement?
         Dim A As Short = CShort(cPanel(1).pHeightSTR) + CShort(cPanel(2).pHeightSTR)
+        Return CType(CInt(A) * 4, PanelHeights)
     End Function 'cPanel(1).Find_TotalHeight_StackOns
 #Enable Warning BC42105 ' Function ' Find_TotalHeight_StackOns' doesn't return a value on all code paths. Are you missing a ' Return ' statement?
 #Enable Warning BC42105 ' Function ' Find_TotalHeight_StackOns' doesn't return a value on all code paths. Are you missing a ' Return ' statement?
