@@ -12,8 +12,8 @@ Public Class cXpressPanelTypeData
 
     Private mDataPath As String
     ''' <summary>
-    ''' Created once in the constructor, then closed and disposed in the Finally block of every Get
-    ''' method.
+    ''' Created in the constructor, then closed, disposed and replaced with a new connection in the
+    ''' Finally block of every Get method.
     ''' </summary>
     Private conn As System.Data.OleDb.OleDbConnection
     ''' <summary>
@@ -69,6 +69,7 @@ Public Class cXpressPanelTypeData
             ' call.
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
     ''' <summary>
@@ -97,6 +98,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -130,6 +132,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -164,6 +167,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -211,6 +215,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -263,6 +268,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
