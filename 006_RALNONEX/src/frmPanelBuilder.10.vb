@@ -243,9 +243,11 @@ Partial Public Class frmPanelBuilder
 
                         ' The width only advances after a 3D symbol, so each 2D symbol and the 3D
                         ' symbol after it share one width; 114 is the upper limit.
-                        If intPanelWidth < 114 Then
-                            intPanelWidth = (intPanelWidth + 6)
-                        End If
+                        Do
+                            If intPanelWidth < 114 Then
+                                intPanelWidth = (intPanelWidth + 6)
+                            End If
+                        Loop While intPanelWidth < 114 And Not WidthOK(intPanelWidth)
                     End If
 
                     'Write attribute header for 2D symbols only.
