@@ -90,7 +90,10 @@ Partial Public Class frmPanelBuilder
             If pnlTypeName(i) <> "" Then
                 ' A failed load ends the whole routine at that point, and no preview dialog is
                 ' shown.
-                If (Load_PTY(strTheProjectPath & "\" & pnlTypeName(i))) = False Then Exit Sub
+                If (Load_PTY(strTheProjectPath & "\" & pnlTypeName(i))) = False Then
+                    Preview = False
+                    Exit Sub
+                End If
 
 
                 ' Processes pending window messages, such as repainting of the just-loaded design,
@@ -131,6 +134,7 @@ Partial Public Class frmPanelBuilder
         Dim PrintReview As New frmPreview()
 
         PrintReview.ShowDialog()
+        PrintReview.Dispose()
         Me.Visible = True
 
         Preview = False
@@ -164,10 +168,10 @@ Partial Public Class frmPanelBuilder
             ' This stays the result when no palette slot matches, or when none of the three
             ' branches applies.
             FindTileColorLabel = ""
-            ' This first branch is taken when either configuration is None. For example,
-            ' WConfiguration WF with AConfiguration None gives the plain colour text, so the WF
-            ' and AF branches run only when neither configuration is None.
-            If (cTile(Index).WConfiguration = RIEPAD.WhiteboardConfigurations.None) Or (cTile(Index).AConfiguration = RIEPAD.AccessoryConfigurations.None) Then
+            ' This first branch is taken only when both configurations are None. For example,
+            ' WConfiguration WF with AConfiguration None gives the colour text with the
+            ' whiteboard suffix.
+            If (cTile(Index).WConfiguration = RIEPAD.WhiteboardConfigurations.None) And (cTile(Index).AConfiguration = RIEPAD.AccessoryConfigurations.None) Then
                 For ColorIdx = 1 To 10
                     If TilesColor.ToString = ColorColor(ColorIdx).ToString Then
                         FindTileColorLabel = ColorText(ColorIdx)
