@@ -116,7 +116,7 @@ Partial Public Class frmPanelBuilder
                         ' InStrRev returns a 1-based position or 0; the check only needs ".pty" to
                         ' occur somewhere in the chosen path, and when it is absent the command
                         ' exits without loading.
-                        intTypePos = InStrRev(.FileName, ".pty")
+                        intTypePos = InStrRev(.FileName, ".pty", -1, CompareMethod.Text)
                         If intTypePos > 0 Then
                             ' This stream is only tested for Nothing and then closed; the loading
                             ' itself goes through Load_PTY with the file name.
@@ -193,15 +193,15 @@ Partial Public Class frmPanelBuilder
 #End Region
 
     ''' <summary>
-    ''' After the modal project explorer closes, the form is left non-topmost whatever the
-    ''' always-on-top option holds.
+    ''' After the modal project explorer closes, the form's topmost state is restored from the
+    ''' always-on-top option.
     ''' </summary>
     Private Sub mnuPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPath.Click
         Dim frm As New frmProjectExplorer
 
         frm.ShowDialog()
         'this TopMost code is should be into the form proc in Visual Basic 6.0 but does not have this event
-        Me.TopMost = False
+        Me.TopMost = boolAlwaysOnTop
 
     End Sub
 
@@ -263,7 +263,7 @@ Partial Public Class frmPanelBuilder
             End If
             txtTag2.Focus()
         End If
-        TopMost = True
+        TopMost = boolAlwaysOnTop
     End Sub
 
     Private Sub txtTag2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTag2.TextChanged
