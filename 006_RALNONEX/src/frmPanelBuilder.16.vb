@@ -137,8 +137,8 @@ Partial Public Class frmPanelBuilder
     ''RadioButton controls in array TabG look like common tabs control. The checked one gets flat style and brings its page to front.
     ''TabEvent: When mouse point to tab change the mouse cursor style.
     Private Sub TabG_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabG_1.CheckedChanged, TabG_6.CheckedChanged, TabG_7.CheckedChanged, TabG_8.CheckedChanged, TabG_9.CheckedChanged, TabG_2.CheckedChanged, TabG_3.CheckedChanged, TabG_4.CheckedChanged, TabG_5.CheckedChanged, TabG_0.CheckedChanged
-        ' Wait is raised while an import runs. A programmatic check change during that time, such
-        ' as TabG_5.Checked = True, then neither restyles a button nor reorders pages.
+        ' Wait is raised while an import or a save runs. A programmatic check change during that
+        ' time then neither restyles a button nor reorders pages.
         If Wait = True Then Exit Sub
 
         ' Each radio button's Tag holds its index into Pages and Tab_Page. A Tag that is not
@@ -381,7 +381,10 @@ Partial Public Class frmPanelBuilder
             Dim PenC As New System.Drawing.Pen(System.Drawing.Color.DeepSkyBlue, 1)
             PenC.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
             g.DrawLine(PenC, 0, 34, 320, 34)
-            g.DrawString("Max Height", New Font("Arial", 8), Brushes.DeepSkyBlue, 5, 36)
+            Using MaxFont As New Font("Arial", 8)
+                g.DrawString("Max Height", MaxFont, Brushes.DeepSkyBlue, 5, 36)
+            End Using
+            PenC.Dispose()
         End If
         ' Every dimension mark depends on outside panel 0 being visible, including the marks for
         ' panel 1.
@@ -401,7 +404,7 @@ Partial Public Class frmPanelBuilder
             ' and from 156 to 249, and the text starts at 144.
             g.DrawLine(Pen, 5, Y, 5, Y + CInt(Outsidepanel(0).Height / 2 - 6))
             g.DrawLine(Pen, 5, Y + CInt(Outsidepanel(0).Height / 2 + 6), 5, X)
-            g.DrawString(strPanel_H, New Font("Arial", 6.75), My_Brush, 1, Y + CInt(Outsidepanel(0).Height / 2 - 6))
+            g.DrawString(strPanel_H, H_Font, My_Brush, 1, Y + CInt(Outsidepanel(0).Height / 2 - 6))
             ' Horizontal ticks close the dimension at the bottom and top edges.
             g.DrawLine(Pen, 1, X, 34, X)
             g.DrawLine(Pen, 1, Y, 34, Y)
@@ -421,7 +424,7 @@ Partial Public Class frmPanelBuilder
                 g.DrawLine(Pen, 18, MaxPanel_W_Top, 34, MaxPanel_W_Top)
                 g.DrawLine(Pen, 24, MaxPanel_W_Top, 24, MaxPanel_W_Top + 28)
                 g.DrawLine(Pen, 24, MaxPanel_W_Top + 40, 24, X)
-                g.DrawString(str_W, New Font("Arial", 6.75), My_Brush, 18, MaxPanel_W_Top + 28)
+                g.DrawString(str_W, H_Font, My_Brush, 18, MaxPanel_W_Top + 28)
                 If cPanel(0).pHeight >= 172 Then
                     ''''Draw second arrow.
                     If cPanel(0).pHeight = cOBRELIAPanel.PanelHeights.PH_51 Then
@@ -429,24 +432,24 @@ Partial Public Class frmPanelBuilder
                         MaxPanel_W_Bot = MaxPanel_W_Top - 112
                         g.DrawLine(Pen, 24, MaxPanel_W_Bot, 24, MaxPanel_W_Bot + 35)
                         g.DrawLine(Pen, 24, MaxPanel_W_Bot + 44, 24, MaxPanel_W_Top)
-                        g.DrawString(str_W, New Font("Arial", 6.75), My_Brush, 18, MaxPanel_W_Bot + 35)
+                        g.DrawString(str_W, H_Font, My_Brush, 18, MaxPanel_W_Bot + 35)
                     Else
                         str_W = "20"""
                         g.DrawLine(Pen, 24, MaxPanel_W_Bot, 24, MaxPanel_W_Bot + 25)
                         g.DrawLine(Pen, 24, MaxPanel_W_Bot + 35, 24, MaxPanel_W_Top)
-                        g.DrawString(str_W, New Font("Arial", 6.75), My_Brush, 18, MaxPanel_W_Bot + 25)
+                        g.DrawString(str_W, H_Font, My_Brush, 18, MaxPanel_W_Bot + 25)
                         ' From 252 up, a third segment spans from Y, which now holds the third
                         ' boundary, to the second boundary, and a tick marks the second boundary.
                         If cPanel(0).pHeight >= 252 Then
                             g.DrawLine(Pen, 24, Y, 24, Y + 25)
                             g.DrawLine(Pen, 24, Y + 35, 24, MaxPanel_W_Bot)
-                            g.DrawString(str_W, New Font("Arial", 6.75), My_Brush, 18, Y + 25)
+                            g.DrawString(str_W, H_Font, My_Brush, 18, Y + 25)
                             g.DrawLine(Pen, 18, MaxPanel_W_Bot, 34, MaxPanel_W_Bot)
                             ' Only PH_83 adds a fourth segment, from S up to Y, and a tick at Y.
                             If cPanel(0).pHeight = cOBRELIAPanel.PanelHeights.PH_83 Then
                                 g.DrawLine(Pen, 24, S, 24, S + 25)
                                 g.DrawLine(Pen, 24, S + 35, 24, Y)
-                                g.DrawString(str_W, New Font("Arial", 6.75), My_Brush, 18, S + 25)
+                                g.DrawString(str_W, H_Font, My_Brush, 18, S + 25)
                                 g.DrawLine(Pen, 18, Y, 34, Y)
                             End If
                         End If
@@ -460,13 +463,13 @@ Partial Public Class frmPanelBuilder
                 StrClient_H = ConvertPanelHeight_PH_STR(cPanel(1).pHeight) & """"
                 g.DrawLine(Pen, 18, MaxPanel_W_Top, 34, MaxPanel_W_Top)
                 g.DrawLine(Pen, 24, MaxPanel_W_Top, 24, MaxPanel_W_Top + CInt(Outsidepanel(1).Height / 2 - 4))
-                g.DrawString(StrClient_H, New Font("Arial", 6.75), My_Brush, 18, MaxPanel_W_Top + CInt(Outsidepanel(1).Height / 2 - 4))
+                g.DrawString(StrClient_H, H_Font, My_Brush, 18, MaxPanel_W_Top + CInt(Outsidepanel(1).Height / 2 - 4))
                 g.DrawLine(Pen, 24, MaxPanel_W_Top + CInt(Outsidepanel(1).Height / 2 + 5), 24, MaxPanel_W_Top + Outsidepanel(1).Height)
             End If
         End If
-        ' The pen is released here. The fonts created for each DrawString call are not released.
+        ' The pen and the shared font are released here.
         Pen.Dispose()
-        g.Dispose()
+        H_Font.Dispose()
     End Sub
     ''Import Panel Types
     ''Check filename extension
@@ -494,7 +497,7 @@ Partial Public Class frmPanelBuilder
                         ' InStrRev gives the 1-based position of the last ".mdb" anywhere in the
                         ' name, or 0. A name without it clears importFileName and nothing is
                         ' imported.
-                        ExtIndex = InStrRev(.FileName, ".mdb")
+                        ExtIndex = InStrRev(.FileName, ".mdb", -1, CompareMethod.Text)
                         If ExtIndex > 0 Then
                             importFileName = .FileName
                             ' lastPart is the 1-based position of the last backslash, so
@@ -516,9 +519,11 @@ Partial Public Class frmPanelBuilder
                                 ' ImportPanelTypeIndex and Cancel.
                                 importDLG = New frmImporting
                                 importDLG.ShowDialog()
+                                importDLG.Dispose()
                             Else
                                 MsgBox("No panel type found in file - '" & importFileName & "'", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Importing panel types")
                                 Me.Cursor = Cursors.Default
+                                Wait = False
                                 Exit Sub
                             End If
 
@@ -526,6 +531,8 @@ Partial Public Class frmPanelBuilder
                             ' cleared first, so the next import does not start already cancelled.
                             If ImportPanelTypeIndex < 0 Or Cancel = True Then
                                 Cancel = False
+                                Me.Cursor = Cursors.Default
+                                Wait = False
                                 Exit Sub
                             Else
                                 Me.Cursor = Cursors.WaitCursor
@@ -571,8 +578,9 @@ Partial Public Class frmPanelBuilder
                                 SetBaseFrameInfo(cPanel(0).Type, False)
                                 cboTypes.Text = strPanelTypeName
                                 txtPanelTypeDescription.Text = cPanel(0).TypeDescription
-                                ' Wait is still raised here, so the tab handler returns early for
-                                ' this programmatic check.
+                                ' Wait is lowered here, so the tab handler restyles the tab and
+                                ' brings its page to front for this programmatic check.
+                                Wait = False
                                 TabG_5.Checked = True
                                 If cPanel(0).Type = cOBRELIAPanel.Types.Screen_Assembly Then
                                     tbElevatedPanelWall.Focus()
@@ -611,6 +619,8 @@ Partial Public Class frmPanelBuilder
         Catch ex As Exception
             ' Any exception in the dialog, file or import steps is shown to the user as a message.
             MsgBox(ex.Message, MsgBoxStyle.Information, "Importing panel type")
+        Finally
+            If MdbImportFileDialog IsNot Nothing Then MdbImportFileDialog.Dispose()
         End Try
         Me.Cursor = Cursors.Default
         Wait = False
