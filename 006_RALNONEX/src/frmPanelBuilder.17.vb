@@ -25,7 +25,7 @@ Partial Public Class frmPanelBuilder
             Dim y2 As Integer = y1 + cTile(Captured_Index).Height
             Dim py1, py2, px1, px2 As Integer
             py1 = Insidepanel(index).Top + panelTop
-            py2 = py1 + Insidepanel(index).Bottom
+            py2 = py1 + Insidepanel(index).Height
             px1 = Insidepanel(index).Left + panelLeft
             px2 = px1 + Insidepanel(index).Width
 
@@ -46,7 +46,7 @@ Partial Public Class frmPanelBuilder
                     End If
                 Else
                     ' placed in outsider boundary ... is wrong
-                    Cursor = InsertStatus(False)
+                    Insidepanel(index).Cursor = InsertStatus(False)
                 End If
             Else
                 ' Without Ctrl there is no level check and the status side and level are left as
@@ -118,7 +118,7 @@ Partial Public Class frmPanelBuilder
 
             Dim py1, py2, px1, px2 As Integer
             py1 = Outsidepanel(index).Top + panelTop
-            py2 = py1 + Outsidepanel(index).Bottom
+            py2 = py1 + Outsidepanel(index).Height
             px1 = Outsidepanel(index).Left + panelLeft
             px2 = px1 + Outsidepanel(index).Width
 
@@ -133,7 +133,7 @@ Partial Public Class frmPanelBuilder
                         Outsidepanel(index).Cursor = InsertStatus(True)
                     End If
                 Else
-                    Cursor = InsertStatus(False)
+                    Outsidepanel(index).Cursor = InsertStatus(False)
                 End If
             Else
                 Cursor = Cursors.Arrow
