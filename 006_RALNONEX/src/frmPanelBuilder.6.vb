@@ -283,8 +283,6 @@ Partial Public Class frmPanelBuilder
         Dim tempType As String
         Me.Hide()
 
-        Me.Close()
-
         tempType = strPanelTypeName
         Dim startup As New frmPanelBuilder()
 
@@ -293,6 +291,7 @@ Partial Public Class frmPanelBuilder
 
         Dim st As New frmProjectBuilt()
         st.ShowDialog()
+        st.Dispose()
 
     End Sub
 
