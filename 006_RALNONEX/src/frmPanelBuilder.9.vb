@@ -286,9 +286,8 @@ Partial Public Class frmPanelBuilder
         End Select
     End Function 'Symbol3DName
     ''' <summary>
-    ''' Builds the PW3 panel name from the width and a height string. The height always comes from
-    ''' cPanel at the index equal to the base panel's StackOnCount, so with no add-ons it is the
-    ''' base panel's own height.
+    ''' Builds the PW3 panel name from the width and a height string. The height comes from cPanel
+    ''' at the index AddOnCounter, so with index 0 it is the base panel's own height.
     ''' </summary>
     Private Function Symbol3DName(ByVal PWidth As Integer, ByVal AddOnCounter As Integer) As String
         '
@@ -300,7 +299,7 @@ Partial Public Class frmPanelBuilder
         'returns correct background symbol name
         '
         Dim theHeight, theName As String
-        theHeight = cPanel(cPanel(0).StackOnCount).pHeightSTR
+        theHeight = cPanel(AddOnCounter).pHeightSTR
         ' Pads a one-character height to two characters: a height string "8" with width 30 gives
         ' "-0830PW3".
         If theHeight.Length = 1 Then
@@ -578,10 +577,10 @@ Partial Public Class frmPanelBuilder
                 End If
             End With
         Next
-        ' The list is built only for two or more codes, so with zero or one code the result is
+        ' The list is built for one or more codes, so with zero codes the result is
         ' Nothing, which joins as empty text. With levels 8 and 1 the sorted list is "0", "63",
         ' which gives "-0-63".
-        If num > 1 Then
+        If num > 0 Then
             Array.Sort(blocs)
             For i = 1 To num
                 result = result & "-" & blocs(i)
@@ -591,8 +590,8 @@ Partial Public Class frmPanelBuilder
 
     End Function
     ''' <summary>
-    ''' Returns "P" or "N" from the first placed tile found in slot order. An outside service beam
-    ''' with P1 or P2 power gives "P", and a placed tile that is not a service beam gives "N".
+    ''' Returns "P" or "N" from the first placed outside service beam found in slot order. P1 or P2
+    ''' power gives "P"; any other power, or no such beam, gives "N".
     ''' </summary>
     Private Function PowerOfBeams() As String
         Dim i As Integer
@@ -611,11 +610,12 @@ Partial Public Class frmPanelBuilder
                             End Select
                         End If
                     Else
-                        Return "N"
+                        Continue For
                     End If
                 End If
             End With
         Next
+        Return "N"
     End Function
     ''' <summary>
     ''' Counts the placed beams and service beams on the outside face, using the same filter as the
