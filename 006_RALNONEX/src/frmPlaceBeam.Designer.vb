@@ -72,7 +72,7 @@ Partial Class frmPlaceBeam
         Me.optNonePower.Size = New System.Drawing.Size(151, 17)
         Me.optNonePower.TabIndex = 0
         Me.optNonePower.TabStop = True
-        Me.optNonePower.Text = "None Power & Data Access"
+        Me.optNonePower.Text = "None Power && Data Access"
         Me.optNonePower.UseVisualStyleBackColor = True
         '
         'cmdCancel
