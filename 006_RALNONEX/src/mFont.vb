@@ -92,7 +92,7 @@ Module mFont
         If FindSmallFonts() = False Then
             If MsgBox("Your computer is currently set to 'Large Fonts'. " & vbCrLf & _
                       "This program REQUIRES 'Small Fonts' to display and run correctly. " & vbCrLf & vbCrLf & _
-                      "Would you like to continue anyways? Some Function may not work correctly.", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, _
+                      "Would you like to continue anyways? Some Function may not work correctly.", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, _
                         " System Not Using Small Fonts") <> MsgBoxResult.Yes Then
                 Return True
             End If
