@@ -41,7 +41,7 @@ Module mMain
             If Windows.Forms.Screen.PrimaryScreen.Bounds.Width < 800 Then
 
                 MsgBox("Your current screen resolution is " & Screen.PrimaryScreen.Bounds.Width & "x" & Screen.PrimaryScreen.Bounds.Height & "." & vbCrLf & _
-                        "This program is designed to run at 800x600 or higher.", MsgBoxStyle.YesNo, "Screen resolution")
+                        "This program is designed to run at 800x600 or higher.", MsgBoxStyle.Exclamation, "Screen resolution")
 
             End If
 
