@@ -19,6 +19,7 @@ Module mPrint
         Dim InsertArrayCount As Integer 'Count of items inserted in the Array
         InsertArrayCount = 0
         Dim ARR_Index As Integer
+        Dim firstLine As Boolean
 
 
         For i = 0 To 1
@@ -99,25 +100,27 @@ Module mPrint
                         PanelOptionPreview(m).IndexLevel(InsertArrayCount) = .VeritcalPosition
 
 
+                        firstLine = (PanelOptionPreview(m).OC(InsertArrayCount) = "" And PanelOptionPreview(m).OD(InsertArrayCount) = "" And PanelOptionPreview(m).UL(InsertArrayCount) = "")
                         For j = 1 To .GTable_Counter
                             ' Unlike the frame loop, this one has no empty check, so every level
                             ' up to TileON_Level(j) adds a line.
                             For k = 1 To .TileON_Level(j)
-                                If PanelOptionPreview(m).OC(InsertArrayCount) = "" Then
+                                If firstLine Then
                                     PanelOptionPreview(m).OC(InsertArrayCount) = .sifData.ONs(j, k)
                                 Else
                                     PanelOptionPreview(m).OC(InsertArrayCount) = PanelOptionPreview(m).OC(InsertArrayCount) & Environment.NewLine & .sifData.ONs(j, k)
                                 End If
-                                If PanelOptionPreview(m).OD(InsertArrayCount) = "" Then
+                                If firstLine Then
                                     PanelOptionPreview(m).OD(InsertArrayCount) = .sifData.ODs(j, k)
                                 Else
                                     PanelOptionPreview(m).OD(InsertArrayCount) = PanelOptionPreview(m).OD(InsertArrayCount) & Environment.NewLine & .sifData.ODs(j, k)
                                 End If
-                                If PanelOptionPreview(m).UL(InsertArrayCount) = "" Then
+                                If firstLine Then
                                     PanelOptionPreview(m).UL(InsertArrayCount) = .sifData.OLs(j, k)
                                 Else
                                     PanelOptionPreview(m).UL(InsertArrayCount) = PanelOptionPreview(m).UL(InsertArrayCount) & Environment.NewLine & .sifData.OLs(j, k)
                                 End If
+                                firstLine = False
                             Next k
                         Next j
 
@@ -127,6 +130,7 @@ Module mPrint
         Next cp
 		' Itemcount is the last slot index, not a row count: two frames and three tiles fill slots
 		' 0 to 4 and give Itemcount 4.
+		If PanelOptionPreview Is Nothing OrElse PanelOptionPreview.GetUpperBound(0) < m Then ReDim Preserve PanelOptionPreview(m)
 		PanelOptionPreview(m).Itemcount = InsertArrayCount
 
 	End Sub
