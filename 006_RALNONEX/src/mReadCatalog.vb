@@ -154,10 +154,18 @@ Module mReadCatalog
 
                 End If
                 Cancel = True
+                sr.Close()
+                IO.File.Delete(sTempfilenameX)
+                IO.File.Delete(sTempFileNameY)
                 Exit Sub
             End If
         Else
-            If OptionCount = 0 Then Exit Sub
+            If OptionCount = 0 Then
+                sr.Close()
+                IO.File.Delete(sTempfilenameX)
+                IO.File.Delete(sTempFileNameY)
+                Exit Sub
+            End If
         End If
 
         Try
@@ -265,10 +273,11 @@ Module mReadCatalog
                     ReDim .sifData.OGs(TableCount, OptionCount)
                     ReDim .sifData.OLs(TableCount, OptionCount)
 
-                    ' Copies each group's options into the frame. Complete is set option by
-                    ' option: False when the option number is "?" or "??", True otherwise.
+                    ' Copies each group's options into the frame. Complete starts True and
+                    ' becomes False when any option number is "?" or "??".
                     ' FrameOptions and FrameOptionDescriptions gain each option number and
                     ' description followed by a space, added to any text they already hold.
+                    .Complete = True
                     For t = 1 To .GTable_Counter
                         .FrameON_Level(t) = optlevel(t)
 
@@ -276,8 +285,6 @@ Module mReadCatalog
                             .sifData.ONs(t, j) = ons(t, j)
                             If .sifData.ONs(t, j) = "??" Or .sifData.ONs(t, j) = "?" Then
                                 .Complete = False
-                            Else
-                                .Complete = True
                             End If
                             .sifData.ODs(t, j) = ods(t, j)
                             .FrameOptions &= ons(t, j) & " "
@@ -323,9 +330,10 @@ Module mReadCatalog
 
 
                     ' Copies groups exactly as for frames, building TileOptions and
-                    ' TileOptionDescriptions as space-separated lists and setting Complete from
-                    ' each option number in turn.
+                    ' TileOptionDescriptions as space-separated lists and clearing Complete when
+                    ' any option number is unresolved.
                     If .GTable_Counter > 0 Then
+                        .Complete = True
                         For t = 1 To .GTable_Counter
                             .TileON_Level(t) = optlevel(t)
 
@@ -334,8 +342,6 @@ Module mReadCatalog
                                 .sifData.ONs(t, j) = ons(t, j)
                                 If .sifData.ONs(t, j) = "??" Or .sifData.ONs(t, j) = "?" Then
                                     .Complete = False
-                                Else
-                                    .Complete = True
                                 End If
                                 .sifData.ODs(t, j) = ods(t, j)
                                 .sifData.OLs(t, j) = ols(t, j)
