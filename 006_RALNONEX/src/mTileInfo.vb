@@ -221,6 +221,7 @@ Module mTileInfo
             Return ""
         End If
         If TheHeight.Length = 1 Then TheHeight = "0" + TheHeight
+        HeightWidth = TheHeight + TheWidth
         Select Case cTile(Index).Type
             Case Types.None_PT
 
