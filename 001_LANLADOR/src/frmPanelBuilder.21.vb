@@ -15,11 +15,12 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>
     ''' Dispatches on the clicked item's Tag string, so a toolbar item does nothing unless its Tag
-    ''' matches one of these cases exactly. On Error Resume Next means an item with no Tag, or an
-    ''' action that raises, is passed over without a message.
+    ''' matches one of these cases exactly. On Error Resume Next means an item with no Tag is passed
+    ''' over without a message; any other error is reported to the user after the action.
     ''' </summary>
     Private Sub MnuToolBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MnuToolBar.ItemClicked
         On Error Resume Next
+        Err.Clear()
         Select Case e.ClickedItem.Tag.ToString
             Case "New"
                 Menu_Click("New")
@@ -60,6 +61,9 @@ Partial Public Class frmPanelBuilder
                 boolCatalogView = btCatalogView.Checked
                 INI_Write("Options", "Catalog View", boolCatalogView, strPathINI)
         End Select
+        If Err.Number <> 0 AndAlso e.ClickedItem.Tag IsNot Nothing Then
+            MsgBox("The action could not be completed: " & Err.Description)
+        End If
 
     End Sub
 

@@ -221,8 +221,8 @@ Partial Public Class frmPanelBuilder
                         Insidepanel(index).Cursor = InsertStatus(True)
                     End If
                 Else
-                    ' Out of range, the refusal cursor goes on the form rather than on the panel.
-                    Me.Cursor = InsertStatus(False)
+                    ' Out of range, the refusal cursor goes on the panel.
+                    Insidepanel(index).Cursor = InsertStatus(False)
                 End If  'end bad value check
             Else
                 ' Without Ctrl, moving over a panel with a captured tile only resets the form
@@ -351,7 +351,7 @@ Partial Public Class frmPanelBuilder
                         Outsidepanel(index).Cursor = InsertStatus(True)
                     End If
                 Else
-                    Me.Cursor = InsertStatus(False)
+                    Outsidepanel(index).Cursor = InsertStatus(False)
                 End If  'end test for good point
             Else
                 Me.Cursor = Cursors.Arrow
@@ -434,8 +434,9 @@ Partial Public Class frmPanelBuilder
         'IF DELETING A TILE ON LEFT/RIGHT THERE MUST BE TWO CALLS TO Left_Right_Position.
         For N = 0 To 14
             If cTile(N).Placed = True Then
-                ' Example: a placed tile with Left 100, Width 50 and Top 200 blocks any X1 from 80
-                ' to 150 when Y1 is at most 200 and Y2 is greater than 220.
+                ' Example: a placed tile with Left 100, Width 50, Top 200 and Height 30 blocks any X1
+                ' from 80 to 150 when Y1 is at most 200 and Y2 is greater than 220, or when Y1 lies
+                ' between 200 and 230.
                 Dim X1Bottom, Y1Bottom, X1Top, Y1Top As Integer
                 Y1Top = cTile(N).Top 'X1, Y1Top, ALL MAKE UP THE TOP LINE OF A TILE. CHECKING ANALAGOUS TO XYT
                 Y1Bottom = cTile(N).Top + cTile(N).Height
@@ -444,8 +445,7 @@ Partial Public Class frmPanelBuilder
                 'top check, and checks below to arch t t/lower g level. // bottom level (arch w/t top/bottom/lowrr t), and checks above to arch t t/middle g
                 If X1 <= X1Top And _
                   X1 >= X1Bottom - 20 And _
-                  Y1 <= Y1Top And _
-                  Y2 > Y1Top + 20 Then
+                  ((Y1 <= Y1Top And Y2 > Y1Top + 20) Or (Y1 > Y1Top And Y1 < Y1Bottom)) Then
 
                     Return True
                 End If
