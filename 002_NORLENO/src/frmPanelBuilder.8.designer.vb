@@ -353,7 +353,7 @@ Partial Public Class frmPanelBuilder
         Me.mnuClose.Image = CType(resources.GetObject("mnuClose.Image"), System.Drawing.Image)
         Me.mnuClose.ImageTransparentColor = System.Drawing.Color.White
         Me.mnuClose.Name = "mnuClose"
-        Me.mnuClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.mnuClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F4), System.Windows.Forms.Keys)
         Me.mnuClose.Size = New System.Drawing.Size(206, 22)
         Me.mnuClose.Tag = "Close"
         Me.mnuClose.Text = "&Close"
@@ -443,7 +443,7 @@ Partial Public Class frmPanelBuilder
         Me.mnuRemoveAll.Image = CType(resources.GetObject("mnuRemoveAll.Image"), System.Drawing.Image)
         Me.mnuRemoveAll.ImageTransparentColor = System.Drawing.Color.White
         Me.mnuRemoveAll.Name = "mnuRemoveAll"
-        Me.mnuRemoveAll.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.mnuRemoveAll.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
         Me.mnuRemoveAll.Size = New System.Drawing.Size(246, 22)
         Me.mnuRemoveAll.Text = "Remove All Add-On Frame"
         Me.mnuClearAll.Image = CType(resources.GetObject("mnuClearAll.Image"), System.Drawing.Image)

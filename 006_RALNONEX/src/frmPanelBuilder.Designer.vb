@@ -697,7 +697,7 @@ Partial Class frmPanelBuilder
         Me.mnuCRemoveAll.Image = CType(resources.GetObject("mnuCRemoveAll.Image"), System.Drawing.Image)
         Me.mnuCRemoveAll.ImageTransparentColor = System.Drawing.Color.White
         Me.mnuCRemoveAll.Name = "mnuCRemoveAll"
-        Me.mnuCRemoveAll.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.mnuCRemoveAll.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
         Me.mnuCRemoveAll.Size = New System.Drawing.Size(259, 22)
         Me.mnuCRemoveAll.Text = "Remove All Clamp-On Screen"
         '
