@@ -275,7 +275,7 @@ Partial Class frmPanelBuilder
         Me.Ex_GlazedSymmetric2.Size = New System.Drawing.Size(115, 36)
         Me.Ex_GlazedSymmetric2.StackOnLevel = 0
         Me.Ex_GlazedSymmetric2.TabIndex = 124
-        Me.Ex_GlazedSymmetric2.Tag = "1"
+        Me.Ex_GlazedSymmetric2.Tag = "2"
         Me.Ex_GlazedSymmetric2.TileBottom = 0
         Me.Ex_GlazedSymmetric2.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
         Me.Ex_GlazedSymmetric2.TileHeight = TLE_EuroPad.TileHeights.TH_30
@@ -557,7 +557,7 @@ Partial Class frmPanelBuilder
         Me.Ex_GlasedCorridor2.Size = New System.Drawing.Size(115, 36)
         Me.Ex_GlasedCorridor2.StackOnLevel = 0
         Me.Ex_GlasedCorridor2.TabIndex = 129
-        Me.Ex_GlasedCorridor2.Tag = "1"
+        Me.Ex_GlasedCorridor2.Tag = "2"
         Me.Ex_GlasedCorridor2.TileBottom = 0
         Me.Ex_GlasedCorridor2.TileFrameStyle = TLE_EuroPad.TileFrameStyles.N
         Me.Ex_GlasedCorridor2.TileHeight = TLE_EuroPad.TileHeights.TH_30
