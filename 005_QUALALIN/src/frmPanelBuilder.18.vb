@@ -451,10 +451,9 @@ Partial Public Class frmPanelBuilder
 					.Filter = "pty files (*.pty)|*.pty|All files (*.*)|*.*"
 					.InitialDirectory = strTheProjectPath
 					If .ShowDialog = Windows.Forms.DialogResult.OK Then
-						' InStrRev uses binary comparison by default, so only a name containing
-						' lower-case ".pty" goes on; choosing "*.*" with another extension does
-						' nothing.
-						Dim n1 As Integer = InStrRev(.FileName, ".pty")
+						' Only a name containing ".pty", in any case, goes on; choosing "*.*"
+						' with another extension does nothing.
+						Dim n1 As Integer = InStrRev(.FileName, ".pty", -1, CompareMethod.Text)
 						If n1 > 0 Then
 							itemStream = .OpenFile() ' This actually doesn't appear to do anything with the opened file
 							If Not (itemStream Is Nothing) Then

@@ -69,10 +69,9 @@ Module mMain
             ' The return value is not checked, so startup goes on whichever answer the user gives.
             UsingLargFont()
 
-            ' Only the width is tested, so a 1024x600 screen passes. The Yes/No answer to the
-            ' message is not used.
+            ' Only the width is tested, so a 1024x600 screen passes.
             If Screen.PrimaryScreen.Bounds.Width < 800 Then
-                MsgBox("Your current screen resolution is " & Screen.PrimaryScreen.Bounds.Width & "x" & Screen.PrimaryScreen.Bounds.Height & "." & vbCrLf & "This program is designed to run at 800x600 or higher.", MsgBoxStyle.YesNo, "Screen resolution")
+                MsgBox("Your current screen resolution is " & Screen.PrimaryScreen.Bounds.Width & "x" & Screen.PrimaryScreen.Bounds.Height & "." & vbCrLf & "This program is designed to run at 800x600 or higher.", MsgBoxStyle.Exclamation, "Screen resolution")
             End If
 
             sMyDocument = GetMyDocumentsDir()
