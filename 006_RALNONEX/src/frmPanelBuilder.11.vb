@@ -353,6 +353,7 @@ Partial Public Class frmPanelBuilder
             .Text = mDeclare.STITLE
             .lblPrompt.Text = "The file '" & """" & strPanelTypeName & """ already exists."
             .ShowDialog()
+            .Dispose()
         End With
         ' The answer comes from the shared Cancel flag rather than from the ShowDialog
         ' result, so the prompt form must set that flag before it closes.

@@ -256,9 +256,10 @@ Partial Public Class frmPanelBuilder
         OptionCheckMarkerOff(False)
         ' Lets the hidden markers repaint before the capture so they do not show in the image.
         Application.DoEvents()
-        bmpPanelType = cCopy.GetFormImage(pnlType)
-
-        bmpPanelType = mComm.ResizedBitmap("0.85", bmpPanelType)
+        Dim captured As Bitmap = cCopy.GetFormImage(pnlType)
+        If bmpPanelType IsNot Nothing Then bmpPanelType.Dispose()
+        bmpPanelType = mComm.ResizedBitmap("0.85", captured)
+        captured.Dispose()
         ' Shows the markers again once the bitmap has been taken.
         OptionCheckMarkerOff(True)
     End Sub

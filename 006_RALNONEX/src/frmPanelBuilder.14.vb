@@ -227,6 +227,7 @@ Partial Public Class frmPanelBuilder
                         If i = 0 Then
                             Dim NewfrmPanel As New frmPlaceBeam
                             NewfrmPanel.ShowDialog()
+                            NewfrmPanel.Dispose()
                         End If
 
                         aTile.ServiceBeamPower = SBMPower
@@ -307,6 +308,7 @@ Partial Public Class frmPanelBuilder
                         If i = 2 Then
                             Dim NewfrmPanel As New frmPlaceBeam
                             NewfrmPanel.ShowDialog()
+                            NewfrmPanel.Dispose()
                         End If
 
                         aTile.ServiceBeamPower = SBMPower
@@ -428,12 +430,14 @@ Partial Public Class frmPanelBuilder
                 If cTile(Index).Type = Types.Whiteboard Then
                     Dim newWhiteboardConfig As New frmWhiteboardCnfg
                     newWhiteboardConfig.ShowDialog()
+                    newWhiteboardConfig.Dispose()
                     cTile(Index).WConfiguration = WhiteboardOption
                     cTile(Index).PartNumber = FindPartNumber_Tile(Index, ConvertTileHeight_TH_STR(cTile(Index).TileHeight), "xx")
 
                 ElseIf cTile(Index).Type = Types.Accessory Then
                     Dim newAccessoryConfig As New frmAccessoryCnfg
                     newAccessoryConfig.ShowDialog()
+                    newAccessoryConfig.Dispose()
                     cTile(Index).AConfiguration = AccessoryOption
                     cTile(Index).PartNumber = FindPartNumber_Tile(Index, ConvertTileHeight_TH_STR(cTile(Index).TileHeight), "xx")
                 End If
@@ -647,7 +651,7 @@ Partial Public Class frmPanelBuilder
         Me.Cursor = cCursors.customCursors(0)
         intcurrentTile = FindAvailableTileIndex()
         If intcurrentTile = 100 Then
-            MsgBox("Error - Ran out of Screens to place.", MsgBoxStyle.Question Or MsgBoxStyle.Information, "  ProjectPanel - Error")
+            MsgBox("Error - Ran out of Screens to place.", MsgBoxStyle.Information, "  ProjectPanel - Error")
             Return
         End If
 

@@ -266,6 +266,8 @@ Public Module mComm
         newBmp = New Bitmap(CInt(oldBmp.Width * sngRatio), CInt(oldBmp.Height * sngRatio))
         g = Graphics.FromImage(newBmp)
         g.DrawImage(oldBmp, 0, 0, newBmp.Width + 1, newBmp.Height + 1)
+        g.Dispose()
+        oldBmp.Dispose()
 
         Return newBmp
 
