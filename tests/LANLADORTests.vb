@@ -319,6 +319,66 @@ Public Class LANLADORTests
     End Sub
 
     <Fact>
+    Public Sub SpecialWidthSifGivesTheSpecialCodeToSpecialPartsOnly()
+        Dim dir As String = NewProject("L25")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        IntcurrentTile = FrameWithTile(f).Index
+        Using a As New Answerer(Sub(w As Form)
+                                    DirectCast(w, frmSpecials).txtWidth.Text = "40"
+                                    DirectCast(w, frmSpecials).txtcustomerRequest.Text = "501"
+                                    Answerer.Button(w, "OK").PerformClick()
+                                End Sub)
+            f.mnuMakeSpecials.PerformClick()
+        End Using
+        SaveAs(f, "W1")
+        Dim sif As String = IO.File.ReadAllText(dir & "/SIFFILES/40W1.sif")
+        Assert.Matches("PN=PAA2640\r?\n((?!PN=|MC=).*\r?\n)*MC=SPC\r?\n", sif)
+        Assert.Matches("PN=PE3640\r?\n((?!PN=|MC=).*\r?\n)*MC=TOS\r?\n", sif)
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub TotalStackHeightCountsEveryStackOn()
+        Assert.True(StartPB())
+        cPanel(0).AddOn_Add(cTOSPanel.PanelHeights.PH_6, cTOSPanel.PanelTypes.AddOn)
+        cPanel(0).AddOn_Add(cTOSPanel.PanelHeights.PH_15, cTOSPanel.PanelTypes.AddOn)
+        cPanel(0).AddOn_Add(cTOSPanel.PanelHeights.PH_15, cTOSPanel.PanelTypes.AddOn)
+        Assert.Equal(cTOSPanel.PanelHeights.PH_36, cPanel(0).Find_TotalHeight_StackOns())
+    End Sub
+
+    <Fact>
+    Public Sub OverPanelOfAnOldFileIsDroppedAndTheAddOnAboveItIsKept()
+        Dim dir As String = NewProject("L27")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        ChooseFrame(f)
+        For i As Integer = 1 To 2
+            Run(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame_1, Click)
+            Run(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_1, Click)
+        Next
+        SaveAs(f, "V1")
+        f.mnuNew.PerformClick()
+        INI_Write("Panels", "1_pType", "7", dir & "/V1.pty")
+        f.lstTypesList.SelectedItem = "V1.pty"
+        Using a As New Answerer()
+            Run(f, "OpenPanelTypeSelected")
+            Assert.Contains("Over Panel", a.Seen(0))
+        End Using
+        Assert.Equal(1, cPanel(0).StackOnCount)
+        Assert.Equal("True", INI_Read("Panels", "1_Visible", dir & "/V1.pty"))
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub PreviewOfALaterTypeWithoutOptionsGetsAnEmptyEntry()
+        NewProject("L26")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        ReDim RALNONEX.PanelOptionPreview(0)
+        Run(f, "SetupPanelOptionStructure", 1)
+        Assert.Equal(-1, RALNONEX.PanelOptionPreview(1).ItemCount)
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
     Public Sub TypeNameDescriptionAndSifTags()
         Dim dir As String = NewProject("L14")
         Dim f As frmPanelBuilder = OpenBuilder()
