@@ -439,4 +439,110 @@ Public Class NORLENOTests
         CloseBuilder(f)
     End Sub
 
+    <Fact>
+    Public Sub PreviewTakesALaterTypeWithoutOptionRows()
+        Dim dir As String = NewProject("N26")
+        ' a type file with no frame, trim or tile
+        IO.File.WriteAllText(dir & "/P2.pty", "[PanelBuilder Info]" & vbCrLf & "Name=ProjectPanel for Selrilia Leverage" & vbCrLf & "Panel Type=P2")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        Frame(f)
+        f.cboTypes.Text = "P1"
+        f.btnSaveType.PerformClick()
+        ' the list follows the folder's order; the empty type goes last
+        f.lstTypesList.Items.Remove("P2.pty")
+        f.lstTypesList.Items.Add("P2.pty")
+        f.lstTypesList.SelectedItems.Add("P1.pty")
+        f.lstTypesList.SelectedItems.Add("P2.pty")
+        Using a As New Answerer()
+            f.mnuCPreview.PerformClick()
+            Assert.Equal("Print Preview|frmPreview", a.Seen(0))
+        End Using
+        Assert.Equal(-1, RALNONEX.PanelOptionPreview(1).ItemCount)
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub TheTopTrimRecordOfASifFileHasOneTag1Line()
+        Dim dir As String = NewProject("N27")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        Frame(f)
+        f.btnSaveType.PerformClick()
+        Dim sif As String = IO.File.ReadAllText(dir & "/SIFFILES/3636.sif")
+        Dim trim As String = sif.Substring(sif.IndexOf("PN=KTR"))
+        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(trim, "^T1=", Text.RegularExpressions.RegexOptions.Multiline).Count)
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub AWoodTileKeepsTheWidthsItCannotTakeOutOfTheSifFiles()
+        Dim dir As String = NewProject("N28")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        Frame(f, "Ex_Standard_MouseDown", f.Ex_Standard1)
+        Assert.True(Drop(f, "Ex_Wood6_MouseDown", f.Ex_Wood6, f.OutsidePanel_0, 1, 1).Placed)
+        ' a whiteboard placed after it takes any width
+        Assert.True(Drop(f, "Ex_Whiteboard_MouseDown", f.Ex_Whiteboard30, f.OutsidePanel_0, 1, 20).Placed)
+        f.btnSaveType.PerformClick()
+        Assert.Equal(5, IO.Directory.GetFiles(dir & "/SIFFILES", "*42.sif").Length)
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub ASpecialRefusedByOKIsNotSavedWhenTheWindowIsClosed()
+        NewProject("N31")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        Frame(f)
+        Dim t As TLEPAD = Acoustic30(f)
+        Pick(f, t)
+        ' a width of only a point is refused too, and the title bar's close then saves nothing
+        Using a As New Answerer(Sub(p As Form)
+                                    Dim s As frmSpecials = DirectCast(p, frmSpecials)
+                                    s.txtWidth.Text = "."
+                                    s.btnOk.PerformClick()
+                                    p.Close()
+                                End Sub, Answerer.Press("OK"))
+            f.mnuMakeSpecials.PerformClick()
+            Assert.Contains("Width cannot", a.Seen(1))
+        End Using
+        Assert.False(t.Specials.special)
+        Assert.Equal("KES30xx", t.PartNumber)
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub ACatalogReloadListsOnlyItsOwnOptionsAndAnUnresolvedOneKeepsTheTileIncomplete()
+        cTile(0) = New TLEPAD
+        Dim read As Action(Of String()) = Sub(lines As String())
+                                              Dim x As String = IO.Path.GetTempFileName(), y As String = IO.Path.GetTempFileName()
+                                              IO.File.WriteAllLines(x, lines)
+                                              NORLENO.ReadCatalogTempFile(0, x, y, False)
+                                          End Sub
+        read({"PN=KES30", "G0=Fabric", "PO=1", "ON=??", "PO=2", "ON=F2"})
+        Assert.False(cTile(0).Complete)
+        read({"PN=KES30", "G0=Fabric", "PO=1", "ON=F1"})
+        Assert.True(cTile(0).Complete)
+        Assert.Equal("F1 ", cTile(0).TileOptions)
+    End Sub
+
+    <Fact>
+    Public Sub ImportedFrameOptionsWhoseLastRowRepeatsAnEarlierNumberFillEverySlot()
+        Assert.True(StartPB())
+        RALNONEX.dsPanelFrameOptions = New DataSet
+        Dim table As DataTable = RALNONEX.dsPanelFrameOptions.Tables.Add("PanelFrameOptions")
+        For c As Integer = 0 To 7
+            table.Columns.Add()
+        Next
+        RALNONEX.PanelFrameOptionData = New String(7, 2) {}
+        For r As Integer = 0 To 2
+            table.Rows.Add()
+            RALNONEX.PanelFrameOptionData(0, r) = "36S"
+            RALNONEX.PanelFrameOptionData(1, r) = {"GR", "LG", "GR"}(r)
+            RALNONEX.PanelFrameOptionData(4, r) = {"1", "2", "1"}(r)
+            RALNONEX.PanelFrameOptionData(7, r) = {"0", "1", "1"}(r)
+        Next
+        RALNONEX.ImportPanelTypeName = {"36S"}
+        NORLENO.mXpressPanelTypeData.ImportingPanelFrameOptions(0)
+        Assert.Equal(2, cPanel(0).FrameON_Counter)
+        Assert.Equal({"GR", "LG"}, {cPanel(0).sifData.ONs(1, 1), cPanel(0).sifData.ONs(1, 2)})
+    End Sub
+
 End Class
