@@ -211,6 +211,22 @@ Public Class PRIROLIXTests
     End Sub
 
     <Fact>
+    Public Sub B07b_CtrlClickRefusesACopyThatHangsBelowThePanel()
+        NewProject("B7b")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        IntcurrentTile = Panel42(f)
+        f.mnuInsertTile.PerformClick()
+        Run(f, "frmBuilder_KeyDown", f, New KeyEventArgs(Keys.ControlKey))
+        Dim inside As Control = f.InsidePanel_0
+        ' a 15" copy whose top lies a third of a level below the level 1 line
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, 5, Tile_Level1 + 15 - f.PointToClient(inside.PointToScreen(Point.Empty)).Y, 0)
+        Run(f, "InsidePanel_MouseMove", inside, e)
+        Run(f, "InsidePanel_MouseDown", inside, e)
+        Assert.Equal(1, Placed())
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
     Public Sub B08_MatchCopiesTheOutsideTilesInside()
         NewProject("B8")
         Dim f As frmPanelBuilder = OpenBuilder()
@@ -414,6 +430,35 @@ Public Class PRIROLIXTests
         Assert.Equal("TTTRxx", cPanel(0).TopTrimPartnumber)
         Assert.Equal("Radius Top Trim 36""w", cPanel(0).TopTrimOption.PD)
         Assert.Equal("THA15xx", cTile.First(Function(x) x.Placed).PartNumber)
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub B16b_SaveNamesEachAddOnSymbolByItsOwnHeight()
+        Dim dir As String = NewProject("B16b")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        Panel42(f)
+        ' a 15" add-on under a 6" one
+        For Each pic As PictureBox In {f.Ex_AddFrame5, f.Ex_AddFrame4}
+            Run(f, "Ex_AddFrame_MouseMove", pic, Left)
+            Run(f, "Ex_AddFrame_MouseDown", pic, Left)
+        Next
+        f.cboTypes.Text = "S63"
+        f.btnSaveType.PerformClick()
+        Assert.Matches("-1536S_3", IO.File.ReadAllText(dir & "/3DSYM/S63.msb"))
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub B17b_AFileThatFailsToLoadLeavesTheOptionWindowOn()
+        NewProject("B17b")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        PRIROLIX.mDeclare.ShowOptionWindow = True
+        Using a As New Answerer()
+            Assert.False(CBool(Run(f, "Load_PTY", strTheProjectPath & "/Missing.pty")))
+            Assert.Contains("could not be located", a.Seen(0))
+        End Using
+        Assert.True(PRIROLIX.mDeclare.ShowOptionWindow)
         CloseBuilder(f)
     End Sub
 
