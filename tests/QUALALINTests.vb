@@ -310,4 +310,22 @@ Public Class QUALALINTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TileHeightTextRoundTripsFor23And42()
+        Assert.Equal("42", ConvertTileHeight_TH_STR(TDIPAD.TileHeights.TH_42))
+        Assert.Equal(TDIPAD.TileHeights.TH_23, ConvertTileHeight_STR_TH(ConvertTileHeight_TH_STR(TDIPAD.TileHeights.TH_23)))
+    End Sub
+
+    <Fact>
+    Public Sub PlacementTintKeepsTheTilePicture()
+        Using t As New TDIPAD, bmp As New Bitmap(4, 4)
+            t.Picture = bmp
+            t.Placeable = DragButton.PlacementConstants.Place_OK
+            Assert.Null(t.BackgroundImage)
+            t.Placeable = DragButton.PlacementConstants.Place_Default
+            Assert.Same(bmp, t.Picture)
+            Assert.Same(bmp, t.BackgroundImage)
+        End Using
+    End Sub
+
 End Class
