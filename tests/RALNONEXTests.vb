@@ -446,4 +446,66 @@ Public Class RALNONEXTests
         CloseBuilder(f)
     End Sub
 
+    <Fact>
+    Public Sub TranslucentScreenWritesEverySymbolOfItsWidths()
+        Dim dir As String = NewProject("R21")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        Drop(f, "ex_Translucent_MouseDown", f.ex_Translucent4, Tile_Level3)
+        f.cboTypes.Text = "TR"
+        f.btnSaveType.PerformClick()
+        ' a translucent screen takes the widths 18 to 60 and 72 to 96, not 66
+        Dim msb As String = IO.File.ReadAllText(dir & "/3DSYM/TR.msb")
+        Assert.Contains("NumSym=26", msb)
+        Assert.Equal(26, System.Text.RegularExpressions.Regex.Matches(msb, "\[Sym_\d+\]").Count)
+        Assert.Contains("BL=96TR-3", msb)
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub PoweredServiceBeamGivesThePowerAttribute()
+        NewProject("R22")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        Run(f, "Ex_ScreenAssembly_MouseDown", f.Ex_ScreenAssembly1, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Using a As New Answerer(Answerer.Press("Yes"), Pick("One Side", "OK"))
+            Drop(f, "Ex_Fabric_MouseDown", f.Ex_Fabric4, Tile_Level5)
+        End Using
+        Assert.Contains("-P-", f.FindAtrValue())
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub FabricBackOfAnAccessoryIsLabelledAsSuch()
+        NewProject("R23")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        Dim i As Integer
+        Using a As New Answerer(Pick("Both Sides", "Ok"))
+            i = Drop(f, "Ex_Accessory_MouseDown", f.Ex_Accessory4, Tile_Level3)
+        End Using
+        IntcurrentTile = CShort(Run(f, "FindPad_OppositeSide_Idx", i))
+        Run(f, "mnuPopupTile_Opening", Nothing, New System.ComponentModel.CancelEventArgs)
+        Using a As New Answerer(Pick("One Side", "Ok"))
+            f.mnuChangeWhiteboardCnfg.PerformClick()
+        End Using
+        Assert.Equal(RIEPAD.Types.Fabric, cTile(i).Type)
+        Assert.EndsWith("/Accessory", CStr(Run(f, "FindTileColorLabel", cTile(i).ButtonColor, i)))
+        CloseBuilder(f)
+    End Sub
+
+    <Fact>
+    Public Sub ImportWithoutTypesLeavesTheTabsWorking()
+        Dim dir As String = NewProject("R24")
+        Dim f As frmPanelBuilder = OpenBuilder()
+        IO.File.WriteAllText(dir & "/catalog.mdb", "")
+        CatalogCode = "NONE"
+        Using a As New Answerer(FileName(dir & "/catalog.mdb", "Open"))
+            f.mnuImport.PerformClick()
+            Assert.Contains("No panel type found", a.Seen(1))
+        End Using
+        CatalogCode = "OBRELIA"
+        Assert.False(Wait)
+        f.TabG_5.Checked = True
+        Assert.Equal(FlatStyle.Flat, f.TabG_5.FlatStyle)
+        CloseBuilder(f)
+    End Sub
+
 End Class
