@@ -20,7 +20,7 @@ CREATE TABLE Finishes (Link_ID INT, Code VARCHAR(20), Description VARCHAR(80), U
 
 INSERT INTO Catalogs VALUES (1, 'TOS'), (2, 'TLE'), (3, 'TQL'), (4, 'TALNEDOR'), (5, 'BELROLIO'), (6, 'OBRELIA');
 
--- OBRELIA (006_RALNONEX): screen assemblies JX<height><width>, screens JC<type><height><width>, beams JFY<width>.
+-- OBRELIA (RALNONEX): screen assemblies JX<height><width>, screens JC<type><height><width>, beams JFY<width>.
 INSERT INTO Items VALUES
  (601, 6, 'JX2318', NULL, 0, 18, 23, 'Screen assembly 23"H x 18"W'),
  (602, 6, 'JX4318', NULL, 0, 18, 43, 'Screen assembly 43"H x 18"W'),
@@ -67,7 +67,7 @@ INSERT INTO TypeElements SELECT ID + 50, TypeID, PN, PD, `Order`, 1, Height FROM
 INSERT INTO TypeElemFinishes SELECT Link_ID + 50, `Order`, Code, Description, GroupDescr, Upcharge, Level FROM TypeElemFinishes WHERE Link_ID BETWEEN 601 AND 608;
 
 -- The other product lines (part numbers as their FindPartNumber_* functions build them, width 36):
--- TOS (001_LANLADOR), TLE and TQL (002_NORLENO), TALNEDOR (004_PRIROLIX), BELROLIO (005_QUALALIN).
+-- TOS (LANLADOR), TLE and TQL (NORLENO), TALNEDOR (PRIROLIX), BELROLIO (QUALALIN).
 INSERT INTO Items VALUES
  (101, 1, 'PE3636', '36A', 2, 36, 36, 'Power panel 36"H x 36"W'),
  (102, 1, 'PAA2636', NULL, 0, 36, 26, 'Acoustic tile 26"H x 36"W'),
@@ -139,7 +139,7 @@ INSERT INTO TypeElemFinishes VALUES
  (503, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0), (504, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (505, 1, 'LM2', 'Laminate, maple', 'Surface', '10', 0), (506, 1, 'PT2', 'Paint, black', 'Finish', '', 0);
 
--- OBRELIA (006_RALNONEX): every part its palette forms at its widths, 18 and 42 (with a powered service beam): screen assemblies, clamp-ons JCT1<height><width>, screens of each type, whiteboards JCR<WF|WW>, accessories JCQ<AF|AA>, beams, service beams JFL<width><power>.
+-- OBRELIA (RALNONEX): every part its palette forms at its widths, 18 and 42 (with a powered service beam): screen assemblies, clamp-ons JCT1<height><width>, screens of each type, whiteboards JCR<WF|WW>, accessories JCQ<AF|AA>, beams, service beams JFL<width><power>.
 INSERT INTO Items VALUES
  (613, 6, 'JX8318', NULL, 0, 18, 83, 'Screen assembly 83"H x 18"W'),
  (614, 6, 'JCT11218', NULL, 0, 18, 12, 'Clamp-on screen 12"H x 18"W'),
@@ -278,7 +278,7 @@ INSERT INTO Finishes VALUES
  (681, 'AC1', 'Acrylic, frosted', '', 1, 'Translucent', 0), (682, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
  (683, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0), (684, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
  (685, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0);
--- BELROLIO (005_QUALALIN): the rest of the walls, add-on windows and tiles its palette forms, power fascias in each option of their window (width 66 unless centered).
+-- BELROLIO (QUALALIN): the rest of the walls, add-on windows and tiles its palette forms, power fascias in each option of their window (width 66 unless centered).
 INSERT INTO Items VALUES
  (506, 5, 'UNPER4236', NULL, 0, 36, 42, 'Elevated panel wall 42"H x 36"W'),
  (507, 5, 'UNPER5136', NULL, 0, 36, 51, 'Elevated panel wall 51"H x 36"W'),
@@ -1249,7 +1249,7 @@ INSERT INTO Finishes VALUES
  (5646, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (5647, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
  (5648, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0), (5649, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0),
  (5650, 'F1', 'Fabric, blue', '', 1, 'Fabric', 0);
--- TOS (001_LANLADOR): every part its palette forms at width 36: power, modular power, super and door frames (each handle and swing), add-ons PX/PXL/PXD, square top trim, and each tile of each palette height.
+-- TOS (LANLADOR): every part its palette forms at width 36: power, modular power, super and door frames (each handle and swing), add-ons PX/PXL/PXD, square top trim, and each tile of each palette height.
 INSERT INTO Items VALUES
  (106, 1, 'PE5136', NULL, 0, 36, 51, 'Power panel 51"H x 36"W'),
  (107, 1, 'PE6036', NULL, 0, 36, 60, 'Power panel 60"H x 36"W'),
@@ -1396,7 +1396,7 @@ INSERT INTO Finishes VALUES
  (189, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0), (190, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
  (191, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0), (192, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0),
  (193, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0), (194, 'PT1', 'Paint, titanium', '', 1, 'Finish', 0);
--- TALNEDOR (004_PRIROLIX): the frames, door panels, add-ons, top trims and tiles the palette forms (width 36).
+-- TALNEDOR (PRIROLIX): the frames, door panels, add-ons, top trims and tiles the palette forms (width 36).
 INSERT INTO Items VALUES
  (405, 4, 'TPMN3636', NULL, 0, 36, 36, 'Modular panel frame 36"H x 36"W'),
  (406, 4, 'TPMN5136', NULL, 0, 36, 51, 'Modular panel frame 51"H x 36"W'),
@@ -1546,7 +1546,7 @@ INSERT INTO Finishes VALUES
  (497, 'CL', 'Glass, clear', '', 1, 'Glazing', 0), (498, 'CL', 'Glass, clear', '', 1, 'Glazing', 0),
  (499, 'CL', 'Glass, clear', '', 1, 'Glazing', 0), (4100, 'CL', 'Glass, clear', '', 1, 'Glazing', 0),
  (4101, 'CL', 'Glass, clear', '', 1, 'Glazing', 0), (4102, 'CL', 'Glass, clear', '', 1, 'Glazing', 0);
--- TLE and TQL (002_NORLENO): every part its palette forms at width 36 (frames in the six frame styles, door, add-ons, wood top trim, tiles with each tile option); TQL the same less the tiles and wood trim it marks unavailable, plus its metal top trim.
+-- TLE and TQL (NORLENO): every part its palette forms at width 36 (frames in the six frame styles, door, add-ons, wood top trim, tiles with each tile option); TQL the same less the tiles and wood trim it marks unavailable, plus its metal top trim.
 INSERT INTO Items VALUES
  (207, 2, 'KPWT3036', NULL, 0, 36, 30, 'Standard panel 30"H x 36"W, conventional'),
  (208, 2, 'KPET3036', NULL, 0, 36, 30, 'Standard panel 30"H x 36"W, elevated'),

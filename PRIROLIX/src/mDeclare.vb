@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ''' <summary>
-''' The builder's globals, as 005's mDeclare holds them for its own line, typed to this line's
+''' The builder's globals, as QUALALIN's mDeclare holds them for its own line, typed to this line's
 ''' frame (cTSTPanel) and tile (TSTPAD). The project, type name and print selection globals that
 ''' the shared forms exchange are RALNONEX's mShared.
 ''' </summary>
