@@ -837,14 +837,14 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     '-------------------------------------------------------------------------------------------------------------------
-    Private Sub mnuSIFTag1SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3SideLevel.Click
+    Private Sub mnuSIFTag3SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3SideLevel.Click
         ' Wired to mnuSIFTag3SideLevel and calls sifOption_Color with False; the colour item below
         ' passes True.
         sifOption_Color(False)
     End Sub
 
     '-------------------------------------------------------------------------------------------------------------------
-    Private Sub mnuSIFTag1Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3Color.Click
+    Private Sub mnuSIFTag3Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3Color.Click
         ' Handles mnuSIFTag3Color; the only difference from the side-level handler is the True
         ' argument.
         sifOption_Color(True)

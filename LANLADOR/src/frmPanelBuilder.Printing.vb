@@ -16,13 +16,13 @@ Partial Public Class frmPanelBuilder
     ''' The capture is scaled by "0.85" and the markers are shown again afterwards.
     ''' </summary>
     Private Sub PicturePanelType()
-        OptionCheckMarkerOff(False)
+        ShowOptionCheckMarkers(False)
         Application.DoEvents()
         Dim captured As Bitmap = cCopy.GetFormImage(pnlType)
         If bmpPanelType IsNot Nothing Then bmpPanelType.Dispose()
         bmpPanelType = ResizedBitmap("0.85", captured)
         If captured IsNot bmpPanelType Then captured.Dispose()
-        OptionCheckMarkerOff(True)
+        ShowOptionCheckMarkers(True)
     End Sub
 
     ''' <summary>
@@ -48,19 +48,19 @@ Partial Public Class frmPanelBuilder
     ''' and widens it to 325. Only placed tiles are touched, and the width changes only when at
     ''' least one outside panel is visible. Several visible panels just set the same width again.
     ''' </summary>
-    Private Sub OptionCheckMarkerOff(ByVal taking As Boolean)
+    Private Sub ShowOptionCheckMarkers(ByVal bShow As Boolean)
         Dim i As Integer
         Dim a As Integer
 
         For i = 0 To 14 'tiles default
             If cTile(i).Placed Then
-                cTile(i).picOption.Visible = taking
+                cTile(i).picOption.Visible = bShow
             End If
         Next i
 
         For a = 0 To 4 'panels default
             If Outsidepanel(a).Visible = True Then
-                If taking = False Then
+                If bShow = False Then
                     pnlType.Width = 245
                 Else
                     pnlType.Width = 325
@@ -71,7 +71,7 @@ Partial Public Class frmPanelBuilder
         ' With no top trim (N), the trim marker is left as it is, so a cleared trim never gets its
         ' marker shown again.
         If cPanel(0).TopTrim <> cTOSPanel.TopTrims.N Then
-            picTopTrimOption.Visible = taking
+            picTopTrimOption.Visible = bShow
         End If
     End Sub
 

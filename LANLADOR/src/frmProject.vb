@@ -49,15 +49,15 @@ Public Class frmProject
     ''' </summary>
     Private Function BrowseForProjectFolder(ByVal Desc As String, ByVal SelectPath As String) As String
 
-        Dim GetFolder As System.Windows.Forms.DialogResult
+        Dim dlgResult As System.Windows.Forms.DialogResult
 
         With FolderBrowser
             .Description = Desc
             .SelectedPath = SelectPath
 
-            GetFolder = FolderBrowser.ShowDialog
+            dlgResult = FolderBrowser.ShowDialog
 
-            If GetFolder = Windows.Forms.DialogResult.OK Then
+            If dlgResult = Windows.Forms.DialogResult.OK Then
                 Return .SelectedPath
             End If
         End With
@@ -114,7 +114,7 @@ Public Class frmProject
 
         Dim Ans As MsgBoxResult
         Dim strFolder As String
-        Dim mp As Integer
+        Dim iLastSlash As Integer
         Dim strTheName As String
         Dim strThePath As String
         Dim strMsg As String
@@ -133,9 +133,9 @@ Public Class frmProject
         If CheckTheProjectFolders(strFolder) = True Then
             ' Splits the full path at its last backslash. For "C:\Work\Alpha.PRJ" the backslash is
             ' at position 8, giving name "Alpha.PRJ" and root "C:\Work" (the first 7 characters).
-            mp = Math.Max(InStrRev(strFolder, "\"), InStrRev(strFolder, "/")) ' Pulls out the project folder name...
-            strTheName = Mid(strFolder, mp + 1)          ' ......
-            strThePath = strFolder.Substring(0, mp - 1) ' Pulls out the project root folder...
+            iLastSlash = Math.Max(InStrRev(strFolder, "\"), InStrRev(strFolder, "/")) ' Pulls out the project folder name...
+            strTheName = Mid(strFolder, iLastSlash + 1)          ' ......
+            strThePath = strFolder.Substring(0, iLastSlash - 1) ' Pulls out the project root folder...
 
             strMsg = "The selected Project Location  =  " & strThePath & vbCr & _
                      "The selected Project Name      =  " & strTheName & vbCr & vbCr & _
@@ -180,7 +180,7 @@ Public Class frmProject
 
     Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
 
-        Dim mTheProject As String
+        Dim strNewProjectName As String
         Dim strFolder As String
         Dim strMsg As String
         Dim Ans As MsgBoxResult
@@ -213,42 +213,42 @@ Get_New_Project_Name:
             TopMost = False
             ' TopMost is turned off just before this so the input box is not hidden behind the
             ' top-most form; InputBox returns an empty string when the user cancels.
-            mTheProject = InputBox("Please enter the name of your new project :" & vbCr & _
+            strNewProjectName = InputBox("Please enter the name of your new project :" & vbCr & _
                                  vbCr & "(  i.e.  -  'My Project'  )" & vbCr & vbCr & _
                                  "* NOTE - Project name length limit = 75 characters", "  Enter The Project Name", "My Project")
 
             ' An empty name asks for confirmation. Yes returns to this dialog and stops; No keeps
             ' the name empty so the GoTo below asks again.
-            If mTheProject = "" Then
+            If strNewProjectName = "" Then
                 Ans = MsgBox("Are you sure you do not want to create new project?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Cancel Input New Project")
                 If Ans = MsgBoxResult.Yes Then
-                    mTheProject = ""
+                    strNewProjectName = ""
                     ' Restores the top-most state turned off for the name prompt.
                     TopMost = True
                     Exit Sub
                 Else
-                    mTheProject = ""
+                    strNewProjectName = ""
                 End If
             End If
 
             'Lets see if the project name is too long...
-            If Len(mTheProject) > 75 Then
+            If Len(strNewProjectName) > 75 Then
                 ' The limit matches the 75-character note in the prompt; clearing the name sends
                 ' the user back to the prompt.
                 MsgBox("You can not have a project name longer than 75 characters." & vbCr & _
-                           "Your project name was " & Len(mTheProject) & " characters long.  Please limit the size of your project name.", _
+                           "Your project name was " & Len(strNewProjectName) & " characters long.  Please limit the size of your project name.", _
                            MsgBoxStyle.Exclamation, "  Project Name Too Long")
-                mTheProject = ""
+                strNewProjectName = ""
             End If
 
             'If here is an error, make him try again to enter a new name...
-            If mTheProject = "" Then GoTo Get_New_Project_Name
+            If strNewProjectName = "" Then GoTo Get_New_Project_Name
 
             ' Restores the top-most state turned off for the name prompt.
             TopMost = True
 
             strMsg = "The selected Project Location  =  " & strFolder & vbCr & _
-                     "The selected Project Name      =  " & mTheProject & vbCr & vbCr & _
+                     "The selected Project Name      =  " & strNewProjectName & vbCr & vbCr & _
                      "Create this project ?"
 
             Ans = MsgBox(strMsg, MsgBoxStyle.YesNo + MsgBoxStyle.Question, "  Verify Information")
@@ -258,20 +258,20 @@ Get_New_Project_Name:
             ' Ensures the folder name ends in .prj so CheckTheProjectFolders accepts it later: "My
             ' Project" becomes "My Project.prj", "ab" (under four characters) becomes "ab.prj",
             ' and "Job.PRJ" is left as is.
-            Leng = Len(mTheProject)
+            Leng = Len(strNewProjectName)
             If Leng < 4 Then
-                mTheProject = mTheProject & ".prj"
+                strNewProjectName = strNewProjectName & ".prj"
             Else
-                StrChk = UCase(mTheProject.Substring(CType(Len(mTheProject) - 4, Integer), 4))
+                StrChk = UCase(strNewProjectName.Substring(CType(Len(strNewProjectName) - 4, Integer), 4))
 
                 If StrChk <> ".PRJ" Then
-                    mTheProject = mTheProject & ".prj"
+                    strNewProjectName = strNewProjectName & ".prj"
                 End If
 
             End If
 
 
-            strTheProjectName = mTheProject
+            strTheProjectName = strNewProjectName
 
             ' The browser can return a root with a trailing backslash, such as "C:\", so only one
             ' separator is added: "C:\" plus "ab.prj" gives "C:\ab.prj".

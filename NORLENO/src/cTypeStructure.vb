@@ -256,7 +256,7 @@ Public Class cTypeStructure
 
         Dim SLCounter_localized As Integer
         Dim ShortCount As Integer
-        Dim Max_GuardAllUse As Integer
+        Dim iFirstPanel As Integer
         Dim b As Integer
 
         ShortCount = 0
@@ -284,11 +284,11 @@ Public Class cTypeStructure
             ' Slot 0 is never scanned. Example: if cPanel(0) has type Standard, slots 1 and 2 are
             ' scanned; if it is PT_None, only slot 2 is scanned.
             If cPanel(0).Type <> cTLEPanel.PanelTypes.PT_None Then
-                Max_GuardAllUse = 1 'added 3-24-2007 to account for the incorrect SLTableCounter calculation (4 instead of 3)
+                iFirstPanel = 1 'added 3-24-2007 to account for the incorrect SLTableCounter calculation (4 instead of 3)
             Else
-                Max_GuardAllUse = 2
+                iFirstPanel = 2
             End If
-            For b = Max_GuardAllUse To 2
+            For b = iFirstPanel To 2
                 With cPanel(b)
                     If .Visible = True Then
                         If Not .FrameON_Counter > 0 Then

@@ -238,11 +238,11 @@ Partial Class frmPanelBuilder
     ''' <summary>
     ''' False selects the side/level option for SIF tag 3; the colour handler below passes True.
     ''' </summary>
-    Private Sub mnuSIFTag1SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3SideLevel.Click
+    Private Sub mnuSIFTag3SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3SideLevel.Click
         sifOption_Color(False)
     End Sub
 
-    Private Sub mnuSIFTag1Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3Color.Click
+    Private Sub mnuSIFTag3Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3Color.Click
         sifOption_Color(True)
     End Sub
 
@@ -678,19 +678,19 @@ Partial Class frmPanelBuilder
     End Sub
 
     ''' <summary>
-    ''' Keeps the two tag 3 menu items mutually exclusive, sets bool_TAG1_IsColor and saves the
+    ''' Keeps the two tag 3 menu items mutually exclusive, sets bool_TAG3_IsColor and saves the
     ''' choice as "True" or "False" text.
     ''' </summary>
     Private Sub sifOption_Color(ByVal optionColor As Boolean)
         If Not optionColor Then
             mnuSIFTag3SideLevel.Checked = True
             mnuSIFTag3Color.Checked = False
-            bool_TAG1_IsColor = False
+            bool_TAG3_IsColor = False
             INI_Write("Options", "TAG 3 Is Color", "False", strPathINI)
         Else
             mnuSIFTag3Color.Checked = True
             mnuSIFTag3SideLevel.Checked = False
-            bool_TAG1_IsColor = True
+            bool_TAG3_IsColor = True
             INI_Write("Options", "TAG 3 Is Color", "True", strPathINI)
         End If
     End Sub

@@ -111,7 +111,7 @@ Partial Public Class frmPanelBuilder
     ''' 245-pixel-wide pnlType gives an image about 208 pixels wide.
     ''' </summary>
     Private Sub PicturePanelType()
-        OptionCheckMarkerOff(False)
+        ShowOptionCheckMarkers(False)
         Application.DoEvents()
         If bmpPanelType IsNot Nothing Then
             bmpPanelType.Dispose()
@@ -121,7 +121,7 @@ Partial Public Class frmPanelBuilder
         Dim captured As Image = bmpPanelType
         bmpPanelType = ResizedBitmap(0.85, bmpPanelType)
         If captured IsNot bmpPanelType Then captured.Dispose()
-        OptionCheckMarkerOff(True)
+        ShowOptionCheckMarkers(True)
     End Sub
 
     ''' <summary>
@@ -142,16 +142,16 @@ Partial Public Class frmPanelBuilder
     ''' the top trim marker, and True shows them again. PicturePanelType calls it with False before
     ''' taking the picture and with True afterwards.
     ''' </summary>
-    Private Sub OptionCheckMarkerOff(ByVal taking As Boolean)
+    Private Sub ShowOptionCheckMarkers(ByVal bShow As Boolean)
         For i As Integer = 0 To 14
-            If cTile(i).Placed Then cTile(i).picOption.Visible = taking
+            If cTile(i).Placed Then cTile(i).picOption.Visible = bShow
         Next
         ' Every pass sets the same width, so one visible outside panel is enough. pnlType is
         ' narrowed to 245 while hiding and widened to 325 while showing, and it is left unchanged
         ' when none of the four is visible.
         For i As Integer = 0 To 3
             If Outsidepanel(i).Visible Then
-                If Not taking Then
+                If Not bShow Then
                     pnlType.Width = 245
                 Else
                     pnlType.Width = 325
@@ -160,7 +160,7 @@ Partial Public Class frmPanelBuilder
         Next
         ' With no top trim (N) the trim marker keeps its current visibility.
         If cPanel(0).TopTrim <> cTLEPanel.PanelTopTrim.N Then
-            picTopTrimOption.Visible = taking
+            picTopTrimOption.Visible = bShow
         End If
     End Sub
 

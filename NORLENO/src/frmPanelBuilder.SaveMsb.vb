@@ -8,7 +8,7 @@ Partial Public Class frmPanelBuilder
     ''' alternate 2D and 3D, one pair per allowed panel width.
     ''' </summary>
     Private Sub Save_MSB(ByVal FilePath As String)
-        Dim CharHold As Double
+        Dim WallWidth As Double
         Dim LineQty As Integer
         Dim ItemHold1 As String
         Dim ItemHold2 As String
@@ -79,13 +79,13 @@ Partial Public Class frmPanelBuilder
             'WALLWIDTH--------------------------------------------------------------
             If MakeSpecial() = True Then
                 ' The special width is used as the single width.
-                CharHold = makeSpecialWidth()
+                WallWidth = makeSpecialWidth()
             Else
                 ' Starts at the smallest allowed width; later widths are reached by the step of 6
-                ' at the end of each 3D symbol. If no width passes, CharHold stays 0.
+                ' at the end of each 3D symbol. If no width passes, WallWidth stays 0.
                 For i = 24 To 60 Step 6
                     If WidthOK(i) Then
-                        CharHold = i
+                        WallWidth = i
                         Exit For
                     End If
                 Next i
@@ -102,7 +102,7 @@ Partial Public Class frmPanelBuilder
             '------------------------------------------------------------------------
             PrintLine(1, "[Global]")
             ' Announces the doubled symbol count; the loop below writes a [Sym_n] block only for
-            ' symbols whose CharHold passes WidthOK.
+            ' symbols whose WallWidth passes WidthOK.
             PrintLine(1, "NumSym=" & LineQty)
             PrintLine(1, "IF=" & CatalogCode)
             PrintLine(1, "TY=" & Trim(strPanelTypeName))
@@ -129,7 +129,7 @@ Partial Public Class frmPanelBuilder
 
                 ' Nothing, not even the section header, is written for a symbol whose current
                 ' width fails WidthOK.
-                If WidthOK(CharHold) Then
+                If WidthOK(WallWidth) Then
 
                     '------------------------------------------------------------------------
                     'WRITE GLOBAL INFORMATION FOR EACH SYMBOL------------------------------
@@ -140,19 +140,19 @@ Partial Public Class frmPanelBuilder
                     PrintLine(1, "NumAttr=" & AttrQty)
                     ' Substring(0) returns the whole "2D" or "3D" text.
                     PrintLine(1, "ST=" & SymbolTypeHold.Substring(0))
-                    PrintLine(1, "PW=" & CharHold)
+                    PrintLine(1, "PW=" & WallWidth)
                     PrintLine(1, "PD=" & WallDepth)
 
                     PrintLine(1, "W1=-12,-12")
                     ' + binds tighter than &, so the sums are numeric: width 24 gives "W2=30,26".
-                    PrintLine(1, "W2=" & CharHold + 6 & "," & WallDepth + 23)
+                    PrintLine(1, "W2=" & WallWidth + 6 & "," & WallDepth + 23)
 
                     If SymbolTypeHold = "2D" Then
                         ' The block name joins the width and the type name, e.g. 36 and "Wall"
                         ' give "36Wall"; the 3D block adds "-3".
-                        PrintLine(1, "BL=" & CharHold.ToString & Trim(strPanelTypeName))
+                        PrintLine(1, "BL=" & WallWidth.ToString & Trim(strPanelTypeName))
                     Else
-                        PrintLine(1, "BL=" & CharHold.ToString & Trim(strPanelTypeName) & "-3")
+                        PrintLine(1, "BL=" & WallWidth.ToString & Trim(strPanelTypeName) & "-3")
                     End If
 
                     PrintLine(1, "IP=0,0,0")
@@ -173,15 +173,15 @@ Partial Public Class frmPanelBuilder
 
                             Select Case cPanel(0).Type
                                 Case cTLEPanel.PanelTypes.Standard
-                                    WriteSymbol_2D(LineHold_2D, SymbolHold, "Standard Panel", Symbol2DName(CharHold, cTLEPanel.PanelTypes.Standard), "Panel_201-001")
+                                    WriteSymbol_2D(LineHold_2D, SymbolHold, "Standard Panel", Symbol2DName(WallWidth, cTLEPanel.PanelTypes.Standard), "Panel_201-001")
                                 Case cTLEPanel.PanelTypes.Segmented
-                                    WriteSymbol_2D(LineHold_2D, SymbolHold, "Segmented Panel", Symbol2DName(CharHold, cTLEPanel.PanelTypes.Segmented), "Panel_201-001")
+                                    WriteSymbol_2D(LineHold_2D, SymbolHold, "Segmented Panel", Symbol2DName(WallWidth, cTLEPanel.PanelTypes.Segmented), "Panel_201-001")
                                 Case cTLEPanel.PanelTypes.SegmentedRail
-                                    WriteSymbol_2D(LineHold_2D, SymbolHold, "SegmentedRail Panel", Symbol2DName(CharHold, cTLEPanel.PanelTypes.SegmentedRail), "Panel_201-001")
+                                    WriteSymbol_2D(LineHold_2D, SymbolHold, "SegmentedRail Panel", Symbol2DName(WallWidth, cTLEPanel.PanelTypes.SegmentedRail), "Panel_201-001")
                                 Case cTLEPanel.PanelTypes.Semi_Segmented
-                                    WriteSymbol_2D(LineHold_2D, SymbolHold, "Semi-Segmented Panel", Symbol2DName(CharHold, cTLEPanel.PanelTypes.Semi_Segmented), "Panel_201-001")
+                                    WriteSymbol_2D(LineHold_2D, SymbolHold, "Semi-Segmented Panel", Symbol2DName(WallWidth, cTLEPanel.PanelTypes.Semi_Segmented), "Panel_201-001")
                                 Case cTLEPanel.PanelTypes.Door
-                                    WriteSymbol_2D(LineHold_2D, SymbolHold, "Door Panel", Symbol2DName(CharHold, cTLEPanel.PanelTypes.Door), "Panel_201-001")
+                                    WriteSymbol_2D(LineHold_2D, SymbolHold, "Door Panel", Symbol2DName(WallWidth, cTLEPanel.PanelTypes.Door), "Panel_201-001")
                             End Select
                         Else
                             LineHold_2D = 0
@@ -195,9 +195,9 @@ Partial Public Class frmPanelBuilder
                                     LineHold_2D = LineHold_2D + 1
                                     Select Case cPanel(i).Type
                                         Case cTLEPanel.PanelTypes.Symmetric
-                                            WriteSymbol_2D(LineHold_2D, SymbolHold, "Addon_Symmetric", Symbol2DName(CharHold, cTLEPanel.PanelTypes.Symmetric), "Panel_201-001")
+                                            WriteSymbol_2D(LineHold_2D, SymbolHold, "Addon_Symmetric", Symbol2DName(WallWidth, cTLEPanel.PanelTypes.Symmetric), "Panel_201-001")
                                         Case cTLEPanel.PanelTypes.Non_Symmetric
-                                            WriteSymbol_2D(LineHold_2D, SymbolHold, "Addon_Non_Symmetric", Symbol2DName(CharHold, cTLEPanel.PanelTypes.Non_Symmetric), "Panel_201-001")
+                                            WriteSymbol_2D(LineHold_2D, SymbolHold, "Addon_Non_Symmetric", Symbol2DName(WallWidth, cTLEPanel.PanelTypes.Non_Symmetric), "Panel_201-001")
                                     End Select
                                 End If
                             Next i
@@ -208,7 +208,7 @@ Partial Public Class frmPanelBuilder
                             LineHold_2D = LineHold_2D + 1
                             ' Top trim component name built from the width, e.g. 48 gives
                             ' "-TE48TS".
-                            WriteSymbol_2D(LineHold_2D, SymbolHold, "Top Trim", "-TE" & CharHold & "TS", "Panel_201-001")
+                            WriteSymbol_2D(LineHold_2D, SymbolHold, "Top Trim", "-TE" & WallWidth & "TS", "Panel_201-001")
                         End If
                     Else
                         '----------------------------------------------------------------------------
@@ -223,15 +223,15 @@ Partial Public Class frmPanelBuilder
                             Select Case cPanel(0).Type
                                 Case cTLEPanel.PanelTypes.Standard
                                     ' Base panel sits at the symbol origin with no rotation.
-                                    WriteSymbol_3D(LineHold_3D, SymbolHold, "Standard Panel", 0, "0,0,0", Symbol3DName(CharHold.ToString, cTLEPanel.PanelTypes.Standard), "Panel_201-001")
+                                    WriteSymbol_3D(LineHold_3D, SymbolHold, "Standard Panel", 0, "0,0,0", Symbol3DName(WallWidth.ToString, cTLEPanel.PanelTypes.Standard), "Panel_201-001")
                                 Case cTLEPanel.PanelTypes.Segmented
-                                    WriteSymbol_3D(LineHold_3D, SymbolHold, "Segmented Panel", 0, "0,0,0", Symbol3DName(CharHold.ToString, cTLEPanel.PanelTypes.Segmented), "Panel_201-001")
+                                    WriteSymbol_3D(LineHold_3D, SymbolHold, "Segmented Panel", 0, "0,0,0", Symbol3DName(WallWidth.ToString, cTLEPanel.PanelTypes.Segmented), "Panel_201-001")
                                 Case cTLEPanel.PanelTypes.SegmentedRail
-                                    WriteSymbol_3D(LineHold_3D, SymbolHold, "SegmentedRail Panel", 0, "0,0,0", Symbol3DName(CharHold.ToString, cTLEPanel.PanelTypes.SegmentedRail), "Panel_201-001")
+                                    WriteSymbol_3D(LineHold_3D, SymbolHold, "SegmentedRail Panel", 0, "0,0,0", Symbol3DName(WallWidth.ToString, cTLEPanel.PanelTypes.SegmentedRail), "Panel_201-001")
                                 Case cTLEPanel.PanelTypes.Semi_Segmented
-                                    WriteSymbol_3D(LineHold_3D, SymbolHold, "Semi_Segmented Panel", 0, "0,0,0", Symbol3DName(CharHold.ToString, cTLEPanel.PanelTypes.Semi_Segmented), "Panel_201-001")
+                                    WriteSymbol_3D(LineHold_3D, SymbolHold, "Semi_Segmented Panel", 0, "0,0,0", Symbol3DName(WallWidth.ToString, cTLEPanel.PanelTypes.Semi_Segmented), "Panel_201-001")
                                 Case cTLEPanel.PanelTypes.Door
-                                    WriteSymbol_3D(LineHold_3D, SymbolHold, "Door Panel", 0, "0,0,0", Symbol3DName(CharHold.ToString, cTLEPanel.PanelTypes.Door), "Panel_201-001")
+                                    WriteSymbol_3D(LineHold_3D, SymbolHold, "Door Panel", 0, "0,0,0", Symbol3DName(WallWidth.ToString, cTLEPanel.PanelTypes.Door), "Panel_201-001")
                             End Select
                         Else
                             LineHold_3D = 0
@@ -250,15 +250,15 @@ Partial Public Class frmPanelBuilder
                                     ' first flag set; higher ones use the second flag, and
                                     ' Symbol3DName gets the stack index i.
                                     If i = 1 Then
-                                        WriteSymbol_3D(LineHold_3D, SymbolHold, "AddOn_Symmetric", 0, "0,0," & AddOnIPZ(True, False, False, False), Symbol3DName(CInt(CharHold), i), "Panel_201-001")
+                                        WriteSymbol_3D(LineHold_3D, SymbolHold, "AddOn_Symmetric", 0, "0,0," & AddOnIPZ(True, False, False, False), Symbol3DName(CInt(WallWidth), i), "Panel_201-001")
                                     Else
-                                        WriteSymbol_3D(LineHold_3D, SymbolHold, "AddOn_Symmetric", 0, "0,0," & AddOnIPZ(False, True, False, False), Symbol3DName(CInt(CharHold), i), "Panel_201-001")
+                                        WriteSymbol_3D(LineHold_3D, SymbolHold, "AddOn_Symmetric", 0, "0,0," & AddOnIPZ(False, True, False, False), Symbol3DName(CInt(WallWidth), i), "Panel_201-001")
                                     End If
                                 ElseIf cPanel(i).Type = cTLEPanel.PanelTypes.Non_Symmetric Then
                                     If i = 1 Then
-                                        WriteSymbol_3D(LineHold_3D, SymbolHold, "AddOn_Non_Symmetric", 0, "0,0," & AddOnIPZ(True, False, False, False), Symbol3DName(CInt(CharHold), i), "Panel_201-001")
+                                        WriteSymbol_3D(LineHold_3D, SymbolHold, "AddOn_Non_Symmetric", 0, "0,0," & AddOnIPZ(True, False, False, False), Symbol3DName(CInt(WallWidth), i), "Panel_201-001")
                                     Else
-                                        WriteSymbol_3D(LineHold_3D, SymbolHold, "AddOn_Non_Symmetric", 0, "0,0," & AddOnIPZ(False, True, False, False), Symbol3DName(CInt(CharHold), i), "Panel_201-001")
+                                        WriteSymbol_3D(LineHold_3D, SymbolHold, "AddOn_Non_Symmetric", 0, "0,0," & AddOnIPZ(False, True, False, False), Symbol3DName(CInt(WallWidth), i), "Panel_201-001")
                                     End If
                                 End If
                             Next i
@@ -287,8 +287,8 @@ Partial Public Class frmPanelBuilder
                                         ' Component name carries the running number, e.g.
                                         ' "In_Tile_4"; the layer text joins the colour label, a
                                         ' dash and ACADColor.
-                                        WriteSymbol_3D(LineHold_3D, SymbolHold, "In_Tile_" & LineHold_3D, 0, TileInsertionPoint_3D(CharHold, 0, NewHeights(intTileInside(k))) _
-                                                    , Symbol3DName(CharHold, intTileInside(k), .HeightSTR), FindTileColorLabel(.ButtonColor, intTileInside(k)) & "-" & .ACADColor)
+                                        WriteSymbol_3D(LineHold_3D, SymbolHold, "In_Tile_" & LineHold_3D, 0, TileInsertionPoint_3D(WallWidth, 0, NewHeights(intTileInside(k))) _
+                                                    , Symbol3DName(WallWidth, intTileInside(k), .HeightSTR), FindTileColorLabel(.ButtonColor, intTileInside(k)) & "-" & .ACADColor)
                                     End If
                                 End With
                             End If
@@ -316,12 +316,12 @@ Partial Public Class frmPanelBuilder
                                             TLEPAD.TileTypes.Double_Architectural_Glazed, _
                                             TLEPAD.TileTypes.Double_Architectural_Glazed_Corridor
 
-                                                WriteSymbol_3D(LineHold_3D, SymbolHold, "Out_Tile_" & LineHold_3D, 0, "3.5,-1.125,1.4375", Symbol3DName(CharHold, intTileOutside(k), .HeightSTR), FindTileColorLabel(.ButtonColor, intTileOutside(k)) & "-" & .ACADColor)
+                                                WriteSymbol_3D(LineHold_3D, SymbolHold, "Out_Tile_" & LineHold_3D, 0, "3.5,-1.125,1.4375", Symbol3DName(WallWidth, intTileOutside(k), .HeightSTR), FindTileColorLabel(.ButtonColor, intTileOutside(k)) & "-" & .ACADColor)
                                             Case Else
                                                 ' Non-glazed outside tiles are rotated 180 degrees,
                                                 ' at the same insertion point as inside tiles.
-                                                WriteSymbol_3D(LineHold_3D, SymbolHold, "Out_Tile_" & LineHold_3D, 180, TileInsertionPoint_3D(CharHold, 0, NewHeights(intTileOutside(k))) _
-                                                    , Symbol3DName(CharHold, intTileOutside(k), .HeightSTR), FindTileColorLabel(.ButtonColor, intTileOutside(k)) & "-" & .ACADColor)
+                                                WriteSymbol_3D(LineHold_3D, SymbolHold, "Out_Tile_" & LineHold_3D, 180, TileInsertionPoint_3D(WallWidth, 0, NewHeights(intTileOutside(k))) _
+                                                    , Symbol3DName(WallWidth, intTileOutside(k), .HeightSTR), FindTileColorLabel(.ButtonColor, intTileOutside(k)) & "-" & .ACADColor)
                                         End Select
 
                                     Else
@@ -340,11 +340,11 @@ Partial Public Class frmPanelBuilder
                                                 ' With a visible base panel, glazed outside tiles
                                                 ' keep rotation 0 at the computed point; only
                                                 ' non-glazed ones turn 180.
-                                                WriteSymbol_3D(LineHold_3D, SymbolHold, "Out_Tile_" & LineHold_3D, 0, TileInsertionPoint_3D(CharHold, 0, NewHeights(intTileOutside(k))) _
-                                                    , Symbol3DName(CharHold, intTileOutside(k), .HeightSTR), FindTileColorLabel(.ButtonColor, intTileOutside(k)) & "-" & .ACADColor)
+                                                WriteSymbol_3D(LineHold_3D, SymbolHold, "Out_Tile_" & LineHold_3D, 0, TileInsertionPoint_3D(WallWidth, 0, NewHeights(intTileOutside(k))) _
+                                                    , Symbol3DName(WallWidth, intTileOutside(k), .HeightSTR), FindTileColorLabel(.ButtonColor, intTileOutside(k)) & "-" & .ACADColor)
                                             Case Else
-                                                WriteSymbol_3D(LineHold_3D, SymbolHold, "Out_Tile_" & LineHold_3D, 180, TileInsertionPoint_3D(CharHold, 0, NewHeights(intTileOutside(k))) _
-                                                    , Symbol3DName(CharHold, intTileOutside(k), .HeightSTR), FindTileColorLabel(.ButtonColor, intTileOutside(k)) & "-" & .ACADColor)
+                                                WriteSymbol_3D(LineHold_3D, SymbolHold, "Out_Tile_" & LineHold_3D, 180, TileInsertionPoint_3D(WallWidth, 0, NewHeights(intTileOutside(k))) _
+                                                    , Symbol3DName(WallWidth, intTileOutside(k), .HeightSTR), FindTileColorLabel(.ButtonColor, intTileOutside(k)) & "-" & .ACADColor)
                                         End Select
                                     End If
                                 End With
@@ -357,16 +357,16 @@ Partial Public Class frmPanelBuilder
                             ' Trim sits 0.25 below the total height: a label of 64 gives the point
                             ' "0,0,63.75".
                             WriteSymbol_3D(LineHold_3D, SymbolHold, "TopTrim", 0, "0,0," & (ConvertStrToInt(lblTotalHeight.Text) - 0.25) _
-                                    , Symbol3DName(CharHold), "TopTrim-254")
+                                    , Symbol3DName(WallWidth), "TopTrim-254")
                         End If
 
                         ' Moves to the next width only after the 3D symbol, so each 2D/3D pair
                         ' shares one width: with 24 and 30 allowed, Sym_1 and Sym_2 use 24, Sym_3
                         ' and Sym_4 use 30. Width 60 is never raised past 60.
                         If Not MakeSpecial() = True Then
-                            If CharHold < 60 Then CharHold = CharHold + 6
-                            Do While CharHold < 60 And Not WidthOK(CharHold)
-                                CharHold = CharHold + 6
+                            If WallWidth < 60 Then WallWidth = WallWidth + 6
+                            Do While WallWidth < 60 And Not WidthOK(WallWidth)
+                                WallWidth = WallWidth + 6
                             Loop
                         End If
                     End If
@@ -405,7 +405,7 @@ Partial Public Class frmPanelBuilder
                             x = "0"
                             y = "0"
                             z = "0"
-                            TextPlacementLocation(AttrNum, CharHold, WallDepth, x, y, z)
+                            TextPlacementLocation(AttrNum, WallWidth, WallDepth, x, y, z)
                             ItemHold = Trim(x) & "," & Trim(y) & "," & Trim(z)
                             PrintLine(1, "TP=" & ItemHold)
 
@@ -415,7 +415,7 @@ Partial Public Class frmPanelBuilder
                             ItemHold2 = ""
                             ItemHold3 = ""
                             ItemHold4 = ""
-                            FindAttribute(AttrNum, ItemHold1, ItemHold2, ItemHold3, ItemHold4, CharHold)
+                            FindAttribute(AttrNum, ItemHold1, ItemHold2, ItemHold3, ItemHold4, WallWidth)
                             PrintLine(1, "AT=" & ItemHold1)
                             PrintLine(1, "AP=" & ItemHold2)
                             PrintLine(1, "AV=" & ItemHold3)
@@ -452,10 +452,10 @@ Partial Public Class frmPanelBuilder
 
         If Not Outsidepanel(0).Visible And Not Outsidepanel(1).Visible Then Exit Function
 
-        Dim WebDialog As New System.Windows.Forms.SaveFileDialog
+        Dim dlgSaveAs As New System.Windows.Forms.SaveFileDialog
         OrigPTYname = strPanelTypeName
 
-        With WebDialog
+        With dlgSaveAs
             .Title = "Save As"
             .Filter = "pty files (*.pty)|*.pty|All files (*.*)|*.*"
             .DefaultExt = "pty"

@@ -231,7 +231,7 @@ Partial Public Class frmPanelBuilder
                             PrintLine(fileNumber, "GC=")
                             PrintLine(fileNumber, "T1=" & t1)
                             PrintLine(fileNumber, "T2=" & strsifTag2)
-                            If bool_TAG1_IsColor = True Then
+                            If bool_TAG3_IsColor = True Then
 
                                 PrintLine(fileNumber, "T3=" & FindTileColorLabel(.ButtonColor, i))
 

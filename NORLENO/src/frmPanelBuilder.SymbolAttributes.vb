@@ -279,7 +279,7 @@ Partial Public Class frmPanelBuilder
 	Public Sub FindAttribute(ByVal iAttribute As Short, ByRef sAttrTag As String, ByRef sAttrPrompt As String, ByRef sAttrVal As String, ByRef sAttrAj As String, ByVal iWid As Double)
 		'Finds attributes, iAttribute=the number of the attribute that we want to find.  Finds and sends back  the variables
 		
-		Dim SDNs As String
+		Dim strPSON As String
 		Dim TLEHW1 As String
 		Dim TLEHW2 As String
 		Dim TLEHW3 As String
@@ -287,7 +287,7 @@ Partial Public Class frmPanelBuilder
 		
 		
 		'Declare that they are empty
-		SDNs = ""
+		strPSON = ""
 		' These hardware tag names stay empty unless a panel exists, so attributes 11 to 14 get
 		' empty tags and prompts when cPanel(0) is PT_None.
 		TLEHW1 = ""
@@ -353,17 +353,17 @@ Partial Public Class frmPanelBuilder
 								End If
 							Next j
 						Next i
-						SDNs = temp
+						strPSON = temp
 					Else
 						' With no frame ONs, a fixed backslash-and-space prefix is put before the
 						' panel type name.
-						SDNs = "\ \ \" & strPanelTypeName
+						strPSON = "\ \ \" & strPanelTypeName
 					End If
 				End With
 				
 				sAttrTag = "PSON"
 				sAttrPrompt = "PSON"
-				sAttrVal = SDNs
+				sAttrVal = strPSON
 				sAttrAj = "BC"
 			Case 6 'PSEC
 				sAttrTag = "PSEC"

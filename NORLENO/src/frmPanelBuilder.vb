@@ -212,7 +212,7 @@ Partial Public Class frmPanelBuilder
     ''' <summary>
     ''' Two separate TAG1 flags. Both start False and are not linked by the declarations.
     ''' </summary>
-    Private bool_TAG1_IsColor As Boolean
+    Private bool_TAG3_IsColor As Boolean
     Private bool_TAG1 As Boolean
 
 

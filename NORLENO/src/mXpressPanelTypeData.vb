@@ -560,8 +560,8 @@ Module mXpressPanelTypeData
         ' lists; the user is offered the version from FindreplaceSpecialChar.
         Dim ER As Integer = CheckSpecialChar(strPanelTypeName)
         If ER > 0 Then
-            Dim futureChar As String = FindreplaceSpecialChar(strPanelTypeName)
-            Dim ans As MsgBoxResult = MsgBox("A panel type name cannot contain space  or any of the following characters: " & Chr(13) & "\ / : * ? '< > |" & Chr(13) & "That will be replaced by underscore." & Chr(13) & Chr(13) & "Do you want to replace " & strPanelTypeName & " by " & futureChar, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sTitle)
+            Dim strNewTypeName As String = FindreplaceSpecialChar(strPanelTypeName)
+            Dim ans As MsgBoxResult = MsgBox("A panel type name cannot contain space  or any of the following characters: " & Chr(13) & "\ / : * ? '< > |" & Chr(13) & "That will be replaced by underscore." & Chr(13) & Chr(13) & "Do you want to replace " & strPanelTypeName & " by " & strNewTypeName, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, sTitle)
 
             ' Cancel sets the shared Cancel flag, empties strPanelTypeName and leaves before
             ' anything is written to cPanel, so the caller can test either to stop the import.
@@ -570,7 +570,7 @@ Module mXpressPanelTypeData
                 strPanelTypeName = ""
                 Exit Sub
             Else
-                strPanelTypeName = futureChar
+                strPanelTypeName = strNewTypeName
             End If
         End If
 

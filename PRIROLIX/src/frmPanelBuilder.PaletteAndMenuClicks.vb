@@ -415,11 +415,11 @@ Partial Public Class frmPanelBuilder
 	''' The handler name differs from the menu it handles. mnuSIFTag3SideLevel calls sifOption_Color
 	''' with False, and mnuSIFTag3Color, below, calls it with True.
 	''' </summary>
-	Private Sub mnuSIFTag1SideLevel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSIFTag3SideLevel.Click
+	Private Sub mnuSIFTag3SideLevel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSIFTag3SideLevel.Click
         sifOption_Color(False)
     End Sub
 
-	Private Sub mnuSIFTag1Color_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSIFTag3Color.Click
+	Private Sub mnuSIFTag3Color_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSIFTag3Color.Click
         sifOption_Color(True)
     End Sub
 

@@ -12,7 +12,7 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Sub PicturePanelType()
 
-        Call OptionCheckMarkerOff(False)
+        Call ShowOptionCheckMarkers(False)
 
         ' Lets the pending repaint of the hidden markers run, so the capture does not still show
         ' them.
@@ -22,7 +22,7 @@ Partial Public Class frmPanelBuilder
 
         bmpPanelType = ResizedBitmap("0.85", bmpPanelType)
 
-        Call OptionCheckMarkerOff(True)
+        Call ShowOptionCheckMarkers(True)
 
     End Sub
     ''' <summary>
@@ -52,24 +52,24 @@ Partial Public Class frmPanelBuilder
     ''' tiles, visible outside panels and a top trim other than N are touched; all others keep their
     ''' current visibility.
     ''' </summary>
-    Private Sub OptionCheckMarkerOff(ByVal taking As Boolean)
+    Private Sub ShowOptionCheckMarkers(ByVal bShow As Boolean)
 
         Dim Index As Integer
 
         For Index = 0 To 14
             If cTile(Index).Placed Then
-                cTile(Index).picOption.Visible = taking
+                cTile(Index).picOption.Visible = bShow
             End If
         Next Index
 
         For Index = 0 To 4
             If Outsidepanel(Index).Visible Then
-                outsidePic(Index).Visible = taking
+                outsidePic(Index).Visible = bShow
             End If
         Next Index
 
         If cPanel(0).TopTrim <> cTSTPanel.TopTrims.N Then
-            Me.picTopTrimOption.Visible = taking
+            Me.picTopTrimOption.Visible = bShow
         End If
 
     End Sub

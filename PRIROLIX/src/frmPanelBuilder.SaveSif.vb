@@ -58,14 +58,14 @@ Partial Public Class frmPanelBuilder
         ' This one file number is shared by every file written here. Save_SIF_Parts closes it and
         ' reopens it for each path, so files are written strictly one after another.
         FileNumber = FreeFile() 'get a free file number
-        Dim CurrentExtension As String
+        Dim sifFilePath As String
 
         Dim current As Integer
 
         Try
 
             'Write the selected items to file
-            CurrentExtension = KillExistingFile(FilePath, ".sif")
+            sifFilePath = KillExistingFile(FilePath, ".sif")
 
             ' MakeSpecial picks the path. In the special case the target path is the one returned
             ' by KillExistingFile, which is the special-width file name.
@@ -73,7 +73,7 @@ Partial Public Class frmPanelBuilder
                 'write out special
 
                 'added multiple sif files according to width like order sheet pdf files
-                Save_SIF = Save_SIF_Parts(FileNumber, CurrentExtension, CInt(makeSpecialWidth()), "SPC")
+                Save_SIF = Save_SIF_Parts(FileNumber, sifFilePath, CInt(makeSpecialWidth()), "SPC")
                 ' Closes the shared number after the single special file has been written.
                 FileClose(FileNumber)
 
@@ -87,8 +87,8 @@ Partial Public Class frmPanelBuilder
                     If WidthOK(current) = True Then
                         ' Built with the same pattern KillExistingFile uses, so a standard file
                         ' replaces the one deleted there.
-                        CurrentExtension = FilePath & "\" & current & strPanelTypeName & ".sif"
-                        Save_SIF = Save_SIF_Parts(FileNumber, CurrentExtension, current, CatalogCode)
+                        sifFilePath = FilePath & "\" & current & strPanelTypeName & ".sif"
+                        Save_SIF = Save_SIF_Parts(FileNumber, sifFilePath, current, CatalogCode)
                     End If
                     ' Closes the shared number after each width step, whether or not a file was
                     ' written for it.
@@ -263,7 +263,7 @@ Partial Public Class frmPanelBuilder
                         PrintLine(fileNumber, "T2=" & strsifTag2)
                         ' For example, with name "P" and level 2, an inside tile gives "T3=PI2"
                         ' and an outside tile gives "T3=PO2".
-                        If bool_TAG1_IsColor Then
+                        If bool_TAG3_IsColor Then
                             PrintLine(fileNumber, "T3=" & FindTileColorLabel(currentTile.ButtonColor, i))
                         Else
                             If currentTile.PanelLocation = TSTPAD.PanelLocations.PanelInside Then

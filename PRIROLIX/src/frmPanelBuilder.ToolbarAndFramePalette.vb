@@ -407,7 +407,7 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>
     ''' Makes the two TAG 3 menu items mutually exclusive and records the choice both in
-    ''' bool_TAG1_IsColor and in the INI file. Each inner If always passes because its check box was
+    ''' bool_TAG3_IsColor and in the INI file. Each inner If always passes because its check box was
     ''' set on the line above.
     ''' </summary>
     Private Sub sifOption_Color(ByVal optionColor As Boolean)
@@ -415,14 +415,14 @@ Partial Public Class frmPanelBuilder
             mnuSIFTag3SideLevel.Checked = True
             If mnuSIFTag3SideLevel.Checked = True Then
                 mnuSIFTag3Color.Checked = False
-                bool_TAG1_IsColor = False
+                bool_TAG3_IsColor = False
                 INI_Write("Options", "TAG 3 Is Color", "False", strPathINI)
             End If
         Else
             mnuSIFTag3Color.Checked = True
             If mnuSIFTag3Color.Checked = True Then
                 mnuSIFTag3SideLevel.Checked = False
-                bool_TAG1_IsColor = True
+                bool_TAG3_IsColor = True
                 INI_Write("Options", "TAG 3 Is Color", "True", strPathINI)
             End If
         End If

@@ -173,9 +173,9 @@ Partial Public Class frmPanelBuilder
 
 
     'Tag 1 varaibles
-    Private bool_TAG1_IsColor As Boolean
+    Private bool_TAG3_IsColor As Boolean
     ''' <summary>
-    ''' Paired with bool_TAG1_IsColor. Both start False and can be set independently of each other.
+    ''' Paired with bool_TAG3_IsColor. Both start False and can be set independently of each other.
     ''' </summary>
     Private bool_TAG1 As Boolean
 

@@ -555,13 +555,13 @@ Partial Public Class frmPanelBuilder
 		ShowTips()
 	End Sub
 
-	Private Sub mnuSIFTag1SideLevel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSIFTag3SideLevel.Click
+	Private Sub mnuSIFTag3SideLevel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSIFTag3SideLevel.Click
 		' Despite the handler names, these serve the SIF Tag 3 items: the side-level item passes
 		' False and the colour item passes True to sifOption_Color.
 		sifOption_Color(False)
 	End Sub
 
-	Private Sub mnuSIFTag1Color_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSIFTag3Color.Click
+	Private Sub mnuSIFTag3Color_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSIFTag3Color.Click
 		sifOption_Color(True)
 	End Sub
 

@@ -56,7 +56,7 @@ Partial Public Class frmPanelBuilder
     ''' 0.85, then shows the markers again.
     ''' </summary>
     Private Sub PicturePanelType()
-        OptionCheckMarkerOff(False)
+        ShowOptionCheckMarkers(False)
         ' Lets the hidden markers repaint before the panel is captured; without it they could
         ' still show in the picture.
         System.Windows.Forms.Application.DoEvents()
@@ -65,7 +65,7 @@ Partial Public Class frmPanelBuilder
 
         bmpPanelType = mPanelBuilder.ResizedBitmap("0.85", bmpPanelType)
 
-        OptionCheckMarkerOff(True)
+        ShowOptionCheckMarkers(True)
 
     End Sub
 
@@ -92,23 +92,23 @@ Partial Public Class frmPanelBuilder
     ''' A True argument shows the option markers and False hides them, but only for placed tiles,
     ''' visible outside panels and a top trim other than N.
     ''' </summary>
-    Private Sub OptionCheckMarkerOff(ByVal taking As Boolean)
+    Private Sub ShowOptionCheckMarkers(ByVal bShow As Boolean)
         Dim i As Integer
 
         For i = 0 To 11
             If cTile(i).Placed = True Then
-                cTile(i).picOption.Visible = taking
+                cTile(i).picOption.Visible = bShow
             End If
         Next i
 
         For i = 0 To 1
             If Outsidepanel(i).Visible = True Then
-                outsidePic(i).Visible = taking
+                outsidePic(i).Visible = bShow
             End If
         Next i
 
         If cPanel(0).TopTrim <> cBELROLIOPanel.TopTrims.N Then
-            picTopTrimOption.Visible = taking
+            picTopTrimOption.Visible = bShow
         End If
 
     End Sub

@@ -233,13 +233,13 @@ Partial Public Class frmPanelBuilder
     ''' Handles mnuSIFTag3SideLevel and passes False to sifOption_Color; the paired color item below
     ''' passes True, so both choices go through that one routine.
     ''' </summary>
-    Private Sub mnuSIFTag1SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3SideLevel.Click
+    Private Sub mnuSIFTag3SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3SideLevel.Click
 
         sifOption_Color(False)
 
     End Sub
 
-    Private Sub mnuSIFTag1Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3Color.Click
+    Private Sub mnuSIFTag3Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag3Color.Click
 
         sifOption_Color(True)
 

@@ -253,7 +253,7 @@ Partial Public Class frmPanelBuilder
 
         ' Passing False hides the markers; the parameter value is assigned directly to their
         ' Visible property.
-        OptionCheckMarkerOff(False)
+        ShowOptionCheckMarkers(False)
         ' Lets the hidden markers repaint before the capture so they do not show in the image.
         Application.DoEvents()
         Dim captured As Bitmap = cCopy.GetFormImage(pnlType)
@@ -261,7 +261,7 @@ Partial Public Class frmPanelBuilder
         bmpPanelType = mComm.ResizedBitmap("0.85", captured)
         captured.Dispose()
         ' Shows the markers again once the bitmap has been taken.
-        OptionCheckMarkerOff(True)
+        ShowOptionCheckMarkers(True)
     End Sub
 
     ''' <summary>
@@ -284,19 +284,19 @@ Partial Public Class frmPanelBuilder
     ''' outside panels that are currently visible are changed, so markers on unplaced tiles or
     ''' hidden panels keep whatever state they had.
     ''' </summary>
-    Private Sub OptionCheckMarkerOff(ByVal taking As Boolean)
+    Private Sub ShowOptionCheckMarkers(ByVal bShow As Boolean)
         Dim rOptionPic As Integer
         ' Looping Variables
         ' remove the dashed rectangles
 
         For rOptionPic = 0 To 20
             If cTile(rOptionPic).Placed = True Then
-                cTile(rOptionPic).picOption.Visible = taking
+                cTile(rOptionPic).picOption.Visible = bShow
             End If
         Next rOptionPic
         For rOptionPic = 0 To 1
             If Outsidepanel(rOptionPic).Visible Then
-                outsidePic(rOptionPic).Visible = taking
+                outsidePic(rOptionPic).Visible = bShow
             End If
         Next rOptionPic
 
