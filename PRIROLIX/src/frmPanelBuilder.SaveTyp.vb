@@ -453,13 +453,13 @@ Partial Public Class frmPanelBuilder
     ''' passes WidthOK, it returns the default False.
     ''' </summary>
     Private Function Save_TYP(ByVal filePath As String) As Boolean
-        Dim tip As String = "", tFN As Integer, I As Integer
+        Dim typFilePath As String = "", tFN As Integer, I As Integer
         ' A single file number is reused for every file written, so it is closed after each width.
         tFN = FreeFile()
         Try
             ' The path returned here is used only as the target of the special-size file; width
             ' files build their own names.
-            tip = KillExistingFile(filePath, ".typ")
+            typFilePath = KillExistingFile(filePath, ".typ")
             ' Resetting the count empties the list, so repeated saves do not append to old
             ' entries.
             typeItem.itemTypeCount = -1
@@ -471,7 +471,7 @@ Partial Public Class frmPanelBuilder
             ' A special-size panel writes just one file at makeSpecialWidth with code "SPC" and
             ' skips the width loop.
             If MakeSpecial() Then
-                Save_TYP = Save_TYP_Parts(tFN, tip, CInt(makeSpecialWidth()), "SPC")
+                Save_TYP = Save_TYP_Parts(tFN, typFilePath, CInt(makeSpecialWidth()), "SPC")
                 FileClose(tFN)
                 Exit Function
             End If
@@ -481,8 +481,8 @@ Partial Public Class frmPanelBuilder
             ' other width.
             For I = 18 To 60 Step 6
                 If WidthOK(I) Then
-                    tip = filePath & "\" & I & strPanelTypeName & ".typ"
-                    Save_TYP = Save_TYP_Parts(tFN, tip, I, CatalogCode)
+                    typFilePath = filePath & "\" & I & strPanelTypeName & ".typ"
+                    Save_TYP = Save_TYP_Parts(tFN, typFilePath, I, CatalogCode)
                 End If
                 ' Runs on every pass, including widths that WidthOK rejects.
                 FileClose(tFN)

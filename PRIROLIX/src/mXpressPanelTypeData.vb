@@ -71,19 +71,19 @@ Module mXpressPanelTypeData
         ' Rows belong to the panel type when column 0 equals ImportPanelTypeName(pr). The results
         ' go to cPanel(0)'s frame grid and its GTable_Counter, FrameON_Level and FrameON_Counter.
         Dim trows As Integer = tableRows("PanelFrameOptions")
-        Dim lev, FINDMAXLEV, max As Integer
-        Dim ONS(,) As String
+        Dim lev, rowLevel, max As Integer
         Dim descriptions(,) As String
-        Dim frame_Type(,) As String
+        Dim Qty(,) As String
+        Dim optionGroup(,) As String
         Dim MaxOptionsTypeElement As Integer
         Dim TempOPVAL(,) As String
         Dim trow As Integer
         ' MaxColumns holds the largest option number counted so far. Starting it at -1 lets the
         ' first matching row count even when its number is 0.
         Dim MaxColumns As Integer = -1
-        ' FindMaxColumnIndex is where the copy pass resumes its scan, so each matching row is
+        ' nextRow is where the copy pass resumes its scan, so each matching row is
         ' consumed once, in table order.
-        Dim FindMaxColumnIndex As Integer
+        Dim nextRow As Integer
         With cPanel(0)
             For trow = 0 To trows - 1
                 If ImportPanelTypeName(pr) = PanelFrameOptionData(0, trow) Then
@@ -98,12 +98,12 @@ Module mXpressPanelTypeData
                     ' level. Other matching rows still update MaxOptionsTypeElement and PD but are
                     ' not counted.
                     If MaxOptionsTypeElement > MaxColumns Then
-                        FINDMAXLEV = ConvertStrToInt(PanelFrameOptionData(7, trow))
+                        rowLevel = ConvertStrToInt(PanelFrameOptionData(7, trow))
                         ' A level of 0 in column 7 opens a new group: GTable_Counter grows on top
                         ' of whatever the panel already held, and ReDim Preserve widens
                         ' FrameON_Level while keeping earlier counts. Example: option numbers 1,
                         ' 2, 3 with levels 0, 1, 0 give group 1 two levels and group 2 one level.
-                        If FINDMAXLEV = 0 Then
+                        If rowLevel = 0 Then
                             .GTable_Counter += 1
                             ReDim Preserve .FrameON_Level(.GTable_Counter)
                         End If
@@ -123,24 +123,24 @@ Module mXpressPanelTypeData
             ' The grids are sized (groups, final option number). Index 0 in both dimensions is
             ' never used, because every loop starts at 1.
             ReDim TempOPVAL(.GTable_Counter, MaxOptionsTypeElement)
-            ReDim ONS(.GTable_Counter, MaxOptionsTypeElement)
             ReDim descriptions(.GTable_Counter, MaxOptionsTypeElement)
-            ReDim frame_Type(.GTable_Counter, MaxOptionsTypeElement)
+            ReDim Qty(.GTable_Counter, MaxOptionsTypeElement)
+            ReDim optionGroup(.GTable_Counter, MaxOptionsTypeElement)
             ' The copy pass scans forward, for each group and level slot, to the next row of this
             ' type and takes columns 1, 2, 3 and 5. Slots are filled purely in table order, so the
             ' table must list a type's rows in group and level order. Any slots left after the
             ' rows run out stay Nothing.
             For max = 1 To .GTable_Counter
                 For lev = 1 To .FrameON_Level(max)
-                    For trow = FindMaxColumnIndex To trows - 1
+                    For trow = nextRow To trows - 1
                         If ImportPanelTypeName(pr) = PanelFrameOptionData(0, trow) Then
                             TempOPVAL(max, lev) = PanelFrameOptionData(1, trow)
-                            ONS(max, lev) = PanelFrameOptionData(2, trow)
-                            descriptions(max, lev) = PanelFrameOptionData(3, trow)
-                            frame_Type(max, lev) = PanelFrameOptionData(5, trow)
+                            descriptions(max, lev) = PanelFrameOptionData(2, trow)
+                            Qty(max, lev) = PanelFrameOptionData(3, trow)
+                            optionGroup(max, lev) = PanelFrameOptionData(5, trow)
                             ' Resuming after this row makes the next slot take the next matching
                             ' row rather than the same one.
-                            FindMaxColumnIndex = trow + 1
+                            nextRow = trow + 1
                             Exit For
                         End If
                     Next
@@ -173,7 +173,7 @@ Module mXpressPanelTypeData
                         Else
                             ' For the frame, the shown text in ODs comes from column 2, while OLs
                             ' below takes column 3.
-                            .sifdata.ODs(max, lev) = ONS(max, lev)
+                            .sifdata.ODs(max, lev) = descriptions(max, lev)
                         End If
                     Else
                         If TempOPVAL(max, lev) = "" Then
@@ -185,11 +185,11 @@ Module mXpressPanelTypeData
                         If .sifdata.ONs(max, lev) = "?" Then
                             .sifdata.ODs(max, lev) = "------ UNSELECTED ------"
                         Else
-                            .sifdata.ODs(max, lev) = ONS(max, lev)
+                            .sifdata.ODs(max, lev) = descriptions(max, lev)
                         End If
                     End If
-                    .sifdata.OLs(max, lev) = descriptions(max, lev)
-                    .sifdata.OGs(max, lev) = frame_Type(max, lev)
+                    .sifdata.OLs(max, lev) = Qty(max, lev)
+                    .sifdata.OGs(max, lev) = optionGroup(max, lev)
                 Next
             Next
         End With
@@ -201,10 +201,10 @@ Module mXpressPanelTypeData
     ''' the option number in column 2, PD in column 7 and the level in column 9.
     ''' </summary>
     Sub ImportingAddOnPanelOptions(ByVal pr As Integer, ByVal ar As Integer)
-        Dim lev, FINDMAXLEV, max As Integer
+        Dim lev, rowLevel, max As Integer
         Dim descriptions(,) As String = Nothing
         Dim Qty(,) As String = Nothing
-        Dim frame_Type(,) As String = Nothing
+        Dim optionGroup(,) As String = Nothing
         Dim MaxOptionsTypeElement As Integer
         Dim TempOPVAL(,) As String = Nothing
         Dim trow As Integer
@@ -212,7 +212,7 @@ Module mXpressPanelTypeData
         ' trowMAX plays the part of MaxColumns in the frame import. Its -1 start lets an option
         ' number of 0 be counted.
         Dim trowMAX As Integer = -1
-        Dim FindMaxColumnIndex As Integer
+        Dim nextRow As Integer
         With cPanel(cPanel(0).StackOnCount)
             For trow = 0 To trows - 1
                 ' A counted row must match the type name and also carry, in column 8, the add-on
@@ -223,8 +223,8 @@ Module mXpressPanelTypeData
                     MaxOptionsTypeElement = ConvertStrToInt(PanelAddOnOPtionData(2, trow))
                     .sifdata.PD = PanelAddOnOPtionData(7, trow)
                     If MaxOptionsTypeElement > trowMAX Then
-                        FINDMAXLEV = ConvertStrToInt(PanelAddOnOPtionData(9, trow))
-                        If FINDMAXLEV = 0 Then
+                        rowLevel = ConvertStrToInt(PanelAddOnOPtionData(9, trow))
+                        If rowLevel = 0 Then
                             .GTable_Counter += 1
                             ReDim Preserve .FrameON_Level(.GTable_Counter)
                         End If
@@ -240,10 +240,10 @@ Module mXpressPanelTypeData
             ReDim TempOPVAL(.GTable_Counter, MaxOptionsTypeElement)
             ReDim descriptions(.GTable_Counter, MaxOptionsTypeElement)
             ReDim Qty(.GTable_Counter, MaxOptionsTypeElement)
-            ReDim frame_Type(.GTable_Counter, MaxOptionsTypeElement)
+            ReDim optionGroup(.GTable_Counter, MaxOptionsTypeElement)
             For max = 1 To .GTable_Counter
                 For lev = 1 To .FrameON_Level(max)
-                    For trow = FindMaxColumnIndex To trows - 1
+                    For trow = nextRow To trows - 1
                         ' The copy pass matches on the type name and the column 8 add-on code,
                         ' as when counting. It takes the value from column 3, the
                         ' description from 4, the type from 5 and the quantity from 6.
@@ -251,8 +251,8 @@ Module mXpressPanelTypeData
                             TempOPVAL(max, lev) = PanelAddOnOPtionData(3, trow)
                             descriptions(max, lev) = PanelAddOnOPtionData(4, trow)
                             Qty(max, lev) = PanelAddOnOPtionData(6, trow)
-                            frame_Type(max, lev) = PanelAddOnOPtionData(5, trow)
-                            FindMaxColumnIndex = trow + 1
+                            optionGroup(max, lev) = PanelAddOnOPtionData(5, trow)
+                            nextRow = trow + 1
                             Exit For
                         End If
                     Next
@@ -295,7 +295,7 @@ Module mXpressPanelTypeData
                             .sifdata.ODs(max, lev) = descriptions(max, lev)
                         End If
                     End If
-                    .sifdata.OGs(max, lev) = frame_Type(max, lev)
+                    .sifdata.OGs(max, lev) = optionGroup(max, lev)
                     ' For add-ons OLs carries the quantity, where the frame grid stores its
                     ' description.
                     .sifdata.OLs(max, lev) = Qty(max, lev)
@@ -310,16 +310,16 @@ Module mXpressPanelTypeData
     ''' description, type and quantity are in columns 3 to 6.
     ''' </summary>
     Sub ImportingToptrimOptions(ByVal pr As Integer)
-        Dim lev, FINDMAXLEV, max As Integer
+        Dim lev, rowLevel, max As Integer
         Dim descriptions(,) As String
         Dim Qty(,) As String
-        Dim frame_Type(,) As String
+        Dim optionGroup(,) As String
         Dim MaxOptionsTypeElement As Integer
         Dim TempOPVAL(,) As String
         Dim trow As Integer
         Dim trows As Integer = tableRows("ToptrimOptions")
         Dim trowMAX As Integer = -1
-        Dim FindMaxColumnIndex As Integer
+        Dim nextRow As Integer
         With cPanel(0)
             For trow = 0 To trows - 1
                 If ImportPanelTypeName(pr) = PanelToptrimOptionData(0, trow) Then
@@ -327,10 +327,10 @@ Module mXpressPanelTypeData
                     ' PD is overwritten per match, so column 7 of the last matching row wins.
                     cPanel(0).TopTrimOption.PD = PanelToptrimOptionData(7, trow)
                     If MaxOptionsTypeElement > trowMAX Then
-                        FINDMAXLEV = ConvertStrToInt(PanelToptrimOptionData(8, trow))
+                        rowLevel = ConvertStrToInt(PanelToptrimOptionData(8, trow))
                         ' A level of 0 opens a new top trim group, added to any groups already on
                         ' the panel.
-                        If FINDMAXLEV = 0 Then
+                        If rowLevel = 0 Then
                             .TopTrim_Gtable_Counter += 1
                             ReDim Preserve .TopTrimON_Level(.TopTrim_Gtable_Counter)
                         End If
@@ -348,16 +348,16 @@ Module mXpressPanelTypeData
             ReDim TempOPVAL(.TopTrim_Gtable_Counter, MaxOptionsTypeElement)
             ReDim descriptions(.TopTrim_Gtable_Counter, MaxOptionsTypeElement)
             ReDim Qty(.TopTrim_Gtable_Counter, MaxOptionsTypeElement)
-            ReDim frame_Type(.TopTrim_Gtable_Counter, MaxOptionsTypeElement)
+            ReDim optionGroup(.TopTrim_Gtable_Counter, MaxOptionsTypeElement)
             For max = 1 To .TopTrim_Gtable_Counter
                 For lev = 1 To .TopTrimON_Level(max)
-                    For trow = FindMaxColumnIndex To trows - 1
+                    For trow = nextRow To trows - 1
                         If ImportPanelTypeName(pr) = PanelToptrimOptionData(0, trow) Then
                             TempOPVAL(max, lev) = PanelToptrimOptionData(3, trow)
                             descriptions(max, lev) = PanelToptrimOptionData(4, trow)
-                            frame_Type(max, lev) = PanelToptrimOptionData(5, trow)
+                            optionGroup(max, lev) = PanelToptrimOptionData(5, trow)
                             Qty(max, lev) = PanelToptrimOptionData(6, trow)
-                            FindMaxColumnIndex = trow + 1
+                            nextRow = trow + 1
                             Exit For
                         End If
                     Next
@@ -398,7 +398,7 @@ Module mXpressPanelTypeData
                             .TopTrimOption.ODs(max, lev) = descriptions(max, lev)
                         End If
                     End If
-                    .TopTrimOption.OGs(max, lev) = frame_Type(max, lev)
+                    .TopTrimOption.OGs(max, lev) = optionGroup(max, lev)
                     .TopTrimOption.OLs(max, lev) = Qty(max, lev)
                     ' Each slot's raw value and description are appended with a trailing space,
                     ' blanks included, and the strings are never cleared here. Example: values
@@ -417,14 +417,14 @@ Module mXpressPanelTypeData
     Sub ImportingPanelFrame(ByVal r As Integer)
         Dim newName As String
         Dim response As MsgBoxResult
-        Dim GFF, temp, trows As Integer
+        Dim badCharCount, temp, trows As Integer
         strPanelTypeName = PanelFrameData(0, r)
         cpanel(0).TypeDescription = PanelFrameData(1, r)
 
         ' CheckSpecialChar gives a count of forbidden characters. Any count above 0 offers the
         ' user the FindreplaceSpecialChar version of the name.
-        GFF = CheckSpecialChar(strPanelTypeName)
-        If GFF > 0 Then
+        badCharCount = CheckSpecialChar(strPanelTypeName)
+        If badCharCount > 0 Then
             newName = FindreplaceSpecialChar(strPanelTypeName)
             response = MsgBox("A panel type name cannot contain space  or any of the following characters: " & Chr(13) _
                 & "\ / : * ? '< > |" & Chr(13) _
@@ -489,15 +489,15 @@ Module mXpressPanelTypeData
         ' column 3, PD in 9 and the level in 10; the value is in 4, the description in 5, the type
         ' in 6 and the quantity in 7.
         Dim trows As Integer = tableRows("TypeElementOptions")
-        Dim lev, FINDMAXLEV, max As Integer
+        Dim lev, rowLevel, max As Integer
         Dim descriptions(,) As String
         Dim Qty(,) As String
-        Dim frame_Type(,) As String
+        Dim optionGroup(,) As String
         Dim MaxOptionsTypeElement As Integer
         Dim TempOPVAL(,) As String
         Dim trow As Integer
         Dim trowMAX As Integer = -1
-        Dim FindMaxColumnIndex As Integer
+        Dim nextRow As Integer
         With cTile(Index)
             For trow = 0 To trows - 1
                 If PanelElementData(0, er) = PanelTypeElementOptionData(0, trow) _
@@ -506,10 +506,10 @@ Module mXpressPanelTypeData
                     ' PD is overwritten per match, so column 9 of the last matching row wins.
                     cTile(Index).sifData.PD = PanelTypeElementOptionData(9, trow)
                     If MaxOptionsTypeElement > trowMAX Then
-                        FINDMAXLEV = ConvertStrToInt(PanelTypeElementOptionData(10, trow))
+                        rowLevel = ConvertStrToInt(PanelTypeElementOptionData(10, trow))
                         ' A level of 0 opens a new group on the tile, added to any it already
                         ' holds.
-                        If FINDMAXLEV = 0 Then
+                        If rowLevel = 0 Then
                             .GTable_Counter += 1
                             ReDim Preserve .TileON_Level(.GTable_Counter)
                         End If
@@ -523,21 +523,21 @@ Module mXpressPanelTypeData
             ReDim TempOPVAL(.GTable_Counter, MaxOptionsTypeElement)
             ReDim descriptions(.GTable_Counter, MaxOptionsTypeElement)
             ReDim Qty(.GTable_Counter, MaxOptionsTypeElement)
-            ReDim frame_Type(.GTable_Counter, MaxOptionsTypeElement)
+            ReDim optionGroup(.GTable_Counter, MaxOptionsTypeElement)
             For max = 1 To .GTable_Counter
                 For lev = 1 To .TileON_Level(max)
-                    For trow = FindMaxColumnIndex To trows - 1
+                    For trow = nextRow To trows - 1
                         If PanelElementData(0, er) = PanelTypeElementOptionData(0, trow) _
                            AndAlso typeID = PanelTypeElementOptionData(1, trow) Then
                             TempOPVAL(max, lev) = PanelTypeElementOptionData(4, trow)
 
                             descriptions(max, lev) = PanelTypeElementOptionData(5, trow)
                             Qty(max, lev) = PanelTypeElementOptionData(7, trow)
-                            frame_Type(max, lev) = PanelTypeElementOptionData(6, trow)
+                            optionGroup(max, lev) = PanelTypeElementOptionData(6, trow)
 
                             ' Resuming after this row hands the next slot the next matching row in
                             ' table order.
-                            FindMaxColumnIndex = trow + 1
+                            nextRow = trow + 1
                             Exit For
                         End If
                     Next
@@ -588,7 +588,7 @@ Module mXpressPanelTypeData
                         ' here.
                         .TileOptions &= TempOPVAL(max, lev) & " "
                         .TileOptionDescriptions &= descriptions(max, lev) & " "
-                        .sifData.OGs(max, lev) = frame_Type(max, lev)
+                        .sifData.OGs(max, lev) = optionGroup(max, lev)
                         .sifData.OLs(max, lev) = Qty(max, lev)
                     Next
                 Next
