@@ -505,8 +505,8 @@ Partial Public Class frmPanelBuilder
         ' Passes the type count to ShowPrintPreview, then shows frmPreview modally and shows this
         ' form again after it closes.
         ShowPrintPreview(SelectedListIndex)
-        Dim asd As New frmPreview
-        asd.ShowDialog()
+        Dim frmPrintPreview As New frmPreview
+        frmPrintPreview.ShowDialog()
         Me.Visible = True
         Preview = False
     End Sub

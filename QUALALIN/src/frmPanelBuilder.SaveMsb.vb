@@ -57,8 +57,8 @@ Partial Public Class frmPanelBuilder
                 sAttrAj = "BC"
             Case 5
 
-                Dim sSur As String
-                Dim sCur As String = Nothing
+                Dim sPsonValue As String
+                Dim sOptionNames As String = Nothing
                 Dim iCol As Integer
                 Dim iRow As Integer
 
@@ -69,29 +69,29 @@ Partial Public Class frmPanelBuilder
                     If .FrameON_Counter > 0 Then
                         For iCol = 1 To .GTable_Counter
                             For iRow = 1 To .FrameON_Level(iCol)
-                                ' sCur starts as Nothing, which VB treats as equal to "", so the
+                                ' sOptionNames starts as Nothing, which VB treats as equal to "", so the
                                 ' first value starts the string.
-                                If sCur = "" Then
-                                    sCur = "\" & .sifdata.ONs(iCol, iRow)
+                                If sOptionNames = "" Then
+                                    sOptionNames = "\" & .sifdata.ONs(iCol, iRow)
                                 Else
-                                    sCur = sCur + "\" & .sifdata.ONs(iCol, iRow)
+                                    sOptionNames = sOptionNames + "\" & .sifdata.ONs(iCol, iRow)
                                 End If
                             Next
                         Next
-                        sSur = sCur
+                        sPsonValue = sOptionNames
                     Else
                         'Catch Samples Without Options
-                        sSur = "\ \ \" & strPanelTypeName
+                        sPsonValue = "\ \ \" & strPanelTypeName
                     End If
                 End With
                 ' Every question mark is removed from the whole option string, for example "\A?\B"
                 ' becomes "\A\B".
-                If InStr(sSur, "?") > 0 Then
-                    sSur = Replace(sSur, "?", "")
+                If InStr(sPsonValue, "?") > 0 Then
+                    sPsonValue = Replace(sPsonValue, "?", "")
                 End If
                 sAttrTag = "PSON"
                 sAttrPrompt = "PSON"
-                sAttrVal = sSur
+                sAttrVal = sPsonValue
                 sAttrAj = "BC"
             Case 6
                 sAttrTag = "PSEC"
@@ -139,13 +139,13 @@ Partial Public Class frmPanelBuilder
     Public Function FindAtrValue(Widthh As Integer, AtrTag As String) As String
 
 
-        Dim varrNOT, varrPo, varrOT, varrPHStr, varrCapNumb As String
+        Dim varrStackOnCount, varrPo, varrOT, varrPHStr, varrCapNumb As String
 
         Dim varrWid As String
         Dim varrTPH As String
         Dim varrBH As String
 
-        varrNOT = ""
+        varrStackOnCount = ""
         varrPo = ""
         varrOT = ""
         varrPHStr = ""
@@ -158,20 +158,20 @@ Partial Public Class frmPanelBuilder
         varrBH = lblBaseHeight.Text
 
         ' The count is held as a string, and the comparisons below convert it back to a number.
-        varrNOT = CStr(cPanel(0).StackOnCount)
-        If varrNOT = 1 Then
+        varrStackOnCount = CStr(cPanel(0).StackOnCount)
+        If varrStackOnCount = 1 Then
             ' The height string comes from cPanel(1), the stacked panel, and is only computed when
             ' exactly one panel is stacked.
             varrPHStr = ConvertPanelHeight_PH_STR(cPanel(1).pHeight)
         End If
 
-        If varrNOT = 1 Then
-            FindAtrValue = "BELROLIO-" & varrWid & "-" & varrTPH & "-" & cPanel(0).TopCap.ToString & "-" & varrOT & "-" & varrBH & "-" & varrNOT & "-" & varrPHStr
+        If varrStackOnCount = 1 Then
+            FindAtrValue = "BELROLIO-" & varrWid & "-" & varrTPH & "-" & cPanel(0).TopCap.ToString & "-" & varrOT & "-" & varrBH & "-" & varrStackOnCount & "-" & varrPHStr
             Exit Function
         End If
 
-        If varrNOT = 0 Then
-            FindAtrValue = "BELROLIO-" & varrWid & "-" & varrTPH & "-" & cPanel(0).TopCap.ToString & "-" & varrOT & "-" & varrBH & "-" & varrNOT
+        If varrStackOnCount = 0 Then
+            FindAtrValue = "BELROLIO-" & varrWid & "-" & varrTPH & "-" & cPanel(0).TopCap.ToString & "-" & varrOT & "-" & varrBH & "-" & varrStackOnCount
             Exit Function
         End If
 
@@ -619,12 +619,12 @@ Partial Public Class frmPanelBuilder
         ' An empty type name returns False before the cursor or Wait flag change.
         If strPanelTypeName = "" Then Exit Function
         If Not Imported Then
-            Dim lenTyGsf As Integer
-            lenTyGsf = strPanelTypeName.Length
+            Dim lenTypeName As Integer
+            lenTypeName = strPanelTypeName.Length
 
             Dim iPgp As String = lblTotalHeight.Text
             ' Names longer than 20 characters are rejected.
-            If lenTyGsf > 20 Then SaveOK = False
+            If lenTypeName > 20 Then SaveOK = False
 
             If SaveOK = False Then
                 MsgBox("Panel Type name must no longer than 20 characters", MsgBoxStyle.Exclamation, "  Invalid Panel Type Name")

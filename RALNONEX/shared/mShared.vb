@@ -61,28 +61,28 @@ Public Module mShared
 	''' </summary>
 	Public Sub ShowPrintPreview(ByVal pnlIndex As Integer)
 		Dim nCount As Integer
-		Dim Data1 As String
-		Dim Data2 As String
+		Dim strLabels As String
+		Dim strLabelTops As String
 		Dim ErrExport As Exception
 		
 		Try
 			
-			Data1 = ""
-			Data2 = ""
+			strLabels = ""
+			strLabelTops = ""
 			Dim initialvalue1 As Integer = 1
 			Dim finalvalue1 As Integer = pnlIndex
 			
 			For nCount = initialvalue1 To finalvalue1
-				If Data1 = "" Then
-					Data1 = TileColorTextLabel(nCount)
-					Data2 = TileColorTextLabelTop(nCount)
+				If strLabels = "" Then
+					strLabels = TileColorTextLabel(nCount)
+					strLabelTops = TileColorTextLabelTop(nCount)
 				Else
-					Data1 = Data1 & ";" & TileColorTextLabel(nCount)
-					Data2 = Data2 & ";" & TileColorTextLabelTop(nCount)
+					strLabels = strLabels & ";" & TileColorTextLabel(nCount)
+					strLabelTops = strLabelTops & ";" & TileColorTextLabelTop(nCount)
 					
 				End If
 			Next nCount
-			GetColorText(Data1, Data2, pnlIndex)
+			GetColorText(strLabels, strLabelTops, pnlIndex)
 			
 			
 		Catch ErrExport

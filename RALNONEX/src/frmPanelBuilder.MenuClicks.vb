@@ -937,13 +937,13 @@ Partial Public Class frmPanelBuilder
     ''' editor exactly as New does, clearing typeChanged so the removed panel counts as unchanged.
     ''' </summary>
     Private Sub mnuDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDelete.Click
-        Dim strReverseName As String
+        Dim strLoadedTypeFile As String
         Dim i As Integer
 
-        strReverseName = Nothing
+        strLoadedTypeFile = Nothing
 
         ' The name match runs only when MultiselectedIndex returns more than 0; otherwise
-        ' strReverseName stays Nothing and the reset below cannot happen.
+        ' strLoadedTypeFile stays Nothing and the reset below cannot happen.
         SelectedListIndex = MultiselectedIndex()
 
         If SelectedListIndex > 0 Then
@@ -951,7 +951,7 @@ Partial Public Class frmPanelBuilder
                 ' Compares each SelectedTypes entry, up to the list's item count, with the loaded
                 ' panel name plus ".pty".
                 If SelectedTypes(i) = strPanelTypeName & ".pty" Then
-                    strReverseName = SelectedTypes(i)
+                    strLoadedTypeFile = SelectedTypes(i)
                 End If
             Next
         End If
@@ -960,7 +960,7 @@ Partial Public Class frmPanelBuilder
         DeletPanelTypeSelected(lstTypesList)
 
         'complebed the revers name
-        If strReverseName = strPanelTypeName & ".pty" Then
+        If strLoadedTypeFile = strPanelTypeName & ".pty" Then
             'subprogramming name
             ClearFrame()
             ClearFrameOptions()

@@ -297,9 +297,9 @@ Partial Public Class frmPanelBuilder
         Dim Y As Integer
         Dim strTxt As String
         Dim MouseLoc As System.Drawing.Point
-        Dim intPanelLevel, intTopOffset As Integer
-        Dim TileBoundsTop, TileBoundsBottom, TileBoundsWidth As Integer
-        Dim TileBoundsRight As Integer
+        Dim InsidePanelBottom, InsidePanelRight As Integer
+        Dim OutsidePanelBottom, TileBoundsBottom, TileRight As Integer
+        Dim OutsidePanelRight As Integer
 
 
         If Dragging Then
@@ -313,22 +313,22 @@ Partial Public Class frmPanelBuilder
             MouseLoc.Offset(mouseX + 2, mouseY + 2)
 
             ' Despite their names, these hold the tile's right edge and bottom edge.
-            TileBoundsWidth = cTile(Index).Left + cTile(Index).Width
+            TileRight = cTile(Index).Left + cTile(Index).Width
             TileBoundsBottom = cTile(Index).Top + cTile(Index).Height
 
-            ' Outside panel right and bottom edges in form coordinates; TileBoundsTop actually
+            ' Outside panel right and bottom edges in form coordinates; OutsidePanelBottom actually
             ' holds the bottom edge.
-            TileBoundsRight = Outsidepanel(0).Left + Outsidepanel(0).Width + panelLeft
-            TileBoundsTop = Outsidepanel(0).Top + Outsidepanel(0).Height + panelTop
+            OutsidePanelRight = Outsidepanel(0).Left + Outsidepanel(0).Width + panelLeft
+            OutsidePanelBottom = Outsidepanel(0).Top + Outsidepanel(0).Height + panelTop
 
-            ' intTopOffset is the inside panel's right edge. intPanelLevel reuses the outside
+            ' InsidePanelRight is the inside panel's right edge. InsidePanelBottom reuses the outside
             ' panel's bottom, so the inside test measures against the outside panel's bottom.
-            intTopOffset = Insidepanel(0).Left + Insidepanel(0).Width + panelLeft
-            intPanelLevel = TileBoundsTop
+            InsidePanelRight = Insidepanel(0).Left + Insidepanel(0).Width + panelLeft
+            InsidePanelBottom = OutsidePanelBottom
 
             'Outside Sizing
 
-            If (((TileBoundsWidth < TileBoundsRight + 3 And TileBoundsBottom < TileBoundsTop + 3 And (cTile(Index).Left > (Outsidepanel(0).Left - 3) + panelLeft And cTile(Index).Top > Outsidepanel(0).Top + panelTop))) And Outsidepanel(0).Visible = True) Then
+            If (((TileRight < OutsidePanelRight + 3 And TileBoundsBottom < OutsidePanelBottom + 3 And (cTile(Index).Left > (Outsidepanel(0).Left - 3) + panelLeft And cTile(Index).Top > Outsidepanel(0).Top + panelTop))) And Outsidepanel(0).Visible = True) Then
                 ' Reached when the tile lies within outside panel 0, with 3 pixels of slack on
                 ' left, right and bottom and none on top. For example, with Left 100, Width 200
                 ' and panelLeft 10, the tile's left must exceed 107 and its right must stay below
@@ -339,7 +339,7 @@ Partial Public Class frmPanelBuilder
 
                     CanNotPlace(Index)
                 End If
-            ElseIf ((TileBoundsWidth < intTopOffset + 3 And TileBoundsBottom < intPanelLevel + 3 And (cTile(Index).Left > (Insidepanel(0).Left - 3) + panelLeft And cTile(Index).Top > Insidepanel(0).Top + panelTop))) And Insidepanel(0).Visible = True Then
+            ElseIf ((TileRight < InsidePanelRight + 3 And TileBoundsBottom < InsidePanelBottom + 3 And (cTile(Index).Left > (Insidepanel(0).Left - 3) + panelLeft And cTile(Index).Top > Insidepanel(0).Top + panelTop))) And Insidepanel(0).Visible = True Then
 
                 ' Same test against inside panel 0. The outside test runs first, so a tile meeting
                 ' both is treated as outside.

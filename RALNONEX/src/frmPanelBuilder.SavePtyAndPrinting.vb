@@ -375,51 +375,51 @@ Partial Public Class frmPanelBuilder
     ''' inside tiles at 100 and 200 and another tile at 150 give "95|45,145".
     ''' </summary>
     Private Function ColorTextLabelTop() As String
-        Dim StringX As String
+        Dim strLabelTops As String
         Dim i As Integer
-        Dim Dcounter As Integer
-        Dim Scounter As Integer
+        Dim InsideIndex As Integer
+        Dim OutsideIndex As Integer
         ' Each array holds 21 entries, enough for every tile slot 0 to 20 even if all tiles fall
         ' in one group.
-        Dim inPlaces(20) As Integer
-        Dim outPlaces(20) As Integer
-        Dim outs As String
-        Dim inss As String
+        Dim OutsidePlaces(20) As Integer
+        Dim InsidePlaces(20) As Integer
+        Dim strInsideTops As String
+        Dim strOutsideTops As String
 
-        inss = ""
-        outs = ""
+        strOutsideTops = ""
+        strInsideTops = ""
 
         For i = 0 To 20
             If cTile(i).Placed Then
-                ' Inside tiles are collected into outPlaces and outs, so despite the names they
-                ' form the part after the bar.
+                ' Inside tiles are collected into InsidePlaces and strInsideTops, the part after the
+                ' bar.
                 If cTile(i).PanelLocation = RIEPAD.PanelLocations.PanelInside Then
-                    outPlaces(Dcounter) = cTile(i).Top - 55
-                    If outs = "" Then
-                        outs = CStr(outPlaces(Dcounter))
+                    InsidePlaces(InsideIndex) = cTile(i).Top - 55
+                    If strInsideTops = "" Then
+                        strInsideTops = CStr(InsidePlaces(InsideIndex))
                     Else
-                        outs = outs & "," & outPlaces(Dcounter)
+                        strInsideTops = strInsideTops & "," & InsidePlaces(InsideIndex)
                     End If
-                    Dcounter = Dcounter + 1
+                    InsideIndex = InsideIndex + 1
                 Else
-                    ' The Scounter and Dcounter counters start at 0 by default and advance only
+                    ' The OutsideIndex and InsideIndex counters start at 0 by default and advance only
                     ' for placed tiles.
-                    inPlaces(Scounter) = cTile(i).Top - 55
-                    If inss = "" Then
-                        inss = CStr(inPlaces(Scounter))
+                    OutsidePlaces(OutsideIndex) = cTile(i).Top - 55
+                    If strOutsideTops = "" Then
+                        strOutsideTops = CStr(OutsidePlaces(OutsideIndex))
                     Else
-                        inss = inss & "," & inPlaces(Scounter)
+                        strOutsideTops = strOutsideTops & "," & OutsidePlaces(OutsideIndex)
                     End If
 
-                    Scounter = Scounter + 1
+                    OutsideIndex = OutsideIndex + 1
                 End If
             End If
         Next
 
         ' When a group is empty, its side of the bar is blank, so with no placed tiles the result
         ' is "|".
-        StringX = inss & "|" & outs
-        ColorTextLabelTop = StringX
+        strLabelTops = strOutsideTops & "|" & strInsideTops
+        ColorTextLabelTop = strLabelTops
 
     End Function
 

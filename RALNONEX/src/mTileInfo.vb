@@ -375,7 +375,7 @@ Module mTileInfo
     ''' </summary>
     Public Sub CheckForStrays()
         Dim y As Integer
-        Dim CheckForString As Boolean
+        Dim tileFound As Boolean
 
         For y = 0 To 20
             With cTile(y)
@@ -385,7 +385,7 @@ Module mTileInfo
                     For other = 0 To 20
                         If other <> y And cTile(other).Placed = True Then
                             If cTile(other).Top > cTile(y).Top - 2 And cTile(other).Top < cTile(y).Top + 2 Then
-                                CheckForString = True
+                                tileFound = True
                                 Exit For
                             End If
                         End If
@@ -393,7 +393,7 @@ Module mTileInfo
 
                     ' Resets the flag after a match so the next tile starts its own search with
                     ' False.
-                    If CheckForString = False Then ClearTile(y) Else CheckForString = False
+                    If tileFound = False Then ClearTile(y) Else tileFound = False
 
                 End If
             End With
