@@ -21,7 +21,7 @@ Partial Public Class frmPanelBuilder
         Dim captured As Bitmap = cCopy.GetFormImage(pnlType)
         If bmpPanelType IsNot Nothing Then bmpPanelType.Dispose()
         bmpPanelType = ResizedBitmap("0.85", captured)
-        If captured IsNot bmpPanelType Then captured.Dispose()
+        captured.Dispose()
         ShowOptionCheckMarkers(True)
     End Sub
 

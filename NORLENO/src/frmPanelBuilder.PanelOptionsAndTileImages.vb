@@ -113,14 +113,10 @@ Partial Public Class frmPanelBuilder
     Private Sub PicturePanelType()
         ShowOptionCheckMarkers(False)
         Application.DoEvents()
-        If bmpPanelType IsNot Nothing Then
-            bmpPanelType.Dispose()
-            bmpPanelType = Nothing
-        End If
-        bmpPanelType = cCopy.GetFormImage(pnlType)
-        Dim captured As Image = bmpPanelType
-        bmpPanelType = ResizedBitmap(0.85, bmpPanelType)
-        If captured IsNot bmpPanelType Then captured.Dispose()
+        Dim captured As Bitmap = cCopy.GetFormImage(pnlType)
+        If bmpPanelType IsNot Nothing Then bmpPanelType.Dispose()
+        bmpPanelType = ResizedBitmap(0.85, captured)
+        captured.Dispose()
         ShowOptionCheckMarkers(True)
     End Sub
 
