@@ -118,6 +118,7 @@ INSERT INTO TypeHeaders VALUES
 INSERT INTO TypeElements VALUES
  (101, 101, 'PAA2636', 'Acoustic tile 26"H', 1, 0, 26), (102, 101, 'PTA0636', 'Tackable tile 6"H', 3, 0, 6),
  (103, 101, 'PAA2636', 'Acoustic tile 26"H', 1, 1, 26), (104, 101, 'TR36', 'Standard top trim', 1, 2, 4),
+ (107, 101, 'PX15', 'Add-on module 15"H', 2, 2, 15),
  (105, 102, 'PAA2636', 'Acoustic tile 26"H', 1, 0, 26), (106, 102, 'PAA2636', 'Acoustic tile 26"H', 1, 1, 26),
  (201, 201, 'KES30', 'Acoustic tile 30"H', 0, 0, 30), (202, 201, 'KEN30', 'Fabric tile 30"H', 0, 1, 30),
  (203, 201, 'KTR', 'Top trim, metal', 0, 2, 4), (204, 202, 'KEN30', 'Fabric tile 30"H', 0, 0, 30),

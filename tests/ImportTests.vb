@@ -85,6 +85,8 @@ Public Class ImportTests
         ImportTwo(f.mnuImport, dir, "36A - 36"" acoustic panel")
         Assert.True(IO.File.Exists(dir & "/36A.pty"))
         Assert.Contains("ON=PT1", IO.File.ReadAllText(dir & "/SIFFILES/3642P.sif"))
+        ' 42P's add-on (the add-on table's first row, stacked in slot 1) has no options, so it is flagged incomplete
+        Assert.Contains("OD=INCOMPLETE OPTIONS", IO.File.ReadAllText(dir & "/SIFFILES/3642P.sif"))
         f.lstTypesList.SelectedItem = "36A.pty"
         Run(f, "OpenPanelTypeSelected")
         Assert.Equal(LANLADOR.cTOSPanel.PanelHeights.PH_36, LANLADOR.cPanel(0).pHeight)

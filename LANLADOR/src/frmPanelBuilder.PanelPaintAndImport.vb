@@ -559,7 +559,7 @@ Partial Public Class frmPanelBuilder
                                             If ImportPanelTypeName(j) = PanelAddOnData(0, te2) Then
                                                 ImportingAddOnFrame(te2)
                                                 mXPressPanelTypeData.ImportingAddOnPanelOptions(j, te2)
-                                                If cPanel(te2).FrameON_Counter = 0 Then IncompleteOptions(True, te2)
+                                                If cPanel(cPanel(0).StackOnCount).FrameON_Counter = 0 Then IncompleteOptions(True, cPanel(0).StackOnCount)
                                             End If
                                         Next
                                     End If
