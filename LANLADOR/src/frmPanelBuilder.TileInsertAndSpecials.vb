@@ -49,12 +49,13 @@ Partial Public Class frmPanelBuilder
                 ReDim .sifData.OGs(1, 1)
                 ReDim .sifData.OLs(1, 1)
                 .FrameON_Level(1) = 1
-                ' Complete is cleared before the special test, so it stays False in both branches
-                ' even when the Complete image is shown.
+                ' Complete is cleared before the special test. A special frame sets it again below,
+                ' so it is not marked incomplete and matches the Complete image.
                 .Complete = False
                 .sifData.OGs(1, 1) = ""
                 .sifData.OLs(1, 1) = ""
                 If .Special.special Then
+                    .Complete = True
                     outsidePic(Index).Image = My.Resources.Resources.Complete
                 Else
                     .sifData.ONs(1, 1) = "??"
