@@ -108,6 +108,8 @@ Public Class ImportTests
         ImportTwo(f.mnuImport, dir, "36S - 36"" conventional panel")
         Assert.True(IO.File.Exists(dir & "/36U.pty"))
         Assert.Contains("ON=F3", IO.File.ReadAllText(dir & "/SIFFILES/3636U.sif"))
+        ' 36U's add-on (the add-on table's first row, stacked in slot 1) has no options, so it is flagged incomplete
+        Assert.Contains("OD=INCOMPLETE OPTIONS", IO.File.ReadAllText(dir & "/SIFFILES/3636U.sif"))
         f.lstTypesList.SelectedItem = "36S.pty"
         Run(f, "lstTypesList_DoubleClick", f.lstTypesList, EventArgs.Empty)
         With NORLENO.mDeclare.cPanel(0)

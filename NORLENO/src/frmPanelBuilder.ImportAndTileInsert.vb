@@ -311,15 +311,16 @@ Partial Public Class frmPanelBuilder
 
                                 '' For the ADD ON::  Loop here to import the frame parameters for the add- on at location j
                                 If a > 0 Then
-                                    ' The add-on row j is matched by type name; j is passed as the
-                                    ' row to ImportingAddOnPanelOptions and is also the cPanel
-                                    ' index whose option counter is checked.
+                                    ' The add-on row j is matched by type name and passed as the
+                                    ' row to ImportingAddOnPanelOptions, which fills the slot the
+                                    ' add-on was just added to, cPanel(0).StackOnCount; that slot's
+                                    ' option counter is checked.
                                     For j As Integer = 0 To a - 1
                                         If ImportPanelTypeName(i) = PanelAddOnData(0, j) Then
                                             ImportingAddOnFrame(j, PanelAddOnData(1, j), PanelAddOnData(2, j))
 
                                             mXpressPanelTypeData.ImportingAddOnPanelOptions(i, j)
-                                            If cPanel(j).FrameON_Counter = 0 Then IncompleteOptions(True, j)
+                                            If cPanel(cPanel(0).StackOnCount).FrameON_Counter = 0 Then IncompleteOptions(True, cPanel(0).StackOnCount)
 
                                         End If
 
