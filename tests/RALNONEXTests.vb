@@ -151,6 +151,15 @@ Public Class RALNONEXTests
     End Sub
 
     <Fact>
+    Public Sub ANineInchAddOnHasATwoDigitHeightInItsPartNumber()
+        Using a As New Answerer()
+            Assert.True(StartPB(IO.Path.GetTempPath()))
+        End Using
+        cPanel(0).AddOn_Add(cOBRELIAPanel.PanelHeights.PH_9, cOBRELIAPanel.Types.ClampOn_Screen)
+        Assert.Equal("JCT109xx", cPanel(1).PartNumber)
+    End Sub
+
+    <Fact>
     Public Sub DraggedTileIsPlacedOnBothFacesAndItsPropertiesShown()
         NewProject("R6")
         Dim f As frmPanelBuilder = OpenBuilder()

@@ -104,11 +104,11 @@ Module mPanelInfo
 		
 		Dim ThePartNumber As String
 		
-		' The part number is the height text exactly as passed, followed by the width text.
-		ThePartNumber = TheHeight & TheWidth
+		' The part number is the height text, padded to two digits, followed by the width text.
 		If TheHeight.Length = 1 Then
 			TheHeight = "0" & TheHeight
 		End If
+		ThePartNumber = TheHeight & TheWidth
 		
 		' Screen_Assembly gets the prefix "JX" and every other type gets "JCT1", so height "20"
 		' and width "36" on a non-screen type give "JCT12036".
