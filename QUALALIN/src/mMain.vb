@@ -37,10 +37,10 @@ Module mMain
 
 
     ''' <summary>
-    ''' Returns False when another process with the same name is running, or when any startup step
-    ''' throws after the error is shown. Otherwise it sizes the panels, records paths, runs the font
-    ''' and screen checks, writes the version and root directory to the INI file, sets up the ACAD
-    ''' colors and returns True.
+    ''' Returns False when another process with the same name is running, when the user declines to
+    ''' go on with large fonts, or when any startup step throws after the error is shown. Otherwise it
+    ''' sizes the panels, records paths, runs the font and screen checks, writes the version and root
+    ''' directory to the INI file, sets up the ACAD colors and returns True.
     ''' </summary>
     Public Function StartPB(ByVal tmpPath As String) As Boolean
 
@@ -66,8 +66,11 @@ Module mMain
             CatalogCode = "BELROLIO"
             strPathINI = GetWinPath() & "\" & inifileName & ".ini"
 
-            ' The return value is not checked, so startup goes on whichever answer the user gives.
-            UsingLargFont()
+            ' A No to carrying on with large fonts ends the start.
+            If UsingLargFont() Then
+                StartPB = False
+                Exit Function
+            End If
 
             ' Only the width is tested, so a 1024x600 screen passes.
             If Screen.PrimaryScreen.Bounds.Width < 800 Then

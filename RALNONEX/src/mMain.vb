@@ -37,7 +37,8 @@ Module mMain
 
             ' The INI path must be set before the INI_Write calls below use it.
             mDeclare.strPathINI = mComm.GetWinPath() & "\" & mDeclare.iniFileName & ".ini"
-            mFont.UsingLargFont()
+            ' A No to carrying on with large fonts ends the start.
+            If mFont.UsingLargFont() Then Return False
             If Windows.Forms.Screen.PrimaryScreen.Bounds.Width < 800 Then
 
                 MsgBox("Your current screen resolution is " & Screen.PrimaryScreen.Bounds.Width & "x" & Screen.PrimaryScreen.Bounds.Height & "." & vbCrLf & _
