@@ -128,7 +128,8 @@ INSERT INTO TypeElements VALUES
  (501, 501, 'UNESD22', 'Solid filler 22"H', 2, 0, 22),
  (502, 501, 'UNELF22', 'Tackable filler 22"H', 2, 1, 22), (503, 501, 'UNTT', 'Top trim', 1, 2, 4),
  (504, 502, 'UNELF22', 'Tackable filler 22"H', 2, 0, 22),
- (505, 502, 'UNESD22', 'Solid filler 22"H', 2, 1, 22), (506, 502, 'UNTT', 'Top trim', 1, 2, 4);
+ (505, 502, 'UNESD22', 'Solid filler 22"H', 2, 1, 22), (506, 502, 'UNTT', 'Top trim', 1, 2, 4),
+ (507, 502, 'UNPWDN22', 'Add-on window, double glazed 22"H', 1, 2, 22);
 INSERT INTO TypeElemFinishes VALUES
  (101, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (102, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (103, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0), (104, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0),

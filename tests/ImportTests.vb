@@ -136,6 +136,8 @@ Public Class ImportTests
         ImportTwo(f.mnuImport, dir, "29A - 29"" solid and tackable")
         Assert.True(IO.File.Exists(dir & "/29B.pty"))
         Assert.Contains("ON=LM2", IO.File.ReadAllText(dir & "/SIFFILES/3629B.sif"))
+        ' 29B's add-on window (the add-on table's first row, stacked in slot 1) has no options, so it is flagged incomplete
+        Assert.Contains("OD=INCOMPLETE OPTIONS", IO.File.ReadAllText(dir & "/SIFFILES/3629B.sif"))
         f.lstTypesList.SelectedItem = "29A.pty"
         Run(f, "OpenPanelTypeSelected")
         Assert.Equal("UNPER29xx", QUALALIN.cPanel(0).PartNumber)

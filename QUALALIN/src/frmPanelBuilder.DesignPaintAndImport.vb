@@ -496,8 +496,8 @@ Partial Public Class frmPanelBuilder
                                         If (ImportPanelTypeName(A) = PanelAddOnData(0, ao)) Then
                                             ImportingAddOnFrame(ao)
                                             ImportingAddOnPanelOptions(A, ao)
-                                            If cPanel(ao).FrameON_Counter = 0 Then
-                                                IncompleteOptions(True, ao)
+                                            If cPanel(cPanel(0).StackOnCount).FrameON_Counter = 0 Then
+                                                IncompleteOptions(True, cPanel(0).StackOnCount)
                                             End If
                                         End If
                                     Next
