@@ -125,6 +125,7 @@ INSERT INTO TypeElements VALUES
  (205, 202, 'KEN30', 'Fabric tile 30"H', 0, 1, 30), (206, 202, 'KPOW24', 'Add-on frame 24"H', 0, 2, 24),
  (401, 401, 'TTA15', 'Tackable tile 15"H', 2, 0, 15),
  (402, 402, 'THA15', 'Acoustic tile 15"H', 2, 0, 15), (403, 402, 'TTA15', 'Tackable tile 15"H', 1, 1, 15),
+ (404, 402, 'TPXD15', 'Add-on module frame TPM42 15"H', 1, 2, 15),
  (501, 501, 'UNESD22', 'Solid filler 22"H', 2, 0, 22),
  (502, 501, 'UNELF22', 'Tackable filler 22"H', 2, 1, 22), (503, 501, 'UNTT', 'Top trim', 1, 2, 4),
  (504, 502, 'UNELF22', 'Tackable filler 22"H', 2, 0, 22),
@@ -138,6 +139,7 @@ INSERT INTO TypeElemFinishes VALUES
  (203, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0), (204, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (205, 1, 'F3', 'Fabric, red', 'Fabric', '', 0), (401, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (402, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0), (403, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
+ (402, 2, '', 'Edge trim', 'Edge trim', '', 0),
  (501, 1, 'LM1', 'Laminate, grey', 'Surface', '', 0), (502, 1, 'F1', 'Fabric, blue', 'Fabric', '', 0),
  (503, 1, 'PT1', 'Paint, titanium', 'Finish', '', 0), (504, 1, 'F2', 'Fabric, sand', 'Fabric', '', 0),
  (505, 1, 'LM2', 'Laminate, maple', 'Surface', '10', 0), (506, 1, 'PT2', 'Paint, black', 'Finish', '', 0);

@@ -64,6 +64,11 @@ Public Class ImportTests
         ImportTwo(f.mnuImport, dir, "36R - 36"" raceway panel, tackable")
         Assert.True(IO.File.Exists(dir & "/42M.pty"))
         Assert.Contains("PN=TPMN4236", IO.File.ReadAllText(dir & "/SIFFILES/3642M.sif"))
+        ' 42M's 15" add-on (the add-on table's first row, stacked in slot 1) has no options, and its acoustic tile's
+        ' second option is blank: both are flagged incomplete; the add-on counts 15" in the total
+        Assert.Contains("OD=INCOMPLETE OPTIONS", IO.File.ReadAllText(dir & "/SIFFILES/3642M.sif"))
+        Assert.Contains("_tComplete=False", IO.File.ReadAllText(dir & "/42M.pty"))
+        Assert.Contains("TTH=57", IO.File.ReadAllText(dir & "/SIFFILES/3642M.typ"))
         f.lstTypesList.SelectedItem = "42M.pty"
         Run(f, "OpenPanelTypeSelected")
         Assert.Equal(PRIROLIX.cTSTPanel.PanelHeights.PH_42, PRIROLIX.cPanel(0).pHeight)

@@ -606,6 +606,7 @@ Partial Public Class frmPanelBuilder
 
         For count = 0 To 4
             cPanel(count) = New cTSTPanel
+            cPanel(count).Index = count
 
             Outsidepanel(count).Visible = False
             Insidepanel(count).Visible = False

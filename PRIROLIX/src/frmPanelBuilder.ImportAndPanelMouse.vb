@@ -416,13 +416,13 @@ Partial Public Class frmPanelBuilder
                                     'Find the add on panels of this panel type
                                     For r = 0 To RowCountAddOnFrame - 1
                                         ' Add-on rows match on column 0. The option check after
-                                        ' them uses cPanel(r), with the add-on row number r as the
-                                        ' panel index.
+                                        ' them uses the add-on's slot, cPanel(0).StackOnCount,
+                                        ' where ImportingAddOnPanelOptions wrote its options.
                                         If ImportPanelTypeName(tries) = PanelAddOnData(0, r) Then
                                             ImportingAddOnFrame(r)
                                             ImportingAddOnPanelOptions(tries, r)
-                                            If cPanel(r).FrameON_Counter = 0 Then _
-                                            IncompleteOptions(True, r)
+                                            If cPanel(cPanel(0).StackOnCount).FrameON_Counter = 0 Then _
+                                            IncompleteOptions(True, cPanel(0).StackOnCount)
                                         End If
                                     Next
                                 End If

@@ -557,12 +557,12 @@ Module mXpressPanelTypeData
 
                 For max = 1 To .GTable_Counter
                     For lev = 1 To .TileON_Level(max)
-                        ' Placeholders follow the other imports. However, a blank slot here does
-                        ' not set Complete back to False, so a tile stays Complete even with "??"
-                        ' or "?" entries.
+                        ' Placeholders follow the other imports, and as there a blank slot
+                        ' clears Complete.
                         If lev = MaxOptionsTypeElement Then
                             If TempOPVAL(max, lev) = "" Then
                                 .sifData.ONs(max, lev) = "??"
+                                .Complete = False
                             Else
                                 .sifData.ONs(max, lev) = TempOPVAL(max, lev)
                             End If
@@ -574,6 +574,7 @@ Module mXpressPanelTypeData
                         Else
                             If TempOPVAL(max, lev) = "" Then
                                 .sifData.ONs(max, lev) = "?"
+                                .Complete = False
                             Else
                                 .sifData.ONs(max, lev) = TempOPVAL(max, lev)
                             End If
